@@ -1,0 +1,61 @@
+Module DatoOgTid
+
+    'returkoder: 0: ok, 1: for kort tidspunkt, 2: ugyldigt start tidspunkt, 3: ugyldigt slut tidspunkt
+    Public Function BeregnTid(ByVal Start As String, ByVal Slut As String, ByRef Tid As Decimal) As Integer
+
+        Dim StartTimeH, StartTimeMin, SlutTimeH, SlutTimeMin, tidTotal, tidSum As Integer
+
+        Tid = 0
+        tidSum = 0
+
+        'format: 13:55
+
+        'laver klokkeslæt beregning
+        If Start.Length < 5 Or Slut.Length < 5 Then Return 1
+
+        StartTimeH = CInt(Mid(Start, 1, 2))
+        StartTimeMin = CInt(Mid(Start, 4, 2))
+        SlutTimeH = CInt(Mid(Slut, 1, 2))
+        SlutTimeMin = CInt(Mid(Slut, 4, 2))
+
+        If StartTimeH > 23 Or StartTimeMin > 59 Then
+            Return 2
+        End If
+
+        If SlutTimeH > 23 Or SlutTimeMin > 59 Then
+            Return 3
+        End If
+
+        If StartTimeMin > SlutTimeMin Then
+            StartTimeH = StartTimeH + 1
+            SlutTimeMin = SlutTimeMin + 60
+        End If
+
+        'hvis sluttidspunktet ligger efter midnat
+        If StartTimeH > SlutTimeH Then
+            SlutTimeH = SlutTimeH + 24
+        End If
+
+        tidTotal = SlutTimeMin - StartTimeMin
+        tidSum = SlutTimeH - StartTimeH
+
+        If tidTotal < 0 Then
+            tidSum = tidSum - 1
+            tidTotal = tidTotal + 60
+        End If
+
+        Tid = Math.Round(CDec(tidSum + (tidTotal / 60)), 2)
+
+        StartTimeH = Nothing
+        StartTimeMin = Nothing
+        SlutTimeH = Nothing
+        SlutTimeMin = Nothing
+        tidTotal = Nothing
+        tidSum = Nothing
+
+        Return 0
+
+
+    End Function
+
+End Module

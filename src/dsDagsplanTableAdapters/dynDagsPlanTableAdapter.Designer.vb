@@ -1,0 +1,271 @@
+Namespace dsDagsplanTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Class dynDagsPlanTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+        
+        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
+        
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Friend Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
+            Get
+                Return Me._transaction
+            End Get
+            Set
+                Me._transaction = value
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    Me.CommandCollection(i).Transaction = Me._transaction
+                    i = (i + 1)
+                Loop
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                    Me.Adapter.InsertCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
+                End If
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "dynDagsPlan"
+            tableMapping.ColumnMappings.Add("PassagerID", "PassagerID")
+            tableMapping.ColumnMappings.Add("KoreTurIdent", "KoreTurIdent")
+            tableMapping.ColumnMappings.Add("KorselIdent", "KorselIdent")
+            tableMapping.ColumnMappings.Add("MasterPassagerIdent", "MasterPassagerIdent")
+            tableMapping.ColumnMappings.Add("Dato", "Dato")
+            tableMapping.ColumnMappings.Add("AutoType", "AutoType")
+            tableMapping.ColumnMappings.Add("AutoDato", "AutoDato")
+            tableMapping.ColumnMappings.Add("KoreUger", "KoreUger")
+            tableMapping.ColumnMappings.Add("RekvirentIdent", "RekvirentIdent")
+            tableMapping.ColumnMappings.Add("KundeIdent", "KundeIdent")
+            tableMapping.ColumnMappings.Add("AntalPassagerer", "AntalPassagerer")
+            tableMapping.ColumnMappings.Add("AfgangTid", "AfgangTid")
+            tableMapping.ColumnMappings.Add("AnkomstTid", "AnkomstTid")
+            tableMapping.ColumnMappings.Add("Afgangsted", "Afgangsted")
+            tableMapping.ColumnMappings.Add("AnkomstSted", "AnkomstSted")
+            tableMapping.ColumnMappings.Add("Bemærkning", "Bemærkning")
+            tableMapping.ColumnMappings.Add("Distance", "Distance")
+            tableMapping.ColumnMappings.Add("Pris", "Pris")
+            tableMapping.ColumnMappings.Add("Gruppe", "Gruppe")
+            tableMapping.ColumnMappings.Add("Bagage", "Bagage")
+            tableMapping.ColumnMappings.Add("KundeNummer", "KundeNummer")
+            tableMapping.ColumnMappings.Add("KundeNavn", "KundeNavn")
+            tableMapping.ColumnMappings.Add("Status", "Status")
+            tableMapping.ColumnMappings.Add("SamkorselKode", "SamkorselKode")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = My.MySettings.Default.rdTPConnection
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(1) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT        KorePlanPassager.PassagerID, KorePlanPassager.KoreTurIdent, K"& _ 
+                "orePlanPassager.KorselIdent, KorePlanPassager.MasterPassagerIdent, KorePlanPassag"& _ 
+                "er.Dato, KorePlanPassager.AutoType, KorePlanPassager.AutoDato, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                  "& _ 
+                "       KorePlanPassager.KoreUger, KorePlanPassager.RekvirentIdent, KorePlanPassager.K"& _ 
+                "undeIdent, KorePlanPassager.AntalPassagerer, KorePlanPassager.AfgangTid, KorePlan"& _ 
+                "Passager.AnkomstTid, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         KorePlanPassager.Afgangsted, KorePlanPassager.Ankoms"& _ 
+                "tSted, KorePlanPassager.Bemærkning, KorePlanPassager.Distance, KorePlanPassager."& _ 
+                "Pris, KorePlanPassager.Gruppe, KorePlanPassager.Bagage, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Kor"& _ 
+                "ePlanPassager.KundeNummer, KorePlanPassager.KundeNavn, COALESCE (KorePlanPassager"& _ 
+                ".Status, 0) AS Status, Rekvirent.SamkorselKode" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM            KorePlanPa"& _ 
+                "ssager LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Rekvirent ON KorePlanPassager"& _ 
+                ".RekvirentIdent = Rekvirent.RekvirentID" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE        (KorePlanPassager.A"& _ 
+                "utoType = @AutoType) AND (KorePlanPassager.KoreUger = @KoreUge1 OR" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            "& _ 
+                "             KorePlanPassager.KoreUger = @KoreUge2) AND (NOT (KorePlanPassager.Passag"& _ 
+                "erID IN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                             (SELECT        MasterPassagerIdent" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                              "& _ 
+                " FROM            KorePlanPassager AS KorePlanPassager_1" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                     "& _ 
+                "          WHERE        (Dato = @Dato) AND (NOT (MasterPassagerIdent IS NULL))"& _ 
+                "))) AND (KorePlanPassager.Dato IS NULL) AND (@Dato BETWEEN COALESCE" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                  "& _ 
+                "           ((SELECT        StartDato AS Expr1" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 FROM  "& _ 
+                "          Kunder AS Kunder_3" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 WHERE   "& _ 
+                "     (KundeID = KorePlanPassager.KundeIdent)), DATEADD(dd, - 1, @Dato)) AND COALESCE" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                             ((SELE"& _ 
+                "CT        SlutDato" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 FROM            Kunder AS Kunde"& _ 
+                "r_2" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 WHERE        (KundeID = KorePlanPassager.Kun"& _ 
+                "deIdent)), DATEADD(dd, 1, @Dato))) AND (KorePlanPassager.MasterStartDato IS NULL"& _ 
+                " OR" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         KorePlanPassager.MasterStartDato <= "& _ 
+                "@Dato) AND (KorePlanPassager.MasterSlutDato IS NULL OR" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                   "& _ 
+                "      KorePlanPassager.MasterSlutDato >= @Dato) OR" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "               "& _ 
+                "          (KorePlanPassager.Dato = @Dato) AND (@Dato BETWEEN COALESCE" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "       "& _ 
+                "                      ((SELECT        StartDato AS Expr1" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            "& _ 
+                "                     FROM            Kunder AS Kunder_3" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "         "& _ 
+                "                        WHERE        (KundeID = KorePlanPassager.KundeIdent)), DATEADD(dd, "& _ 
+                "- 1, @Dato)) AND COALESCE" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                             ((SELECT        Slut"& _ 
+                "Dato" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 FROM            Kunder AS Kunder_2" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "& _ 
+                "             WHERE        (KundeID = KorePlanPassager.KundeIdent)), DATEADD(dd, 1,"& _ 
+                " @Dato))) OR" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         (KorePlanPassager.Dato = @Dato) AND "& _ 
+                "(KorePlanPassager.KundeIdent IS NULL OR" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         KorePlanPa"& _ 
+                "ssager.KundeIdent = 0)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "ORDER BY KorePlanPassager.AfgangTid, KorePlanP"& _ 
+                "assager.AnkomstTid"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AutoType", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "AutoType", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KoreUge1", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "KoreUger", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KoreUge2", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "KoreUger", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Dato", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "SELECT AfgangTid, Afgangsted, AnkomstSted, AnkomstTid, AntalPassagerer, AutoDato,"& _ 
+                " AutoType, Bagage, Bemærkning, Dato, Distance, Gruppe, KoreTurIdent, KoreUger, K"& _ 
+                "orselIdent, KundeIdent, KundeNavn, KundeNummer, MasterPassagerIdent, PassagerID,"& _ 
+                " Pris, RekvirentIdent, Status FROM KorePlanPassager WHERE (Dato = @Dato)"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Dato", Global.System.Data.SqlDbType.SmallDateTime, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "Dato", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsDagsplan.dynDagsPlanDataTable, ByVal AutoType As Global.System.Nullable(Of Integer), ByVal KoreUge1 As Global.System.Nullable(Of Integer), ByVal KoreUge2 As Global.System.Nullable(Of Integer), ByVal Dato As Date) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (AutoType.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(AutoType.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (KoreUge1.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(KoreUge1.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (KoreUge2.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(KoreUge2.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            Me.Adapter.SelectCommand.Parameters(3).Value = CType(Dato,Date)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillLaaste(ByVal dataTable As dsDagsplan.dynDagsPlanDataTable, ByVal Dato As Global.System.Nullable(Of Date)) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (Dato.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(Dato.Value,Date)
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+    End Class
+    
+End Namespace

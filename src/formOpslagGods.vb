@@ -1,0 +1,28 @@
+Imports System.Data.SqlClient
+
+Public Class formOpslagGods
+
+    Private Sub formOpslagGods_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Set the connection string before Fill so loading and saving use the configured database.
+        GodsTableAdapter.Connection.ConnectionString = calvaNex.rdSettings.Settings.rdConnStr
+        GodsTableAdapter.Fill(DsOpslagGods.Gods)
+    End Sub
+
+    Private Sub btnFortryd_Click(sender As Object, e As EventArgs) Handles btnFortryd.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnGem_Click(sender As Object, e As EventArgs) Handles btnGem.Click
+        Try
+            ' Validate and EndEdit push the cell still being edited into the dataset, so Update
+            ' also saves the last change.
+            Me.Validate()
+            Me.GodsBindingSource.EndEdit()
+            Me.GodsTableAdapter.Update(Me.DsOpslagGods)
+        Catch ex As SqlException
+            MessageBox.Show("Godset kan ikke slettes - det anvendes fortsat af kunder.", calvaNex.rdSettings.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        End Try
+    End Sub
+
+
+End Class

@@ -1,0 +1,59 @@
+Partial Class formPlanner
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Planner As calvaNex.Planner
+    Friend WithEvents TreeViewPlan As System.Windows.Forms.TreeView
+    Friend WithEvents KorePlanBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents KorePlanTableAdapter As calvaNex.PlannerTableAdapters.KorePlanTableAdapter
+    Friend WithEvents PassagererBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PassagererTableAdapter As calvaNex.PlannerTableAdapters.PassagererTableAdapter
+    Friend WithEvents TreeViewUnplanned As System.Windows.Forms.TreeView
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents Plandato As System.Windows.Forms.DateTimePicker
+    Friend WithEvents bsKoreTurPassagerer As System.Windows.Forms.BindingSource
+    Friend WithEvents VagterBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents VagterTableAdapter As calvaNex.PlannerTableAdapters.VagterTableAdapter
+    Friend WithEvents DsDagsplan As calvaNex.dsDagsplan
+    Friend WithEvents LabelUge As System.Windows.Forms.Label
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents TreeViewUnplanTure As System.Windows.Forms.TreeView
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonSoegPass As System.Windows.Forms.Button
+    Friend WithEvents TextBoxSoegPass As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonClearSoegPass As System.Windows.Forms.Button
+    Friend WithEvents SaveBilag As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents PlannedToolbar As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnOpdaterPlan As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnShowVogne As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnShowPassagerer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnShowTure As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnPlan2Excel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnPlan2PDF As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnEditPassager As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnForgaeves As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnUdeblevet As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnAflyst As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnKoert As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnKontantPris As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnSendBesked As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnDanBilag As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnReset As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnSpaerring As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripIkkePlanlagt As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripGroup As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnIPForgaeves As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnIPUdeblevet As System.Windows.Forms.ToolStripButton
+
+End Class
