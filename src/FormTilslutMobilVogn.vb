@@ -12,7 +12,7 @@ Public Class FormTilslutMobilVogn
             Else
                 Dim UserTable As New VagtPlan.UserDataTable
                 Dim UserTableAdapter As New VagtPlanTableAdapters.UserTableAdapter
-                UserTableAdapter.Connection.ConnectionString = rdSettings.rdLoginConnStr
+                UserTableAdapter.Connection.ConnectionString = rdSettings.Settings.rdLoginConnStr
                 Dim UserRow As VagtPlan.UserRow = UserTable.NewUserRow()
                 UserRow.CustID = My.Settings.Firma
                 UserRow.UserNavn = TextBoxBrugernavn.Text

@@ -98,7 +98,7 @@ Module Locking
     ''' data. The caller adds and saves it.
     ''' </summary>
     Private Function copyFare(ByVal source As dsLocking.KoreTurMasterRow, ByVal Dato As Date) As dsLocking.KoreTurLockedRow
-        taPrisInfo.Connection.ConnectionString = rdSettings.rdConnStr
+        taPrisInfo.Connection.ConnectionString = rdSettings.Settings.rdConnStr
         Dim Trg As dsLocking.KoreTurLockedRow = tblKoreTurLocked.NewKoreTurLockedRow
 
         Trg.Dato = Dato
@@ -191,9 +191,9 @@ Module Locking
     ''' </summary>
     Public Function createFare(ByVal PassagerID As Long, ByVal Dato As Date) As Long
 
-        taPrisInfo.Connection.ConnectionString = rdSettings.rdConnStr
-        taKoreTurLocked.Connection.ConnectionString = rdSettings.rdConnStr
-        taPassagerMaster.Connection.ConnectionString = rdSettings.rdConnStr
+        taPrisInfo.Connection.ConnectionString = rdSettings.Settings.rdConnStr
+        taKoreTurLocked.Connection.ConnectionString = rdSettings.Settings.rdConnStr
+        taPassagerMaster.Connection.ConnectionString = rdSettings.Settings.rdConnStr
 
         taPassagerMaster.Fill(tblPassagerMaster, PassagerID)
         Dim Passager As dsLocking.PassagerMasterRow = tblPassagerMaster.Rows.Item(0)
@@ -300,8 +300,8 @@ Module Locking
     ''' </summary>
     Private Function LockAllPassengers(ByVal sourceKoreturID As Long, ByVal destKoreTurID As Long, ByVal dato As Date) As Boolean
 
-        taPassagerMaster.Connection.ConnectionString = rdSettings.rdConnStr
-        taPassagerLocked.Connection.ConnectionString = rdSettings.rdConnStr
+        taPassagerMaster.Connection.ConnectionString = rdSettings.Settings.rdConnStr
+        taPassagerLocked.Connection.ConnectionString = rdSettings.Settings.rdConnStr
 
         taPassagerMaster.FillByFare(tblPassagerMaster, sourceKoreturID, dato, _
                 Weekday(dato), _
@@ -338,8 +338,8 @@ Module Locking
     ''' </summary>
     Public Function LockPassenger(ByVal PassengerID As Long, ByVal Dato As Date) As Long
 
-        taPassagerMaster.Connection.ConnectionString = rdSettings.rdConnStr
-        taPassagerLocked.Connection.ConnectionString = rdSettings.rdConnStr
+        taPassagerMaster.Connection.ConnectionString = rdSettings.Settings.rdConnStr
+        taPassagerLocked.Connection.ConnectionString = rdSettings.Settings.rdConnStr
 
         LockPassenger = 0
 
@@ -373,8 +373,8 @@ Module Locking
     ''' </summary>
     Public Function LockFare(ByVal KoreturIdent As Long, ByVal Dato As Date) As Long
 
-        taKoreTurMaster.Connection.ConnectionString = rdSettings.rdConnStr
-        taKoreTurLocked.Connection.ConnectionString = rdSettings.rdConnStr
+        taKoreTurMaster.Connection.ConnectionString = rdSettings.Settings.rdConnStr
+        taKoreTurLocked.Connection.ConnectionString = rdSettings.Settings.rdConnStr
 
         LockFare = 0
 
@@ -417,7 +417,7 @@ Module Locking
         Dage = DateDiff(DateInterval.Day, Today, Dato)
         If Not ((Dage < 0) OrElse (Dage > My.Settings.AutoLockDays)) OrElse Force Then
 
-            taOpenFares.Connection.ConnectionString = rdSettings.rdConnStr
+            taOpenFares.Connection.ConnectionString = rdSettings.Settings.rdConnStr
             taOpenFares.Fill(tblOpenFares, Weekday(Dato), (Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetWeekOfYear(Dato, Globalization.CalendarWeekRule.FirstFourDayWeek, DayOfWeek.Sunday) Mod 2) + 2, Dato)
             ' Trips are locked before loose passengers, so passengers on a trip are moved with it
             ' by LockAllPassengers. The recalculation then uses the locked trip's passengers.
@@ -425,7 +425,7 @@ Module Locking
                 recalcFare(LockFare(OpenFare.KoreTurID, Dato))
             Next
 
-            taOpenPassengers.Connection.ConnectionString = rdSettings.rdConnStr
+            taOpenPassengers.Connection.ConnectionString = rdSettings.Settings.rdConnStr
             taOpenPassengers.Fill(tblOpenPassengers, Weekday(Dato), (Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetWeekOfYear(Dato, Globalization.CalendarWeekRule.FirstFourDayWeek, DayOfWeek.Sunday) Mod 2) + 2, Dato)
             For Each OpenPassenger In tblOpenPassengers.Rows
                 LockPassenger(OpenPassenger.PassagerID, Dato)
@@ -443,7 +443,7 @@ Module Locking
     ''' </summary>
     Public Function Koretur2Vagt(ByVal Koretur As Long, ByVal Vagt As Long) As Integer
 
-        taKoreTurLocked.Connection.ConnectionString = rdSettings.rdConnStr
+        taKoreTurLocked.Connection.ConnectionString = rdSettings.Settings.rdConnStr
 
         i = taKoreTurLocked.Koretur2Vagt(Vagt, Koretur)
         Return i
@@ -456,7 +456,7 @@ Module Locking
     ''' </summary>
     Public Function Passenger2Fare(ByVal PassagerID As Long, ByVal KoreturID As Long) As Integer
 
-        taKoreTurLocked.Connection.ConnectionString = rdSettings.rdConnStr
+        taKoreTurLocked.Connection.ConnectionString = rdSettings.Settings.rdConnStr
 
         i = taKoreTurLocked.Passager2Koretur(KoreturID, PassagerID)
 
@@ -471,8 +471,8 @@ Module Locking
     ''' </summary>
     Public Sub recalcFare(ByVal KoreturID As Long)
 
-        TarecalcTur.Connection.ConnectionString = rdSettings.rdConnStr
-        tarecalcPass.Connection.ConnectionString = rdSettings.rdConnStr
+        TarecalcTur.Connection.ConnectionString = rdSettings.Settings.rdConnStr
+        tarecalcPass.Connection.ConnectionString = rdSettings.Settings.rdConnStr
 
         TarecalcTur.Fill(recalcTur, KoreturID)
 

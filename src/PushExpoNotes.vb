@@ -16,7 +16,7 @@ Module PushExpoNotes
         ' send URL, so PostAsync posts to an empty relative path.
         If client.BaseAddress Is Nothing Then
             With client
-                .BaseAddress = New Uri("https://push.example/api/notifications/send?access_token=YOUR_ACCESS_TOKEN")
+                .BaseAddress = New Uri(My.Settings.PushUrl)
                 .DefaultRequestHeaders.Accept.Clear()
                 .DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             End With

@@ -224,7 +224,7 @@ Public Class TaxaPlan
     Private Sub KundekortToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KundekortToolStripMenuItem.Click
         ' Each menu keeps one window per kind. A second click maximizes and activates that window
         ' instead of opening another.
-        If frmKundeKort Is Nothing Then
+        If frmKundeKort Is Nothing OrElse frmKundeKort.IsDisposed Then
             frmKundeKort = New formKundeKort With {
                 .MdiParent = Me,
                 .WindowState = FormWindowState.Maximized
@@ -237,7 +237,7 @@ Public Class TaxaPlan
     End Sub
 
     Private Sub RekvirenterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RekvirenterToolStripMenuItem.Click
-        If frmRekvirent Is Nothing Then
+        If frmRekvirent Is Nothing OrElse frmRekvirent.IsDisposed Then
             frmRekvirent = New formRekvirent With {
                 .MdiParent = Me,
                 .WindowState = FormWindowState.Maximized
@@ -250,7 +250,7 @@ Public Class TaxaPlan
     End Sub
 
     Private Sub OpsatningToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpsatningToolStripMenuItem.Click
-        If frmOpsatning Is Nothing Then
+        If frmOpsatning Is Nothing OrElse frmOpsatning.IsDisposed Then
             frmOpsatning = New formcalvaNexSettings With {
                 .MdiParent = Me,
                 .WindowState = FormWindowState.Maximized
@@ -267,7 +267,7 @@ Public Class TaxaPlan
     End Sub
 
     Private Sub PlanlægningToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PlanlægningToolStripMenuItem.Click
-        If frmPlanner Is Nothing Then
+        If frmPlanner Is Nothing OrElse frmPlanner.IsDisposed Then
             frmPlanner = New formPlanner With {
                 .MdiParent = Me,
                 .WindowState = FormWindowState.Maximized
@@ -280,7 +280,7 @@ Public Class TaxaPlan
     End Sub
 
     Private Sub ChaufforToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChaufforToolStripMenuItem.Click
-        If frmChauffor Is Nothing Then
+        If frmChauffor Is Nothing OrElse frmChauffor.IsDisposed Then
             frmChauffor = New FormChauffor With {
                 .MdiParent = Me,
                 .WindowState = FormWindowState.Maximized
@@ -308,7 +308,7 @@ Public Class TaxaPlan
     End Sub
 
     Private Sub UgeplanToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UgeplanToolStripMenuItem.Click
-        If frmUgePlan Is Nothing Then
+        If frmUgePlan Is Nothing OrElse frmUgePlan.IsDisposed Then
             frmUgePlan = New FormUgePlan With {
                 .MdiParent = Me,
                 .WindowState = FormWindowState.Maximized
@@ -322,7 +322,7 @@ Public Class TaxaPlan
     End Sub
 
     Private Sub BilagToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles BilagToolStripMenuItem1.Click
-        If frmDagensPriser Is Nothing Then
+        If frmDagensPriser Is Nothing OrElse frmDagensPriser.IsDisposed Then
             frmDagensPriser = New FormDagensPriser With {
                 .MdiParent = Me,
                 .WindowState = FormWindowState.Maximized
@@ -336,7 +336,7 @@ Public Class TaxaPlan
     End Sub
 
     Private Sub LønberegnerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LønberegnerToolStripMenuItem.Click
-        If frmLonBeregner Is Nothing Then
+        If frmLonBeregner Is Nothing OrElse frmLonBeregner.IsDisposed Then
             frmLonBeregner = New FormChaufforAfregning With {
                 .MdiParent = Me,
                 .WindowState = FormWindowState.Maximized

@@ -87,7 +87,7 @@ Module UgePlan
     Public Function sletPassagerUgeplan(PassagerID As Long, Dato As Date) As Integer
 
         ' slet ALLE planlagte passagerer på denne masterid
-        taEditPass.Connection.ConnectionString = rdSettings.rdConnStr
+        taEditPass.Connection.ConnectionString = rdSettings.Settings.rdConnStr
         taEditPass.frigoerFraMaster(PassagerID, Dato)
         taEditPass.Fill(tblEditPass, PassagerID, Dato)
         For Each P In tblEditPass.Rows
@@ -116,8 +116,8 @@ Module UgePlan
 
 
         ' nulstil tabeller
-        taEditPass.Connection.ConnectionString = rdSettings.rdConnStr
-        taEditTur.Connection.ConnectionString = rdSettings.rdConnStr
+        taEditPass.Connection.ConnectionString = rdSettings.Settings.rdConnStr
+        taEditTur.Connection.ConnectionString = rdSettings.Settings.rdConnStr
 
         ' først hent master for at kende kredsen
         taEditPass.FillMaster(tblOriginal, MasterPassagerID)

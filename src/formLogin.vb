@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Public Class formLogin
 
     Private Sub setLoginTime(ByVal UserID As Integer)
-        Dim connStr = rdSettings.rdLoginConnStr
+        Dim connStr = rdSettings.Settings.rdLoginConnStr
         Dim sqlConn As New System.Data.SqlClient.SqlConnection(connStr)
         Dim sqlCmd As New System.Data.SqlClient.SqlCommand("UPDATE [User] SET LoginTime = @parmDato, ProgVersion = '" & My.Application.Info.Version.Major.ToString _
                                                              & "." & My.Application.Info.Version.Minor.ToString _
@@ -29,7 +29,7 @@ Public Class formLogin
     End Sub
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        Dim sConnStr = rdSettings.rdLoginConnStr
+        Dim sConnStr = rdSettings.Settings.rdLoginConnStr
         Dim sSQLstr = "SELECT [User].UserID, [User].UserNavn, [User].LoginTime, [User].ChaufforID, [User].RekvirentID, " _
                       & "Cust.Connection, Cust.CustNavn, Cust.DriftStatus, Cust.Version " _
                       & "FROM [User] INNER JOIN Cust ON [User].CustID = Cust.CustID WHERE UserNavn = @parmNavn" _
@@ -47,17 +47,17 @@ Public Class formLogin
                 If (rdr.HasRows) Then
                     While (rdr.Read())
                         If Not IsDBNull(rdr.Item("LoginTime")) Then
-                            MessageBox.Show("Bruger " & rdr.Item("UserNavn").ToString() & " er allerede logget på.", rdSettings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            MessageBox.Show("Bruger " & rdr.Item("UserNavn").ToString() & " er allerede logget på.", rdSettings.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Else
                             Select Case CInt(rdr.Item("DriftStatus"))
                                 Case 0
 
                                 Case 1
-                                    MessageBox.Show("Betalingspåmindelse." & vbLf & vbLf & "Du har vist glemt at betale licensafgift." & vbLf & vbLf & "Beløbet bedes indbetalt snarest.", rdSettings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                                    MessageBox.Show("Betalingspåmindelse." & vbLf & vbLf & "Du har vist glemt at betale licensafgift." & vbLf & vbLf & "Beløbet bedes indbetalt snarest.", rdSettings.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Information)
                                 Case 2
-                                    MessageBox.Show("Betalingspåmindelse II." & vbLf & vbLf & "Licensafgiften er endnu ikke betalt." & vbLf & vbLf & "Beløbet bedes indbetalt snarest - dog inden 5 dage." & vbLf & "Sker dette ikke, lukkes adgangen til systemet uden yderligere varsel.", rdSettings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                                    MessageBox.Show("Betalingspåmindelse II." & vbLf & vbLf & "Licensafgiften er endnu ikke betalt." & vbLf & vbLf & "Beløbet bedes indbetalt snarest - dog inden 5 dage." & vbLf & "Sker dette ikke, lukkes adgangen til systemet uden yderligere varsel.", rdSettings.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Information)
                                 Case 3
-                                    MessageBox.Show("Adgang til systemet er lukket." & vbLf & vbLf & "Kontakt Fjordsoft" & vbLf & vbLf & "Telefon 1234 5678  -  mail: support@fjordsoft.example", rdSettings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                                    MessageBox.Show("Adgang til systemet er lukket." & vbLf & vbLf & "Kontakt Fjordsoft" & vbLf & vbLf & "Telefon 1234 5678  -  mail: support@fjordsoft.example", rdSettings.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Information)
                                     OK.Enabled = False
                                     Exit Sub
                             End Select
@@ -79,23 +79,23 @@ Public Class formLogin
                                 My.Settings.RekvirentID = CInt(rdr.Item("RekvirentID"))
                             End If
 
-                            rdSettings.rdConnStr = rdr.Item("Connection").ToString()
+                            rdSettings.Settings.rdConnStr = rdr.Item("Connection").ToString()
                             setLoginTime(rdr.Item("UserID"))
                             DialogResult = Windows.Forms.DialogResult.OK
                             Me.Close()
                         End If
                     End While
                 Else
-                    MessageBox.Show("Loginoplysningerne er forkerte.", rdSettings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("Loginoplysningerne er forkerte.", rdSettings.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
             Catch sex As System.Data.SqlClient.SqlException
                 MessageBox.Show("Der kan ikke etableres forbindelse til data-serveren." _
                     & vbLf & "Afslut programmet og prøv igen senere." _
                     & vbLf & vbLf & "Hvis problemet fortsætter, kontakt Fjordsoft" _
-                                , rdSettings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                , rdSettings.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Catch ex As Exception
-                MessageBox.Show("rdForening.btnLogin_Click:" & ex.Message, rdSettings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("rdForening.btnLogin_Click:" & ex.Message, rdSettings.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End Using
 

@@ -1,7 +1,7 @@
 Namespace rdSettings
 Friend NotInheritable Class Settings
     Public Shared rdConnStr As String
-    Public Shared rdLoginConnStr As String = "Data Source=db.example;Initial Catalog=database;User ID=user;Password=<password>"
+    Public Shared rdLoginConnStr As String = My.Settings.rdtpLoginConnection
     Public Shared constPROGRAMNAVN As String = "calvaNex"
 
     ''' <summary>

@@ -1,0 +1,3962 @@
+﻿Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("dsChaufforSetup"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class dsChaufforSetup
+    Inherits Global.System.Data.DataSet
+
+    Private tableChauffor As ChaufforDataTable
+
+    Private tableUser As UserDataTable
+
+    Private tableChaufforTimeSats As ChaufforTimeSatsDataTable
+
+    Private tableChaufforList As ChaufforListDataTable
+
+    Private tableChaufforLogin As ChaufforLoginDataTable
+
+    Private tablechAfregningGruppe As chAfregningGruppeDataTable
+
+    Private tablechKilometerSatser As chKilometerSatserDataTable
+
+    Private tablechKilometerSatserEdit As chKilometerSatserEditDataTable
+
+    Private tableChaufforKorselTimeSatser As ChaufforKorselTimeSatserDataTable
+
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Chauffor() As ChaufforDataTable
+        Get
+            Return Me.tableChauffor
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property User() As UserDataTable
+        Get
+            Return Me.tableUser
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property ChaufforTimeSats() As ChaufforTimeSatsDataTable
+        Get
+            Return Me.tableChaufforTimeSats
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property ChaufforList() As ChaufforListDataTable
+        Get
+            Return Me.tableChaufforList
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property ChaufforLogin() As ChaufforLoginDataTable
+        Get
+            Return Me.tableChaufforLogin
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property chAfregningGruppe() As chAfregningGruppeDataTable
+        Get
+            Return Me.tablechAfregningGruppe
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property chKilometerSatser() As chKilometerSatserDataTable
+        Get
+            Return Me.tablechKilometerSatser
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property chKilometerSatserEdit() As chKilometerSatserEditDataTable
+        Get
+            Return Me.tablechKilometerSatserEdit
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property ChaufforKorselTimeSatser() As ChaufforKorselTimeSatserDataTable
+        Get
+            Return Me.tableChaufforKorselTimeSatser
+        End Get
+    End Property
+
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As dsChaufforSetup = CType(MyBase.Clone,dsChaufforSetup)
+        cln.InitVars
+        Return cln
+    End Function
+
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableChauffor = CType(MyBase.Tables("Chauffor"),ChaufforDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableChauffor) Is Nothing) Then
+                Me.tableChauffor.InitVars
+            End If
+        End If
+        Me.tableUser = CType(MyBase.Tables("User"),UserDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableUser) Is Nothing) Then
+                Me.tableUser.InitVars
+            End If
+        End If
+        Me.tableChaufforTimeSats = CType(MyBase.Tables("ChaufforTimeSats"),ChaufforTimeSatsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableChaufforTimeSats) Is Nothing) Then
+                Me.tableChaufforTimeSats.InitVars
+            End If
+        End If
+        Me.tableChaufforList = CType(MyBase.Tables("ChaufforList"),ChaufforListDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableChaufforList) Is Nothing) Then
+                Me.tableChaufforList.InitVars
+            End If
+        End If
+        Me.tableChaufforLogin = CType(MyBase.Tables("ChaufforLogin"),ChaufforLoginDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableChaufforLogin) Is Nothing) Then
+                Me.tableChaufforLogin.InitVars
+            End If
+        End If
+        Me.tablechAfregningGruppe = CType(MyBase.Tables("chAfregningGruppe"),chAfregningGruppeDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablechAfregningGruppe) Is Nothing) Then
+                Me.tablechAfregningGruppe.InitVars
+            End If
+        End If
+        Me.tablechKilometerSatser = CType(MyBase.Tables("chKilometerSatser"),chKilometerSatserDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablechKilometerSatser) Is Nothing) Then
+                Me.tablechKilometerSatser.InitVars
+            End If
+        End If
+        Me.tablechKilometerSatserEdit = CType(MyBase.Tables("chKilometerSatserEdit"),chKilometerSatserEditDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablechKilometerSatserEdit) Is Nothing) Then
+                Me.tablechKilometerSatserEdit.InitVars
+            End If
+        End If
+        Me.tableChaufforKorselTimeSatser = CType(MyBase.Tables("ChaufforKorselTimeSatser"),ChaufforKorselTimeSatserDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableChaufforKorselTimeSatser) Is Nothing) Then
+                Me.tableChaufforKorselTimeSatser.InitVars
+            End If
+        End If
+    End Sub
+
+    Private Sub InitClass()
+        Me.DataSetName = "dsChaufforSetup"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/dsChaufforSetup.xsd"
+        Me.EnforceConstraints = true
+        Me.tableChauffor = New ChaufforDataTable()
+        MyBase.Tables.Add(Me.tableChauffor)
+        Me.tableUser = New UserDataTable()
+        MyBase.Tables.Add(Me.tableUser)
+        Me.tableChaufforTimeSats = New ChaufforTimeSatsDataTable()
+        MyBase.Tables.Add(Me.tableChaufforTimeSats)
+        Me.tableChaufforList = New ChaufforListDataTable()
+        MyBase.Tables.Add(Me.tableChaufforList)
+        Me.tableChaufforLogin = New ChaufforLoginDataTable()
+        MyBase.Tables.Add(Me.tableChaufforLogin)
+        Me.tablechAfregningGruppe = New chAfregningGruppeDataTable()
+        MyBase.Tables.Add(Me.tablechAfregningGruppe)
+        Me.tablechKilometerSatser = New chKilometerSatserDataTable()
+        MyBase.Tables.Add(Me.tablechKilometerSatser)
+        Me.tablechKilometerSatserEdit = New chKilometerSatserEditDataTable()
+        MyBase.Tables.Add(Me.tablechKilometerSatserEdit)
+        Me.tableChaufforKorselTimeSatser = New ChaufforKorselTimeSatserDataTable()
+        MyBase.Tables.Add(Me.tableChaufforKorselTimeSatser)
+    End Sub
+
+    Private Function ShouldSerializeChauffor() As Boolean
+        Return false
+    End Function
+
+    Private Function ShouldSerializeUser() As Boolean
+        Return false
+    End Function
+
+    Private Function ShouldSerializeChaufforTimeSats() As Boolean
+        Return false
+    End Function
+
+    Private Function ShouldSerializeChaufforList() As Boolean
+        Return false
+    End Function
+
+    Private Function ShouldSerializeChaufforLogin() As Boolean
+        Return false
+    End Function
+
+    Private Function ShouldSerializechAfregningGruppe() As Boolean
+        Return false
+    End Function
+
+    Private Function ShouldSerializechKilometerSatser() As Boolean
+        Return false
+    End Function
+
+    Private Function ShouldSerializechKilometerSatserEdit() As Boolean
+        Return false
+    End Function
+
+    Private Function ShouldSerializeChaufforKorselTimeSatser() As Boolean
+        Return false
+    End Function
+
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+
+    Public Delegate Sub ChaufforRowChangeEventHandler(ByVal sender As Object, ByVal e As ChaufforRowChangeEvent)
+
+    Public Delegate Sub UserRowChangeEventHandler(ByVal sender As Object, ByVal e As UserRowChangeEvent)
+
+    Public Delegate Sub ChaufforTimeSatsRowChangeEventHandler(ByVal sender As Object, ByVal e As ChaufforTimeSatsRowChangeEvent)
+
+    Public Delegate Sub ChaufforListRowChangeEventHandler(ByVal sender As Object, ByVal e As ChaufforListRowChangeEvent)
+
+    Public Delegate Sub ChaufforLoginRowChangeEventHandler(ByVal sender As Object, ByVal e As ChaufforLoginRowChangeEvent)
+
+    Public Delegate Sub chAfregningGruppeRowChangeEventHandler(ByVal sender As Object, ByVal e As chAfregningGruppeRowChangeEvent)
+
+    Public Delegate Sub chKilometerSatserRowChangeEventHandler(ByVal sender As Object, ByVal e As chKilometerSatserRowChangeEvent)
+
+    Public Delegate Sub chKilometerSatserEditRowChangeEventHandler(ByVal sender As Object, ByVal e As chKilometerSatserEditRowChangeEvent)
+
+    Public Delegate Sub ChaufforKorselTimeSatserRowChangeEventHandler(ByVal sender As Object, ByVal e As ChaufforKorselTimeSatserRowChangeEvent)
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class ChaufforDataTable
+        Inherits Global.System.Data.TypedTableBase(Of ChaufforRow)
+
+        Private columnChaufforID As Global.System.Data.DataColumn
+
+        Private columnChaufforNavn As Global.System.Data.DataColumn
+
+        Private columnPriskode As Global.System.Data.DataColumn
+
+        Private columnKmSatsType As Global.System.Data.DataColumn
+
+        Private columnProvision As Global.System.Data.DataColumn
+
+        Private columnKorselTimeSatsType As Global.System.Data.DataColumn
+
+        Private columnVarkstedTimeSatsType As Global.System.Data.DataColumn
+
+        Private columnAndetTimeSatsType As Global.System.Data.DataColumn
+
+        Private columnKmProvision As Global.System.Data.DataColumn
+
+        Private columnFastKilometerAfregning As Global.System.Data.DataColumn
+
+        Private columnFastKilometerSats As Global.System.Data.DataColumn
+
+        Private columnFastTimeAfregning As Global.System.Data.DataColumn
+
+        Private columnFastTimeSats As Global.System.Data.DataColumn
+
+        Private columnRekvirentAfregning As Global.System.Data.DataColumn
+
+        Private columnAktiv As Global.System.Data.DataColumn
+
+        Private columnTimeStamp As Global.System.Data.DataColumn
+
+        Private columnAflonning As Global.System.Data.DataColumn
+
+        Private columnUgeVagter As Global.System.Data.DataColumn
+
+        Private columnUgeTimer As Global.System.Data.DataColumn
+
+        Private columnBeregnLon As Global.System.Data.DataColumn
+
+        Private columnHideOmsatning As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Chauffor"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property ChaufforIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChaufforID
+            End Get
+        End Property
+
+        Public ReadOnly Property ChaufforNavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChaufforNavn
+            End Get
+        End Property
+
+        Public ReadOnly Property PriskodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPriskode
+            End Get
+        End Property
+
+        Public ReadOnly Property KmSatsTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKmSatsType
+            End Get
+        End Property
+
+        Public ReadOnly Property ProvisionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProvision
+            End Get
+        End Property
+
+        Public ReadOnly Property KorselTimeSatsTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKorselTimeSatsType
+            End Get
+        End Property
+
+        Public ReadOnly Property VarkstedTimeSatsTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVarkstedTimeSatsType
+            End Get
+        End Property
+
+        Public ReadOnly Property AndetTimeSatsTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAndetTimeSatsType
+            End Get
+        End Property
+
+        Public ReadOnly Property KmProvisionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKmProvision
+            End Get
+        End Property
+
+        Public ReadOnly Property FastKilometerAfregningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFastKilometerAfregning
+            End Get
+        End Property
+
+        Public ReadOnly Property FastKilometerSatsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFastKilometerSats
+            End Get
+        End Property
+
+        Public ReadOnly Property FastTimeAfregningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFastTimeAfregning
+            End Get
+        End Property
+
+        Public ReadOnly Property FastTimeSatsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFastTimeSats
+            End Get
+        End Property
+
+        Public ReadOnly Property RekvirentAfregningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRekvirentAfregning
+            End Get
+        End Property
+
+        Public ReadOnly Property AktivColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAktiv
+            End Get
+        End Property
+
+        Public ReadOnly Property TimeStampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimeStamp
+            End Get
+        End Property
+
+        Public ReadOnly Property AflonningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAflonning
+            End Get
+        End Property
+
+        Public ReadOnly Property UgeVagterColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUgeVagter
+            End Get
+        End Property
+
+        Public ReadOnly Property UgeTimerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUgeTimer
+            End Get
+        End Property
+
+        Public ReadOnly Property BeregnLonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBeregnLon
+            End Get
+        End Property
+
+        Public ReadOnly Property HideOmsatningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHideOmsatning
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforRow
+            Get
+                Return CType(Me.Rows(index),ChaufforRow)
+            End Get
+        End Property
+
+        Public Event ChaufforRowChanging As ChaufforRowChangeEventHandler
+
+        Public Event ChaufforRowChanged As ChaufforRowChangeEventHandler
+
+        Public Event ChaufforRowDeleting As ChaufforRowChangeEventHandler
+
+        Public Event ChaufforRowDeleted As ChaufforRowChangeEventHandler
+
+        Public Overloads Sub AddChaufforRow(ByVal row As ChaufforRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddChaufforRow(ByVal ChaufforNavn As String, ByVal Priskode As Integer, ByVal KmSatsType As Integer, ByVal Provision As Integer, ByVal KorselTimeSatsType As Integer, ByVal VarkstedTimeSatsType As Integer, ByVal AndetTimeSatsType As Integer, ByVal KmProvision As Boolean, ByVal FastKilometerAfregning As Boolean, ByVal FastKilometerSats As Integer, ByVal FastTimeAfregning As Boolean, ByVal FastTimeSats As Integer, ByVal RekvirentAfregning As Boolean, ByVal Aktiv As Boolean, ByVal TimeStamp As Byte(), ByVal Aflonning As Integer, ByVal UgeVagter As Integer, ByVal UgeTimer As Decimal, ByVal BeregnLon As Boolean, ByVal HideOmsatning As Boolean) As ChaufforRow
+            Dim rowChaufforRow As ChaufforRow = CType(Me.NewRow,ChaufforRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, ChaufforNavn, Priskode, KmSatsType, Provision, KorselTimeSatsType, VarkstedTimeSatsType, AndetTimeSatsType, KmProvision, FastKilometerAfregning, FastKilometerSats, FastTimeAfregning, FastTimeSats, RekvirentAfregning, Aktiv, TimeStamp, Aflonning, UgeVagter, UgeTimer, BeregnLon, HideOmsatning}
+            rowChaufforRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowChaufforRow)
+            Return rowChaufforRow
+        End Function
+
+        Public Function FindByChaufforID(ByVal ChaufforID As Integer) As ChaufforRow
+            Return CType(Me.Rows.Find(New Object() {ChaufforID}),ChaufforRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As ChaufforDataTable = CType(MyBase.Clone,ChaufforDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New ChaufforDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnChaufforID = MyBase.Columns("ChaufforID")
+            Me.columnChaufforNavn = MyBase.Columns("ChaufforNavn")
+            Me.columnPriskode = MyBase.Columns("Priskode")
+            Me.columnKmSatsType = MyBase.Columns("KmSatsType")
+            Me.columnProvision = MyBase.Columns("Provision")
+            Me.columnKorselTimeSatsType = MyBase.Columns("KorselTimeSatsType")
+            Me.columnVarkstedTimeSatsType = MyBase.Columns("VarkstedTimeSatsType")
+            Me.columnAndetTimeSatsType = MyBase.Columns("AndetTimeSatsType")
+            Me.columnKmProvision = MyBase.Columns("KmProvision")
+            Me.columnFastKilometerAfregning = MyBase.Columns("FastKilometerAfregning")
+            Me.columnFastKilometerSats = MyBase.Columns("FastKilometerSats")
+            Me.columnFastTimeAfregning = MyBase.Columns("FastTimeAfregning")
+            Me.columnFastTimeSats = MyBase.Columns("FastTimeSats")
+            Me.columnRekvirentAfregning = MyBase.Columns("RekvirentAfregning")
+            Me.columnAktiv = MyBase.Columns("Aktiv")
+            Me.columnTimeStamp = MyBase.Columns("TimeStamp")
+            Me.columnAflonning = MyBase.Columns("Aflonning")
+            Me.columnUgeVagter = MyBase.Columns("UgeVagter")
+            Me.columnUgeTimer = MyBase.Columns("UgeTimer")
+            Me.columnBeregnLon = MyBase.Columns("BeregnLon")
+            Me.columnHideOmsatning = MyBase.Columns("HideOmsatning")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnChaufforID = New Global.System.Data.DataColumn("ChaufforID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChaufforID)
+            Me.columnChaufforNavn = New Global.System.Data.DataColumn("ChaufforNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChaufforNavn)
+            Me.columnPriskode = New Global.System.Data.DataColumn("Priskode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPriskode)
+            Me.columnKmSatsType = New Global.System.Data.DataColumn("KmSatsType", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKmSatsType)
+            Me.columnProvision = New Global.System.Data.DataColumn("Provision", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProvision)
+            Me.columnKorselTimeSatsType = New Global.System.Data.DataColumn("KorselTimeSatsType", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKorselTimeSatsType)
+            Me.columnVarkstedTimeSatsType = New Global.System.Data.DataColumn("VarkstedTimeSatsType", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVarkstedTimeSatsType)
+            Me.columnAndetTimeSatsType = New Global.System.Data.DataColumn("AndetTimeSatsType", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAndetTimeSatsType)
+            Me.columnKmProvision = New Global.System.Data.DataColumn("KmProvision", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKmProvision)
+            Me.columnFastKilometerAfregning = New Global.System.Data.DataColumn("FastKilometerAfregning", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFastKilometerAfregning)
+            Me.columnFastKilometerSats = New Global.System.Data.DataColumn("FastKilometerSats", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFastKilometerSats)
+            Me.columnFastTimeAfregning = New Global.System.Data.DataColumn("FastTimeAfregning", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFastTimeAfregning)
+            Me.columnFastTimeSats = New Global.System.Data.DataColumn("FastTimeSats", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFastTimeSats)
+            Me.columnRekvirentAfregning = New Global.System.Data.DataColumn("RekvirentAfregning", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRekvirentAfregning)
+            Me.columnAktiv = New Global.System.Data.DataColumn("Aktiv", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAktiv)
+            Me.columnTimeStamp = New Global.System.Data.DataColumn("TimeStamp", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTimeStamp)
+            Me.columnAflonning = New Global.System.Data.DataColumn("Aflonning", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAflonning)
+            Me.columnUgeVagter = New Global.System.Data.DataColumn("UgeVagter", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUgeVagter)
+            Me.columnUgeTimer = New Global.System.Data.DataColumn("UgeTimer", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUgeTimer)
+            Me.columnBeregnLon = New Global.System.Data.DataColumn("BeregnLon", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBeregnLon)
+            Me.columnHideOmsatning = New Global.System.Data.DataColumn("HideOmsatning", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHideOmsatning)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnChaufforID}, true))
+            Me.columnChaufforID.AutoIncrement = true
+            Me.columnChaufforID.AutoIncrementSeed = -1
+            Me.columnChaufforID.AutoIncrementStep = -1
+            Me.columnChaufforID.AllowDBNull = false
+            Me.columnChaufforID.ReadOnly = true
+            Me.columnChaufforID.Unique = true
+            Me.columnChaufforNavn.MaxLength = 50
+            Me.columnTimeStamp.ReadOnly = true
+        End Sub
+
+        Public Function NewChaufforRow() As ChaufforRow
+            Return CType(Me.NewRow,ChaufforRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ChaufforRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ChaufforRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent ChaufforRowChanged(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent ChaufforRowChanging(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent ChaufforRowDeleted(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent ChaufforRowDeleting(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
+        End Sub
+
+        Public Sub RemoveChaufforRow(ByVal row As ChaufforRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class UserDataTable
+        Inherits Global.System.Data.TypedTableBase(Of UserRow)
+
+        Private columnUserID As Global.System.Data.DataColumn
+
+        Private columnCustID As Global.System.Data.DataColumn
+
+        Private columnUserNavn As Global.System.Data.DataColumn
+
+        Private columnPassword As Global.System.Data.DataColumn
+
+        Private columnLoginTime As Global.System.Data.DataColumn
+
+        Private columnLastLoginTime As Global.System.Data.DataColumn
+
+        Private columnChaufforID As Global.System.Data.DataColumn
+
+        Private columnVognID As Global.System.Data.DataColumn
+
+        Private columnNavn As Global.System.Data.DataColumn
+
+        Private columnTelefon1 As Global.System.Data.DataColumn
+
+        Private columnTelefon2 As Global.System.Data.DataColumn
+
+        Private columnMail As Global.System.Data.DataColumn
+
+        Private columncurrAfdeling As Global.System.Data.DataColumn
+
+        Private columncurrRegnskab As Global.System.Data.DataColumn
+
+        Private columnsmtpServer As Global.System.Data.DataColumn
+
+        Private columnsmtpPort As Global.System.Data.DataColumn
+
+        Private columnmailUsr As Global.System.Data.DataColumn
+
+        Private columnmailPwd As Global.System.Data.DataColumn
+
+        Private columnuseCredentials As Global.System.Data.DataColumn
+
+        Private columnuseSSL As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "User"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property UserIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserID
+            End Get
+        End Property
+
+        Public ReadOnly Property CustIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustID
+            End Get
+        End Property
+
+        Public ReadOnly Property UserNavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserNavn
+            End Get
+        End Property
+
+        Public ReadOnly Property PasswordColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPassword
+            End Get
+        End Property
+
+        Public ReadOnly Property LoginTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoginTime
+            End Get
+        End Property
+
+        Public ReadOnly Property LastLoginTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastLoginTime
+            End Get
+        End Property
+
+        Public ReadOnly Property ChaufforIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChaufforID
+            End Get
+        End Property
+
+        Public ReadOnly Property VognIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVognID
+            End Get
+        End Property
+
+        Public ReadOnly Property NavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNavn
+            End Get
+        End Property
+
+        Public ReadOnly Property Telefon1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTelefon1
+            End Get
+        End Property
+
+        Public ReadOnly Property Telefon2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTelefon2
+            End Get
+        End Property
+
+        Public ReadOnly Property MailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMail
+            End Get
+        End Property
+
+        Public ReadOnly Property currAfdelingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncurrAfdeling
+            End Get
+        End Property
+
+        Public ReadOnly Property currRegnskabColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncurrRegnskab
+            End Get
+        End Property
+
+        Public ReadOnly Property smtpServerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsmtpServer
+            End Get
+        End Property
+
+        Public ReadOnly Property smtpPortColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsmtpPort
+            End Get
+        End Property
+
+        Public ReadOnly Property mailUsrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnmailUsr
+            End Get
+        End Property
+
+        Public ReadOnly Property mailPwdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnmailPwd
+            End Get
+        End Property
+
+        Public ReadOnly Property useCredentialsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnuseCredentials
+            End Get
+        End Property
+
+        Public ReadOnly Property useSSLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnuseSSL
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As UserRow
+            Get
+                Return CType(Me.Rows(index),UserRow)
+            End Get
+        End Property
+
+        Public Event UserRowChanging As UserRowChangeEventHandler
+
+        Public Event UserRowChanged As UserRowChangeEventHandler
+
+        Public Event UserRowDeleting As UserRowChangeEventHandler
+
+        Public Event UserRowDeleted As UserRowChangeEventHandler
+
+        Public Overloads Sub AddUserRow(ByVal row As UserRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddUserRow(ByVal CustID As String, ByVal UserNavn As String, ByVal Password As String, ByVal LoginTime As Date, ByVal LastLoginTime As Date, ByVal ChaufforID As Integer, ByVal VognID As Integer, ByVal Navn As String, ByVal Telefon1 As String, ByVal Telefon2 As String, ByVal Mail As String, ByVal currAfdeling As Integer, ByVal currRegnskab As Integer, ByVal smtpServer As String, ByVal smtpPort As Integer, ByVal mailUsr As String, ByVal mailPwd As String, ByVal useCredentials As Boolean, ByVal useSSL As Boolean) As UserRow
+            Dim rowUserRow As UserRow = CType(Me.NewRow,UserRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, CustID, UserNavn, Password, LoginTime, LastLoginTime, ChaufforID, VognID, Navn, Telefon1, Telefon2, Mail, currAfdeling, currRegnskab, smtpServer, smtpPort, mailUsr, mailPwd, useCredentials, useSSL}
+            rowUserRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowUserRow)
+            Return rowUserRow
+        End Function
+
+        Public Function FindByUserID(ByVal UserID As Integer) As UserRow
+            Return CType(Me.Rows.Find(New Object() {UserID}),UserRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As UserDataTable = CType(MyBase.Clone,UserDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New UserDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnCustID = MyBase.Columns("CustID")
+            Me.columnUserNavn = MyBase.Columns("UserNavn")
+            Me.columnPassword = MyBase.Columns("Password")
+            Me.columnLoginTime = MyBase.Columns("LoginTime")
+            Me.columnLastLoginTime = MyBase.Columns("LastLoginTime")
+            Me.columnChaufforID = MyBase.Columns("ChaufforID")
+            Me.columnVognID = MyBase.Columns("VognID")
+            Me.columnNavn = MyBase.Columns("Navn")
+            Me.columnTelefon1 = MyBase.Columns("Telefon1")
+            Me.columnTelefon2 = MyBase.Columns("Telefon2")
+            Me.columnMail = MyBase.Columns("Mail")
+            Me.columncurrAfdeling = MyBase.Columns("currAfdeling")
+            Me.columncurrRegnskab = MyBase.Columns("currRegnskab")
+            Me.columnsmtpServer = MyBase.Columns("smtpServer")
+            Me.columnsmtpPort = MyBase.Columns("smtpPort")
+            Me.columnmailUsr = MyBase.Columns("mailUsr")
+            Me.columnmailPwd = MyBase.Columns("mailPwd")
+            Me.columnuseCredentials = MyBase.Columns("useCredentials")
+            Me.columnuseSSL = MyBase.Columns("useSSL")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnCustID = New Global.System.Data.DataColumn("CustID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCustID)
+            Me.columnUserNavn = New Global.System.Data.DataColumn("UserNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserNavn)
+            Me.columnPassword = New Global.System.Data.DataColumn("Password", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPassword)
+            Me.columnLoginTime = New Global.System.Data.DataColumn("LoginTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLoginTime)
+            Me.columnLastLoginTime = New Global.System.Data.DataColumn("LastLoginTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastLoginTime)
+            Me.columnChaufforID = New Global.System.Data.DataColumn("ChaufforID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChaufforID)
+            Me.columnVognID = New Global.System.Data.DataColumn("VognID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVognID)
+            Me.columnNavn = New Global.System.Data.DataColumn("Navn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNavn)
+            Me.columnTelefon1 = New Global.System.Data.DataColumn("Telefon1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTelefon1)
+            Me.columnTelefon2 = New Global.System.Data.DataColumn("Telefon2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTelefon2)
+            Me.columnMail = New Global.System.Data.DataColumn("Mail", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMail)
+            Me.columncurrAfdeling = New Global.System.Data.DataColumn("currAfdeling", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncurrAfdeling)
+            Me.columncurrRegnskab = New Global.System.Data.DataColumn("currRegnskab", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncurrRegnskab)
+            Me.columnsmtpServer = New Global.System.Data.DataColumn("smtpServer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsmtpServer)
+            Me.columnsmtpPort = New Global.System.Data.DataColumn("smtpPort", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsmtpPort)
+            Me.columnmailUsr = New Global.System.Data.DataColumn("mailUsr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmailUsr)
+            Me.columnmailPwd = New Global.System.Data.DataColumn("mailPwd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmailPwd)
+            Me.columnuseCredentials = New Global.System.Data.DataColumn("useCredentials", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnuseCredentials)
+            Me.columnuseSSL = New Global.System.Data.DataColumn("useSSL", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnuseSSL)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnUserID}, true))
+            Me.columnUserID.AutoIncrement = true
+            Me.columnUserID.AutoIncrementSeed = -1
+            Me.columnUserID.AutoIncrementStep = -1
+            Me.columnUserID.AllowDBNull = false
+            Me.columnUserID.ReadOnly = true
+            Me.columnUserID.Unique = true
+            Me.columnCustID.AllowDBNull = false
+            Me.columnUserNavn.AllowDBNull = false
+            Me.columnPassword.AllowDBNull = false
+            Me.columncurrAfdeling.AllowDBNull = false
+            Me.columncurrRegnskab.AllowDBNull = false
+            Me.columnuseCredentials.AllowDBNull = false
+            Me.columnuseSSL.AllowDBNull = false
+        End Sub
+
+        Public Function NewUserRow() As UserRow
+            Return CType(Me.NewRow,UserRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New UserRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(UserRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent UserRowChanged(Me, New UserRowChangeEvent(CType(e.Row,UserRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent UserRowChanging(Me, New UserRowChangeEvent(CType(e.Row,UserRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent UserRowDeleted(Me, New UserRowChangeEvent(CType(e.Row,UserRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent UserRowDeleting(Me, New UserRowChangeEvent(CType(e.Row,UserRow), e.Action))
+        End Sub
+
+        Public Sub RemoveUserRow(ByVal row As UserRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class ChaufforTimeSatsDataTable
+        Inherits Global.System.Data.TypedTableBase(Of ChaufforTimeSatsRow)
+
+        Private columnSatsTypeID As Global.System.Data.DataColumn
+
+        Private columnSatstype As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "ChaufforTimeSats"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property SatsTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSatsTypeID
+            End Get
+        End Property
+
+        Public ReadOnly Property SatstypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSatstype
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforTimeSatsRow
+            Get
+                Return CType(Me.Rows(index),ChaufforTimeSatsRow)
+            End Get
+        End Property
+
+        Public Event ChaufforTimeSatsRowChanging As ChaufforTimeSatsRowChangeEventHandler
+
+        Public Event ChaufforTimeSatsRowChanged As ChaufforTimeSatsRowChangeEventHandler
+
+        Public Event ChaufforTimeSatsRowDeleting As ChaufforTimeSatsRowChangeEventHandler
+
+        Public Event ChaufforTimeSatsRowDeleted As ChaufforTimeSatsRowChangeEventHandler
+
+        Public Overloads Sub AddChaufforTimeSatsRow(ByVal row As ChaufforTimeSatsRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddChaufforTimeSatsRow(ByVal SatsTypeID As Integer, ByVal Satstype As String) As ChaufforTimeSatsRow
+            Dim rowChaufforTimeSatsRow As ChaufforTimeSatsRow = CType(Me.NewRow,ChaufforTimeSatsRow)
+            Dim columnValuesArray() As Object = New Object() {SatsTypeID, Satstype}
+            rowChaufforTimeSatsRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowChaufforTimeSatsRow)
+            Return rowChaufforTimeSatsRow
+        End Function
+
+        Public Function FindBySatsTypeID(ByVal SatsTypeID As Integer) As ChaufforTimeSatsRow
+            Return CType(Me.Rows.Find(New Object() {SatsTypeID}),ChaufforTimeSatsRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As ChaufforTimeSatsDataTable = CType(MyBase.Clone,ChaufforTimeSatsDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New ChaufforTimeSatsDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnSatsTypeID = MyBase.Columns("SatsTypeID")
+            Me.columnSatstype = MyBase.Columns("Satstype")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnSatsTypeID = New Global.System.Data.DataColumn("SatsTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSatsTypeID)
+            Me.columnSatstype = New Global.System.Data.DataColumn("Satstype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSatstype)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSatsTypeID}, true))
+            Me.columnSatsTypeID.AllowDBNull = false
+            Me.columnSatsTypeID.Unique = true
+            Me.columnSatstype.MaxLength = 64
+        End Sub
+
+        Public Function NewChaufforTimeSatsRow() As ChaufforTimeSatsRow
+            Return CType(Me.NewRow,ChaufforTimeSatsRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ChaufforTimeSatsRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ChaufforTimeSatsRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent ChaufforTimeSatsRowChanged(Me, New ChaufforTimeSatsRowChangeEvent(CType(e.Row,ChaufforTimeSatsRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent ChaufforTimeSatsRowChanging(Me, New ChaufforTimeSatsRowChangeEvent(CType(e.Row,ChaufforTimeSatsRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent ChaufforTimeSatsRowDeleted(Me, New ChaufforTimeSatsRowChangeEvent(CType(e.Row,ChaufforTimeSatsRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent ChaufforTimeSatsRowDeleting(Me, New ChaufforTimeSatsRowChangeEvent(CType(e.Row,ChaufforTimeSatsRow), e.Action))
+        End Sub
+
+        Public Sub RemoveChaufforTimeSatsRow(ByVal row As ChaufforTimeSatsRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class ChaufforListDataTable
+        Inherits Global.System.Data.TypedTableBase(Of ChaufforListRow)
+
+        Private columnChaufforID As Global.System.Data.DataColumn
+
+        Private columnChaufforNavn As Global.System.Data.DataColumn
+
+        Private columnAfregningsform As Global.System.Data.DataColumn
+
+        Private columnProvisionID As Global.System.Data.DataColumn
+
+        Private columnProvision As Global.System.Data.DataColumn
+
+        Private columnkmProvision As Global.System.Data.DataColumn
+
+        Private columnKorselTimeSatsTypeID As Global.System.Data.DataColumn
+
+        Private columnKorselTimeSatsType As Global.System.Data.DataColumn
+
+        Private columnVarkstedTimeSatsTypeID As Global.System.Data.DataColumn
+
+        Private columnVarkstedTimeSatsType As Global.System.Data.DataColumn
+
+        Private columnAndetTimeSatsTypeID As Global.System.Data.DataColumn
+
+        Private columnAndetTimeSatsType As Global.System.Data.DataColumn
+
+        Private columnFastKilometerSatsID As Global.System.Data.DataColumn
+
+        Private columnFastKilometerSats As Global.System.Data.DataColumn
+
+        Private columnFastTimeSatsID As Global.System.Data.DataColumn
+
+        Private columnFastTimeSats As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "ChaufforList"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property ChaufforIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChaufforID
+            End Get
+        End Property
+
+        Public ReadOnly Property ChaufforNavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChaufforNavn
+            End Get
+        End Property
+
+        Public ReadOnly Property AfregningsformColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfregningsform
+            End Get
+        End Property
+
+        Public ReadOnly Property ProvisionIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProvisionID
+            End Get
+        End Property
+
+        Public ReadOnly Property ProvisionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProvision
+            End Get
+        End Property
+
+        Public ReadOnly Property kmProvisionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnkmProvision
+            End Get
+        End Property
+
+        Public ReadOnly Property KorselTimeSatsTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKorselTimeSatsTypeID
+            End Get
+        End Property
+
+        Public ReadOnly Property KorselTimeSatsTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKorselTimeSatsType
+            End Get
+        End Property
+
+        Public ReadOnly Property VarkstedTimeSatsTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVarkstedTimeSatsTypeID
+            End Get
+        End Property
+
+        Public ReadOnly Property VarkstedTimeSatsTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVarkstedTimeSatsType
+            End Get
+        End Property
+
+        Public ReadOnly Property AndetTimeSatsTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAndetTimeSatsTypeID
+            End Get
+        End Property
+
+        Public ReadOnly Property AndetTimeSatsTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAndetTimeSatsType
+            End Get
+        End Property
+
+        Public ReadOnly Property FastKilometerSatsIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFastKilometerSatsID
+            End Get
+        End Property
+
+        Public ReadOnly Property FastKilometerSatsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFastKilometerSats
+            End Get
+        End Property
+
+        Public ReadOnly Property FastTimeSatsIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFastTimeSatsID
+            End Get
+        End Property
+
+        Public ReadOnly Property FastTimeSatsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFastTimeSats
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforListRow
+            Get
+                Return CType(Me.Rows(index),ChaufforListRow)
+            End Get
+        End Property
+
+        Public Event ChaufforListRowChanging As ChaufforListRowChangeEventHandler
+
+        Public Event ChaufforListRowChanged As ChaufforListRowChangeEventHandler
+
+        Public Event ChaufforListRowDeleting As ChaufforListRowChangeEventHandler
+
+        Public Event ChaufforListRowDeleted As ChaufforListRowChangeEventHandler
+
+        Public Overloads Sub AddChaufforListRow(ByVal row As ChaufforListRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddChaufforListRow(ByVal ChaufforID As Integer, ByVal ChaufforNavn As String, ByVal Afregningsform As String, ByVal ProvisionID As Integer, ByVal Provision As String, ByVal kmProvision As Boolean, ByVal KorselTimeSatsTypeID As Integer, ByVal KorselTimeSatsType As String, ByVal VarkstedTimeSatsTypeID As Integer, ByVal VarkstedTimeSatsType As String, ByVal AndetTimeSatsTypeID As Integer, ByVal AndetTimeSatsType As String, ByVal FastKilometerSatsID As Integer, ByVal FastKilometerSats As String, ByVal FastTimeSatsID As Integer, ByVal FastTimeSats As String) As ChaufforListRow
+            Dim rowChaufforListRow As ChaufforListRow = CType(Me.NewRow,ChaufforListRow)
+            Dim columnValuesArray() As Object = New Object() {ChaufforID, ChaufforNavn, Afregningsform, ProvisionID, Provision, kmProvision, KorselTimeSatsTypeID, KorselTimeSatsType, VarkstedTimeSatsTypeID, VarkstedTimeSatsType, AndetTimeSatsTypeID, AndetTimeSatsType, FastKilometerSatsID, FastKilometerSats, FastTimeSatsID, FastTimeSats}
+            rowChaufforListRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowChaufforListRow)
+            Return rowChaufforListRow
+        End Function
+
+        Public Function FindByChaufforID(ByVal ChaufforID As Integer) As ChaufforListRow
+            Return CType(Me.Rows.Find(New Object() {ChaufforID}),ChaufforListRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As ChaufforListDataTable = CType(MyBase.Clone,ChaufforListDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New ChaufforListDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnChaufforID = MyBase.Columns("ChaufforID")
+            Me.columnChaufforNavn = MyBase.Columns("ChaufforNavn")
+            Me.columnAfregningsform = MyBase.Columns("Afregningsform")
+            Me.columnProvisionID = MyBase.Columns("ProvisionID")
+            Me.columnProvision = MyBase.Columns("Provision")
+            Me.columnkmProvision = MyBase.Columns("kmProvision")
+            Me.columnKorselTimeSatsTypeID = MyBase.Columns("KorselTimeSatsTypeID")
+            Me.columnKorselTimeSatsType = MyBase.Columns("KorselTimeSatsType")
+            Me.columnVarkstedTimeSatsTypeID = MyBase.Columns("VarkstedTimeSatsTypeID")
+            Me.columnVarkstedTimeSatsType = MyBase.Columns("VarkstedTimeSatsType")
+            Me.columnAndetTimeSatsTypeID = MyBase.Columns("AndetTimeSatsTypeID")
+            Me.columnAndetTimeSatsType = MyBase.Columns("AndetTimeSatsType")
+            Me.columnFastKilometerSatsID = MyBase.Columns("FastKilometerSatsID")
+            Me.columnFastKilometerSats = MyBase.Columns("FastKilometerSats")
+            Me.columnFastTimeSatsID = MyBase.Columns("FastTimeSatsID")
+            Me.columnFastTimeSats = MyBase.Columns("FastTimeSats")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnChaufforID = New Global.System.Data.DataColumn("ChaufforID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChaufforID)
+            Me.columnChaufforNavn = New Global.System.Data.DataColumn("ChaufforNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChaufforNavn)
+            Me.columnAfregningsform = New Global.System.Data.DataColumn("Afregningsform", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAfregningsform)
+            Me.columnProvisionID = New Global.System.Data.DataColumn("ProvisionID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProvisionID)
+            Me.columnProvision = New Global.System.Data.DataColumn("Provision", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProvision)
+            Me.columnkmProvision = New Global.System.Data.DataColumn("kmProvision", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnkmProvision)
+            Me.columnKorselTimeSatsTypeID = New Global.System.Data.DataColumn("KorselTimeSatsTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKorselTimeSatsTypeID)
+            Me.columnKorselTimeSatsType = New Global.System.Data.DataColumn("KorselTimeSatsType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKorselTimeSatsType)
+            Me.columnVarkstedTimeSatsTypeID = New Global.System.Data.DataColumn("VarkstedTimeSatsTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVarkstedTimeSatsTypeID)
+            Me.columnVarkstedTimeSatsType = New Global.System.Data.DataColumn("VarkstedTimeSatsType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVarkstedTimeSatsType)
+            Me.columnAndetTimeSatsTypeID = New Global.System.Data.DataColumn("AndetTimeSatsTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAndetTimeSatsTypeID)
+            Me.columnAndetTimeSatsType = New Global.System.Data.DataColumn("AndetTimeSatsType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAndetTimeSatsType)
+            Me.columnFastKilometerSatsID = New Global.System.Data.DataColumn("FastKilometerSatsID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFastKilometerSatsID)
+            Me.columnFastKilometerSats = New Global.System.Data.DataColumn("FastKilometerSats", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFastKilometerSats)
+            Me.columnFastTimeSatsID = New Global.System.Data.DataColumn("FastTimeSatsID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFastTimeSatsID)
+            Me.columnFastTimeSats = New Global.System.Data.DataColumn("FastTimeSats", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFastTimeSats)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnChaufforID}, true))
+            Me.columnChaufforID.AllowDBNull = false
+            Me.columnChaufforID.Unique = true
+            Me.columnChaufforNavn.MaxLength = 50
+        End Sub
+
+        Public Function NewChaufforListRow() As ChaufforListRow
+            Return CType(Me.NewRow,ChaufforListRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ChaufforListRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ChaufforListRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent ChaufforListRowChanged(Me, New ChaufforListRowChangeEvent(CType(e.Row,ChaufforListRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent ChaufforListRowChanging(Me, New ChaufforListRowChangeEvent(CType(e.Row,ChaufforListRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent ChaufforListRowDeleted(Me, New ChaufforListRowChangeEvent(CType(e.Row,ChaufforListRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent ChaufforListRowDeleting(Me, New ChaufforListRowChangeEvent(CType(e.Row,ChaufforListRow), e.Action))
+        End Sub
+
+        Public Sub RemoveChaufforListRow(ByVal row As ChaufforListRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class ChaufforLoginDataTable
+        Inherits Global.System.Data.TypedTableBase(Of ChaufforLoginRow)
+
+        Private columnUserID As Global.System.Data.DataColumn
+
+        Private columnUserNavn As Global.System.Data.DataColumn
+
+        Private columnPassword As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "ChaufforLogin"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property UserIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserID
+            End Get
+        End Property
+
+        Public ReadOnly Property UserNavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserNavn
+            End Get
+        End Property
+
+        Public ReadOnly Property PasswordColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPassword
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforLoginRow
+            Get
+                Return CType(Me.Rows(index),ChaufforLoginRow)
+            End Get
+        End Property
+
+        Public Event ChaufforLoginRowChanging As ChaufforLoginRowChangeEventHandler
+
+        Public Event ChaufforLoginRowChanged As ChaufforLoginRowChangeEventHandler
+
+        Public Event ChaufforLoginRowDeleting As ChaufforLoginRowChangeEventHandler
+
+        Public Event ChaufforLoginRowDeleted As ChaufforLoginRowChangeEventHandler
+
+        Public Overloads Sub AddChaufforLoginRow(ByVal row As ChaufforLoginRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddChaufforLoginRow(ByVal UserID As Integer, ByVal UserNavn As String, ByVal Password As String) As ChaufforLoginRow
+            Dim rowChaufforLoginRow As ChaufforLoginRow = CType(Me.NewRow,ChaufforLoginRow)
+            Dim columnValuesArray() As Object = New Object() {UserID, UserNavn, Password}
+            rowChaufforLoginRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowChaufforLoginRow)
+            Return rowChaufforLoginRow
+        End Function
+
+        Public Function FindByUserID(ByVal UserID As Integer) As ChaufforLoginRow
+            Return CType(Me.Rows.Find(New Object() {UserID}),ChaufforLoginRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As ChaufforLoginDataTable = CType(MyBase.Clone,ChaufforLoginDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New ChaufforLoginDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnUserNavn = MyBase.Columns("UserNavn")
+            Me.columnPassword = MyBase.Columns("Password")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnUserNavn = New Global.System.Data.DataColumn("UserNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserNavn)
+            Me.columnPassword = New Global.System.Data.DataColumn("Password", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPassword)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnUserID}, true))
+            Me.columnUserID.AllowDBNull = false
+            Me.columnUserID.Unique = true
+        End Sub
+
+        Public Function NewChaufforLoginRow() As ChaufforLoginRow
+            Return CType(Me.NewRow,ChaufforLoginRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ChaufforLoginRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ChaufforLoginRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent ChaufforLoginRowChanged(Me, New ChaufforLoginRowChangeEvent(CType(e.Row,ChaufforLoginRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent ChaufforLoginRowChanging(Me, New ChaufforLoginRowChangeEvent(CType(e.Row,ChaufforLoginRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent ChaufforLoginRowDeleted(Me, New ChaufforLoginRowChangeEvent(CType(e.Row,ChaufforLoginRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent ChaufforLoginRowDeleting(Me, New ChaufforLoginRowChangeEvent(CType(e.Row,ChaufforLoginRow), e.Action))
+        End Sub
+
+        Public Sub RemoveChaufforLoginRow(ByVal row As ChaufforLoginRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class chAfregningGruppeDataTable
+        Inherits Global.System.Data.TypedTableBase(Of chAfregningGruppeRow)
+
+        Private columnchAfregningGruppeID As Global.System.Data.DataColumn
+
+        Private columnchAfregningGruppe As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "chAfregningGruppe"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property chAfregningGruppeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchAfregningGruppeID
+            End Get
+        End Property
+
+        Public ReadOnly Property chAfregningGruppeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchAfregningGruppe
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As chAfregningGruppeRow
+            Get
+                Return CType(Me.Rows(index),chAfregningGruppeRow)
+            End Get
+        End Property
+
+        Public Event chAfregningGruppeRowChanging As chAfregningGruppeRowChangeEventHandler
+
+        Public Event chAfregningGruppeRowChanged As chAfregningGruppeRowChangeEventHandler
+
+        Public Event chAfregningGruppeRowDeleting As chAfregningGruppeRowChangeEventHandler
+
+        Public Event chAfregningGruppeRowDeleted As chAfregningGruppeRowChangeEventHandler
+
+        Public Overloads Sub AddchAfregningGruppeRow(ByVal row As chAfregningGruppeRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddchAfregningGruppeRow(ByVal chAfregningGruppeID As Integer, ByVal chAfregningGruppe As String) As chAfregningGruppeRow
+            Dim rowchAfregningGruppeRow As chAfregningGruppeRow = CType(Me.NewRow,chAfregningGruppeRow)
+            Dim columnValuesArray() As Object = New Object() {chAfregningGruppeID, chAfregningGruppe}
+            rowchAfregningGruppeRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowchAfregningGruppeRow)
+            Return rowchAfregningGruppeRow
+        End Function
+
+        Public Function FindBychAfregningGruppeID(ByVal chAfregningGruppeID As Integer) As chAfregningGruppeRow
+            Return CType(Me.Rows.Find(New Object() {chAfregningGruppeID}),chAfregningGruppeRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As chAfregningGruppeDataTable = CType(MyBase.Clone,chAfregningGruppeDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New chAfregningGruppeDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnchAfregningGruppeID = MyBase.Columns("chAfregningGruppeID")
+            Me.columnchAfregningGruppe = MyBase.Columns("chAfregningGruppe")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnchAfregningGruppeID = New Global.System.Data.DataColumn("chAfregningGruppeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchAfregningGruppeID)
+            Me.columnchAfregningGruppe = New Global.System.Data.DataColumn("chAfregningGruppe", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchAfregningGruppe)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnchAfregningGruppeID}, true))
+            Me.columnchAfregningGruppeID.AllowDBNull = false
+            Me.columnchAfregningGruppeID.Unique = true
+            Me.columnchAfregningGruppe.MaxLength = 32
+        End Sub
+
+        Public Function NewchAfregningGruppeRow() As chAfregningGruppeRow
+            Return CType(Me.NewRow,chAfregningGruppeRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New chAfregningGruppeRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(chAfregningGruppeRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent chAfregningGruppeRowChanged(Me, New chAfregningGruppeRowChangeEvent(CType(e.Row,chAfregningGruppeRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent chAfregningGruppeRowChanging(Me, New chAfregningGruppeRowChangeEvent(CType(e.Row,chAfregningGruppeRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent chAfregningGruppeRowDeleted(Me, New chAfregningGruppeRowChangeEvent(CType(e.Row,chAfregningGruppeRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent chAfregningGruppeRowDeleting(Me, New chAfregningGruppeRowChangeEvent(CType(e.Row,chAfregningGruppeRow), e.Action))
+        End Sub
+
+        Public Sub RemovechAfregningGruppeRow(ByVal row As chAfregningGruppeRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class chKilometerSatserDataTable
+        Inherits Global.System.Data.TypedTableBase(Of chKilometerSatserRow)
+
+        Private columnchKilometerSatsID As Global.System.Data.DataColumn
+
+        Private columnchAfregningGruppe As Global.System.Data.DataColumn
+
+        Private columnSatstype As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "chKilometerSatser"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property chKilometerSatsIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchKilometerSatsID
+            End Get
+        End Property
+
+        Public ReadOnly Property chAfregningGruppeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchAfregningGruppe
+            End Get
+        End Property
+
+        Public ReadOnly Property SatstypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSatstype
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As chKilometerSatserRow
+            Get
+                Return CType(Me.Rows(index),chKilometerSatserRow)
+            End Get
+        End Property
+
+        Public Event chKilometerSatserRowChanging As chKilometerSatserRowChangeEventHandler
+
+        Public Event chKilometerSatserRowChanged As chKilometerSatserRowChangeEventHandler
+
+        Public Event chKilometerSatserRowDeleting As chKilometerSatserRowChangeEventHandler
+
+        Public Event chKilometerSatserRowDeleted As chKilometerSatserRowChangeEventHandler
+
+        Public Overloads Sub AddchKilometerSatserRow(ByVal row As chKilometerSatserRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddchKilometerSatserRow(ByVal chKilometerSatsID As Integer, ByVal chAfregningGruppe As String, ByVal Satstype As String) As chKilometerSatserRow
+            Dim rowchKilometerSatserRow As chKilometerSatserRow = CType(Me.NewRow,chKilometerSatserRow)
+            Dim columnValuesArray() As Object = New Object() {chKilometerSatsID, chAfregningGruppe, Satstype}
+            rowchKilometerSatserRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowchKilometerSatserRow)
+            Return rowchKilometerSatserRow
+        End Function
+
+        Public Function FindBychKilometerSatsID(ByVal chKilometerSatsID As Integer) As chKilometerSatserRow
+            Return CType(Me.Rows.Find(New Object() {chKilometerSatsID}),chKilometerSatserRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As chKilometerSatserDataTable = CType(MyBase.Clone,chKilometerSatserDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New chKilometerSatserDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnchKilometerSatsID = MyBase.Columns("chKilometerSatsID")
+            Me.columnchAfregningGruppe = MyBase.Columns("chAfregningGruppe")
+            Me.columnSatstype = MyBase.Columns("Satstype")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnchKilometerSatsID = New Global.System.Data.DataColumn("chKilometerSatsID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchKilometerSatsID)
+            Me.columnchAfregningGruppe = New Global.System.Data.DataColumn("chAfregningGruppe", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchAfregningGruppe)
+            Me.columnSatstype = New Global.System.Data.DataColumn("Satstype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSatstype)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnchKilometerSatsID}, true))
+            Me.columnchKilometerSatsID.AllowDBNull = false
+            Me.columnchKilometerSatsID.Unique = true
+            Me.columnchAfregningGruppe.MaxLength = 32
+            Me.columnSatstype.MaxLength = 64
+        End Sub
+
+        Public Function NewchKilometerSatserRow() As chKilometerSatserRow
+            Return CType(Me.NewRow,chKilometerSatserRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New chKilometerSatserRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(chKilometerSatserRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent chKilometerSatserRowChanged(Me, New chKilometerSatserRowChangeEvent(CType(e.Row,chKilometerSatserRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent chKilometerSatserRowChanging(Me, New chKilometerSatserRowChangeEvent(CType(e.Row,chKilometerSatserRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent chKilometerSatserRowDeleted(Me, New chKilometerSatserRowChangeEvent(CType(e.Row,chKilometerSatserRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent chKilometerSatserRowDeleting(Me, New chKilometerSatserRowChangeEvent(CType(e.Row,chKilometerSatserRow), e.Action))
+        End Sub
+
+        Public Sub RemovechKilometerSatserRow(ByVal row As chKilometerSatserRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class chKilometerSatserEditDataTable
+        Inherits Global.System.Data.TypedTableBase(Of chKilometerSatserEditRow)
+
+        Private columnchKilometerSatsID As Global.System.Data.DataColumn
+
+        Private columnchAfregningGruppe As Global.System.Data.DataColumn
+
+        Private columnSatsType As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "chKilometerSatserEdit"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property chKilometerSatsIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchKilometerSatsID
+            End Get
+        End Property
+
+        Public ReadOnly Property chAfregningGruppeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchAfregningGruppe
+            End Get
+        End Property
+
+        Public ReadOnly Property SatsTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSatsType
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As chKilometerSatserEditRow
+            Get
+                Return CType(Me.Rows(index),chKilometerSatserEditRow)
+            End Get
+        End Property
+
+        Public Event chKilometerSatserEditRowChanging As chKilometerSatserEditRowChangeEventHandler
+
+        Public Event chKilometerSatserEditRowChanged As chKilometerSatserEditRowChangeEventHandler
+
+        Public Event chKilometerSatserEditRowDeleting As chKilometerSatserEditRowChangeEventHandler
+
+        Public Event chKilometerSatserEditRowDeleted As chKilometerSatserEditRowChangeEventHandler
+
+        Public Overloads Sub AddchKilometerSatserEditRow(ByVal row As chKilometerSatserEditRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddchKilometerSatserEditRow(ByVal chAfregningGruppe As Integer, ByVal SatsType As Integer) As chKilometerSatserEditRow
+            Dim rowchKilometerSatserEditRow As chKilometerSatserEditRow = CType(Me.NewRow,chKilometerSatserEditRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, chAfregningGruppe, SatsType}
+            rowchKilometerSatserEditRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowchKilometerSatserEditRow)
+            Return rowchKilometerSatserEditRow
+        End Function
+
+        Public Function FindBychKilometerSatsID(ByVal chKilometerSatsID As Integer) As chKilometerSatserEditRow
+            Return CType(Me.Rows.Find(New Object() {chKilometerSatsID}),chKilometerSatserEditRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As chKilometerSatserEditDataTable = CType(MyBase.Clone,chKilometerSatserEditDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New chKilometerSatserEditDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnchKilometerSatsID = MyBase.Columns("chKilometerSatsID")
+            Me.columnchAfregningGruppe = MyBase.Columns("chAfregningGruppe")
+            Me.columnSatsType = MyBase.Columns("SatsType")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnchKilometerSatsID = New Global.System.Data.DataColumn("chKilometerSatsID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchKilometerSatsID)
+            Me.columnchAfregningGruppe = New Global.System.Data.DataColumn("chAfregningGruppe", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchAfregningGruppe)
+            Me.columnSatsType = New Global.System.Data.DataColumn("SatsType", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSatsType)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnchKilometerSatsID}, true))
+            Me.columnchKilometerSatsID.AutoIncrement = true
+            Me.columnchKilometerSatsID.AutoIncrementSeed = -1
+            Me.columnchKilometerSatsID.AutoIncrementStep = -1
+            Me.columnchKilometerSatsID.AllowDBNull = false
+            Me.columnchKilometerSatsID.ReadOnly = true
+            Me.columnchKilometerSatsID.Unique = true
+        End Sub
+
+        Public Function NewchKilometerSatserEditRow() As chKilometerSatserEditRow
+            Return CType(Me.NewRow,chKilometerSatserEditRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New chKilometerSatserEditRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(chKilometerSatserEditRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent chKilometerSatserEditRowChanged(Me, New chKilometerSatserEditRowChangeEvent(CType(e.Row,chKilometerSatserEditRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent chKilometerSatserEditRowChanging(Me, New chKilometerSatserEditRowChangeEvent(CType(e.Row,chKilometerSatserEditRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent chKilometerSatserEditRowDeleted(Me, New chKilometerSatserEditRowChangeEvent(CType(e.Row,chKilometerSatserEditRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent chKilometerSatserEditRowDeleting(Me, New chKilometerSatserEditRowChangeEvent(CType(e.Row,chKilometerSatserEditRow), e.Action))
+        End Sub
+
+        Public Sub RemovechKilometerSatserEditRow(ByVal row As chKilometerSatserEditRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class ChaufforKorselTimeSatserDataTable
+        Inherits Global.System.Data.TypedTableBase(Of ChaufforKorselTimeSatserRow)
+
+        Private columnSatsTypeID As Global.System.Data.DataColumn
+
+        Private columnSatstype As Global.System.Data.DataColumn
+
+        Private columnSatsTypeGruppe As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "ChaufforKorselTimeSatser"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property SatsTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSatsTypeID
+            End Get
+        End Property
+
+        Public ReadOnly Property SatstypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSatstype
+            End Get
+        End Property
+
+        Public ReadOnly Property SatsTypeGruppeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSatsTypeGruppe
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforKorselTimeSatserRow
+            Get
+                Return CType(Me.Rows(index),ChaufforKorselTimeSatserRow)
+            End Get
+        End Property
+
+        Public Event ChaufforKorselTimeSatserRowChanging As ChaufforKorselTimeSatserRowChangeEventHandler
+
+        Public Event ChaufforKorselTimeSatserRowChanged As ChaufforKorselTimeSatserRowChangeEventHandler
+
+        Public Event ChaufforKorselTimeSatserRowDeleting As ChaufforKorselTimeSatserRowChangeEventHandler
+
+        Public Event ChaufforKorselTimeSatserRowDeleted As ChaufforKorselTimeSatserRowChangeEventHandler
+
+        Public Overloads Sub AddChaufforKorselTimeSatserRow(ByVal row As ChaufforKorselTimeSatserRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddChaufforKorselTimeSatserRow(ByVal Satstype As String, ByVal SatsTypeGruppe As String) As ChaufforKorselTimeSatserRow
+            Dim rowChaufforKorselTimeSatserRow As ChaufforKorselTimeSatserRow = CType(Me.NewRow,ChaufforKorselTimeSatserRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, Satstype, SatsTypeGruppe}
+            rowChaufforKorselTimeSatserRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowChaufforKorselTimeSatserRow)
+            Return rowChaufforKorselTimeSatserRow
+        End Function
+
+        Public Function FindBySatsTypeID(ByVal SatsTypeID As Integer) As ChaufforKorselTimeSatserRow
+            Return CType(Me.Rows.Find(New Object() {SatsTypeID}),ChaufforKorselTimeSatserRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As ChaufforKorselTimeSatserDataTable = CType(MyBase.Clone,ChaufforKorselTimeSatserDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New ChaufforKorselTimeSatserDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnSatsTypeID = MyBase.Columns("SatsTypeID")
+            Me.columnSatstype = MyBase.Columns("Satstype")
+            Me.columnSatsTypeGruppe = MyBase.Columns("SatsTypeGruppe")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnSatsTypeID = New Global.System.Data.DataColumn("SatsTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSatsTypeID)
+            Me.columnSatstype = New Global.System.Data.DataColumn("Satstype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSatstype)
+            Me.columnSatsTypeGruppe = New Global.System.Data.DataColumn("SatsTypeGruppe", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSatsTypeGruppe)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSatsTypeID}, true))
+            Me.columnSatsTypeID.AutoIncrement = true
+            Me.columnSatsTypeID.AutoIncrementSeed = -1
+            Me.columnSatsTypeID.AutoIncrementStep = -1
+            Me.columnSatsTypeID.AllowDBNull = false
+            Me.columnSatsTypeID.ReadOnly = true
+            Me.columnSatsTypeID.Unique = true
+            Me.columnSatstype.MaxLength = 64
+            Me.columnSatsTypeGruppe.MaxLength = 1
+        End Sub
+
+        Public Function NewChaufforKorselTimeSatserRow() As ChaufforKorselTimeSatserRow
+            Return CType(Me.NewRow,ChaufforKorselTimeSatserRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ChaufforKorselTimeSatserRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ChaufforKorselTimeSatserRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent ChaufforKorselTimeSatserRowChanged(Me, New ChaufforKorselTimeSatserRowChangeEvent(CType(e.Row,ChaufforKorselTimeSatserRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent ChaufforKorselTimeSatserRowChanging(Me, New ChaufforKorselTimeSatserRowChangeEvent(CType(e.Row,ChaufforKorselTimeSatserRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent ChaufforKorselTimeSatserRowDeleted(Me, New ChaufforKorselTimeSatserRowChangeEvent(CType(e.Row,ChaufforKorselTimeSatserRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent ChaufforKorselTimeSatserRowDeleting(Me, New ChaufforKorselTimeSatserRowChangeEvent(CType(e.Row,ChaufforKorselTimeSatserRow), e.Action))
+        End Sub
+
+        Public Sub RemoveChaufforKorselTimeSatserRow(ByVal row As ChaufforKorselTimeSatserRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class ChaufforRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableChauffor As ChaufforDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableChauffor = CType(Me.Table,ChaufforDataTable)
+        End Sub
+
+        Public Property ChaufforID() As Integer
+            Get
+                Return CType(Me(Me.tableChauffor.ChaufforIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableChauffor.ChaufforIDColumn) = value
+            End Set
+        End Property
+
+        Public Property ChaufforNavn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.ChaufforNavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ChaufforNavn' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.ChaufforNavnColumn) = value
+            End Set
+        End Property
+
+        Public Property Priskode() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.PriskodeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Priskode' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.PriskodeColumn) = value
+            End Set
+        End Property
+
+        Public Property KmSatsType() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.KmSatsTypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KmSatsType' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.KmSatsTypeColumn) = value
+            End Set
+        End Property
+
+        Public Property Provision() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.ProvisionColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Provision' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.ProvisionColumn) = value
+            End Set
+        End Property
+
+        Public Property KorselTimeSatsType() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.KorselTimeSatsTypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KorselTimeSatsType' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.KorselTimeSatsTypeColumn) = value
+            End Set
+        End Property
+
+        Public Property VarkstedTimeSatsType() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.VarkstedTimeSatsTypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VarkstedTimeSatsType' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.VarkstedTimeSatsTypeColumn) = value
+            End Set
+        End Property
+
+        Public Property AndetTimeSatsType() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.AndetTimeSatsTypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AndetTimeSatsType' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.AndetTimeSatsTypeColumn) = value
+            End Set
+        End Property
+
+        Public Property KmProvision() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.KmProvisionColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KmProvision' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.KmProvisionColumn) = value
+            End Set
+        End Property
+
+        Public Property FastKilometerAfregning() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.FastKilometerAfregningColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FastKilometerAfregning' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.FastKilometerAfregningColumn) = value
+            End Set
+        End Property
+
+        Public Property FastKilometerSats() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.FastKilometerSatsColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FastKilometerSats' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.FastKilometerSatsColumn) = value
+            End Set
+        End Property
+
+        Public Property FastTimeAfregning() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.FastTimeAfregningColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FastTimeAfregning' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.FastTimeAfregningColumn) = value
+            End Set
+        End Property
+
+        Public Property FastTimeSats() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.FastTimeSatsColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FastTimeSats' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.FastTimeSatsColumn) = value
+            End Set
+        End Property
+
+        Public Property RekvirentAfregning() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.RekvirentAfregningColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RekvirentAfregning' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.RekvirentAfregningColumn) = value
+            End Set
+        End Property
+
+        Public Property Aktiv() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.AktivColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Aktiv' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.AktivColumn) = value
+            End Set
+        End Property
+
+        Public Property TimeStamp() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.TimeStampColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.TimeStampColumn) = value
+            End Set
+        End Property
+
+        Public Property Aflonning() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.AflonningColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Aflonning' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.AflonningColumn) = value
+            End Set
+        End Property
+
+        Public Property UgeVagter() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.UgeVagterColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UgeVagter' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.UgeVagterColumn) = value
+            End Set
+        End Property
+
+        Public Property UgeTimer() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.UgeTimerColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UgeTimer' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.UgeTimerColumn) = value
+            End Set
+        End Property
+
+        Public Property BeregnLon() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.BeregnLonColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BeregnLon' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.BeregnLonColumn) = value
+            End Set
+        End Property
+
+        Public Property HideOmsatning() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.HideOmsatningColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HideOmsatning' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.HideOmsatningColumn) = value
+            End Set
+        End Property
+
+        Public Function IsChaufforNavnNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.ChaufforNavnColumn)
+        End Function
+
+        Public Sub SetChaufforNavnNull()
+            Me(Me.tableChauffor.ChaufforNavnColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPriskodeNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.PriskodeColumn)
+        End Function
+
+        Public Sub SetPriskodeNull()
+            Me(Me.tableChauffor.PriskodeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKmSatsTypeNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.KmSatsTypeColumn)
+        End Function
+
+        Public Sub SetKmSatsTypeNull()
+            Me(Me.tableChauffor.KmSatsTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsProvisionNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.ProvisionColumn)
+        End Function
+
+        Public Sub SetProvisionNull()
+            Me(Me.tableChauffor.ProvisionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKorselTimeSatsTypeNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.KorselTimeSatsTypeColumn)
+        End Function
+
+        Public Sub SetKorselTimeSatsTypeNull()
+            Me(Me.tableChauffor.KorselTimeSatsTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVarkstedTimeSatsTypeNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.VarkstedTimeSatsTypeColumn)
+        End Function
+
+        Public Sub SetVarkstedTimeSatsTypeNull()
+            Me(Me.tableChauffor.VarkstedTimeSatsTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAndetTimeSatsTypeNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.AndetTimeSatsTypeColumn)
+        End Function
+
+        Public Sub SetAndetTimeSatsTypeNull()
+            Me(Me.tableChauffor.AndetTimeSatsTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKmProvisionNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.KmProvisionColumn)
+        End Function
+
+        Public Sub SetKmProvisionNull()
+            Me(Me.tableChauffor.KmProvisionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsFastKilometerAfregningNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.FastKilometerAfregningColumn)
+        End Function
+
+        Public Sub SetFastKilometerAfregningNull()
+            Me(Me.tableChauffor.FastKilometerAfregningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsFastKilometerSatsNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.FastKilometerSatsColumn)
+        End Function
+
+        Public Sub SetFastKilometerSatsNull()
+            Me(Me.tableChauffor.FastKilometerSatsColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsFastTimeAfregningNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.FastTimeAfregningColumn)
+        End Function
+
+        Public Sub SetFastTimeAfregningNull()
+            Me(Me.tableChauffor.FastTimeAfregningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsFastTimeSatsNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.FastTimeSatsColumn)
+        End Function
+
+        Public Sub SetFastTimeSatsNull()
+            Me(Me.tableChauffor.FastTimeSatsColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsRekvirentAfregningNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.RekvirentAfregningColumn)
+        End Function
+
+        Public Sub SetRekvirentAfregningNull()
+            Me(Me.tableChauffor.RekvirentAfregningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAktivNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.AktivColumn)
+        End Function
+
+        Public Sub SetAktivNull()
+            Me(Me.tableChauffor.AktivColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTimeStampNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.TimeStampColumn)
+        End Function
+
+        Public Sub SetTimeStampNull()
+            Me(Me.tableChauffor.TimeStampColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAflonningNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.AflonningColumn)
+        End Function
+
+        Public Sub SetAflonningNull()
+            Me(Me.tableChauffor.AflonningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUgeVagterNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.UgeVagterColumn)
+        End Function
+
+        Public Sub SetUgeVagterNull()
+            Me(Me.tableChauffor.UgeVagterColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUgeTimerNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.UgeTimerColumn)
+        End Function
+
+        Public Sub SetUgeTimerNull()
+            Me(Me.tableChauffor.UgeTimerColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBeregnLonNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.BeregnLonColumn)
+        End Function
+
+        Public Sub SetBeregnLonNull()
+            Me(Me.tableChauffor.BeregnLonColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsHideOmsatningNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.HideOmsatningColumn)
+        End Function
+
+        Public Sub SetHideOmsatningNull()
+            Me(Me.tableChauffor.HideOmsatningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class UserRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableUser As UserDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableUser = CType(Me.Table,UserDataTable)
+        End Sub
+
+        Public Property UserID() As Integer
+            Get
+                Return CType(Me(Me.tableUser.UserIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableUser.UserIDColumn) = value
+            End Set
+        End Property
+
+        Public Property CustID() As String
+            Get
+                Return CType(Me(Me.tableUser.CustIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableUser.CustIDColumn) = value
+            End Set
+        End Property
+
+        Public Property UserNavn() As String
+            Get
+                Return CType(Me(Me.tableUser.UserNavnColumn),String)
+            End Get
+            Set
+                Me(Me.tableUser.UserNavnColumn) = value
+            End Set
+        End Property
+
+        Public Property Password() As String
+            Get
+                Return CType(Me(Me.tableUser.PasswordColumn),String)
+            End Get
+            Set
+                Me(Me.tableUser.PasswordColumn) = value
+            End Set
+        End Property
+
+        Public Property LoginTime() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableUser.LoginTimeColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LoginTime' in table 'User' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUser.LoginTimeColumn) = value
+            End Set
+        End Property
+
+        Public Property LastLoginTime() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableUser.LastLoginTimeColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastLoginTime' in table 'User' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUser.LastLoginTimeColumn) = value
+            End Set
+        End Property
+
+        Public Property ChaufforID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableUser.ChaufforIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ChaufforID' in table 'User' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUser.ChaufforIDColumn) = value
+            End Set
+        End Property
+
+        Public Property VognID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableUser.VognIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VognID' in table 'User' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUser.VognIDColumn) = value
+            End Set
+        End Property
+
+        Public Property Navn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableUser.NavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Navn' in table 'User' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUser.NavnColumn) = value
+            End Set
+        End Property
+
+        Public Property Telefon1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableUser.Telefon1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefon1' in table 'User' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUser.Telefon1Column) = value
+            End Set
+        End Property
+
+        Public Property Telefon2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableUser.Telefon2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefon2' in table 'User' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUser.Telefon2Column) = value
+            End Set
+        End Property
+
+        Public Property Mail() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableUser.MailColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Mail' in table 'User' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUser.MailColumn) = value
+            End Set
+        End Property
+
+        Public Property currAfdeling() As Integer
+            Get
+                Return CType(Me(Me.tableUser.currAfdelingColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableUser.currAfdelingColumn) = value
+            End Set
+        End Property
+
+        Public Property currRegnskab() As Integer
+            Get
+                Return CType(Me(Me.tableUser.currRegnskabColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableUser.currRegnskabColumn) = value
+            End Set
+        End Property
+
+        Public Property smtpServer() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableUser.smtpServerColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'smtpServer' in table 'User' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUser.smtpServerColumn) = value
+            End Set
+        End Property
+
+        Public Property smtpPort() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableUser.smtpPortColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'smtpPort' in table 'User' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUser.smtpPortColumn) = value
+            End Set
+        End Property
+
+        Public Property mailUsr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableUser.mailUsrColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'mailUsr' in table 'User' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUser.mailUsrColumn) = value
+            End Set
+        End Property
+
+        Public Property mailPwd() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableUser.mailPwdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'mailPwd' in table 'User' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUser.mailPwdColumn) = value
+            End Set
+        End Property
+
+        Public Property useCredentials() As Boolean
+            Get
+                Return CType(Me(Me.tableUser.useCredentialsColumn),Boolean)
+            End Get
+            Set
+                Me(Me.tableUser.useCredentialsColumn) = value
+            End Set
+        End Property
+
+        Public Property useSSL() As Boolean
+            Get
+                Return CType(Me(Me.tableUser.useSSLColumn),Boolean)
+            End Get
+            Set
+                Me(Me.tableUser.useSSLColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLoginTimeNull() As Boolean
+            Return Me.IsNull(Me.tableUser.LoginTimeColumn)
+        End Function
+
+        Public Sub SetLoginTimeNull()
+            Me(Me.tableUser.LoginTimeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsLastLoginTimeNull() As Boolean
+            Return Me.IsNull(Me.tableUser.LastLoginTimeColumn)
+        End Function
+
+        Public Sub SetLastLoginTimeNull()
+            Me(Me.tableUser.LastLoginTimeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsChaufforIDNull() As Boolean
+            Return Me.IsNull(Me.tableUser.ChaufforIDColumn)
+        End Function
+
+        Public Sub SetChaufforIDNull()
+            Me(Me.tableUser.ChaufforIDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVognIDNull() As Boolean
+            Return Me.IsNull(Me.tableUser.VognIDColumn)
+        End Function
+
+        Public Sub SetVognIDNull()
+            Me(Me.tableUser.VognIDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNavnNull() As Boolean
+            Return Me.IsNull(Me.tableUser.NavnColumn)
+        End Function
+
+        Public Sub SetNavnNull()
+            Me(Me.tableUser.NavnColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTelefon1Null() As Boolean
+            Return Me.IsNull(Me.tableUser.Telefon1Column)
+        End Function
+
+        Public Sub SetTelefon1Null()
+            Me(Me.tableUser.Telefon1Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTelefon2Null() As Boolean
+            Return Me.IsNull(Me.tableUser.Telefon2Column)
+        End Function
+
+        Public Sub SetTelefon2Null()
+            Me(Me.tableUser.Telefon2Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsMailNull() As Boolean
+            Return Me.IsNull(Me.tableUser.MailColumn)
+        End Function
+
+        Public Sub SetMailNull()
+            Me(Me.tableUser.MailColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IssmtpServerNull() As Boolean
+            Return Me.IsNull(Me.tableUser.smtpServerColumn)
+        End Function
+
+        Public Sub SetsmtpServerNull()
+            Me(Me.tableUser.smtpServerColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IssmtpPortNull() As Boolean
+            Return Me.IsNull(Me.tableUser.smtpPortColumn)
+        End Function
+
+        Public Sub SetsmtpPortNull()
+            Me(Me.tableUser.smtpPortColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsmailUsrNull() As Boolean
+            Return Me.IsNull(Me.tableUser.mailUsrColumn)
+        End Function
+
+        Public Sub SetmailUsrNull()
+            Me(Me.tableUser.mailUsrColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsmailPwdNull() As Boolean
+            Return Me.IsNull(Me.tableUser.mailPwdColumn)
+        End Function
+
+        Public Sub SetmailPwdNull()
+            Me(Me.tableUser.mailPwdColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class ChaufforTimeSatsRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableChaufforTimeSats As ChaufforTimeSatsDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableChaufforTimeSats = CType(Me.Table,ChaufforTimeSatsDataTable)
+        End Sub
+
+        Public Property SatsTypeID() As Integer
+            Get
+                Return CType(Me(Me.tableChaufforTimeSats.SatsTypeIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableChaufforTimeSats.SatsTypeIDColumn) = value
+            End Set
+        End Property
+
+        Public Property Satstype() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforTimeSats.SatstypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Satstype' in table 'ChaufforTimeSats' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforTimeSats.SatstypeColumn) = value
+            End Set
+        End Property
+
+        Public Function IsSatstypeNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforTimeSats.SatstypeColumn)
+        End Function
+
+        Public Sub SetSatstypeNull()
+            Me(Me.tableChaufforTimeSats.SatstypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class ChaufforListRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableChaufforList As ChaufforListDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableChaufforList = CType(Me.Table,ChaufforListDataTable)
+        End Sub
+
+        Public Property ChaufforID() As Integer
+            Get
+                Return CType(Me(Me.tableChaufforList.ChaufforIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableChaufforList.ChaufforIDColumn) = value
+            End Set
+        End Property
+
+        Public Property ChaufforNavn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.ChaufforNavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ChaufforNavn' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.ChaufforNavnColumn) = value
+            End Set
+        End Property
+
+        Public Property Afregningsform() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.AfregningsformColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Afregningsform' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.AfregningsformColumn) = value
+            End Set
+        End Property
+
+        Public Property ProvisionID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.ProvisionIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProvisionID' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.ProvisionIDColumn) = value
+            End Set
+        End Property
+
+        Public Property Provision() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.ProvisionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Provision' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.ProvisionColumn) = value
+            End Set
+        End Property
+
+        Public Property kmProvision() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.kmProvisionColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'kmProvision' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.kmProvisionColumn) = value
+            End Set
+        End Property
+
+        Public Property KorselTimeSatsTypeID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.KorselTimeSatsTypeIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KorselTimeSatsTypeID' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.KorselTimeSatsTypeIDColumn) = value
+            End Set
+        End Property
+
+        Public Property KorselTimeSatsType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.KorselTimeSatsTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KorselTimeSatsType' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.KorselTimeSatsTypeColumn) = value
+            End Set
+        End Property
+
+        Public Property VarkstedTimeSatsTypeID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.VarkstedTimeSatsTypeIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VarkstedTimeSatsTypeID' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.VarkstedTimeSatsTypeIDColumn) = value
+            End Set
+        End Property
+
+        Public Property VarkstedTimeSatsType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.VarkstedTimeSatsTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VarkstedTimeSatsType' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.VarkstedTimeSatsTypeColumn) = value
+            End Set
+        End Property
+
+        Public Property AndetTimeSatsTypeID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.AndetTimeSatsTypeIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AndetTimeSatsTypeID' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.AndetTimeSatsTypeIDColumn) = value
+            End Set
+        End Property
+
+        Public Property AndetTimeSatsType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.AndetTimeSatsTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AndetTimeSatsType' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.AndetTimeSatsTypeColumn) = value
+            End Set
+        End Property
+
+        Public Property FastKilometerSatsID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.FastKilometerSatsIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FastKilometerSatsID' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.FastKilometerSatsIDColumn) = value
+            End Set
+        End Property
+
+        Public Property FastKilometerSats() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.FastKilometerSatsColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FastKilometerSats' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.FastKilometerSatsColumn) = value
+            End Set
+        End Property
+
+        Public Property FastTimeSatsID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.FastTimeSatsIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FastTimeSatsID' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.FastTimeSatsIDColumn) = value
+            End Set
+        End Property
+
+        Public Property FastTimeSats() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforList.FastTimeSatsColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FastTimeSats' in table 'ChaufforList' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforList.FastTimeSatsColumn) = value
+            End Set
+        End Property
+
+        Public Function IsChaufforNavnNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.ChaufforNavnColumn)
+        End Function
+
+        Public Sub SetChaufforNavnNull()
+            Me(Me.tableChaufforList.ChaufforNavnColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAfregningsformNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.AfregningsformColumn)
+        End Function
+
+        Public Sub SetAfregningsformNull()
+            Me(Me.tableChaufforList.AfregningsformColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsProvisionIDNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.ProvisionIDColumn)
+        End Function
+
+        Public Sub SetProvisionIDNull()
+            Me(Me.tableChaufforList.ProvisionIDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsProvisionNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.ProvisionColumn)
+        End Function
+
+        Public Sub SetProvisionNull()
+            Me(Me.tableChaufforList.ProvisionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IskmProvisionNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.kmProvisionColumn)
+        End Function
+
+        Public Sub SetkmProvisionNull()
+            Me(Me.tableChaufforList.kmProvisionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKorselTimeSatsTypeIDNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.KorselTimeSatsTypeIDColumn)
+        End Function
+
+        Public Sub SetKorselTimeSatsTypeIDNull()
+            Me(Me.tableChaufforList.KorselTimeSatsTypeIDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKorselTimeSatsTypeNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.KorselTimeSatsTypeColumn)
+        End Function
+
+        Public Sub SetKorselTimeSatsTypeNull()
+            Me(Me.tableChaufforList.KorselTimeSatsTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVarkstedTimeSatsTypeIDNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.VarkstedTimeSatsTypeIDColumn)
+        End Function
+
+        Public Sub SetVarkstedTimeSatsTypeIDNull()
+            Me(Me.tableChaufforList.VarkstedTimeSatsTypeIDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVarkstedTimeSatsTypeNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.VarkstedTimeSatsTypeColumn)
+        End Function
+
+        Public Sub SetVarkstedTimeSatsTypeNull()
+            Me(Me.tableChaufforList.VarkstedTimeSatsTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAndetTimeSatsTypeIDNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.AndetTimeSatsTypeIDColumn)
+        End Function
+
+        Public Sub SetAndetTimeSatsTypeIDNull()
+            Me(Me.tableChaufforList.AndetTimeSatsTypeIDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAndetTimeSatsTypeNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.AndetTimeSatsTypeColumn)
+        End Function
+
+        Public Sub SetAndetTimeSatsTypeNull()
+            Me(Me.tableChaufforList.AndetTimeSatsTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsFastKilometerSatsIDNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.FastKilometerSatsIDColumn)
+        End Function
+
+        Public Sub SetFastKilometerSatsIDNull()
+            Me(Me.tableChaufforList.FastKilometerSatsIDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsFastKilometerSatsNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.FastKilometerSatsColumn)
+        End Function
+
+        Public Sub SetFastKilometerSatsNull()
+            Me(Me.tableChaufforList.FastKilometerSatsColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsFastTimeSatsIDNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.FastTimeSatsIDColumn)
+        End Function
+
+        Public Sub SetFastTimeSatsIDNull()
+            Me(Me.tableChaufforList.FastTimeSatsIDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsFastTimeSatsNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.FastTimeSatsColumn)
+        End Function
+
+        Public Sub SetFastTimeSatsNull()
+            Me(Me.tableChaufforList.FastTimeSatsColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class ChaufforLoginRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableChaufforLogin As ChaufforLoginDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableChaufforLogin = CType(Me.Table,ChaufforLoginDataTable)
+        End Sub
+
+        Public Property UserID() As Integer
+            Get
+                Return CType(Me(Me.tableChaufforLogin.UserIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableChaufforLogin.UserIDColumn) = value
+            End Set
+        End Property
+
+        Public Property UserNavn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforLogin.UserNavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UserNavn' in table 'ChaufforLogin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforLogin.UserNavnColumn) = value
+            End Set
+        End Property
+
+        Public Property Password() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforLogin.PasswordColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Password' in table 'ChaufforLogin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforLogin.PasswordColumn) = value
+            End Set
+        End Property
+
+        Public Function IsUserNavnNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforLogin.UserNavnColumn)
+        End Function
+
+        Public Sub SetUserNavnNull()
+            Me(Me.tableChaufforLogin.UserNavnColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPasswordNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforLogin.PasswordColumn)
+        End Function
+
+        Public Sub SetPasswordNull()
+            Me(Me.tableChaufforLogin.PasswordColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class chAfregningGruppeRow
+        Inherits Global.System.Data.DataRow
+
+        Private tablechAfregningGruppe As chAfregningGruppeDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablechAfregningGruppe = CType(Me.Table,chAfregningGruppeDataTable)
+        End Sub
+
+        Public Property chAfregningGruppeID() As Integer
+            Get
+                Return CType(Me(Me.tablechAfregningGruppe.chAfregningGruppeIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablechAfregningGruppe.chAfregningGruppeIDColumn) = value
+            End Set
+        End Property
+
+        Public Property chAfregningGruppe() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablechAfregningGruppe.chAfregningGruppeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAfregningGruppe' in table 'chAfregningGruppe' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablechAfregningGruppe.chAfregningGruppeColumn) = value
+            End Set
+        End Property
+
+        Public Function IschAfregningGruppeNull() As Boolean
+            Return Me.IsNull(Me.tablechAfregningGruppe.chAfregningGruppeColumn)
+        End Function
+
+        Public Sub SetchAfregningGruppeNull()
+            Me(Me.tablechAfregningGruppe.chAfregningGruppeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class chKilometerSatserRow
+        Inherits Global.System.Data.DataRow
+
+        Private tablechKilometerSatser As chKilometerSatserDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablechKilometerSatser = CType(Me.Table,chKilometerSatserDataTable)
+        End Sub
+
+        Public Property chKilometerSatsID() As Integer
+            Get
+                Return CType(Me(Me.tablechKilometerSatser.chKilometerSatsIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablechKilometerSatser.chKilometerSatsIDColumn) = value
+            End Set
+        End Property
+
+        Public Property chAfregningGruppe() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablechKilometerSatser.chAfregningGruppeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAfregningGruppe' in table 'chKilometerSatser' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablechKilometerSatser.chAfregningGruppeColumn) = value
+            End Set
+        End Property
+
+        Public Property Satstype() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablechKilometerSatser.SatstypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Satstype' in table 'chKilometerSatser' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablechKilometerSatser.SatstypeColumn) = value
+            End Set
+        End Property
+
+        Public Function IschAfregningGruppeNull() As Boolean
+            Return Me.IsNull(Me.tablechKilometerSatser.chAfregningGruppeColumn)
+        End Function
+
+        Public Sub SetchAfregningGruppeNull()
+            Me(Me.tablechKilometerSatser.chAfregningGruppeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsSatstypeNull() As Boolean
+            Return Me.IsNull(Me.tablechKilometerSatser.SatstypeColumn)
+        End Function
+
+        Public Sub SetSatstypeNull()
+            Me(Me.tablechKilometerSatser.SatstypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class chKilometerSatserEditRow
+        Inherits Global.System.Data.DataRow
+
+        Private tablechKilometerSatserEdit As chKilometerSatserEditDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablechKilometerSatserEdit = CType(Me.Table,chKilometerSatserEditDataTable)
+        End Sub
+
+        Public Property chKilometerSatsID() As Integer
+            Get
+                Return CType(Me(Me.tablechKilometerSatserEdit.chKilometerSatsIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablechKilometerSatserEdit.chKilometerSatsIDColumn) = value
+            End Set
+        End Property
+
+        Public Property chAfregningGruppe() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablechKilometerSatserEdit.chAfregningGruppeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAfregningGruppe' in table 'chKilometerSatserEdit' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablechKilometerSatserEdit.chAfregningGruppeColumn) = value
+            End Set
+        End Property
+
+        Public Property SatsType() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablechKilometerSatserEdit.SatsTypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SatsType' in table 'chKilometerSatserEdit' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablechKilometerSatserEdit.SatsTypeColumn) = value
+            End Set
+        End Property
+
+        Public Function IschAfregningGruppeNull() As Boolean
+            Return Me.IsNull(Me.tablechKilometerSatserEdit.chAfregningGruppeColumn)
+        End Function
+
+        Public Sub SetchAfregningGruppeNull()
+            Me(Me.tablechKilometerSatserEdit.chAfregningGruppeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsSatsTypeNull() As Boolean
+            Return Me.IsNull(Me.tablechKilometerSatserEdit.SatsTypeColumn)
+        End Function
+
+        Public Sub SetSatsTypeNull()
+            Me(Me.tablechKilometerSatserEdit.SatsTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class ChaufforKorselTimeSatserRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableChaufforKorselTimeSatser As ChaufforKorselTimeSatserDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableChaufforKorselTimeSatser = CType(Me.Table,ChaufforKorselTimeSatserDataTable)
+        End Sub
+
+        Public Property SatsTypeID() As Integer
+            Get
+                Return CType(Me(Me.tableChaufforKorselTimeSatser.SatsTypeIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableChaufforKorselTimeSatser.SatsTypeIDColumn) = value
+            End Set
+        End Property
+
+        Public Property Satstype() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforKorselTimeSatser.SatstypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Satstype' in table 'ChaufforKorselTimeSatser' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforKorselTimeSatser.SatstypeColumn) = value
+            End Set
+        End Property
+
+        Public Property SatsTypeGruppe() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChaufforKorselTimeSatser.SatsTypeGruppeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SatsTypeGruppe' in table 'ChaufforKorselTimeSatser' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChaufforKorselTimeSatser.SatsTypeGruppeColumn) = value
+            End Set
+        End Property
+
+        Public Function IsSatstypeNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforKorselTimeSatser.SatstypeColumn)
+        End Function
+
+        Public Sub SetSatstypeNull()
+            Me(Me.tableChaufforKorselTimeSatser.SatstypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsSatsTypeGruppeNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforKorselTimeSatser.SatsTypeGruppeColumn)
+        End Function
+
+        Public Sub SetSatsTypeGruppeNull()
+            Me(Me.tableChaufforKorselTimeSatser.SatsTypeGruppeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class ChaufforRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As ChaufforRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As ChaufforRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As ChaufforRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class UserRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As UserRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As UserRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As UserRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class ChaufforTimeSatsRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As ChaufforTimeSatsRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As ChaufforTimeSatsRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As ChaufforTimeSatsRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class ChaufforListRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As ChaufforListRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As ChaufforListRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As ChaufforListRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class ChaufforLoginRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As ChaufforLoginRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As ChaufforLoginRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As ChaufforLoginRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class chAfregningGruppeRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As chAfregningGruppeRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As chAfregningGruppeRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As chAfregningGruppeRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class chKilometerSatserRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As chKilometerSatserRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As chKilometerSatserRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As chKilometerSatserRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class chKilometerSatserEditRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As chKilometerSatserEditRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As chKilometerSatserEditRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As chKilometerSatserEditRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class ChaufforKorselTimeSatserRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As ChaufforKorselTimeSatserRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As ChaufforKorselTimeSatserRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As ChaufforKorselTimeSatserRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+End Class
