@@ -242,7 +242,7 @@ Public Class FormChauffor
         ' The pay period starts on day ChaufforPeriodeStart of this month once that day is
         ' reached, and otherwise of last month. It ends one month later, less a day. For example,
         ' start day 20 and today the 5th gives the 20th of last month to the 19th of this month.
-        If Day(Today) >= My.Settings.ChaufforPeriodeStart Then
+        If Today.Day >= My.Settings.ChaufforPeriodeStart Then
             ' Setting the period pickers raises their ValueChanged, which reloads the settlement.
             dtpPeriodeStart.Value = My.Settings.ChaufforPeriodeStart.ToString() & "-" & Month(Today).ToString() & "-" & Year(Today).ToString()
             dtpPeriodeSlut.Value = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, dtpPeriodeStart.Value))

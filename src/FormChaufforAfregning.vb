@@ -106,7 +106,7 @@ Public Class FormChaufforAfregning
         ' Before the configured start day, the default period starts on that day last month;
         ' otherwise it starts this month. It ends the day before the same date one month later.
         ' With start day 15 and today 10 March, the period is 15 Feb to 14 Mar.
-        If Day(Today) < My.Settings.ChaufforPeriodeStart Then
+        If Today.Day < My.Settings.ChaufforPeriodeStart Then
             dtpPeriodeStart.Value = My.Settings.ChaufforPeriodeStart.ToString & "-" & _
             Month(DateAdd(DateInterval.Month, -1, Today)).ToString & "-" & _
             Year(DateAdd(DateInterval.Month, -1, Today)).ToString()

@@ -1,7 +1,7 @@
 Public Class FormChaufforSetup
     Dim Chauff As dsChaufforSetup.ChaufforRow
     Private taUsr As New dsChaufforSetupTableAdapters.UserTableAdapter
-    Public huskChauffor As Integer
+    Public Shared huskChauffor As Integer
 
     Private Sub ButtonGem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGem.Click
         Me.ChaufforBindingSource.EndEdit()

@@ -104,8 +104,11 @@ Public Class FormVagtPlan
     End Sub
 
     Private Sub ButtonTilslutMobil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTilslutMobil.Click
-
-
+        If MasterVagtPlanDataGridView.SelectedRows.Count > 0 Then
+            Dim frmMobil As New FormTilslutMobilVogn
+            frmMobil.VognID = CInt(MasterVagtPlanDataGridView.SelectedRows(0).Cells("VognID").Value)
+            frmMobil.ShowDialog()
+        End If
     End Sub
 
     Private Sub ButtonAfmeldMobil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAfmeldMobil.Click

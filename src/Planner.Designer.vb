@@ -1,4 +1,4 @@
-Option Strict Off
+﻿Option Strict Off
 Option Explicit On
 
 Partial Public Class Planner
@@ -548,4 +548,1669 @@ Partial Public Class Planner
         
     End Class
     
+End Class
+
+Partial Public Class Planner
+    Private tableKunder As KunderDataTable
+
+    Private tableLoesePassagerer As LoesePassagererDataTable
+
+    Private tableVogne As VogneDataTable
+
+    Private tableKorePlan As KorePlanDataTable
+
+    Private tablePassagerer As PassagererDataTable
+
+    Private tableVagter As VagterDataTable
+
+    Private relationKoreTur_Passagerer As Global.System.Data.DataRelation
+
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Kunder() As KunderDataTable
+        Get
+            Return Me.tableKunder
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property LoesePassagerer() As LoesePassagererDataTable
+        Get
+            Return Me.tableLoesePassagerer
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Vogne() As VogneDataTable
+        Get
+            Return Me.tableVogne
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property KorePlan() As KorePlanDataTable
+        Get
+            Return Me.tableKorePlan
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Passagerer() As PassagererDataTable
+        Get
+            Return Me.tablePassagerer
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Vagter() As VagterDataTable
+        Get
+            Return Me.tableVagter
+        End Get
+    End Property
+
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As Planner = CType(MyBase.Clone,Planner)
+        cln.InitVars
+        Return cln
+    End Function
+
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableKunder = CType(MyBase.Tables("Kunder"),KunderDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableKunder) Is Nothing) Then
+                Me.tableKunder.InitVars
+            End If
+        End If
+        Me.tableLoesePassagerer = CType(MyBase.Tables("LoesePassagerer"),LoesePassagererDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableLoesePassagerer) Is Nothing) Then
+                Me.tableLoesePassagerer.InitVars
+            End If
+        End If
+        Me.tableVogne = CType(MyBase.Tables("Vogne"),VogneDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableVogne) Is Nothing) Then
+                Me.tableVogne.InitVars
+            End If
+        End If
+        Me.tableKorePlan = CType(MyBase.Tables("KorePlan"),KorePlanDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableKorePlan) Is Nothing) Then
+                Me.tableKorePlan.InitVars
+            End If
+        End If
+        Me.tablePassagerer = CType(MyBase.Tables("Passagerer"),PassagererDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePassagerer) Is Nothing) Then
+                Me.tablePassagerer.InitVars
+            End If
+        End If
+        Me.tableVagter = CType(MyBase.Tables("Vagter"),VagterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableVagter) Is Nothing) Then
+                Me.tableVagter.InitVars
+            End If
+        End If
+        Me.relationKoreTur_Passagerer = Me.Relations("KoreTur_Passagerer")
+    End Sub
+
+    Private Sub InitClass()
+        Me.DataSetName = "Planner"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/Planner.xsd"
+        Me.EnforceConstraints = true
+        Me.tableKunder = New KunderDataTable()
+        MyBase.Tables.Add(Me.tableKunder)
+        Me.tableLoesePassagerer = New LoesePassagererDataTable()
+        MyBase.Tables.Add(Me.tableLoesePassagerer)
+        Me.tableVogne = New VogneDataTable()
+        MyBase.Tables.Add(Me.tableVogne)
+        Me.tableKorePlan = New KorePlanDataTable()
+        MyBase.Tables.Add(Me.tableKorePlan)
+        Me.tablePassagerer = New PassagererDataTable()
+        MyBase.Tables.Add(Me.tablePassagerer)
+        Me.tableVagter = New VagterDataTable()
+        MyBase.Tables.Add(Me.tableVagter)
+        Me.relationKoreTur_Passagerer = New Global.System.Data.DataRelation("KoreTur_Passagerer", New Global.System.Data.DataColumn() {Me.tableKorePlan.KoreTurIDColumn}, New Global.System.Data.DataColumn() {Me.tablePassagerer.KoreTurIdentColumn}, false)
+        Me.Relations.Add(Me.relationKoreTur_Passagerer)
+    End Sub
+
+    Private Function ShouldSerializeKorePlan() As Boolean
+        Return false
+    End Function
+
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+
+    Public Delegate Sub KunderRowChangeEventHandler(ByVal sender As Object, ByVal e As KunderRowChangeEvent)
+
+    Public Delegate Sub LoesePassagererRowChangeEventHandler(ByVal sender As Object, ByVal e As LoesePassagererRowChangeEvent)
+
+    Public Delegate Sub KorePlanRowChangeEventHandler(ByVal sender As Object, ByVal e As KorePlanRowChangeEvent)
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class KunderDataTable
+        Inherits Global.System.Data.TypedTableBase(Of KunderRow)
+
+        Private columnKundeID As Global.System.Data.DataColumn
+
+        Private columnNavn As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Kunder"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property KundeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKundeID
+            End Get
+        End Property
+
+        Public ReadOnly Property NavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNavn
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As KunderRow
+            Get
+                Return CType(Me.Rows(index),KunderRow)
+            End Get
+        End Property
+
+        Public Event KunderRowChanging As KunderRowChangeEventHandler
+
+        Public Event KunderRowChanged As KunderRowChangeEventHandler
+
+        Public Event KunderRowDeleting As KunderRowChangeEventHandler
+
+        Public Event KunderRowDeleted As KunderRowChangeEventHandler
+
+        Public Overloads Sub AddKunderRow(ByVal row As KunderRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function FindByKundeID(ByVal KundeID As Long) As KunderRow
+            Return CType(Me.Rows.Find(New Object() {KundeID}),KunderRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As KunderDataTable = CType(MyBase.Clone,KunderDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New KunderDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnKundeID = MyBase.Columns("KundeID")
+            Me.columnNavn = MyBase.Columns("Navn")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnKundeID = New Global.System.Data.DataColumn("KundeID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKundeID)
+            Me.columnNavn = New Global.System.Data.DataColumn("Navn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNavn)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnKundeID}, true))
+            Me.columnKundeID.AutoIncrement = true
+            Me.columnKundeID.AutoIncrementSeed = -1
+            Me.columnKundeID.AutoIncrementStep = -1
+            Me.columnKundeID.AllowDBNull = false
+            Me.columnKundeID.ReadOnly = true
+            Me.columnKundeID.Unique = true
+            Me.columnNavn.MaxLength = 50
+        End Sub
+
+        Public Function NewKunderRow() As KunderRow
+            Return CType(Me.NewRow,KunderRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New KunderRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(KunderRow)
+        End Function
+
+        Public Sub RemoveKunderRow(ByVal row As KunderRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class LoesePassagererDataTable
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "LoesePassagerer"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property PassagerIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPassagerID
+            End Get
+        End Property
+
+        Public ReadOnly Property KoreTurIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoreTurIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property KorselIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKorselIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property MasterPassagerIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMasterPassagerIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property DatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDato
+            End Get
+        End Property
+
+        Public ReadOnly Property AutoTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAutoType
+            End Get
+        End Property
+
+        Public ReadOnly Property AutoDatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAutoDato
+            End Get
+        End Property
+
+        Public ReadOnly Property RekvirentIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRekvirentIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property KundeIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKundeIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property AntalPassagererColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAntalPassagerer
+            End Get
+        End Property
+
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+
+        Public ReadOnly Property AfgangTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangTid
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstTid
+            End Get
+        End Property
+
+        Public ReadOnly Property AfgangstedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangsted
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstSted
+            End Get
+        End Property
+
+        Public ReadOnly Property BemærkningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBemærkning
+            End Get
+        End Property
+
+        Public ReadOnly Property DistanceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDistance
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPris
+            End Get
+        End Property
+
+        Public ReadOnly Property GruppeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGruppe
+            End Get
+        End Property
+
+        Public ReadOnly Property BagageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBagage
+            End Get
+        End Property
+
+        Public ReadOnly Property KundeNummerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKundeNummer
+            End Get
+        End Property
+
+        Public ReadOnly Property KundeNavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKundeNavn
+            End Get
+        End Property
+
+        Public ReadOnly Property KoreUgerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoreUger
+            End Get
+        End Property
+
+        Public ReadOnly Property Status1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus1
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As LoesePassagererRow
+            Get
+                Return CType(Me.Rows(index),LoesePassagererRow)
+            End Get
+        End Property
+
+        Public Event LoesePassagererRowChanging As LoesePassagererRowChangeEventHandler
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class VogneDataTable
+        Inherits Global.System.Data.TypedTableBase(Of VogneRow)
+
+        Private columnVognID As Global.System.Data.DataColumn
+
+        Private columnVogn As Global.System.Data.DataColumn
+
+        Private columnAktiv As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Vogne"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property VognIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVognID
+            End Get
+        End Property
+
+        Public ReadOnly Property VognColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVogn
+            End Get
+        End Property
+
+        Public ReadOnly Property AktivColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAktiv
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As VogneRow
+            Get
+                Return CType(Me.Rows(index),VogneRow)
+            End Get
+        End Property
+
+        Public Overloads Sub AddVogneRow(ByVal row As VogneRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function FindByVognID(ByVal VognID As Integer) As VogneRow
+            Return CType(Me.Rows.Find(New Object() {VognID}),VogneRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As VogneDataTable = CType(MyBase.Clone,VogneDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New VogneDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnVognID = MyBase.Columns("VognID")
+            Me.columnVogn = MyBase.Columns("Vogn")
+            Me.columnAktiv = MyBase.Columns("Aktiv")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnVognID = New Global.System.Data.DataColumn("VognID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVognID)
+            Me.columnVogn = New Global.System.Data.DataColumn("Vogn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVogn)
+            Me.columnAktiv = New Global.System.Data.DataColumn("Aktiv", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAktiv)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnVognID}, true))
+            Me.columnVognID.AutoIncrement = true
+            Me.columnVognID.AutoIncrementSeed = -1
+            Me.columnVognID.AutoIncrementStep = -1
+            Me.columnVognID.AllowDBNull = false
+            Me.columnVognID.ReadOnly = true
+            Me.columnVognID.Unique = true
+            Me.columnVogn.MaxLength = 50
+        End Sub
+
+        Public Function NewVogneRow() As VogneRow
+            Return CType(Me.NewRow,VogneRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New VogneRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(VogneRow)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class KorePlanDataTable
+        Inherits Global.System.Data.TypedTableBase(Of KorePlanRow)
+
+        Private columnKoreTurID As Global.System.Data.DataColumn
+
+        Private columnAfgangTid As Global.System.Data.DataColumn
+
+        Private columnAnkomstTid As Global.System.Data.DataColumn
+
+        Private columnAfgangSted As Global.System.Data.DataColumn
+
+        Private columnAnkomstSted As Global.System.Data.DataColumn
+
+        Private columnVogn As Global.System.Data.DataColumn
+
+        Private columnDato As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "KorePlan"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property KoreTurIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoreTurID
+            End Get
+        End Property
+
+        Public ReadOnly Property AfgangTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangTid
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstTid
+            End Get
+        End Property
+
+        Public ReadOnly Property AfgangStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangSted
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstSted
+            End Get
+        End Property
+
+        Public ReadOnly Property VognColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVogn
+            End Get
+        End Property
+
+        Public ReadOnly Property DatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDato
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As KorePlanRow
+            Get
+                Return CType(Me.Rows(index),KorePlanRow)
+            End Get
+        End Property
+
+        Public Event KorePlanRowChanging As KorePlanRowChangeEventHandler
+
+        Public Event KorePlanRowChanged As KorePlanRowChangeEventHandler
+
+        Public Event KorePlanRowDeleting As KorePlanRowChangeEventHandler
+
+        Public Event KorePlanRowDeleted As KorePlanRowChangeEventHandler
+
+        Public Overloads Sub AddKorePlanRow(ByVal row As KorePlanRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As KorePlanRow
+            Return CType(Me.Rows.Find(New Object() {KoreTurID}),KorePlanRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As KorePlanDataTable = CType(MyBase.Clone,KorePlanDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New KorePlanDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnKoreTurID = MyBase.Columns("KoreTurID")
+            Me.columnAfgangTid = MyBase.Columns("AfgangTid")
+            Me.columnAnkomstTid = MyBase.Columns("AnkomstTid")
+            Me.columnAfgangSted = MyBase.Columns("AfgangSted")
+            Me.columnAnkomstSted = MyBase.Columns("AnkomstSted")
+            Me.columnVogn = MyBase.Columns("Vogn")
+            Me.columnDato = MyBase.Columns("Dato")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnKoreTurID = New Global.System.Data.DataColumn("KoreTurID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKoreTurID)
+            Me.columnAfgangTid = New Global.System.Data.DataColumn("AfgangTid", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAfgangTid)
+            Me.columnAnkomstTid = New Global.System.Data.DataColumn("AnkomstTid", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAnkomstTid)
+            Me.columnAfgangSted = New Global.System.Data.DataColumn("AfgangSted", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAfgangSted)
+            Me.columnAnkomstSted = New Global.System.Data.DataColumn("AnkomstSted", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAnkomstSted)
+            Me.columnVogn = New Global.System.Data.DataColumn("Vogn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVogn)
+            Me.columnDato = New Global.System.Data.DataColumn("Dato", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDato)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnKoreTurID}, true))
+            Me.columnKoreTurID.AutoIncrement = true
+            Me.columnKoreTurID.AutoIncrementSeed = -1
+            Me.columnKoreTurID.AutoIncrementStep = -1
+            Me.columnKoreTurID.AllowDBNull = false
+            Me.columnKoreTurID.ReadOnly = true
+            Me.columnKoreTurID.Unique = true
+            Me.columnAfgangTid.MaxLength = 5
+            Me.columnAnkomstTid.MaxLength = 5
+            Me.columnAfgangSted.MaxLength = 50
+            Me.columnAnkomstSted.MaxLength = 50
+        End Sub
+
+        Public Function NewKorePlanRow() As KorePlanRow
+            Return CType(Me.NewRow,KorePlanRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New KorePlanRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(KorePlanRow)
+        End Function
+
+        Public Sub RemoveKorePlanRow(ByVal row As KorePlanRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class PassagererDataTable
+        Inherits Global.System.Data.TypedTableBase(Of PassagererRow)
+
+        Private columnPassagerID As Global.System.Data.DataColumn
+
+        Private columnKoreTurIdent As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Passagerer"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property PassagerIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPassagerID
+            End Get
+        End Property
+
+        Public ReadOnly Property KoreTurIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoreTurIdent
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As PassagererRow
+            Get
+                Return CType(Me.Rows(index),PassagererRow)
+            End Get
+        End Property
+
+        Public Function FindByPassagerID(ByVal PassagerID As Long) As PassagererRow
+            Return CType(Me.Rows.Find(New Object() {PassagerID}),PassagererRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As PassagererDataTable = CType(MyBase.Clone,PassagererDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New PassagererDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnPassagerID = MyBase.Columns("PassagerID")
+            Me.columnKoreTurIdent = MyBase.Columns("KoreTurIdent")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnPassagerID = New Global.System.Data.DataColumn("PassagerID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPassagerID)
+            Me.columnKoreTurIdent = New Global.System.Data.DataColumn("KoreTurIdent", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKoreTurIdent)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnPassagerID}, true))
+            Me.columnPassagerID.AutoIncrement = true
+            Me.columnPassagerID.AutoIncrementSeed = -1
+            Me.columnPassagerID.AutoIncrementStep = -1
+            Me.columnPassagerID.AllowDBNull = false
+            Me.columnPassagerID.ReadOnly = true
+            Me.columnPassagerID.Unique = true
+            Me.columnKoreTurIdent.AllowDBNull = false
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New PassagererRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(PassagererRow)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class VagterDataTable
+        Inherits Global.System.Data.TypedTableBase(Of VagterRow)
+
+        Private columnVagtID As Global.System.Data.DataColumn
+
+        Private columnVagtTekst As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Vagter"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property VagtIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVagtID
+            End Get
+        End Property
+
+        Public ReadOnly Property VagtTekstColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVagtTekst
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As VagterRow
+            Get
+                Return CType(Me.Rows(index),VagterRow)
+            End Get
+        End Property
+
+        Public Function FindByVagtID(ByVal VagtID As Integer) As VagterRow
+            Return CType(Me.Rows.Find(New Object() {VagtID}),VagterRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As VagterDataTable = CType(MyBase.Clone,VagterDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New VagterDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnVagtID = MyBase.Columns("VagtID")
+            Me.columnVagtTekst = MyBase.Columns("VagtTekst")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnVagtID = New Global.System.Data.DataColumn("VagtID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVagtID)
+            Me.columnVagtTekst = New Global.System.Data.DataColumn("VagtTekst", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVagtTekst)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnVagtID}, true))
+            Me.columnVagtID.AutoIncrement = true
+            Me.columnVagtID.AutoIncrementSeed = -1
+            Me.columnVagtID.AutoIncrementStep = -1
+            Me.columnVagtID.AllowDBNull = false
+            Me.columnVagtID.ReadOnly = true
+            Me.columnVagtID.Unique = true
+            Me.columnVagtTekst.MaxLength = 16
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New VagterRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(VagterRow)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class KunderRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableKunder As KunderDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableKunder = CType(Me.Table,KunderDataTable)
+        End Sub
+
+        Public Property KundeID() As Long
+            Get
+                Return CType(Me(Me.tableKunder.KundeIDColumn),Long)
+            End Get
+            Set
+                Me(Me.tableKunder.KundeIDColumn) = value
+            End Set
+        End Property
+
+        Public Property Navn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKunder.NavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Navn' in table 'Kunder' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKunder.NavnColumn) = value
+            End Set
+        End Property
+
+        Public Function IsNavnNull() As Boolean
+            Return Me.IsNull(Me.tableKunder.NavnColumn)
+        End Function
+
+        Public Sub SetNavnNull()
+            Me(Me.tableKunder.NavnColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class LoesePassagererRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableLoesePassagerer As LoesePassagererDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableLoesePassagerer = CType(Me.Table,LoesePassagererDataTable)
+        End Sub
+
+        Public Property PassagerID() As Long
+            Get
+                Return CType(Me(Me.tableLoesePassagerer.PassagerIDColumn),Long)
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.PassagerIDColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreTurIdent() As Long
+            Get
+                Return CType(Me(Me.tableLoesePassagerer.KoreTurIdentColumn),Long)
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.KoreTurIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property KorselIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.KorselIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KorselIdent' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.KorselIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property MasterPassagerIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.MasterPassagerIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterPassagerIdent' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.MasterPassagerIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property Dato() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.DatoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dato' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.DatoColumn) = value
+            End Set
+        End Property
+
+        Public Property AutoType() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.AutoTypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoType' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.AutoTypeColumn) = value
+            End Set
+        End Property
+
+        Public Property AutoDato() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.AutoDatoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.AutoDatoColumn) = value
+            End Set
+        End Property
+
+        Public Property RekvirentIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.RekvirentIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RekvirentIdent' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.RekvirentIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property KundeIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.KundeIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KundeIdent' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.KundeIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property AntalPassagerer() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.AntalPassagererColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AntalPassagerer' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.AntalPassagererColumn) = value
+            End Set
+        End Property
+
+        Public Property Status() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.StatusColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Status' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.StatusColumn) = value
+            End Set
+        End Property
+
+        Public Property AfgangTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.AfgangTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AfgangTid' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.AfgangTidColumn) = value
+            End Set
+        End Property
+
+        Public Property AnkomstTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.AnkomstTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AnkomstTid' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.AnkomstTidColumn) = value
+            End Set
+        End Property
+
+        Public Property Afgangsted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.AfgangstedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Afgangsted' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.AfgangstedColumn) = value
+            End Set
+        End Property
+
+        Public Property AnkomstSted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.AnkomstStedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AnkomstSted' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.AnkomstStedColumn) = value
+            End Set
+        End Property
+
+        Public Property Bemærkning() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.BemærkningColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Bemærkning' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.BemærkningColumn) = value
+            End Set
+        End Property
+
+        Public Property Distance() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.DistanceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Distance' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.DistanceColumn) = value
+            End Set
+        End Property
+
+        Public Property Pris() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.PrisColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pris' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.PrisColumn) = value
+            End Set
+        End Property
+
+        Public Property Gruppe() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.GruppeColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Gruppe' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.GruppeColumn) = value
+            End Set
+        End Property
+
+        Public Property Bagage() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.BagageColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Bagage' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.BagageColumn) = value
+            End Set
+        End Property
+
+        Public Property KundeNummer() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.KundeNummerColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KundeNummer' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.KundeNummerColumn) = value
+            End Set
+        End Property
+
+        Public Property KundeNavn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.KundeNavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KundeNavn' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.KundeNavnColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreUger() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableLoesePassagerer.KoreUgerColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KoreUger' in table 'LoesePassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLoesePassagerer.KoreUgerColumn) = value
+            End Set
+        End Property
+
+        Public Function IsKorselIdentNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.KorselIdentColumn)
+        End Function
+
+        Public Sub SetKorselIdentNull()
+            Me(Me.tableLoesePassagerer.KorselIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsMasterPassagerIdentNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.MasterPassagerIdentColumn)
+        End Function
+
+        Public Sub SetMasterPassagerIdentNull()
+            Me(Me.tableLoesePassagerer.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDatoNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.DatoColumn)
+        End Function
+
+        Public Sub SetDatoNull()
+            Me(Me.tableLoesePassagerer.DatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAutoTypeNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.AutoTypeColumn)
+        End Function
+
+        Public Sub SetAutoTypeNull()
+            Me(Me.tableLoesePassagerer.AutoTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAutoDatoNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.AutoDatoColumn)
+        End Function
+
+        Public Sub SetAutoDatoNull()
+            Me(Me.tableLoesePassagerer.AutoDatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsRekvirentIdentNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.RekvirentIdentColumn)
+        End Function
+
+        Public Sub SetRekvirentIdentNull()
+            Me(Me.tableLoesePassagerer.RekvirentIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKundeIdentNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.KundeIdentColumn)
+        End Function
+
+        Public Sub SetKundeIdentNull()
+            Me(Me.tableLoesePassagerer.KundeIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAntalPassagererNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.AntalPassagererColumn)
+        End Function
+
+        Public Sub SetAntalPassagererNull()
+            Me(Me.tableLoesePassagerer.AntalPassagererColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStatusNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.StatusColumn)
+        End Function
+
+        Public Function IsAfgangTidNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.AfgangTidColumn)
+        End Function
+
+        Public Sub SetAfgangTidNull()
+            Me(Me.tableLoesePassagerer.AfgangTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstTidNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.AnkomstTidColumn)
+        End Function
+
+        Public Sub SetAnkomstTidNull()
+            Me(Me.tableLoesePassagerer.AnkomstTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAfgangstedNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.AfgangstedColumn)
+        End Function
+
+        Public Sub SetAfgangstedNull()
+            Me(Me.tableLoesePassagerer.AfgangstedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstStedNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.AnkomstStedColumn)
+        End Function
+
+        Public Sub SetAnkomstStedNull()
+            Me(Me.tableLoesePassagerer.AnkomstStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBemærkningNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.BemærkningColumn)
+        End Function
+
+        Public Sub SetBemærkningNull()
+            Me(Me.tableLoesePassagerer.BemærkningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDistanceNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.DistanceColumn)
+        End Function
+
+        Public Sub SetDistanceNull()
+            Me(Me.tableLoesePassagerer.DistanceColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.PrisColumn)
+        End Function
+
+        Public Sub SetPrisNull()
+            Me(Me.tableLoesePassagerer.PrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsGruppeNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.GruppeColumn)
+        End Function
+
+        Public Sub SetGruppeNull()
+            Me(Me.tableLoesePassagerer.GruppeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBagageNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.BagageColumn)
+        End Function
+
+        Public Sub SetBagageNull()
+            Me(Me.tableLoesePassagerer.BagageColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKundeNummerNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.KundeNummerColumn)
+        End Function
+
+        Public Sub SetKundeNummerNull()
+            Me(Me.tableLoesePassagerer.KundeNummerColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKundeNavnNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.KundeNavnColumn)
+        End Function
+
+        Public Sub SetKundeNavnNull()
+            Me(Me.tableLoesePassagerer.KundeNavnColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKoreUgerNull() As Boolean
+            Return Me.IsNull(Me.tableLoesePassagerer.KoreUgerColumn)
+        End Function
+
+        Public Sub SetKoreUgerNull()
+            Me(Me.tableLoesePassagerer.KoreUgerColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class KorePlanRow
+        Public Function IsAfgangTidNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.AfgangTidColumn)
+        End Function
+
+        Public Sub SetAfgangTidNull()
+            Me(Me.tableKorePlan.AfgangTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstTidNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.AnkomstTidColumn)
+        End Function
+
+        Public Sub SetAnkomstTidNull()
+            Me(Me.tableKorePlan.AnkomstTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAfgangStedNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.AfgangStedColumn)
+        End Function
+
+        Public Sub SetAfgangStedNull()
+            Me(Me.tableKorePlan.AfgangStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstStedNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.AnkomstStedColumn)
+        End Function
+
+        Public Sub SetAnkomstStedNull()
+            Me(Me.tableKorePlan.AnkomstStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVognNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.VognColumn)
+        End Function
+
+        Public Sub SetVognNull()
+            Me(Me.tableKorePlan.VognColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDatoNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.DatoColumn)
+        End Function
+
+        Public Sub SetDatoNull()
+            Me(Me.tableKorePlan.DatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class PassagererRow
+        Inherits Global.System.Data.DataRow
+
+        Private tablePassagerer As PassagererDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePassagerer = CType(Me.Table,PassagererDataTable)
+        End Sub
+
+        Public Property PassagerID() As Long
+            Get
+                Return CType(Me(Me.tablePassagerer.PassagerIDColumn),Long)
+            End Get
+            Set
+                Me(Me.tablePassagerer.PassagerIDColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreTurIdent() As Long
+            Get
+                Return CType(Me(Me.tablePassagerer.KoreTurIdentColumn),Long)
+            End Get
+            Set
+                Me(Me.tablePassagerer.KoreTurIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property KorePlanRow() As KorePlanRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("KoreTur_Passagerer")),KorePlanRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("KoreTur_Passagerer"))
+            End Set
+        End Property
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class VagterRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableVagter As VagterDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableVagter = CType(Me.Table,VagterDataTable)
+        End Sub
+
+        Public Property VagtID() As Integer
+            Get
+                Return CType(Me(Me.tableVagter.VagtIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableVagter.VagtIDColumn) = value
+            End Set
+        End Property
+
+        Public Property VagtTekst() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVagter.VagtTekstColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VagtTekst' in table 'Vagter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVagter.VagtTekstColumn) = value
+            End Set
+        End Property
+
+        Public Sub SetVagtTekstNull()
+            Me(Me.tableVagter.VagtTekstColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class KunderRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As KunderRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As KunderRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As KunderRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class LoesePassagererRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As LoesePassagererRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As LoesePassagererRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As LoesePassagererRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class KorePlanRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As KorePlanRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As KorePlanRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As KorePlanRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

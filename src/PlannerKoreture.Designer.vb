@@ -1,4 +1,4 @@
-Option Strict Off
+﻿Option Strict Off
 Option Explicit On
 
 Partial Public Class PlannerKoreture
@@ -440,4 +440,1265 @@ Partial Public Class PlannerKoreture
         
     End Class
     
+End Class
+
+Partial Public Class PlannerKoreture
+    Private tableKorePlan As KorePlanDataTable
+
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property KorePlan() As KorePlanDataTable
+        Get
+            Return Me.tableKorePlan
+        End Get
+    End Property
+
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As PlannerKoreture = CType(MyBase.Clone,PlannerKoreture)
+        cln.InitVars
+        Return cln
+    End Function
+
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableKorePlan = CType(MyBase.Tables("KorePlan"),KorePlanDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableKorePlan) Is Nothing) Then
+                Me.tableKorePlan.InitVars
+            End If
+        End If
+    End Sub
+
+    Private Sub InitClass()
+        Me.DataSetName = "PlannerKoreture"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/PlannerKoreture.xsd"
+        Me.EnforceConstraints = true
+        Me.tableKorePlan = New KorePlanDataTable()
+        MyBase.Tables.Add(Me.tableKorePlan)
+    End Sub
+
+    Private Function ShouldSerializeKorePlan() As Boolean
+        Return false
+    End Function
+
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+
+    Public Delegate Sub KorePlanRowChangeEventHandler(ByVal sender As Object, ByVal e As KorePlanRowChangeEvent)
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class KorePlanDataTable
+        Private columnKoreTurID As Global.System.Data.DataColumn
+
+        Private columnDato As Global.System.Data.DataColumn
+
+        Private columnNU As Global.System.Data.DataColumn
+
+        Private columnKorselIdent As Global.System.Data.DataColumn
+
+        Private columnMasterKoreTurIdent As Global.System.Data.DataColumn
+
+        Private columnAutoType As Global.System.Data.DataColumn
+
+        Private columnAutoDato As Global.System.Data.DataColumn
+
+        Private columnAfgangTid As Global.System.Data.DataColumn
+
+        Private columnAnkomstTid As Global.System.Data.DataColumn
+
+        Private columnAfgangSted As Global.System.Data.DataColumn
+
+        Private columnAnkomstSted As Global.System.Data.DataColumn
+
+        Private columnBemarkning As Global.System.Data.DataColumn
+
+        Private columnStatus As Global.System.Data.DataColumn
+
+        Private columnPris As Global.System.Data.DataColumn
+
+        Private columnPrisKode As Global.System.Data.DataColumn
+
+        Private columnDistance As Global.System.Data.DataColumn
+
+        Private columnRekvirentIdent As Global.System.Data.DataColumn
+
+        Private columnManualChanged As Global.System.Data.DataColumn
+
+        Private columnVognNummer As Global.System.Data.DataColumn
+
+        Private columnKoreUger As Global.System.Data.DataColumn
+
+        Private columnVogn As Global.System.Data.DataColumn
+
+        Private columnChauffor As Global.System.Data.DataColumn
+
+        Private columnVagt As Global.System.Data.DataColumn
+
+        Private columnchDistance As Global.System.Data.DataColumn
+
+        Private columnchPris As Global.System.Data.DataColumn
+
+        Private columnchPrisType As Global.System.Data.DataColumn
+
+        Private columnchFlex As Global.System.Data.DataColumn
+
+        Private columnchFlexBrugerBetaling As Global.System.Data.DataColumn
+
+        Private columnchStartTid As Global.System.Data.DataColumn
+
+        Private columnchSlutTid As Global.System.Data.DataColumn
+
+        Private columnchAndetStartTid As Global.System.Data.DataColumn
+
+        Private columnchAndetSlutTid As Global.System.Data.DataColumn
+
+        Private columnBeregnetTid As Global.System.Data.DataColumn
+
+        Private columnchTidType As Global.System.Data.DataColumn
+
+        Private columnFakturaSats As Global.System.Data.DataColumn
+
+        Private columnChaufforPrisKode As Global.System.Data.DataColumn
+
+        Private columnChaufforSats As Global.System.Data.DataColumn
+
+        Private columnChaufforFastPris As Global.System.Data.DataColumn
+
+        Private columnchAfregning As Global.System.Data.DataColumn
+
+        Private columnOmsatning As Global.System.Data.DataColumn
+
+        Private columnTimeStamp As Global.System.Data.DataColumn
+
+        Private columnFakturaSatsBelob As Global.System.Data.DataColumn
+
+        Private columnKoreturStartGPS As Global.System.Data.DataColumn
+
+        Private columnKoreturStartTid As Global.System.Data.DataColumn
+
+        Private columnKoreturSlutGPS As Global.System.Data.DataColumn
+
+        Private columnKoreturSlutTid As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "KorePlan"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property KoreTurIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoreTurID
+            End Get
+        End Property
+
+        Public ReadOnly Property DatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDato
+            End Get
+        End Property
+
+        Public ReadOnly Property NUColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNU
+            End Get
+        End Property
+
+        Public ReadOnly Property KorselIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKorselIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property MasterKoreTurIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMasterKoreTurIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property AutoTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAutoType
+            End Get
+        End Property
+
+        Public ReadOnly Property AutoDatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAutoDato
+            End Get
+        End Property
+
+        Public ReadOnly Property AfgangTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangTid
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstTid
+            End Get
+        End Property
+
+        Public ReadOnly Property AfgangStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangSted
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstSted
+            End Get
+        End Property
+
+        Public ReadOnly Property BemarkningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBemarkning
+            End Get
+        End Property
+
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPris
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisKodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrisKode
+            End Get
+        End Property
+
+        Public ReadOnly Property DistanceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDistance
+            End Get
+        End Property
+
+        Public ReadOnly Property RekvirentIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRekvirentIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property ManualChangedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnManualChanged
+            End Get
+        End Property
+
+        Public ReadOnly Property VognNummerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVognNummer
+            End Get
+        End Property
+
+        Public ReadOnly Property KoreUgerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoreUger
+            End Get
+        End Property
+
+        Public ReadOnly Property VognColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVogn
+            End Get
+        End Property
+
+        Public ReadOnly Property ChaufforColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChauffor
+            End Get
+        End Property
+
+        Public ReadOnly Property VagtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVagt
+            End Get
+        End Property
+
+        Public ReadOnly Property chDistanceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchDistance
+            End Get
+        End Property
+
+        Public ReadOnly Property chPrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchPris
+            End Get
+        End Property
+
+        Public ReadOnly Property chPrisTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchPrisType
+            End Get
+        End Property
+
+        Public ReadOnly Property chFlexColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchFlex
+            End Get
+        End Property
+
+        Public ReadOnly Property chFlexBrugerBetalingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchFlexBrugerBetaling
+            End Get
+        End Property
+
+        Public ReadOnly Property chStartTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchStartTid
+            End Get
+        End Property
+
+        Public ReadOnly Property chSlutTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchSlutTid
+            End Get
+        End Property
+
+        Public ReadOnly Property chAndetStartTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchAndetStartTid
+            End Get
+        End Property
+
+        Public ReadOnly Property chAndetSlutTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchAndetSlutTid
+            End Get
+        End Property
+
+        Public Sub RemoveKorePlanRow(ByVal row As KorePlanRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class KorePlanRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableKorePlan As KorePlanDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableKorePlan = CType(Me.Table,KorePlanDataTable)
+        End Sub
+
+        Public Property KoreTurID() As Long
+            Get
+                Return CType(Me(Me.tableKorePlan.KoreTurIDColumn),Long)
+            End Get
+            Set
+                Me(Me.tableKorePlan.KoreTurIDColumn) = value
+            End Set
+        End Property
+
+        Public Property Dato() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.DatoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dato' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.DatoColumn) = value
+            End Set
+        End Property
+
+        Public Property KorselIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.KorselIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KorselIdent' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.KorselIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property MasterKoreTurIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.MasterKoreTurIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterKoreTurIdent' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.MasterKoreTurIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property AutoType() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.AutoTypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoType' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.AutoTypeColumn) = value
+            End Set
+        End Property
+
+        Public Property AutoDato() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.AutoDatoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.AutoDatoColumn) = value
+            End Set
+        End Property
+
+        Public Property AfgangTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.AfgangTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AfgangTid' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.AfgangTidColumn) = value
+            End Set
+        End Property
+
+        Public Property AnkomstTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.AnkomstTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AnkomstTid' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.AnkomstTidColumn) = value
+            End Set
+        End Property
+
+        Public Property AfgangSted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.AfgangStedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AfgangSted' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.AfgangStedColumn) = value
+            End Set
+        End Property
+
+        Public Property AnkomstSted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.AnkomstStedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AnkomstSted' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.AnkomstStedColumn) = value
+            End Set
+        End Property
+
+        Public Property Bemarkning() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.BemarkningColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Bemarkning' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.BemarkningColumn) = value
+            End Set
+        End Property
+
+        Public Property Status() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.StatusColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Status' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.StatusColumn) = value
+            End Set
+        End Property
+
+        Public Property Pris() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.PrisColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pris' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.PrisColumn) = value
+            End Set
+        End Property
+
+        Public Property PrisKode() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.PrisKodeColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrisKode' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.PrisKodeColumn) = value
+            End Set
+        End Property
+
+        Public Property Distance() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.DistanceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Distance' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.DistanceColumn) = value
+            End Set
+        End Property
+
+        Public Property RekvirentIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.RekvirentIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RekvirentIdent' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.RekvirentIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property ManualChanged() As Boolean
+            Get
+                Return CType(Me(Me.tableKorePlan.ManualChangedColumn),Boolean)
+            End Get
+            Set
+                Me(Me.tableKorePlan.ManualChangedColumn) = value
+            End Set
+        End Property
+
+        Public Property VognNummer() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.VognNummerColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VognNummer' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.VognNummerColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreUger() As Integer
+            Get
+                Return CType(Me(Me.tableKorePlan.KoreUgerColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableKorePlan.KoreUgerColumn) = value
+            End Set
+        End Property
+
+        Public Property Vogn() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.VognColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Vogn' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.VognColumn) = value
+            End Set
+        End Property
+
+        Public Property Chauffor() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.ChaufforColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Chauffor' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.ChaufforColumn) = value
+            End Set
+        End Property
+
+        Public Property Vagt() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.VagtColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Vagt' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.VagtColumn) = value
+            End Set
+        End Property
+
+        Public Property chDistance() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.chDistanceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chDistance' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.chDistanceColumn) = value
+            End Set
+        End Property
+
+        Public Property chPris() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.chPrisColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chPris' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.chPrisColumn) = value
+            End Set
+        End Property
+
+        Public Property chPrisType() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.chPrisTypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chPrisType' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.chPrisTypeColumn) = value
+            End Set
+        End Property
+
+        Public Property chFlex() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.chFlexColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chFlex' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.chFlexColumn) = value
+            End Set
+        End Property
+
+        Public Property chFlexBrugerBetaling() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.chFlexBrugerBetalingColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chFlexBrugerBetaling' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.chFlexBrugerBetalingColumn) = value
+            End Set
+        End Property
+
+        Public Property chStartTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.chStartTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chStartTid' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.chStartTidColumn) = value
+            End Set
+        End Property
+
+        Public Property chSlutTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.chSlutTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chSlutTid' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.chSlutTidColumn) = value
+            End Set
+        End Property
+
+        Public Property chAndetStartTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.chAndetStartTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAndetStartTid' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.chAndetStartTidColumn) = value
+            End Set
+        End Property
+
+        Public Property chAndetSlutTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.chAndetSlutTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAndetSlutTid' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.chAndetSlutTidColumn) = value
+            End Set
+        End Property
+
+        Public Property BeregnetTid() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.BeregnetTidColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BeregnetTid' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.BeregnetTidColumn) = value
+            End Set
+        End Property
+
+        Public Property chTidType() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.chTidTypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chTidType' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.chTidTypeColumn) = value
+            End Set
+        End Property
+
+        Public Property FakturaSats() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.FakturaSatsColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FakturaSats' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.FakturaSatsColumn) = value
+            End Set
+        End Property
+
+        Public Property ChaufforPrisKode() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.ChaufforPrisKodeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ChaufforPrisKode' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.ChaufforPrisKodeColumn) = value
+            End Set
+        End Property
+
+        Public Property ChaufforSats() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.ChaufforSatsColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ChaufforSats' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.ChaufforSatsColumn) = value
+            End Set
+        End Property
+
+        Public Property ChaufforFastPris() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.ChaufforFastPrisColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ChaufforFastPris' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.ChaufforFastPrisColumn) = value
+            End Set
+        End Property
+
+        Public Property chAfregning() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.chAfregningColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAfregning' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.chAfregningColumn) = value
+            End Set
+        End Property
+
+        Public Property Omsatning() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.OmsatningColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Omsatning' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.OmsatningColumn) = value
+            End Set
+        End Property
+
+        Public Property TimeStamp() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.TimeStampColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.TimeStampColumn) = value
+            End Set
+        End Property
+
+        Public Property FakturaSatsBelob() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.FakturaSatsBelobColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FakturaSatsBelob' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.FakturaSatsBelobColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreturStartGPS() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.KoreturStartGPSColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KoreturStartGPS' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.KoreturStartGPSColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreturStartTid() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.KoreturStartTidColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KoreturStartTid' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.KoreturStartTidColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreturSlutGPS() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.KoreturSlutGPSColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KoreturSlutGPS' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.KoreturSlutGPSColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreturSlutTid() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableKorePlan.KoreturSlutTidColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KoreturSlutTid' in table 'KorePlan' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKorePlan.KoreturSlutTidColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDatoNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.DatoColumn)
+        End Function
+
+        Public Sub SetDatoNull()
+            Me(Me.tableKorePlan.DatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Sub SetNUNull()
+            Me(Me.tableKorePlan.NUColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKorselIdentNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.KorselIdentColumn)
+        End Function
+
+        Public Sub SetKorselIdentNull()
+            Me(Me.tableKorePlan.KorselIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsMasterKoreTurIdentNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.MasterKoreTurIdentColumn)
+        End Function
+
+        Public Sub SetMasterKoreTurIdentNull()
+            Me(Me.tableKorePlan.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAutoTypeNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.AutoTypeColumn)
+        End Function
+
+        Public Sub SetAutoTypeNull()
+            Me(Me.tableKorePlan.AutoTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAutoDatoNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.AutoDatoColumn)
+        End Function
+
+        Public Sub SetAutoDatoNull()
+            Me(Me.tableKorePlan.AutoDatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAfgangTidNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.AfgangTidColumn)
+        End Function
+
+        Public Sub SetAfgangTidNull()
+            Me(Me.tableKorePlan.AfgangTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstTidNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.AnkomstTidColumn)
+        End Function
+
+        Public Sub SetAnkomstTidNull()
+            Me(Me.tableKorePlan.AnkomstTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAfgangStedNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.AfgangStedColumn)
+        End Function
+
+        Public Sub SetAfgangStedNull()
+            Me(Me.tableKorePlan.AfgangStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstStedNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.AnkomstStedColumn)
+        End Function
+
+        Public Sub SetAnkomstStedNull()
+            Me(Me.tableKorePlan.AnkomstStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBemarkningNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.BemarkningColumn)
+        End Function
+
+        Public Sub SetBemarkningNull()
+            Me(Me.tableKorePlan.BemarkningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStatusNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.StatusColumn)
+        End Function
+
+        Public Function IsPrisNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.PrisColumn)
+        End Function
+
+        Public Sub SetPrisNull()
+            Me(Me.tableKorePlan.PrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisKodeNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.PrisKodeColumn)
+        End Function
+
+        Public Function IsDistanceNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.DistanceColumn)
+        End Function
+
+        Public Sub SetDistanceNull()
+            Me(Me.tableKorePlan.DistanceColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsRekvirentIdentNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.RekvirentIdentColumn)
+        End Function
+
+        Public Sub SetRekvirentIdentNull()
+            Me(Me.tableKorePlan.RekvirentIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVognNummerNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.VognNummerColumn)
+        End Function
+
+        Public Sub SetVognNummerNull()
+            Me(Me.tableKorePlan.VognNummerColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVognNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.VognColumn)
+        End Function
+
+        Public Sub SetVognNull()
+            Me(Me.tableKorePlan.VognColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsChaufforNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.ChaufforColumn)
+        End Function
+
+        Public Sub SetChaufforNull()
+            Me(Me.tableKorePlan.ChaufforColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVagtNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.VagtColumn)
+        End Function
+
+        Public Sub SetVagtNull()
+            Me(Me.tableKorePlan.VagtColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschDistanceNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.chDistanceColumn)
+        End Function
+
+        Public Sub SetchDistanceNull()
+            Me(Me.tableKorePlan.chDistanceColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschPrisNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.chPrisColumn)
+        End Function
+
+        Public Sub SetchPrisNull()
+            Me(Me.tableKorePlan.chPrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschPrisTypeNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.chPrisTypeColumn)
+        End Function
+
+        Public Sub SetchPrisTypeNull()
+            Me(Me.tableKorePlan.chPrisTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschFlexNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.chFlexColumn)
+        End Function
+
+        Public Sub SetchFlexNull()
+            Me(Me.tableKorePlan.chFlexColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschFlexBrugerBetalingNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.chFlexBrugerBetalingColumn)
+        End Function
+
+        Public Sub SetchFlexBrugerBetalingNull()
+            Me(Me.tableKorePlan.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschStartTidNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.chStartTidColumn)
+        End Function
+
+        Public Sub SetchStartTidNull()
+            Me(Me.tableKorePlan.chStartTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschSlutTidNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.chSlutTidColumn)
+        End Function
+
+        Public Sub SetchSlutTidNull()
+            Me(Me.tableKorePlan.chSlutTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschAndetStartTidNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.chAndetStartTidColumn)
+        End Function
+
+        Public Sub SetchAndetStartTidNull()
+            Me(Me.tableKorePlan.chAndetStartTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschAndetSlutTidNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.chAndetSlutTidColumn)
+        End Function
+
+        Public Sub SetchAndetSlutTidNull()
+            Me(Me.tableKorePlan.chAndetSlutTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBeregnetTidNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.BeregnetTidColumn)
+        End Function
+
+        Public Sub SetBeregnetTidNull()
+            Me(Me.tableKorePlan.BeregnetTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsChaufforPrisKodeNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.ChaufforPrisKodeColumn)
+        End Function
+
+        Public Function IsChaufforSatsNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.ChaufforSatsColumn)
+        End Function
+
+        Public Function IsChaufforFastPrisNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.ChaufforFastPrisColumn)
+        End Function
+
+        Public Function IschAfregningNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.chAfregningColumn)
+        End Function
+
+        Public Sub SetchAfregningNull()
+            Me(Me.tableKorePlan.chAfregningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsOmsatningNull() As Boolean
+            Return Me.IsNull(Me.tableKorePlan.OmsatningColumn)
+        End Function
+
+        Public Sub SetOmsatningNull()
+            Me(Me.tableKorePlan.OmsatningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class KorePlanRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As KorePlanRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As KorePlanRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As KorePlanRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

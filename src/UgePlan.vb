@@ -23,7 +23,7 @@ Module UgePlan
     Dim tblPlanPass As New EditPassagerDataTable
     Dim taEditPass As New calvaNex.dsUgeplanRedigerTableAdapters.EditPassagerTableAdapter
 
-    Dim tblEditTur As New KorePlanDataTable
+    Dim tblEditTur As New dsUgeplanRediger.KorePlanDataTable
     Dim taEditTur As New calvaNex.dsUgeplanRedigerTableAdapters.KorePlanTableAdapter
 
 
@@ -210,7 +210,7 @@ Module UgePlan
         End If
         taEditTur.Fill(tblEditTur, O.KoreTurIdent, DagsDato.AddDays(1), TilDato, MasterPassagerID)
         TilDato = Date.MinValue
-        For Each Tur As KorePlanRow In tblEditTur
+        For Each Tur As dsUgeplanRediger.KorePlanRow In tblEditTur
             ' tjek om denne tur ligger indenfor kredsens gyldighed
             week = (DateTimeFormatInfo.CurrentInfo.Calendar.GetWeekOfYear(CDate(Tur.Dato), CalendarWeekRule.FirstFourDayWeek, DayOfWeek.Sunday) Mod 2) + 2
             If O.KoreUger = 1 OrElse O.KoreUger = week Then

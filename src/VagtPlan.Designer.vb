@@ -186,38 +186,6 @@ Partial Public Class VagtPlan
         MyBase.Tables.Add(Me.tableChauffor)
     End Sub
 
-    Private Function ShouldSerializeUser() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeVogne() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeVagt() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeVagtPlan() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeMasterVagtPlan() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeVognTyper() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializemobilVogne() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeChauffor() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -230,20 +198,6 @@ Partial Public Class VagtPlan
             Me.InitVars
         End If
     End Sub
-
-    Public Delegate Sub UserRowChangeEventHandler(ByVal sender As Object, ByVal e As UserRowChangeEvent)
-
-    Public Delegate Sub VogneRowChangeEventHandler(ByVal sender As Object, ByVal e As VogneRowChangeEvent)
-
-    Public Delegate Sub VagtRowChangeEventHandler(ByVal sender As Object, ByVal e As VagtRowChangeEvent)
-
-    Public Delegate Sub VagtPlanRowChangeEventHandler(ByVal sender As Object, ByVal e As VagtPlanRowChangeEvent)
-
-    Public Delegate Sub MasterVagtPlanRowChangeEventHandler(ByVal sender As Object, ByVal e As MasterVagtPlanRowChangeEvent)
-
-    Public Delegate Sub VognTyperRowChangeEventHandler(ByVal sender As Object, ByVal e As VognTyperRowChangeEvent)
-
-    Public Delegate Sub mobilVogneRowChangeEventHandler(ByVal sender As Object, ByVal e As mobilVogneRowChangeEvent)
 
     Public Delegate Sub ChaufforRowChangeEventHandler(ByVal sender As Object, ByVal e As ChaufforRowChangeEvent)
 
@@ -299,22 +253,6 @@ Partial Public Class VagtPlan
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property UserIDColumn() As Global.System.Data.DataColumn
@@ -450,29 +388,9 @@ Partial Public Class VagtPlan
             End Get
         End Property
 
-        Public Event UserRowChanging As UserRowChangeEventHandler
-
-        Public Event UserRowChanged As UserRowChangeEventHandler
-
-        Public Event UserRowDeleting As UserRowChangeEventHandler
-
-        Public Event UserRowDeleted As UserRowChangeEventHandler
-
         Public Overloads Sub AddUserRow(ByVal row As UserRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddUserRow(ByVal CustID As String, ByVal UserNavn As String, ByVal Password As String, ByVal LoginTime As Date, ByVal LastLoginTime As Date, ByVal ChaufforID As Integer, ByVal Navn As String, ByVal Telefon1 As String, ByVal Telefon2 As String, ByVal Mail As String, ByVal currAfdeling As Integer, ByVal currRegnskab As Integer, ByVal smtpServer As String, ByVal smtpPort As Integer, ByVal mailUsr As String, ByVal mailPwd As String, ByVal useCredentials As Boolean, ByVal useSSL As Boolean, ByVal VognID As Integer) As UserRow
-            Dim rowUserRow As UserRow = CType(Me.NewRow,UserRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, CustID, UserNavn, Password, LoginTime, LastLoginTime, ChaufforID, Navn, Telefon1, Telefon2, Mail, currAfdeling, currRegnskab, smtpServer, smtpPort, mailUsr, mailPwd, useCredentials, useSSL, VognID}
-            rowUserRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowUserRow)
-            Return rowUserRow
-        End Function
-
-        Public Function FindByUserID(ByVal UserID As Integer) As UserRow
-            Return CType(Me.Rows.Find(New Object() {UserID}),UserRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As UserDataTable = CType(MyBase.Clone,UserDataTable)
@@ -576,30 +494,6 @@ Partial Public Class VagtPlan
             Return GetType(UserRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent UserRowChanged(Me, New UserRowChangeEvent(CType(e.Row,UserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent UserRowChanging(Me, New UserRowChangeEvent(CType(e.Row,UserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent UserRowDeleted(Me, New UserRowChangeEvent(CType(e.Row,UserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent UserRowDeleting(Me, New UserRowChangeEvent(CType(e.Row,UserRow), e.Action))
-        End Sub
-
-        Public Sub RemoveUserRow(ByVal row As UserRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     '''<summary>
@@ -624,22 +518,6 @@ Partial Public Class VagtPlan
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property VognIDColumn() As Global.System.Data.DataColumn
@@ -685,25 +563,9 @@ Partial Public Class VagtPlan
             End Get
         End Property
 
-        Public Event VogneRowChanging As VogneRowChangeEventHandler
-
-        Public Event VogneRowChanged As VogneRowChangeEventHandler
-
-        Public Event VogneRowDeleting As VogneRowChangeEventHandler
-
-        Public Event VogneRowDeleted As VogneRowChangeEventHandler
-
         Public Overloads Sub AddVogneRow(ByVal row As VogneRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddVogneRow(ByVal Vogn As String, ByVal Aktiv As Boolean, ByVal Skrottet As Date, ByVal VognType As Integer) As VogneRow
-            Dim rowVogneRow As VogneRow = CType(Me.NewRow,VogneRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Vogn, Aktiv, Skrottet, VognType}
-            rowVogneRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowVogneRow)
-            Return rowVogneRow
-        End Function
 
         Public Function FindByVognID(ByVal VognID As Integer) As VogneRow
             Return CType(Me.Rows.Find(New Object() {VognID}),VogneRow)
@@ -760,30 +622,6 @@ Partial Public Class VagtPlan
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(VogneRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent VogneRowChanged(Me, New VogneRowChangeEvent(CType(e.Row,VogneRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent VogneRowChanging(Me, New VogneRowChangeEvent(CType(e.Row,VogneRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent VogneRowDeleted(Me, New VogneRowChangeEvent(CType(e.Row,VogneRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent VogneRowDeleting(Me, New VogneRowChangeEvent(CType(e.Row,VogneRow), e.Action))
-        End Sub
-
-        Public Sub RemoveVogneRow(ByVal row As VogneRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -894,25 +732,9 @@ Partial Public Class VagtPlan
             End Get
         End Property
 
-        Public Event VagtRowChanging As VagtRowChangeEventHandler
-
-        Public Event VagtRowChanged As VagtRowChangeEventHandler
-
-        Public Event VagtRowDeleting As VagtRowChangeEventHandler
-
-        Public Event VagtRowDeleted As VagtRowChangeEventHandler
-
         Public Overloads Sub AddVagtRow(ByVal row As VagtRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddVagtRow(ByVal MasterID As Integer, ByVal VagtDato As Date, ByVal VognID As Integer, ByVal VagtTekst As String, ByVal ChaufforID As Integer, ByVal AjourDato As Date, ByVal StartTid As String) As VagtRow
-            Dim rowVagtRow As VagtRow = CType(Me.NewRow,VagtRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, MasterID, VagtDato, VognID, VagtTekst, ChaufforID, AjourDato, StartTid}
-            rowVagtRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowVagtRow)
-            Return rowVagtRow
-        End Function
 
         Public Function FindByVagtID(ByVal VagtID As Integer) As VagtRow
             Return CType(Me.Rows.Find(New Object() {VagtID}),VagtRow)
@@ -978,30 +800,6 @@ Partial Public Class VagtPlan
             Return GetType(VagtRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent VagtRowChanged(Me, New VagtRowChangeEvent(CType(e.Row,VagtRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent VagtRowChanging(Me, New VagtRowChangeEvent(CType(e.Row,VagtRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent VagtRowDeleted(Me, New VagtRowChangeEvent(CType(e.Row,VagtRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent VagtRowDeleting(Me, New VagtRowChangeEvent(CType(e.Row,VagtRow), e.Action))
-        End Sub
-
-        Public Sub RemoveVagtRow(ByVal row As VagtRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     '''<summary>
@@ -1032,22 +830,6 @@ Partial Public Class VagtPlan
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property VagtIDColumn() As Global.System.Data.DataColumn
@@ -1111,26 +893,6 @@ Partial Public Class VagtPlan
             End Get
         End Property
 
-        Public Event VagtPlanRowChanging As VagtPlanRowChangeEventHandler
-
-        Public Event VagtPlanRowChanged As VagtPlanRowChangeEventHandler
-
-        Public Event VagtPlanRowDeleting As VagtPlanRowChangeEventHandler
-
-        Public Event VagtPlanRowDeleted As VagtPlanRowChangeEventHandler
-
-        Public Overloads Sub AddVagtPlanRow(ByVal row As VagtPlanRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddVagtPlanRow(ByVal MasterID As Integer, ByVal VognID As Integer, ByVal ChaufforID As Integer, ByVal VagtDato As Date, ByVal AjourDato As Date, ByVal VagtTekst As String, ByVal StartTid As String) As VagtPlanRow
-            Dim rowVagtPlanRow As VagtPlanRow = CType(Me.NewRow,VagtPlanRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, MasterID, VognID, ChaufforID, VagtDato, AjourDato, VagtTekst, StartTid}
-            rowVagtPlanRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowVagtPlanRow)
-            Return rowVagtPlanRow
-        End Function
-
         Public Function FindByVagtID(ByVal VagtID As Integer) As VagtPlanRow
             Return CType(Me.Rows.Find(New Object() {VagtID}),VagtPlanRow)
         End Function
@@ -1183,10 +945,6 @@ Partial Public Class VagtPlan
             Me.columnVagtTekst.MaxLength = 16
         End Sub
 
-        Public Function NewVagtPlanRow() As VagtPlanRow
-            Return CType(Me.NewRow,VagtPlanRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New VagtPlanRow(builder)
         End Function
@@ -1194,30 +952,6 @@ Partial Public Class VagtPlan
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(VagtPlanRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent VagtPlanRowChanged(Me, New VagtPlanRowChangeEvent(CType(e.Row,VagtPlanRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent VagtPlanRowChanging(Me, New VagtPlanRowChangeEvent(CType(e.Row,VagtPlanRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent VagtPlanRowDeleted(Me, New VagtPlanRowChangeEvent(CType(e.Row,VagtPlanRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent VagtPlanRowDeleting(Me, New VagtPlanRowChangeEvent(CType(e.Row,VagtPlanRow), e.Action))
-        End Sub
-
-        Public Sub RemoveVagtPlanRow(ByVal row As VagtPlanRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -1251,22 +985,6 @@ Partial Public Class VagtPlan
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property VagtIDColumn() As Global.System.Data.DataColumn
@@ -1336,26 +1054,6 @@ Partial Public Class VagtPlan
             End Get
         End Property
 
-        Public Event MasterVagtPlanRowChanging As MasterVagtPlanRowChangeEventHandler
-
-        Public Event MasterVagtPlanRowChanged As MasterVagtPlanRowChangeEventHandler
-
-        Public Event MasterVagtPlanRowDeleting As MasterVagtPlanRowChangeEventHandler
-
-        Public Event MasterVagtPlanRowDeleted As MasterVagtPlanRowChangeEventHandler
-
-        Public Overloads Sub AddMasterVagtPlanRow(ByVal row As MasterVagtPlanRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddMasterVagtPlanRow(ByVal VagtID As Integer, ByVal Vogn As String, ByVal Vogntype As Integer, ByVal ChaufforNavn As String, ByVal StartTid As String, ByVal VagtTekst As String, ByVal VagtDato As Date, ByVal AjourDato As Date, ByVal VognID As Integer) As MasterVagtPlanRow
-            Dim rowMasterVagtPlanRow As MasterVagtPlanRow = CType(Me.NewRow,MasterVagtPlanRow)
-            Dim columnValuesArray() As Object = New Object() {VagtID, Vogn, Vogntype, ChaufforNavn, StartTid, VagtTekst, VagtDato, AjourDato, VognID}
-            rowMasterVagtPlanRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowMasterVagtPlanRow)
-            Return rowMasterVagtPlanRow
-        End Function
-
         Public Function FindByVagtID(ByVal VagtID As Integer) As MasterVagtPlanRow
             Return CType(Me.Rows.Find(New Object() {VagtID}),MasterVagtPlanRow)
         End Function
@@ -1409,10 +1107,6 @@ Partial Public Class VagtPlan
             Me.columnVagtTekst.MaxLength = 16
         End Sub
 
-        Public Function NewMasterVagtPlanRow() As MasterVagtPlanRow
-            Return CType(Me.NewRow,MasterVagtPlanRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New MasterVagtPlanRow(builder)
         End Function
@@ -1420,30 +1114,6 @@ Partial Public Class VagtPlan
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(MasterVagtPlanRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent MasterVagtPlanRowChanged(Me, New MasterVagtPlanRowChangeEvent(CType(e.Row,MasterVagtPlanRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent MasterVagtPlanRowChanging(Me, New MasterVagtPlanRowChangeEvent(CType(e.Row,MasterVagtPlanRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent MasterVagtPlanRowDeleted(Me, New MasterVagtPlanRowChangeEvent(CType(e.Row,MasterVagtPlanRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent MasterVagtPlanRowDeleting(Me, New MasterVagtPlanRowChangeEvent(CType(e.Row,MasterVagtPlanRow), e.Action))
-        End Sub
-
-        Public Sub RemoveMasterVagtPlanRow(ByVal row As MasterVagtPlanRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -1465,28 +1135,6 @@ Partial Public Class VagtPlan
             Me.EndInit
         End Sub
 
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Public ReadOnly Property VognTypeIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnVognTypeID
-            End Get
-        End Property
-
         Public ReadOnly Property VogntypeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnVogntype
@@ -1505,30 +1153,6 @@ Partial Public Class VagtPlan
                 Return CType(Me.Rows(index),VognTyperRow)
             End Get
         End Property
-
-        Public Event VognTyperRowChanging As VognTyperRowChangeEventHandler
-
-        Public Event VognTyperRowChanged As VognTyperRowChangeEventHandler
-
-        Public Event VognTyperRowDeleting As VognTyperRowChangeEventHandler
-
-        Public Event VognTyperRowDeleted As VognTyperRowChangeEventHandler
-
-        Public Overloads Sub AddVognTyperRow(ByVal row As VognTyperRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddVognTyperRow(ByVal VognTypeID As Integer, ByVal Vogntype As String) As VognTyperRow
-            Dim rowVognTyperRow As VognTyperRow = CType(Me.NewRow,VognTyperRow)
-            Dim columnValuesArray() As Object = New Object() {VognTypeID, Vogntype}
-            rowVognTyperRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowVognTyperRow)
-            Return rowVognTyperRow
-        End Function
-
-        Public Function FindByVognTypeID(ByVal VognTypeID As Integer) As VognTyperRow
-            Return CType(Me.Rows.Find(New Object() {VognTypeID}),VognTyperRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VognTyperDataTable = CType(MyBase.Clone,VognTyperDataTable)
@@ -1556,10 +1180,6 @@ Partial Public Class VagtPlan
             Me.columnVogntype.MaxLength = 32
         End Sub
 
-        Public Function NewVognTyperRow() As VognTyperRow
-            Return CType(Me.NewRow,VognTyperRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New VognTyperRow(builder)
         End Function
@@ -1567,30 +1187,6 @@ Partial Public Class VagtPlan
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(VognTyperRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent VognTyperRowChanged(Me, New VognTyperRowChangeEvent(CType(e.Row,VognTyperRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent VognTyperRowChanging(Me, New VognTyperRowChangeEvent(CType(e.Row,VognTyperRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent VognTyperRowDeleted(Me, New VognTyperRowChangeEvent(CType(e.Row,VognTyperRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent VognTyperRowDeleting(Me, New VognTyperRowChangeEvent(CType(e.Row,VognTyperRow), e.Action))
-        End Sub
-
-        Public Sub RemoveVognTyperRow(ByVal row As VognTyperRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -1612,22 +1208,6 @@ Partial Public Class VagtPlan
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property UserIDColumn() As Global.System.Data.DataColumn
@@ -1661,30 +1241,6 @@ Partial Public Class VagtPlan
             End Get
         End Property
 
-        Public Event mobilVogneRowChanging As mobilVogneRowChangeEventHandler
-
-        Public Event mobilVogneRowChanged As mobilVogneRowChangeEventHandler
-
-        Public Event mobilVogneRowDeleting As mobilVogneRowChangeEventHandler
-
-        Public Event mobilVogneRowDeleted As mobilVogneRowChangeEventHandler
-
-        Public Overloads Sub AddmobilVogneRow(ByVal row As mobilVogneRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddmobilVogneRow(ByVal UserID As Integer, ByVal UserNavn As String, ByVal Password As String) As mobilVogneRow
-            Dim rowmobilVogneRow As mobilVogneRow = CType(Me.NewRow,mobilVogneRow)
-            Dim columnValuesArray() As Object = New Object() {UserID, UserNavn, Password}
-            rowmobilVogneRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowmobilVogneRow)
-            Return rowmobilVogneRow
-        End Function
-
-        Public Function FindByUserID(ByVal UserID As Integer) As mobilVogneRow
-            Return CType(Me.Rows.Find(New Object() {UserID}),mobilVogneRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As mobilVogneDataTable = CType(MyBase.Clone,mobilVogneDataTable)
             cln.InitVars
@@ -1713,10 +1269,6 @@ Partial Public Class VagtPlan
             Me.columnUserID.Unique = true
         End Sub
 
-        Public Function NewmobilVogneRow() As mobilVogneRow
-            Return CType(Me.NewRow,mobilVogneRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New mobilVogneRow(builder)
         End Function
@@ -1724,30 +1276,6 @@ Partial Public Class VagtPlan
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(mobilVogneRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent mobilVogneRowChanged(Me, New mobilVogneRowChangeEvent(CType(e.Row,mobilVogneRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent mobilVogneRowChanging(Me, New mobilVogneRowChangeEvent(CType(e.Row,mobilVogneRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent mobilVogneRowDeleted(Me, New mobilVogneRowChangeEvent(CType(e.Row,mobilVogneRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent mobilVogneRowDeleting(Me, New mobilVogneRowChangeEvent(CType(e.Row,mobilVogneRow), e.Action))
-        End Sub
-
-        Public Sub RemovemobilVogneRow(ByVal row As mobilVogneRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -1868,26 +1396,6 @@ Partial Public Class VagtPlan
             Return GetType(ChaufforRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ChaufforRowChanged(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ChaufforRowChanging(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ChaufforRowDeleted(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ChaufforRowDeleting(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
-        End Sub
-
         Public Sub RemoveChaufforRow(ByVal row As ChaufforRow)
             Me.Rows.Remove(row)
         End Sub
@@ -1956,19 +1464,6 @@ Partial Public Class VagtPlan
             End Set
         End Property
 
-        Public Property LastLoginTime() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.LastLoginTimeColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastLoginTime' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.LastLoginTimeColumn) = value
-            End Set
-        End Property
-
         Public Property ChaufforID() As Integer
             Get
                 Try 
@@ -1995,45 +1490,6 @@ Partial Public Class VagtPlan
             End Set
         End Property
 
-        Public Property Telefon1() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.Telefon1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefon1' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.Telefon1Column) = value
-            End Set
-        End Property
-
-        Public Property Telefon2() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.Telefon2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefon2' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.Telefon2Column) = value
-            End Set
-        End Property
-
-        Public Property Mail() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.MailColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Mail' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.MailColumn) = value
-            End Set
-        End Property
-
         Public Property currAfdeling() As Integer
             Get
                 Return CType(Me(Me.tableUser.currAfdelingColumn),Integer)
@@ -2049,58 +1505,6 @@ Partial Public Class VagtPlan
             End Get
             Set
                 Me(Me.tableUser.currRegnskabColumn) = value
-            End Set
-        End Property
-
-        Public Property smtpServer() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.smtpServerColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'smtpServer' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.smtpServerColumn) = value
-            End Set
-        End Property
-
-        Public Property smtpPort() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.smtpPortColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'smtpPort' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.smtpPortColumn) = value
-            End Set
-        End Property
-
-        Public Property mailUsr() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.mailUsrColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'mailUsr' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.mailUsrColumn) = value
-            End Set
-        End Property
-
-        Public Property mailPwd() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.mailPwdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'mailPwd' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.mailPwdColumn) = value
             End Set
         End Property
 
@@ -2135,25 +1539,13 @@ Partial Public Class VagtPlan
             End Set
         End Property
 
-        Public Function IsLoginTimeNull() As Boolean
-            Return Me.IsNull(Me.tableUser.LoginTimeColumn)
-        End Function
-
         Public Sub SetLoginTimeNull()
             Me(Me.tableUser.LoginTimeColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsLastLoginTimeNull() As Boolean
-            Return Me.IsNull(Me.tableUser.LastLoginTimeColumn)
-        End Function
-
         Public Sub SetLastLoginTimeNull()
             Me(Me.tableUser.LastLoginTimeColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsChaufforIDNull() As Boolean
-            Return Me.IsNull(Me.tableUser.ChaufforIDColumn)
-        End Function
 
         Public Sub SetChaufforIDNull()
             Me(Me.tableUser.ChaufforIDColumn) = Global.System.Convert.DBNull
@@ -2167,65 +1559,33 @@ Partial Public Class VagtPlan
             Me(Me.tableUser.NavnColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsTelefon1Null() As Boolean
-            Return Me.IsNull(Me.tableUser.Telefon1Column)
-        End Function
-
         Public Sub SetTelefon1Null()
             Me(Me.tableUser.Telefon1Column) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsTelefon2Null() As Boolean
-            Return Me.IsNull(Me.tableUser.Telefon2Column)
-        End Function
 
         Public Sub SetTelefon2Null()
             Me(Me.tableUser.Telefon2Column) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsMailNull() As Boolean
-            Return Me.IsNull(Me.tableUser.MailColumn)
-        End Function
-
         Public Sub SetMailNull()
             Me(Me.tableUser.MailColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IssmtpServerNull() As Boolean
-            Return Me.IsNull(Me.tableUser.smtpServerColumn)
-        End Function
 
         Public Sub SetsmtpServerNull()
             Me(Me.tableUser.smtpServerColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IssmtpPortNull() As Boolean
-            Return Me.IsNull(Me.tableUser.smtpPortColumn)
-        End Function
-
         Public Sub SetsmtpPortNull()
             Me(Me.tableUser.smtpPortColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsmailUsrNull() As Boolean
-            Return Me.IsNull(Me.tableUser.mailUsrColumn)
-        End Function
 
         Public Sub SetmailUsrNull()
             Me(Me.tableUser.mailUsrColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsmailPwdNull() As Boolean
-            Return Me.IsNull(Me.tableUser.mailPwdColumn)
-        End Function
-
         Public Sub SetmailPwdNull()
             Me(Me.tableUser.mailPwdColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsVognIDNull() As Boolean
-            Return Me.IsNull(Me.tableUser.VognIDColumn)
-        End Function
 
         Public Sub SetVognIDNull()
             Me(Me.tableUser.VognIDColumn) = Global.System.Convert.DBNull
@@ -2281,19 +1641,6 @@ Partial Public Class VagtPlan
             End Set
         End Property
 
-        Public Property Skrottet() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableVogne.SkrottetColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Skrottet' in table 'Vogne' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVogne.SkrottetColumn) = value
-            End Set
-        End Property
-
         Public Property VognType() As Integer
             Get
                 Return CType(Me(Me.tableVogne.VognTypeColumn),Integer)
@@ -2318,10 +1665,6 @@ Partial Public Class VagtPlan
         Public Sub SetAktivNull()
             Me(Me.tableVogne.AktivColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsSkrottetNull() As Boolean
-            Return Me.IsNull(Me.tableVogne.SkrottetColumn)
-        End Function
 
         Public Sub SetSkrottetNull()
             Me(Me.tableVogne.SkrottetColumn) = Global.System.Convert.DBNull
@@ -2348,19 +1691,6 @@ Partial Public Class VagtPlan
             End Get
             Set
                 Me(Me.tableVagt.VagtIDColumn) = value
-            End Set
-        End Property
-
-        Public Property MasterID() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableVagt.MasterIDColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterID' in table 'Vagt' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVagt.MasterIDColumn) = value
             End Set
         End Property
 
@@ -2416,19 +1746,6 @@ Partial Public Class VagtPlan
             End Set
         End Property
 
-        Public Property AjourDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableVagt.AjourDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AjourDato' in table 'Vagt' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVagt.AjourDatoColumn) = value
-            End Set
-        End Property
-
         Public Property StartTid() As String
             Get
                 Try 
@@ -2442,57 +1759,29 @@ Partial Public Class VagtPlan
             End Set
         End Property
 
-        Public Function IsMasterIDNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.MasterIDColumn)
-        End Function
-
         Public Sub SetMasterIDNull()
             Me(Me.tableVagt.MasterIDColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsVagtDatoNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.VagtDatoColumn)
-        End Function
 
         Public Sub SetVagtDatoNull()
             Me(Me.tableVagt.VagtDatoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsVognIDNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.VognIDColumn)
-        End Function
-
         Public Sub SetVognIDNull()
             Me(Me.tableVagt.VognIDColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsVagtTekstNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.VagtTekstColumn)
-        End Function
 
         Public Sub SetVagtTekstNull()
             Me(Me.tableVagt.VagtTekstColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsChaufforIDNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.ChaufforIDColumn)
-        End Function
-
         Public Sub SetChaufforIDNull()
             Me(Me.tableVagt.ChaufforIDColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAjourDatoNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.AjourDatoColumn)
-        End Function
-
         Public Sub SetAjourDatoNull()
             Me(Me.tableVagt.AjourDatoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsStartTidNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.StartTidColumn)
-        End Function
 
         Public Sub SetStartTidNull()
             Me(Me.tableVagt.StartTidColumn) = Global.System.Convert.DBNull
@@ -2519,19 +1808,6 @@ Partial Public Class VagtPlan
             End Get
             Set
                 Me(Me.tableVagtPlan.VagtIDColumn) = value
-            End Set
-        End Property
-
-        Public Property MasterID() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableVagtPlan.MasterIDColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterID' in table 'VagtPlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVagtPlan.MasterIDColumn) = value
             End Set
         End Property
 
@@ -2574,19 +1850,6 @@ Partial Public Class VagtPlan
             End Set
         End Property
 
-        Public Property AjourDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableVagtPlan.AjourDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AjourDato' in table 'VagtPlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVagtPlan.AjourDatoColumn) = value
-            End Set
-        End Property
-
         Public Property VagtTekst() As String
             Get
                 Try 
@@ -2613,57 +1876,29 @@ Partial Public Class VagtPlan
             End Set
         End Property
 
-        Public Function IsMasterIDNull() As Boolean
-            Return Me.IsNull(Me.tableVagtPlan.MasterIDColumn)
-        End Function
-
         Public Sub SetMasterIDNull()
             Me(Me.tableVagtPlan.MasterIDColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsVognIDNull() As Boolean
-            Return Me.IsNull(Me.tableVagtPlan.VognIDColumn)
-        End Function
 
         Public Sub SetVognIDNull()
             Me(Me.tableVagtPlan.VognIDColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsChaufforIDNull() As Boolean
-            Return Me.IsNull(Me.tableVagtPlan.ChaufforIDColumn)
-        End Function
-
         Public Sub SetChaufforIDNull()
             Me(Me.tableVagtPlan.ChaufforIDColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsVagtDatoNull() As Boolean
-            Return Me.IsNull(Me.tableVagtPlan.VagtDatoColumn)
-        End Function
 
         Public Sub SetVagtDatoNull()
             Me(Me.tableVagtPlan.VagtDatoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAjourDatoNull() As Boolean
-            Return Me.IsNull(Me.tableVagtPlan.AjourDatoColumn)
-        End Function
-
         Public Sub SetAjourDatoNull()
             Me(Me.tableVagtPlan.AjourDatoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsVagtTekstNull() As Boolean
-            Return Me.IsNull(Me.tableVagtPlan.VagtTekstColumn)
-        End Function
-
         Public Sub SetVagtTekstNull()
             Me(Me.tableVagtPlan.VagtTekstColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsStartTidNull() As Boolean
-            Return Me.IsNull(Me.tableVagtPlan.StartTidColumn)
-        End Function
 
         Public Sub SetStartTidNull()
             Me(Me.tableVagtPlan.StartTidColumn) = Global.System.Convert.DBNull
@@ -2771,19 +2006,6 @@ Partial Public Class VagtPlan
             End Set
         End Property
 
-        Public Property AjourDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableMasterVagtPlan.AjourDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AjourDato' in table 'MasterVagtPlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableMasterVagtPlan.AjourDatoColumn) = value
-            End Set
-        End Property
-
         Public Property VognID() As Integer
             Get
                 Try 
@@ -2805,57 +2027,25 @@ Partial Public Class VagtPlan
             Me(Me.tableMasterVagtPlan.VognColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsVogntypeNull() As Boolean
-            Return Me.IsNull(Me.tableMasterVagtPlan.VogntypeColumn)
-        End Function
-
-        Public Sub SetVogntypeNull()
-            Me(Me.tableMasterVagtPlan.VogntypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsChaufforNavnNull() As Boolean
             Return Me.IsNull(Me.tableMasterVagtPlan.ChaufforNavnColumn)
-        End Function
-
-        Public Sub SetChaufforNavnNull()
-            Me(Me.tableMasterVagtPlan.ChaufforNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStartTidNull() As Boolean
-            Return Me.IsNull(Me.tableMasterVagtPlan.StartTidColumn)
         End Function
 
         Public Sub SetStartTidNull()
             Me(Me.tableMasterVagtPlan.StartTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsVagtTekstNull() As Boolean
-            Return Me.IsNull(Me.tableMasterVagtPlan.VagtTekstColumn)
-        End Function
-
         Public Sub SetVagtTekstNull()
             Me(Me.tableMasterVagtPlan.VagtTekstColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsVagtDatoNull() As Boolean
-            Return Me.IsNull(Me.tableMasterVagtPlan.VagtDatoColumn)
-        End Function
 
         Public Sub SetVagtDatoNull()
             Me(Me.tableMasterVagtPlan.VagtDatoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAjourDatoNull() As Boolean
-            Return Me.IsNull(Me.tableMasterVagtPlan.AjourDatoColumn)
-        End Function
-
         Public Sub SetAjourDatoNull()
             Me(Me.tableMasterVagtPlan.AjourDatoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsVognIDNull() As Boolean
-            Return Me.IsNull(Me.tableMasterVagtPlan.VognIDColumn)
-        End Function
 
         Public Sub SetVognIDNull()
             Me(Me.tableMasterVagtPlan.VognIDColumn) = Global.System.Convert.DBNull
@@ -2876,15 +2066,6 @@ Partial Public Class VagtPlan
             Me.tableVognTyper = CType(Me.Table,VognTyperDataTable)
         End Sub
 
-        Public Property VognTypeID() As Integer
-            Get
-                Return CType(Me(Me.tableVognTyper.VognTypeIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableVognTyper.VognTypeIDColumn) = value
-            End Set
-        End Property
-
         Public Property Vogntype() As String
             Get
                 Try 
@@ -2897,14 +2078,6 @@ Partial Public Class VagtPlan
                 Me(Me.tableVognTyper.VogntypeColumn) = value
             End Set
         End Property
-
-        Public Function IsVogntypeNull() As Boolean
-            Return Me.IsNull(Me.tableVognTyper.VogntypeColumn)
-        End Function
-
-        Public Sub SetVogntypeNull()
-            Me(Me.tableVognTyper.VogntypeColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -2956,22 +2129,6 @@ Partial Public Class VagtPlan
             End Set
         End Property
 
-        Public Function IsUserNavnNull() As Boolean
-            Return Me.IsNull(Me.tablemobilVogne.UserNavnColumn)
-        End Function
-
-        Public Sub SetUserNavnNull()
-            Me(Me.tablemobilVogne.UserNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPasswordNull() As Boolean
-            Return Me.IsNull(Me.tablemobilVogne.PasswordColumn)
-        End Function
-
-        Public Sub SetPasswordNull()
-            Me(Me.tablemobilVogne.PasswordColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -3013,213 +2170,6 @@ Partial Public Class VagtPlan
             Return Me.IsNull(Me.tableChauffor.ChaufforNavnColumn)
         End Function
 
-        Public Sub SetChaufforNavnNull()
-            Me(Me.tableChauffor.ChaufforNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class UserRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As UserRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As UserRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As UserRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class VogneRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As VogneRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As VogneRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As VogneRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class VagtRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As VagtRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As VagtRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As VagtRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class VagtPlanRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As VagtPlanRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As VagtPlanRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As VagtPlanRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class MasterVagtPlanRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As MasterVagtPlanRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As MasterVagtPlanRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As MasterVagtPlanRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class VognTyperRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As VognTyperRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As VognTyperRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As VognTyperRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class mobilVogneRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As mobilVogneRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As mobilVogneRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As mobilVogneRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>

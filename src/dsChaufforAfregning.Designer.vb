@@ -1,4 +1,4 @@
-Option Compare Text
+﻿Option Compare Text
 Option Strict Off
 Option Explicit On
 
@@ -475,4 +475,1535 @@ Partial Public Class dsChaufforAfregning
         
     End Class
     
+End Class
+
+Partial Public Class dsChaufforAfregning
+    Private tableChauffor As ChaufforDataTable
+
+    Private tableOmsatning As OmsatningDataTable
+
+    Private tableVagter As VagterDataTable
+
+    Private tableOverenskomst As OverenskomstDataTable
+
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Chauffor() As ChaufforDataTable
+        Get
+            Return Me.tableChauffor
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Omsatning() As OmsatningDataTable
+        Get
+            Return Me.tableOmsatning
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Vagter() As VagterDataTable
+        Get
+            Return Me.tableVagter
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Overenskomst() As OverenskomstDataTable
+        Get
+            Return Me.tableOverenskomst
+        End Get
+    End Property
+
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As dsChaufforAfregning = CType(MyBase.Clone,dsChaufforAfregning)
+        cln.InitVars
+        Return cln
+    End Function
+
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableChauffor = CType(MyBase.Tables("Chauffor"),ChaufforDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableChauffor) Is Nothing) Then
+                Me.tableChauffor.InitVars
+            End If
+        End If
+        Me.tableOmsatning = CType(MyBase.Tables("Omsatning"),OmsatningDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableOmsatning) Is Nothing) Then
+                Me.tableOmsatning.InitVars
+            End If
+        End If
+        Me.tableVagter = CType(MyBase.Tables("Vagter"),VagterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableVagter) Is Nothing) Then
+                Me.tableVagter.InitVars
+            End If
+        End If
+        Me.tableOverenskomst = CType(MyBase.Tables("Overenskomst"),OverenskomstDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableOverenskomst) Is Nothing) Then
+                Me.tableOverenskomst.InitVars
+            End If
+        End If
+    End Sub
+
+    Private Sub InitClass()
+        Me.DataSetName = "dsChaufforAfregning"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/dsChaufforAfregning.xsd"
+        Me.EnforceConstraints = true
+        Me.tableChauffor = New ChaufforDataTable()
+        MyBase.Tables.Add(Me.tableChauffor)
+        Me.tableOmsatning = New OmsatningDataTable()
+        MyBase.Tables.Add(Me.tableOmsatning)
+        Me.tableVagter = New VagterDataTable()
+        MyBase.Tables.Add(Me.tableVagter)
+        Me.tableOverenskomst = New OverenskomstDataTable()
+        MyBase.Tables.Add(Me.tableOverenskomst)
+    End Sub
+
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+
+    Public Delegate Sub ChaufforRowChangeEventHandler(ByVal sender As Object, ByVal e As ChaufforRowChangeEvent)
+
+    Public Delegate Sub OmsatningRowChangeEventHandler(ByVal sender As Object, ByVal e As OmsatningRowChangeEvent)
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class ChaufforDataTable
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Chauffor"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property ChaufforIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChaufforID
+            End Get
+        End Property
+
+        Public ReadOnly Property TimelonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimelon
+            End Get
+        End Property
+
+        Public ReadOnly Property OmsatningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOmsatning
+            End Get
+        End Property
+
+        Public ReadOnly Property NavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNavn
+            End Get
+        End Property
+
+        Public ReadOnly Property AflonningsformColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAflonningsform
+            End Get
+        End Property
+
+        Public ReadOnly Property TimerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimer
+            End Get
+        End Property
+
+        Public ReadOnly Property KontantColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKontant
+            End Get
+        End Property
+
+        Public ReadOnly Property FlexColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFlex
+            End Get
+        End Property
+
+        Public ReadOnly Property KorselColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKorsel
+            End Get
+        End Property
+
+        Public ReadOnly Property BerAfregningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBerAfregning
+            End Get
+        End Property
+
+        Public ReadOnly Property AktAfregningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAktAfregning
+            End Get
+        End Property
+
+        Public ReadOnly Property AflonningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAflonning
+            End Get
+        End Property
+
+        Public ReadOnly Property VagterColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVagter
+            End Get
+        End Property
+
+        Public ReadOnly Property FerieDageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFerieDage
+            End Get
+        End Property
+
+        Public ReadOnly Property SygedageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSygedage
+            End Get
+        End Property
+
+        Public ReadOnly Property GarantilonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGarantilon
+            End Get
+        End Property
+
+        Public ReadOnly Property BonusGrenseColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBonusGrense
+            End Get
+        End Property
+
+        Public ReadOnly Property UgeVagterColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUgeVagter
+            End Get
+        End Property
+
+        Public ReadOnly Property UgeTimerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUgeTimer
+            End Get
+        End Property
+
+        Public ReadOnly Property BeskaftigGradColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBeskaftigGrad
+            End Get
+        End Property
+
+        Public ReadOnly Property BasisProvisionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBasisProvision
+            End Get
+        End Property
+
+        Public ReadOnly Property BonusProvisionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBonusProvision
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforRow
+            Get
+                Return CType(Me.Rows(index),ChaufforRow)
+            End Get
+        End Property
+
+        Public Event ChaufforRowChanging As ChaufforRowChangeEventHandler
+
+        Public Event ChaufforRowChanged As ChaufforRowChangeEventHandler
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class OmsatningDataTable
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As OmsatningDataTable = CType(MyBase.Clone,OmsatningDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New OmsatningDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnchDistance = MyBase.Columns("chDistance")
+            Me.columnchPris = MyBase.Columns("chPris")
+            Me.columnchFlex = MyBase.Columns("chFlex")
+            Me.columnSats = MyBase.Columns("Sats")
+            Me.columnSatstype = MyBase.Columns("Satstype")
+            Me.columnPrisKode = MyBase.Columns("PrisKode")
+            Me.columnPrisKodeID = MyBase.Columns("PrisKodeID")
+            Me.columnDato = MyBase.Columns("Dato")
+            Me.columnOmsatning = MyBase.Columns("Omsatning")
+            Me.columnKorsel = MyBase.Columns("Korsel")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnchDistance = New Global.System.Data.DataColumn("chDistance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchDistance)
+            Me.columnchPris = New Global.System.Data.DataColumn("chPris", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchPris)
+            Me.columnchFlex = New Global.System.Data.DataColumn("chFlex", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchFlex)
+            Me.columnSats = New Global.System.Data.DataColumn("Sats", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSats)
+            Me.columnSatstype = New Global.System.Data.DataColumn("Satstype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSatstype)
+            Me.columnPrisKode = New Global.System.Data.DataColumn("PrisKode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrisKode)
+            Me.columnPrisKodeID = New Global.System.Data.DataColumn("PrisKodeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrisKodeID)
+            Me.columnDato = New Global.System.Data.DataColumn("Dato", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDato)
+            Me.columnOmsatning = New Global.System.Data.DataColumn("Omsatning", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOmsatning)
+            Me.columnKorsel = New Global.System.Data.DataColumn("Korsel", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKorsel)
+            Me.columnSatstype.MaxLength = 64
+            Me.columnPrisKode.MaxLength = 50
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New OmsatningRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(OmsatningRow)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class VagterDataTable
+        Inherits Global.System.Data.TypedTableBase(Of VagterRow)
+
+        Private columnVagter As Global.System.Data.DataColumn
+
+        Private columnFeriedage As Global.System.Data.DataColumn
+
+        Private columnSygedage As Global.System.Data.DataColumn
+
+        Private columnTimer As Global.System.Data.DataColumn
+
+        Private columnsats As Global.System.Data.DataColumn
+
+        Private columnTimelon As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Vagter"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property VagterColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVagter
+            End Get
+        End Property
+
+        Public ReadOnly Property FeriedageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFeriedage
+            End Get
+        End Property
+
+        Public ReadOnly Property SygedageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSygedage
+            End Get
+        End Property
+
+        Public ReadOnly Property TimerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimer
+            End Get
+        End Property
+
+        Public ReadOnly Property satsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsats
+            End Get
+        End Property
+
+        Public ReadOnly Property TimelonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimelon
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As VagterRow
+            Get
+                Return CType(Me.Rows(index),VagterRow)
+            End Get
+        End Property
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As VagterDataTable = CType(MyBase.Clone,VagterDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New VagterDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnVagter = MyBase.Columns("Vagter")
+            Me.columnFeriedage = MyBase.Columns("Feriedage")
+            Me.columnSygedage = MyBase.Columns("Sygedage")
+            Me.columnTimer = MyBase.Columns("Timer")
+            Me.columnsats = MyBase.Columns("sats")
+            Me.columnTimelon = MyBase.Columns("Timelon")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnVagter = New Global.System.Data.DataColumn("Vagter", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVagter)
+            Me.columnFeriedage = New Global.System.Data.DataColumn("Feriedage", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFeriedage)
+            Me.columnSygedage = New Global.System.Data.DataColumn("Sygedage", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSygedage)
+            Me.columnTimer = New Global.System.Data.DataColumn("Timer", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTimer)
+            Me.columnsats = New Global.System.Data.DataColumn("sats", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsats)
+            Me.columnTimelon = New Global.System.Data.DataColumn("Timelon", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTimelon)
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New VagterRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(VagterRow)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class OverenskomstDataTable
+        Inherits Global.System.Data.TypedTableBase(Of OverenskomstRow)
+
+        Private columnOverenskomstID As Global.System.Data.DataColumn
+
+        Private columnStartDato As Global.System.Data.DataColumn
+
+        Private columnSlutDato As Global.System.Data.DataColumn
+
+        Private columnProvision As Global.System.Data.DataColumn
+
+        Private columnUgeTimer As Global.System.Data.DataColumn
+
+        Private columnUgevagter As Global.System.Data.DataColumn
+
+        Private columnGarantiLon As Global.System.Data.DataColumn
+
+        Private columnGarantiReduktion As Global.System.Data.DataColumn
+
+        Private columnFerieDagLon As Global.System.Data.DataColumn
+
+        Private columnBonusGrense As Global.System.Data.DataColumn
+
+        Private columnBonusProvision As Global.System.Data.DataColumn
+
+        Private columnBonusReduktion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Overenskomst"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property StartDatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStartDato
+            End Get
+        End Property
+
+        Public ReadOnly Property SlutDatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSlutDato
+            End Get
+        End Property
+
+        Public ReadOnly Property ProvisionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProvision
+            End Get
+        End Property
+
+        Public ReadOnly Property UgeTimerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUgeTimer
+            End Get
+        End Property
+
+        Public ReadOnly Property UgevagterColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUgevagter
+            End Get
+        End Property
+
+        Public ReadOnly Property GarantiLonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGarantiLon
+            End Get
+        End Property
+
+        Public ReadOnly Property GarantiReduktionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGarantiReduktion
+            End Get
+        End Property
+
+        Public ReadOnly Property FerieDagLonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFerieDagLon
+            End Get
+        End Property
+
+        Public ReadOnly Property BonusGrenseColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBonusGrense
+            End Get
+        End Property
+
+        Public ReadOnly Property BonusProvisionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBonusProvision
+            End Get
+        End Property
+
+        Public ReadOnly Property BonusReduktionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBonusReduktion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As OverenskomstRow
+            Get
+                Return CType(Me.Rows(index),OverenskomstRow)
+            End Get
+        End Property
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As OverenskomstDataTable = CType(MyBase.Clone,OverenskomstDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New OverenskomstDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnOverenskomstID = MyBase.Columns("OverenskomstID")
+            Me.columnStartDato = MyBase.Columns("StartDato")
+            Me.columnSlutDato = MyBase.Columns("SlutDato")
+            Me.columnProvision = MyBase.Columns("Provision")
+            Me.columnUgeTimer = MyBase.Columns("UgeTimer")
+            Me.columnUgevagter = MyBase.Columns("Ugevagter")
+            Me.columnGarantiLon = MyBase.Columns("GarantiLon")
+            Me.columnGarantiReduktion = MyBase.Columns("GarantiReduktion")
+            Me.columnFerieDagLon = MyBase.Columns("FerieDagLon")
+            Me.columnBonusGrense = MyBase.Columns("BonusGrense")
+            Me.columnBonusProvision = MyBase.Columns("BonusProvision")
+            Me.columnBonusReduktion = MyBase.Columns("BonusReduktion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnOverenskomstID = New Global.System.Data.DataColumn("OverenskomstID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOverenskomstID)
+            Me.columnStartDato = New Global.System.Data.DataColumn("StartDato", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStartDato)
+            Me.columnSlutDato = New Global.System.Data.DataColumn("SlutDato", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSlutDato)
+            Me.columnProvision = New Global.System.Data.DataColumn("Provision", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProvision)
+            Me.columnUgeTimer = New Global.System.Data.DataColumn("UgeTimer", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUgeTimer)
+            Me.columnUgevagter = New Global.System.Data.DataColumn("Ugevagter", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUgevagter)
+            Me.columnGarantiLon = New Global.System.Data.DataColumn("GarantiLon", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGarantiLon)
+            Me.columnGarantiReduktion = New Global.System.Data.DataColumn("GarantiReduktion", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGarantiReduktion)
+            Me.columnFerieDagLon = New Global.System.Data.DataColumn("FerieDagLon", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFerieDagLon)
+            Me.columnBonusGrense = New Global.System.Data.DataColumn("BonusGrense", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBonusGrense)
+            Me.columnBonusProvision = New Global.System.Data.DataColumn("BonusProvision", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBonusProvision)
+            Me.columnBonusReduktion = New Global.System.Data.DataColumn("BonusReduktion", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBonusReduktion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnOverenskomstID}, true))
+            Me.columnOverenskomstID.AutoIncrement = true
+            Me.columnOverenskomstID.AutoIncrementSeed = -1
+            Me.columnOverenskomstID.AutoIncrementStep = -1
+            Me.columnOverenskomstID.AllowDBNull = false
+            Me.columnOverenskomstID.ReadOnly = true
+            Me.columnOverenskomstID.Unique = true
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New OverenskomstRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(OverenskomstRow)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class ChaufforRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableChauffor As ChaufforDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableChauffor = CType(Me.Table,ChaufforDataTable)
+        End Sub
+
+        Public Property ChaufforID() As Integer
+            Get
+                Return CType(Me(Me.tableChauffor.ChaufforIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableChauffor.ChaufforIDColumn) = value
+            End Set
+        End Property
+
+        Public Property Timelon() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.TimelonColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Timelon' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.TimelonColumn) = value
+            End Set
+        End Property
+
+        Public Property Omsatning() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.OmsatningColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Omsatning' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.OmsatningColumn) = value
+            End Set
+        End Property
+
+        Public Property Navn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.NavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Navn' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.NavnColumn) = value
+            End Set
+        End Property
+
+        Public Property Aflonningsform() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.AflonningsformColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Aflonningsform' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.AflonningsformColumn) = value
+            End Set
+        End Property
+
+        Public Property Timer() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.TimerColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Timer' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.TimerColumn) = value
+            End Set
+        End Property
+
+        Public Property Kontant() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.KontantColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Kontant' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.KontantColumn) = value
+            End Set
+        End Property
+
+        Public Property Flex() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.FlexColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Flex' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.FlexColumn) = value
+            End Set
+        End Property
+
+        Public Property Korsel() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.KorselColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Korsel' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.KorselColumn) = value
+            End Set
+        End Property
+
+        Public Property BerAfregning() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.BerAfregningColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BerAfregning' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.BerAfregningColumn) = value
+            End Set
+        End Property
+
+        Public Property AktAfregning() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.AktAfregningColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AktAfregning' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.AktAfregningColumn) = value
+            End Set
+        End Property
+
+        Public Property Aflonning() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.AflonningColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Aflonning' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.AflonningColumn) = value
+            End Set
+        End Property
+
+        Public Property Vagter() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.VagterColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Vagter' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.VagterColumn) = value
+            End Set
+        End Property
+
+        Public Property FerieDage() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.FerieDageColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FerieDage' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.FerieDageColumn) = value
+            End Set
+        End Property
+
+        Public Property Sygedage() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.SygedageColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Sygedage' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.SygedageColumn) = value
+            End Set
+        End Property
+
+        Public Property Garantilon() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.GarantilonColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Garantilon' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.GarantilonColumn) = value
+            End Set
+        End Property
+
+        Public Property BonusGrense() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.BonusGrenseColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BonusGrense' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.BonusGrenseColumn) = value
+            End Set
+        End Property
+
+        Public Property UgeVagter() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.UgeVagterColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UgeVagter' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.UgeVagterColumn) = value
+            End Set
+        End Property
+
+        Public Property UgeTimer() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.UgeTimerColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UgeTimer' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.UgeTimerColumn) = value
+            End Set
+        End Property
+
+        Public Property BeskaftigGrad() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.BeskaftigGradColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BeskaftigGrad' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.BeskaftigGradColumn) = value
+            End Set
+        End Property
+
+        Public Property BasisProvision() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.BasisProvisionColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BasisProvision' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.BasisProvisionColumn) = value
+            End Set
+        End Property
+
+        Public Property BonusProvision() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableChauffor.BonusProvisionColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BonusProvision' in table 'Chauffor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableChauffor.BonusProvisionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsOmsatningNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.OmsatningColumn)
+        End Function
+
+        Public Sub SetOmsatningNull()
+            Me(Me.tableChauffor.OmsatningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNavnNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.NavnColumn)
+        End Function
+
+        Public Sub SetNavnNull()
+            Me(Me.tableChauffor.NavnColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Sub SetBasisProvisionNull()
+            Me(Me.tableChauffor.BasisProvisionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Sub SetBonusProvisionNull()
+            Me(Me.tableChauffor.BonusProvisionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class OmsatningRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableOmsatning As OmsatningDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableOmsatning = CType(Me.Table,OmsatningDataTable)
+        End Sub
+
+        Public Property chDistance() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableOmsatning.chDistanceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chDistance' in table 'Omsatning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOmsatning.chDistanceColumn) = value
+            End Set
+        End Property
+
+        Public Property chPris() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableOmsatning.chPrisColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chPris' in table 'Omsatning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOmsatning.chPrisColumn) = value
+            End Set
+        End Property
+
+        Public Property chFlex() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableOmsatning.chFlexColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chFlex' in table 'Omsatning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOmsatning.chFlexColumn) = value
+            End Set
+        End Property
+
+        Public Property Sats() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableOmsatning.SatsColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Sats' in table 'Omsatning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOmsatning.SatsColumn) = value
+            End Set
+        End Property
+
+        Public Property Satstype() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableOmsatning.SatstypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Satstype' in table 'Omsatning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOmsatning.SatstypeColumn) = value
+            End Set
+        End Property
+
+        Public Property PrisKode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableOmsatning.PrisKodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrisKode' in table 'Omsatning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOmsatning.PrisKodeColumn) = value
+            End Set
+        End Property
+
+        Public Property PrisKodeID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableOmsatning.PrisKodeIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrisKodeID' in table 'Omsatning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOmsatning.PrisKodeIDColumn) = value
+            End Set
+        End Property
+
+        Public Property Dato() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableOmsatning.DatoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dato' in table 'Omsatning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOmsatning.DatoColumn) = value
+            End Set
+        End Property
+
+        Public Property Omsatning() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableOmsatning.OmsatningColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Omsatning' in table 'Omsatning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOmsatning.OmsatningColumn) = value
+            End Set
+        End Property
+
+        Public Property Korsel() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableOmsatning.KorselColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Korsel' in table 'Omsatning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOmsatning.KorselColumn) = value
+            End Set
+        End Property
+
+        Public Function IschDistanceNull() As Boolean
+            Return Me.IsNull(Me.tableOmsatning.chDistanceColumn)
+        End Function
+
+        Public Sub SetchDistanceNull()
+            Me(Me.tableOmsatning.chDistanceColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschPrisNull() As Boolean
+            Return Me.IsNull(Me.tableOmsatning.chPrisColumn)
+        End Function
+
+        Public Sub SetchPrisNull()
+            Me(Me.tableOmsatning.chPrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschFlexNull() As Boolean
+            Return Me.IsNull(Me.tableOmsatning.chFlexColumn)
+        End Function
+
+        Public Sub SetchFlexNull()
+            Me(Me.tableOmsatning.chFlexColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsSatstypeNull() As Boolean
+            Return Me.IsNull(Me.tableOmsatning.SatstypeColumn)
+        End Function
+
+        Public Sub SetSatstypeNull()
+            Me(Me.tableOmsatning.SatstypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisKodeNull() As Boolean
+            Return Me.IsNull(Me.tableOmsatning.PrisKodeColumn)
+        End Function
+
+        Public Function IsPrisKodeIDNull() As Boolean
+            Return Me.IsNull(Me.tableOmsatning.PrisKodeIDColumn)
+        End Function
+
+        Public Function IsDatoNull() As Boolean
+            Return Me.IsNull(Me.tableOmsatning.DatoColumn)
+        End Function
+
+        Public Sub SetDatoNull()
+            Me(Me.tableOmsatning.DatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsOmsatningNull() As Boolean
+            Return Me.IsNull(Me.tableOmsatning.OmsatningColumn)
+        End Function
+
+        Public Sub SetOmsatningNull()
+            Me(Me.tableOmsatning.OmsatningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class VagterRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableVagter As VagterDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableVagter = CType(Me.Table,VagterDataTable)
+        End Sub
+
+        Public Property Vagter() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableVagter.VagterColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Vagter' in table 'Vagter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVagter.VagterColumn) = value
+            End Set
+        End Property
+
+        Public Property Feriedage() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableVagter.FeriedageColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Feriedage' in table 'Vagter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVagter.FeriedageColumn) = value
+            End Set
+        End Property
+
+        Public Property Sygedage() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableVagter.SygedageColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Sygedage' in table 'Vagter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVagter.SygedageColumn) = value
+            End Set
+        End Property
+
+        Public Property Timer() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVagter.TimerColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Timer' in table 'Vagter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVagter.TimerColumn) = value
+            End Set
+        End Property
+
+        Public Property sats() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVagter.satsColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'sats' in table 'Vagter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVagter.satsColumn) = value
+            End Set
+        End Property
+
+        Public Property Timelon() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVagter.TimelonColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Timelon' in table 'Vagter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVagter.TimelonColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class OverenskomstRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableOverenskomst As OverenskomstDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableOverenskomst = CType(Me.Table,OverenskomstDataTable)
+        End Sub
+
+        Public Property StartDato() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableOverenskomst.StartDatoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'StartDato' in table 'Overenskomst' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOverenskomst.StartDatoColumn) = value
+            End Set
+        End Property
+
+        Public Property SlutDato() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableOverenskomst.SlutDatoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SlutDato' in table 'Overenskomst' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOverenskomst.SlutDatoColumn) = value
+            End Set
+        End Property
+
+        Public Property Provision() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableOverenskomst.ProvisionColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Provision' in table 'Overenskomst' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOverenskomst.ProvisionColumn) = value
+            End Set
+        End Property
+
+        Public Property UgeTimer() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableOverenskomst.UgeTimerColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UgeTimer' in table 'Overenskomst' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOverenskomst.UgeTimerColumn) = value
+            End Set
+        End Property
+
+        Public Property Ugevagter() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableOverenskomst.UgevagterColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ugevagter' in table 'Overenskomst' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOverenskomst.UgevagterColumn) = value
+            End Set
+        End Property
+
+        Public Property GarantiLon() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableOverenskomst.GarantiLonColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GarantiLon' in table 'Overenskomst' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOverenskomst.GarantiLonColumn) = value
+            End Set
+        End Property
+
+        Public Property GarantiReduktion() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableOverenskomst.GarantiReduktionColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GarantiReduktion' in table 'Overenskomst' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOverenskomst.GarantiReduktionColumn) = value
+            End Set
+        End Property
+
+        Public Property FerieDagLon() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableOverenskomst.FerieDagLonColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FerieDagLon' in table 'Overenskomst' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOverenskomst.FerieDagLonColumn) = value
+            End Set
+        End Property
+
+        Public Property BonusGrense() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableOverenskomst.BonusGrenseColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BonusGrense' in table 'Overenskomst' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOverenskomst.BonusGrenseColumn) = value
+            End Set
+        End Property
+
+        Public Property BonusProvision() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableOverenskomst.BonusProvisionColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BonusProvision' in table 'Overenskomst' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOverenskomst.BonusProvisionColumn) = value
+            End Set
+        End Property
+
+        Public Property BonusReduktion() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableOverenskomst.BonusReduktionColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BonusReduktion' in table 'Overenskomst' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOverenskomst.BonusReduktionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsStartDatoNull() As Boolean
+            Return Me.IsNull(Me.tableOverenskomst.StartDatoColumn)
+        End Function
+
+        Public Function IsSlutDatoNull() As Boolean
+            Return Me.IsNull(Me.tableOverenskomst.SlutDatoColumn)
+        End Function
+
+        Public Sub SetSlutDatoNull()
+            Me(Me.tableOverenskomst.SlutDatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Sub SetBonusProvisionNull()
+            Me(Me.tableOverenskomst.BonusProvisionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class ChaufforRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As ChaufforRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As ChaufforRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As ChaufforRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class OmsatningRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As OmsatningRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As OmsatningRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As OmsatningRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

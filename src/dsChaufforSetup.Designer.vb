@@ -204,42 +204,6 @@ Partial Public Class dsChaufforSetup
         MyBase.Tables.Add(Me.tableChaufforKorselTimeSatser)
     End Sub
 
-    Private Function ShouldSerializeChauffor() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeUser() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeChaufforTimeSats() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeChaufforList() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeChaufforLogin() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializechAfregningGruppe() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializechKilometerSatser() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializechKilometerSatserEdit() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeChaufforKorselTimeSatser() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -254,22 +218,6 @@ Partial Public Class dsChaufforSetup
     End Sub
 
     Public Delegate Sub ChaufforRowChangeEventHandler(ByVal sender As Object, ByVal e As ChaufforRowChangeEvent)
-
-    Public Delegate Sub UserRowChangeEventHandler(ByVal sender As Object, ByVal e As UserRowChangeEvent)
-
-    Public Delegate Sub ChaufforTimeSatsRowChangeEventHandler(ByVal sender As Object, ByVal e As ChaufforTimeSatsRowChangeEvent)
-
-    Public Delegate Sub ChaufforListRowChangeEventHandler(ByVal sender As Object, ByVal e As ChaufforListRowChangeEvent)
-
-    Public Delegate Sub ChaufforLoginRowChangeEventHandler(ByVal sender As Object, ByVal e As ChaufforLoginRowChangeEvent)
-
-    Public Delegate Sub chAfregningGruppeRowChangeEventHandler(ByVal sender As Object, ByVal e As chAfregningGruppeRowChangeEvent)
-
-    Public Delegate Sub chKilometerSatserRowChangeEventHandler(ByVal sender As Object, ByVal e As chKilometerSatserRowChangeEvent)
-
-    Public Delegate Sub chKilometerSatserEditRowChangeEventHandler(ByVal sender As Object, ByVal e As chKilometerSatserEditRowChangeEvent)
-
-    Public Delegate Sub ChaufforKorselTimeSatserRowChangeEventHandler(ByVal sender As Object, ByVal e As ChaufforKorselTimeSatserRowChangeEvent)
 
     '''<summary>
     '''Represents the strongly named DataTable class.
@@ -457,12 +405,6 @@ Partial Public Class dsChaufforSetup
             End Get
         End Property
 
-        Public ReadOnly Property BeregnLonColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBeregnLon
-            End Get
-        End Property
-
         Public ReadOnly Property HideOmsatningColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnHideOmsatning
@@ -606,26 +548,6 @@ Partial Public Class dsChaufforSetup
             Return GetType(ChaufforRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ChaufforRowChanged(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ChaufforRowChanging(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ChaufforRowDeleted(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ChaufforRowDeleting(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
-        End Sub
-
         Public Sub RemoveChaufforRow(ByVal row As ChaufforRow)
             Me.Rows.Remove(row)
         End Sub
@@ -684,22 +606,6 @@ Partial Public Class dsChaufforSetup
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property UserIDColumn() As Global.System.Data.DataColumn
@@ -835,29 +741,9 @@ Partial Public Class dsChaufforSetup
             End Get
         End Property
 
-        Public Event UserRowChanging As UserRowChangeEventHandler
-
-        Public Event UserRowChanged As UserRowChangeEventHandler
-
-        Public Event UserRowDeleting As UserRowChangeEventHandler
-
-        Public Event UserRowDeleted As UserRowChangeEventHandler
-
         Public Overloads Sub AddUserRow(ByVal row As UserRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddUserRow(ByVal CustID As String, ByVal UserNavn As String, ByVal Password As String, ByVal LoginTime As Date, ByVal LastLoginTime As Date, ByVal ChaufforID As Integer, ByVal VognID As Integer, ByVal Navn As String, ByVal Telefon1 As String, ByVal Telefon2 As String, ByVal Mail As String, ByVal currAfdeling As Integer, ByVal currRegnskab As Integer, ByVal smtpServer As String, ByVal smtpPort As Integer, ByVal mailUsr As String, ByVal mailPwd As String, ByVal useCredentials As Boolean, ByVal useSSL As Boolean) As UserRow
-            Dim rowUserRow As UserRow = CType(Me.NewRow,UserRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, CustID, UserNavn, Password, LoginTime, LastLoginTime, ChaufforID, VognID, Navn, Telefon1, Telefon2, Mail, currAfdeling, currRegnskab, smtpServer, smtpPort, mailUsr, mailPwd, useCredentials, useSSL}
-            rowUserRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowUserRow)
-            Return rowUserRow
-        End Function
-
-        Public Function FindByUserID(ByVal UserID As Integer) As UserRow
-            Return CType(Me.Rows.Find(New Object() {UserID}),UserRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As UserDataTable = CType(MyBase.Clone,UserDataTable)
@@ -961,30 +847,6 @@ Partial Public Class dsChaufforSetup
             Return GetType(UserRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent UserRowChanged(Me, New UserRowChangeEvent(CType(e.Row,UserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent UserRowChanging(Me, New UserRowChangeEvent(CType(e.Row,UserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent UserRowDeleted(Me, New UserRowChangeEvent(CType(e.Row,UserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent UserRowDeleting(Me, New UserRowChangeEvent(CType(e.Row,UserRow), e.Action))
-        End Sub
-
-        Public Sub RemoveUserRow(ByVal row As UserRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     '''<summary>
@@ -1003,22 +865,6 @@ Partial Public Class dsChaufforSetup
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property SatsTypeIDColumn() As Global.System.Data.DataColumn
@@ -1045,26 +891,6 @@ Partial Public Class dsChaufforSetup
                 Return CType(Me.Rows(index),ChaufforTimeSatsRow)
             End Get
         End Property
-
-        Public Event ChaufforTimeSatsRowChanging As ChaufforTimeSatsRowChangeEventHandler
-
-        Public Event ChaufforTimeSatsRowChanged As ChaufforTimeSatsRowChangeEventHandler
-
-        Public Event ChaufforTimeSatsRowDeleting As ChaufforTimeSatsRowChangeEventHandler
-
-        Public Event ChaufforTimeSatsRowDeleted As ChaufforTimeSatsRowChangeEventHandler
-
-        Public Overloads Sub AddChaufforTimeSatsRow(ByVal row As ChaufforTimeSatsRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddChaufforTimeSatsRow(ByVal SatsTypeID As Integer, ByVal Satstype As String) As ChaufforTimeSatsRow
-            Dim rowChaufforTimeSatsRow As ChaufforTimeSatsRow = CType(Me.NewRow,ChaufforTimeSatsRow)
-            Dim columnValuesArray() As Object = New Object() {SatsTypeID, Satstype}
-            rowChaufforTimeSatsRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowChaufforTimeSatsRow)
-            Return rowChaufforTimeSatsRow
-        End Function
 
         Public Function FindBySatsTypeID(ByVal SatsTypeID As Integer) As ChaufforTimeSatsRow
             Return CType(Me.Rows.Find(New Object() {SatsTypeID}),ChaufforTimeSatsRow)
@@ -1096,10 +922,6 @@ Partial Public Class dsChaufforSetup
             Me.columnSatstype.MaxLength = 64
         End Sub
 
-        Public Function NewChaufforTimeSatsRow() As ChaufforTimeSatsRow
-            Return CType(Me.NewRow,ChaufforTimeSatsRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ChaufforTimeSatsRow(builder)
         End Function
@@ -1107,30 +929,6 @@ Partial Public Class dsChaufforSetup
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(ChaufforTimeSatsRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ChaufforTimeSatsRowChanged(Me, New ChaufforTimeSatsRowChangeEvent(CType(e.Row,ChaufforTimeSatsRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ChaufforTimeSatsRowChanging(Me, New ChaufforTimeSatsRowChangeEvent(CType(e.Row,ChaufforTimeSatsRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ChaufforTimeSatsRowDeleted(Me, New ChaufforTimeSatsRowChangeEvent(CType(e.Row,ChaufforTimeSatsRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ChaufforTimeSatsRowDeleting(Me, New ChaufforTimeSatsRowChangeEvent(CType(e.Row,ChaufforTimeSatsRow), e.Action))
-        End Sub
-
-        Public Sub RemoveChaufforTimeSatsRow(ByVal row As ChaufforTimeSatsRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -1180,22 +978,6 @@ Partial Public Class dsChaufforSetup
             Me.EndInit
         End Sub
 
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
         Public ReadOnly Property ChaufforIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnChaufforID
@@ -1205,18 +987,6 @@ Partial Public Class dsChaufforSetup
         Public ReadOnly Property ChaufforNavnColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnChaufforNavn
-            End Get
-        End Property
-
-        Public ReadOnly Property AfregningsformColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAfregningsform
-            End Get
-        End Property
-
-        Public ReadOnly Property ProvisionIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnProvisionID
             End Get
         End Property
 
@@ -1232,21 +1002,9 @@ Partial Public Class dsChaufforSetup
             End Get
         End Property
 
-        Public ReadOnly Property KorselTimeSatsTypeIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKorselTimeSatsTypeID
-            End Get
-        End Property
-
         Public ReadOnly Property KorselTimeSatsTypeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKorselTimeSatsType
-            End Get
-        End Property
-
-        Public ReadOnly Property VarkstedTimeSatsTypeIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnVarkstedTimeSatsTypeID
             End Get
         End Property
 
@@ -1256,33 +1014,15 @@ Partial Public Class dsChaufforSetup
             End Get
         End Property
 
-        Public ReadOnly Property AndetTimeSatsTypeIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAndetTimeSatsTypeID
-            End Get
-        End Property
-
         Public ReadOnly Property AndetTimeSatsTypeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnAndetTimeSatsType
             End Get
         End Property
 
-        Public ReadOnly Property FastKilometerSatsIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFastKilometerSatsID
-            End Get
-        End Property
-
         Public ReadOnly Property FastKilometerSatsColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnFastKilometerSats
-            End Get
-        End Property
-
-        Public ReadOnly Property FastTimeSatsIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFastTimeSatsID
             End Get
         End Property
 
@@ -1304,26 +1044,6 @@ Partial Public Class dsChaufforSetup
                 Return CType(Me.Rows(index),ChaufforListRow)
             End Get
         End Property
-
-        Public Event ChaufforListRowChanging As ChaufforListRowChangeEventHandler
-
-        Public Event ChaufforListRowChanged As ChaufforListRowChangeEventHandler
-
-        Public Event ChaufforListRowDeleting As ChaufforListRowChangeEventHandler
-
-        Public Event ChaufforListRowDeleted As ChaufforListRowChangeEventHandler
-
-        Public Overloads Sub AddChaufforListRow(ByVal row As ChaufforListRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddChaufforListRow(ByVal ChaufforID As Integer, ByVal ChaufforNavn As String, ByVal Afregningsform As String, ByVal ProvisionID As Integer, ByVal Provision As String, ByVal kmProvision As Boolean, ByVal KorselTimeSatsTypeID As Integer, ByVal KorselTimeSatsType As String, ByVal VarkstedTimeSatsTypeID As Integer, ByVal VarkstedTimeSatsType As String, ByVal AndetTimeSatsTypeID As Integer, ByVal AndetTimeSatsType As String, ByVal FastKilometerSatsID As Integer, ByVal FastKilometerSats As String, ByVal FastTimeSatsID As Integer, ByVal FastTimeSats As String) As ChaufforListRow
-            Dim rowChaufforListRow As ChaufforListRow = CType(Me.NewRow,ChaufforListRow)
-            Dim columnValuesArray() As Object = New Object() {ChaufforID, ChaufforNavn, Afregningsform, ProvisionID, Provision, kmProvision, KorselTimeSatsTypeID, KorselTimeSatsType, VarkstedTimeSatsTypeID, VarkstedTimeSatsType, AndetTimeSatsTypeID, AndetTimeSatsType, FastKilometerSatsID, FastKilometerSats, FastTimeSatsID, FastTimeSats}
-            rowChaufforListRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowChaufforListRow)
-            Return rowChaufforListRow
-        End Function
 
         Public Function FindByChaufforID(ByVal ChaufforID As Integer) As ChaufforListRow
             Return CType(Me.Rows.Find(New Object() {ChaufforID}),ChaufforListRow)
@@ -1397,10 +1117,6 @@ Partial Public Class dsChaufforSetup
             Me.columnChaufforNavn.MaxLength = 50
         End Sub
 
-        Public Function NewChaufforListRow() As ChaufforListRow
-            Return CType(Me.NewRow,ChaufforListRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ChaufforListRow(builder)
         End Function
@@ -1408,30 +1124,6 @@ Partial Public Class dsChaufforSetup
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(ChaufforListRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ChaufforListRowChanged(Me, New ChaufforListRowChangeEvent(CType(e.Row,ChaufforListRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ChaufforListRowChanging(Me, New ChaufforListRowChangeEvent(CType(e.Row,ChaufforListRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ChaufforListRowDeleted(Me, New ChaufforListRowChangeEvent(CType(e.Row,ChaufforListRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ChaufforListRowDeleting(Me, New ChaufforListRowChangeEvent(CType(e.Row,ChaufforListRow), e.Action))
-        End Sub
-
-        Public Sub RemoveChaufforListRow(ByVal row As ChaufforListRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -1453,22 +1145,6 @@ Partial Public Class dsChaufforSetup
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property UserIDColumn() As Global.System.Data.DataColumn
@@ -1502,30 +1178,6 @@ Partial Public Class dsChaufforSetup
             End Get
         End Property
 
-        Public Event ChaufforLoginRowChanging As ChaufforLoginRowChangeEventHandler
-
-        Public Event ChaufforLoginRowChanged As ChaufforLoginRowChangeEventHandler
-
-        Public Event ChaufforLoginRowDeleting As ChaufforLoginRowChangeEventHandler
-
-        Public Event ChaufforLoginRowDeleted As ChaufforLoginRowChangeEventHandler
-
-        Public Overloads Sub AddChaufforLoginRow(ByVal row As ChaufforLoginRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddChaufforLoginRow(ByVal UserID As Integer, ByVal UserNavn As String, ByVal Password As String) As ChaufforLoginRow
-            Dim rowChaufforLoginRow As ChaufforLoginRow = CType(Me.NewRow,ChaufforLoginRow)
-            Dim columnValuesArray() As Object = New Object() {UserID, UserNavn, Password}
-            rowChaufforLoginRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowChaufforLoginRow)
-            Return rowChaufforLoginRow
-        End Function
-
-        Public Function FindByUserID(ByVal UserID As Integer) As ChaufforLoginRow
-            Return CType(Me.Rows.Find(New Object() {UserID}),ChaufforLoginRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ChaufforLoginDataTable = CType(MyBase.Clone,ChaufforLoginDataTable)
             cln.InitVars
@@ -1554,10 +1206,6 @@ Partial Public Class dsChaufforSetup
             Me.columnUserID.Unique = true
         End Sub
 
-        Public Function NewChaufforLoginRow() As ChaufforLoginRow
-            Return CType(Me.NewRow,ChaufforLoginRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ChaufforLoginRow(builder)
         End Function
@@ -1565,30 +1213,6 @@ Partial Public Class dsChaufforSetup
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(ChaufforLoginRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ChaufforLoginRowChanged(Me, New ChaufforLoginRowChangeEvent(CType(e.Row,ChaufforLoginRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ChaufforLoginRowChanging(Me, New ChaufforLoginRowChangeEvent(CType(e.Row,ChaufforLoginRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ChaufforLoginRowDeleted(Me, New ChaufforLoginRowChangeEvent(CType(e.Row,ChaufforLoginRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ChaufforLoginRowDeleting(Me, New ChaufforLoginRowChangeEvent(CType(e.Row,ChaufforLoginRow), e.Action))
-        End Sub
-
-        Public Sub RemoveChaufforLoginRow(ByVal row As ChaufforLoginRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -1610,34 +1234,6 @@ Partial Public Class dsChaufforSetup
             Me.EndInit
         End Sub
 
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Public ReadOnly Property chAfregningGruppeIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnchAfregningGruppeID
-            End Get
-        End Property
-
-        Public ReadOnly Property chAfregningGruppeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnchAfregningGruppe
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -1650,30 +1246,6 @@ Partial Public Class dsChaufforSetup
                 Return CType(Me.Rows(index),chAfregningGruppeRow)
             End Get
         End Property
-
-        Public Event chAfregningGruppeRowChanging As chAfregningGruppeRowChangeEventHandler
-
-        Public Event chAfregningGruppeRowChanged As chAfregningGruppeRowChangeEventHandler
-
-        Public Event chAfregningGruppeRowDeleting As chAfregningGruppeRowChangeEventHandler
-
-        Public Event chAfregningGruppeRowDeleted As chAfregningGruppeRowChangeEventHandler
-
-        Public Overloads Sub AddchAfregningGruppeRow(ByVal row As chAfregningGruppeRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddchAfregningGruppeRow(ByVal chAfregningGruppeID As Integer, ByVal chAfregningGruppe As String) As chAfregningGruppeRow
-            Dim rowchAfregningGruppeRow As chAfregningGruppeRow = CType(Me.NewRow,chAfregningGruppeRow)
-            Dim columnValuesArray() As Object = New Object() {chAfregningGruppeID, chAfregningGruppe}
-            rowchAfregningGruppeRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowchAfregningGruppeRow)
-            Return rowchAfregningGruppeRow
-        End Function
-
-        Public Function FindBychAfregningGruppeID(ByVal chAfregningGruppeID As Integer) As chAfregningGruppeRow
-            Return CType(Me.Rows.Find(New Object() {chAfregningGruppeID}),chAfregningGruppeRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As chAfregningGruppeDataTable = CType(MyBase.Clone,chAfregningGruppeDataTable)
@@ -1701,10 +1273,6 @@ Partial Public Class dsChaufforSetup
             Me.columnchAfregningGruppe.MaxLength = 32
         End Sub
 
-        Public Function NewchAfregningGruppeRow() As chAfregningGruppeRow
-            Return CType(Me.NewRow,chAfregningGruppeRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New chAfregningGruppeRow(builder)
         End Function
@@ -1712,30 +1280,6 @@ Partial Public Class dsChaufforSetup
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(chAfregningGruppeRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent chAfregningGruppeRowChanged(Me, New chAfregningGruppeRowChangeEvent(CType(e.Row,chAfregningGruppeRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent chAfregningGruppeRowChanging(Me, New chAfregningGruppeRowChangeEvent(CType(e.Row,chAfregningGruppeRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent chAfregningGruppeRowDeleted(Me, New chAfregningGruppeRowChangeEvent(CType(e.Row,chAfregningGruppeRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent chAfregningGruppeRowDeleting(Me, New chAfregningGruppeRowChangeEvent(CType(e.Row,chAfregningGruppeRow), e.Action))
-        End Sub
-
-        Public Sub RemovechAfregningGruppeRow(ByVal row As chAfregningGruppeRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -1759,34 +1303,6 @@ Partial Public Class dsChaufforSetup
             Me.EndInit
         End Sub
 
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Public ReadOnly Property chKilometerSatsIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnchKilometerSatsID
-            End Get
-        End Property
-
-        Public ReadOnly Property chAfregningGruppeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnchAfregningGruppe
-            End Get
-        End Property
-
         Public ReadOnly Property SatstypeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnSatstype
@@ -1805,30 +1321,6 @@ Partial Public Class dsChaufforSetup
                 Return CType(Me.Rows(index),chKilometerSatserRow)
             End Get
         End Property
-
-        Public Event chKilometerSatserRowChanging As chKilometerSatserRowChangeEventHandler
-
-        Public Event chKilometerSatserRowChanged As chKilometerSatserRowChangeEventHandler
-
-        Public Event chKilometerSatserRowDeleting As chKilometerSatserRowChangeEventHandler
-
-        Public Event chKilometerSatserRowDeleted As chKilometerSatserRowChangeEventHandler
-
-        Public Overloads Sub AddchKilometerSatserRow(ByVal row As chKilometerSatserRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddchKilometerSatserRow(ByVal chKilometerSatsID As Integer, ByVal chAfregningGruppe As String, ByVal Satstype As String) As chKilometerSatserRow
-            Dim rowchKilometerSatserRow As chKilometerSatserRow = CType(Me.NewRow,chKilometerSatserRow)
-            Dim columnValuesArray() As Object = New Object() {chKilometerSatsID, chAfregningGruppe, Satstype}
-            rowchKilometerSatserRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowchKilometerSatserRow)
-            Return rowchKilometerSatserRow
-        End Function
-
-        Public Function FindBychKilometerSatsID(ByVal chKilometerSatsID As Integer) As chKilometerSatserRow
-            Return CType(Me.Rows.Find(New Object() {chKilometerSatsID}),chKilometerSatserRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As chKilometerSatserDataTable = CType(MyBase.Clone,chKilometerSatserDataTable)
@@ -1860,10 +1352,6 @@ Partial Public Class dsChaufforSetup
             Me.columnSatstype.MaxLength = 64
         End Sub
 
-        Public Function NewchKilometerSatserRow() As chKilometerSatserRow
-            Return CType(Me.NewRow,chKilometerSatserRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New chKilometerSatserRow(builder)
         End Function
@@ -1871,30 +1359,6 @@ Partial Public Class dsChaufforSetup
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(chKilometerSatserRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent chKilometerSatserRowChanged(Me, New chKilometerSatserRowChangeEvent(CType(e.Row,chKilometerSatserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent chKilometerSatserRowChanging(Me, New chKilometerSatserRowChangeEvent(CType(e.Row,chKilometerSatserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent chKilometerSatserRowDeleted(Me, New chKilometerSatserRowChangeEvent(CType(e.Row,chKilometerSatserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent chKilometerSatserRowDeleting(Me, New chKilometerSatserRowChangeEvent(CType(e.Row,chKilometerSatserRow), e.Action))
-        End Sub
-
-        Public Sub RemovechKilometerSatserRow(ByVal row As chKilometerSatserRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -1918,34 +1382,6 @@ Partial Public Class dsChaufforSetup
             Me.EndInit
         End Sub
 
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Public ReadOnly Property chKilometerSatsIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnchKilometerSatsID
-            End Get
-        End Property
-
-        Public ReadOnly Property chAfregningGruppeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnchAfregningGruppe
-            End Get
-        End Property
-
         Public ReadOnly Property SatsTypeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnSatsType
@@ -1964,30 +1400,6 @@ Partial Public Class dsChaufforSetup
                 Return CType(Me.Rows(index),chKilometerSatserEditRow)
             End Get
         End Property
-
-        Public Event chKilometerSatserEditRowChanging As chKilometerSatserEditRowChangeEventHandler
-
-        Public Event chKilometerSatserEditRowChanged As chKilometerSatserEditRowChangeEventHandler
-
-        Public Event chKilometerSatserEditRowDeleting As chKilometerSatserEditRowChangeEventHandler
-
-        Public Event chKilometerSatserEditRowDeleted As chKilometerSatserEditRowChangeEventHandler
-
-        Public Overloads Sub AddchKilometerSatserEditRow(ByVal row As chKilometerSatserEditRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddchKilometerSatserEditRow(ByVal chAfregningGruppe As Integer, ByVal SatsType As Integer) As chKilometerSatserEditRow
-            Dim rowchKilometerSatserEditRow As chKilometerSatserEditRow = CType(Me.NewRow,chKilometerSatserEditRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, chAfregningGruppe, SatsType}
-            rowchKilometerSatserEditRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowchKilometerSatserEditRow)
-            Return rowchKilometerSatserEditRow
-        End Function
-
-        Public Function FindBychKilometerSatsID(ByVal chKilometerSatsID As Integer) As chKilometerSatserEditRow
-            Return CType(Me.Rows.Find(New Object() {chKilometerSatsID}),chKilometerSatserEditRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As chKilometerSatserEditDataTable = CType(MyBase.Clone,chKilometerSatserEditDataTable)
@@ -2021,10 +1433,6 @@ Partial Public Class dsChaufforSetup
             Me.columnchKilometerSatsID.Unique = true
         End Sub
 
-        Public Function NewchKilometerSatserEditRow() As chKilometerSatserEditRow
-            Return CType(Me.NewRow,chKilometerSatserEditRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New chKilometerSatserEditRow(builder)
         End Function
@@ -2032,30 +1440,6 @@ Partial Public Class dsChaufforSetup
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(chKilometerSatserEditRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent chKilometerSatserEditRowChanged(Me, New chKilometerSatserEditRowChangeEvent(CType(e.Row,chKilometerSatserEditRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent chKilometerSatserEditRowChanging(Me, New chKilometerSatserEditRowChangeEvent(CType(e.Row,chKilometerSatserEditRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent chKilometerSatserEditRowDeleted(Me, New chKilometerSatserEditRowChangeEvent(CType(e.Row,chKilometerSatserEditRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent chKilometerSatserEditRowDeleting(Me, New chKilometerSatserEditRowChangeEvent(CType(e.Row,chKilometerSatserEditRow), e.Action))
-        End Sub
-
-        Public Sub RemovechKilometerSatserEditRow(ByVal row As chKilometerSatserEditRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -2077,22 +1461,6 @@ Partial Public Class dsChaufforSetup
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property SatsTypeIDColumn() As Global.System.Data.DataColumn
@@ -2125,26 +1493,6 @@ Partial Public Class dsChaufforSetup
                 Return CType(Me.Rows(index),ChaufforKorselTimeSatserRow)
             End Get
         End Property
-
-        Public Event ChaufforKorselTimeSatserRowChanging As ChaufforKorselTimeSatserRowChangeEventHandler
-
-        Public Event ChaufforKorselTimeSatserRowChanged As ChaufforKorselTimeSatserRowChangeEventHandler
-
-        Public Event ChaufforKorselTimeSatserRowDeleting As ChaufforKorselTimeSatserRowChangeEventHandler
-
-        Public Event ChaufforKorselTimeSatserRowDeleted As ChaufforKorselTimeSatserRowChangeEventHandler
-
-        Public Overloads Sub AddChaufforKorselTimeSatserRow(ByVal row As ChaufforKorselTimeSatserRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddChaufforKorselTimeSatserRow(ByVal Satstype As String, ByVal SatsTypeGruppe As String) As ChaufforKorselTimeSatserRow
-            Dim rowChaufforKorselTimeSatserRow As ChaufforKorselTimeSatserRow = CType(Me.NewRow,ChaufforKorselTimeSatserRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Satstype, SatsTypeGruppe}
-            rowChaufforKorselTimeSatserRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowChaufforKorselTimeSatserRow)
-            Return rowChaufforKorselTimeSatserRow
-        End Function
 
         Public Function FindBySatsTypeID(ByVal SatsTypeID As Integer) As ChaufforKorselTimeSatserRow
             Return CType(Me.Rows.Find(New Object() {SatsTypeID}),ChaufforKorselTimeSatserRow)
@@ -2184,10 +1532,6 @@ Partial Public Class dsChaufforSetup
             Me.columnSatsTypeGruppe.MaxLength = 1
         End Sub
 
-        Public Function NewChaufforKorselTimeSatserRow() As ChaufforKorselTimeSatserRow
-            Return CType(Me.NewRow,ChaufforKorselTimeSatserRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ChaufforKorselTimeSatserRow(builder)
         End Function
@@ -2195,30 +1539,6 @@ Partial Public Class dsChaufforSetup
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(ChaufforKorselTimeSatserRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ChaufforKorselTimeSatserRowChanged(Me, New ChaufforKorselTimeSatserRowChangeEvent(CType(e.Row,ChaufforKorselTimeSatserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ChaufforKorselTimeSatserRowChanging(Me, New ChaufforKorselTimeSatserRowChangeEvent(CType(e.Row,ChaufforKorselTimeSatserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ChaufforKorselTimeSatserRowDeleted(Me, New ChaufforKorselTimeSatserRowChangeEvent(CType(e.Row,ChaufforKorselTimeSatserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ChaufforKorselTimeSatserRowDeleting(Me, New ChaufforKorselTimeSatserRowChangeEvent(CType(e.Row,ChaufforKorselTimeSatserRow), e.Action))
-        End Sub
-
-        Public Sub RemoveChaufforKorselTimeSatserRow(ByVal row As ChaufforKorselTimeSatserRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -2478,19 +1798,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Property BeregnLon() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableChauffor.BeregnLonColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'BeregnLon' in table 'Chauffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChauffor.BeregnLonColumn) = value
-            End Set
-        End Property
-
         Public Property HideOmsatning() As Boolean
             Get
                 Try 
@@ -2508,105 +1815,9 @@ Partial Public Class dsChaufforSetup
             Return Me.IsNull(Me.tableChauffor.ChaufforNavnColumn)
         End Function
 
-        Public Sub SetChaufforNavnNull()
-            Me(Me.tableChauffor.ChaufforNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPriskodeNull() As Boolean
             Return Me.IsNull(Me.tableChauffor.PriskodeColumn)
         End Function
-
-        Public Sub SetPriskodeNull()
-            Me(Me.tableChauffor.PriskodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKmSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.KmSatsTypeColumn)
-        End Function
-
-        Public Sub SetKmSatsTypeNull()
-            Me(Me.tableChauffor.KmSatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsProvisionNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.ProvisionColumn)
-        End Function
-
-        Public Sub SetProvisionNull()
-            Me(Me.tableChauffor.ProvisionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKorselTimeSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.KorselTimeSatsTypeColumn)
-        End Function
-
-        Public Sub SetKorselTimeSatsTypeNull()
-            Me(Me.tableChauffor.KorselTimeSatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVarkstedTimeSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.VarkstedTimeSatsTypeColumn)
-        End Function
-
-        Public Sub SetVarkstedTimeSatsTypeNull()
-            Me(Me.tableChauffor.VarkstedTimeSatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAndetTimeSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.AndetTimeSatsTypeColumn)
-        End Function
-
-        Public Sub SetAndetTimeSatsTypeNull()
-            Me(Me.tableChauffor.AndetTimeSatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKmProvisionNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.KmProvisionColumn)
-        End Function
-
-        Public Sub SetKmProvisionNull()
-            Me(Me.tableChauffor.KmProvisionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFastKilometerAfregningNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.FastKilometerAfregningColumn)
-        End Function
-
-        Public Sub SetFastKilometerAfregningNull()
-            Me(Me.tableChauffor.FastKilometerAfregningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFastKilometerSatsNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.FastKilometerSatsColumn)
-        End Function
-
-        Public Sub SetFastKilometerSatsNull()
-            Me(Me.tableChauffor.FastKilometerSatsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFastTimeAfregningNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.FastTimeAfregningColumn)
-        End Function
-
-        Public Sub SetFastTimeAfregningNull()
-            Me(Me.tableChauffor.FastTimeAfregningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFastTimeSatsNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.FastTimeSatsColumn)
-        End Function
-
-        Public Sub SetFastTimeSatsNull()
-            Me(Me.tableChauffor.FastTimeSatsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentAfregningNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.RekvirentAfregningColumn)
-        End Function
-
-        Public Sub SetRekvirentAfregningNull()
-            Me(Me.tableChauffor.RekvirentAfregningColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsAktivNull() As Boolean
             Return Me.IsNull(Me.tableChauffor.AktivColumn)
@@ -2614,54 +1825,6 @@ Partial Public Class dsChaufforSetup
 
         Public Sub SetAktivNull()
             Me(Me.tableChauffor.AktivColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTimeStampNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.TimeStampColumn)
-        End Function
-
-        Public Sub SetTimeStampNull()
-            Me(Me.tableChauffor.TimeStampColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAflonningNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.AflonningColumn)
-        End Function
-
-        Public Sub SetAflonningNull()
-            Me(Me.tableChauffor.AflonningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUgeVagterNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.UgeVagterColumn)
-        End Function
-
-        Public Sub SetUgeVagterNull()
-            Me(Me.tableChauffor.UgeVagterColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUgeTimerNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.UgeTimerColumn)
-        End Function
-
-        Public Sub SetUgeTimerNull()
-            Me(Me.tableChauffor.UgeTimerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBeregnLonNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.BeregnLonColumn)
-        End Function
-
-        Public Sub SetBeregnLonNull()
-            Me(Me.tableChauffor.BeregnLonColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHideOmsatningNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.HideOmsatningColumn)
-        End Function
-
-        Public Sub SetHideOmsatningNull()
-            Me(Me.tableChauffor.HideOmsatningColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -2728,19 +1891,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Property LastLoginTime() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.LastLoginTimeColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastLoginTime' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.LastLoginTimeColumn) = value
-            End Set
-        End Property
-
         Public Property ChaufforID() As Integer
             Get
                 Try 
@@ -2780,45 +1930,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Property Telefon1() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.Telefon1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefon1' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.Telefon1Column) = value
-            End Set
-        End Property
-
-        Public Property Telefon2() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.Telefon2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefon2' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.Telefon2Column) = value
-            End Set
-        End Property
-
-        Public Property Mail() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.MailColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Mail' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.MailColumn) = value
-            End Set
-        End Property
-
         Public Property currAfdeling() As Integer
             Get
                 Return CType(Me(Me.tableUser.currAfdelingColumn),Integer)
@@ -2834,58 +1945,6 @@ Partial Public Class dsChaufforSetup
             End Get
             Set
                 Me(Me.tableUser.currRegnskabColumn) = value
-            End Set
-        End Property
-
-        Public Property smtpServer() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.smtpServerColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'smtpServer' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.smtpServerColumn) = value
-            End Set
-        End Property
-
-        Public Property smtpPort() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.smtpPortColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'smtpPort' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.smtpPortColumn) = value
-            End Set
-        End Property
-
-        Public Property mailUsr() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.mailUsrColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'mailUsr' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.mailUsrColumn) = value
-            End Set
-        End Property
-
-        Public Property mailPwd() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUser.mailPwdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'mailPwd' in table 'User' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUser.mailPwdColumn) = value
             End Set
         End Property
 
@@ -2907,33 +1966,17 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Function IsLoginTimeNull() As Boolean
-            Return Me.IsNull(Me.tableUser.LoginTimeColumn)
-        End Function
-
         Public Sub SetLoginTimeNull()
             Me(Me.tableUser.LoginTimeColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsLastLoginTimeNull() As Boolean
-            Return Me.IsNull(Me.tableUser.LastLoginTimeColumn)
-        End Function
 
         Public Sub SetLastLoginTimeNull()
             Me(Me.tableUser.LastLoginTimeColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsChaufforIDNull() As Boolean
-            Return Me.IsNull(Me.tableUser.ChaufforIDColumn)
-        End Function
-
         Public Sub SetChaufforIDNull()
             Me(Me.tableUser.ChaufforIDColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsVognIDNull() As Boolean
-            Return Me.IsNull(Me.tableUser.VognIDColumn)
-        End Function
 
         Public Sub SetVognIDNull()
             Me(Me.tableUser.VognIDColumn) = Global.System.Convert.DBNull
@@ -2947,57 +1990,29 @@ Partial Public Class dsChaufforSetup
             Me(Me.tableUser.NavnColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsTelefon1Null() As Boolean
-            Return Me.IsNull(Me.tableUser.Telefon1Column)
-        End Function
-
         Public Sub SetTelefon1Null()
             Me(Me.tableUser.Telefon1Column) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsTelefon2Null() As Boolean
-            Return Me.IsNull(Me.tableUser.Telefon2Column)
-        End Function
 
         Public Sub SetTelefon2Null()
             Me(Me.tableUser.Telefon2Column) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsMailNull() As Boolean
-            Return Me.IsNull(Me.tableUser.MailColumn)
-        End Function
-
         Public Sub SetMailNull()
             Me(Me.tableUser.MailColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IssmtpServerNull() As Boolean
-            Return Me.IsNull(Me.tableUser.smtpServerColumn)
-        End Function
 
         Public Sub SetsmtpServerNull()
             Me(Me.tableUser.smtpServerColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IssmtpPortNull() As Boolean
-            Return Me.IsNull(Me.tableUser.smtpPortColumn)
-        End Function
-
         Public Sub SetsmtpPortNull()
             Me(Me.tableUser.smtpPortColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsmailUsrNull() As Boolean
-            Return Me.IsNull(Me.tableUser.mailUsrColumn)
-        End Function
-
         Public Sub SetmailUsrNull()
             Me(Me.tableUser.mailUsrColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsmailPwdNull() As Boolean
-            Return Me.IsNull(Me.tableUser.mailPwdColumn)
-        End Function
 
         Public Sub SetmailPwdNull()
             Me(Me.tableUser.mailPwdColumn) = Global.System.Convert.DBNull
@@ -3085,32 +2100,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Property Afregningsform() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableChaufforList.AfregningsformColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Afregningsform' in table 'ChaufforList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChaufforList.AfregningsformColumn) = value
-            End Set
-        End Property
-
-        Public Property ProvisionID() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableChaufforList.ProvisionIDColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProvisionID' in table 'ChaufforList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChaufforList.ProvisionIDColumn) = value
-            End Set
-        End Property
-
         Public Property Provision() As String
             Get
                 Try 
@@ -3137,19 +2126,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Property KorselTimeSatsTypeID() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableChaufforList.KorselTimeSatsTypeIDColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'KorselTimeSatsTypeID' in table 'ChaufforList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChaufforList.KorselTimeSatsTypeIDColumn) = value
-            End Set
-        End Property
-
         Public Property KorselTimeSatsType() As String
             Get
                 Try 
@@ -3160,19 +2136,6 @@ Partial Public Class dsChaufforSetup
             End Get
             Set
                 Me(Me.tableChaufforList.KorselTimeSatsTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property VarkstedTimeSatsTypeID() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableChaufforList.VarkstedTimeSatsTypeIDColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'VarkstedTimeSatsTypeID' in table 'ChaufforList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChaufforList.VarkstedTimeSatsTypeIDColumn) = value
             End Set
         End Property
 
@@ -3189,19 +2152,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Property AndetTimeSatsTypeID() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableChaufforList.AndetTimeSatsTypeIDColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AndetTimeSatsTypeID' in table 'ChaufforList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChaufforList.AndetTimeSatsTypeIDColumn) = value
-            End Set
-        End Property
-
         Public Property AndetTimeSatsType() As String
             Get
                 Try 
@@ -3215,19 +2165,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Property FastKilometerSatsID() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableChaufforList.FastKilometerSatsIDColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FastKilometerSatsID' in table 'ChaufforList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChaufforList.FastKilometerSatsIDColumn) = value
-            End Set
-        End Property
-
         Public Property FastKilometerSats() As String
             Get
                 Try 
@@ -3238,19 +2175,6 @@ Partial Public Class dsChaufforSetup
             End Get
             Set
                 Me(Me.tableChaufforList.FastKilometerSatsColumn) = value
-            End Set
-        End Property
-
-        Public Property FastTimeSatsID() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableChaufforList.FastTimeSatsIDColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FastTimeSatsID' in table 'ChaufforList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChaufforList.FastTimeSatsIDColumn) = value
             End Set
         End Property
 
@@ -3270,122 +2194,6 @@ Partial Public Class dsChaufforSetup
         Public Function IsChaufforNavnNull() As Boolean
             Return Me.IsNull(Me.tableChaufforList.ChaufforNavnColumn)
         End Function
-
-        Public Sub SetChaufforNavnNull()
-            Me(Me.tableChaufforList.ChaufforNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfregningsformNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.AfregningsformColumn)
-        End Function
-
-        Public Sub SetAfregningsformNull()
-            Me(Me.tableChaufforList.AfregningsformColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsProvisionIDNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.ProvisionIDColumn)
-        End Function
-
-        Public Sub SetProvisionIDNull()
-            Me(Me.tableChaufforList.ProvisionIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsProvisionNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.ProvisionColumn)
-        End Function
-
-        Public Sub SetProvisionNull()
-            Me(Me.tableChaufforList.ProvisionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IskmProvisionNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.kmProvisionColumn)
-        End Function
-
-        Public Sub SetkmProvisionNull()
-            Me(Me.tableChaufforList.kmProvisionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKorselTimeSatsTypeIDNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.KorselTimeSatsTypeIDColumn)
-        End Function
-
-        Public Sub SetKorselTimeSatsTypeIDNull()
-            Me(Me.tableChaufforList.KorselTimeSatsTypeIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKorselTimeSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.KorselTimeSatsTypeColumn)
-        End Function
-
-        Public Sub SetKorselTimeSatsTypeNull()
-            Me(Me.tableChaufforList.KorselTimeSatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVarkstedTimeSatsTypeIDNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.VarkstedTimeSatsTypeIDColumn)
-        End Function
-
-        Public Sub SetVarkstedTimeSatsTypeIDNull()
-            Me(Me.tableChaufforList.VarkstedTimeSatsTypeIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVarkstedTimeSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.VarkstedTimeSatsTypeColumn)
-        End Function
-
-        Public Sub SetVarkstedTimeSatsTypeNull()
-            Me(Me.tableChaufforList.VarkstedTimeSatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAndetTimeSatsTypeIDNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.AndetTimeSatsTypeIDColumn)
-        End Function
-
-        Public Sub SetAndetTimeSatsTypeIDNull()
-            Me(Me.tableChaufforList.AndetTimeSatsTypeIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAndetTimeSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.AndetTimeSatsTypeColumn)
-        End Function
-
-        Public Sub SetAndetTimeSatsTypeNull()
-            Me(Me.tableChaufforList.AndetTimeSatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFastKilometerSatsIDNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.FastKilometerSatsIDColumn)
-        End Function
-
-        Public Sub SetFastKilometerSatsIDNull()
-            Me(Me.tableChaufforList.FastKilometerSatsIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFastKilometerSatsNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.FastKilometerSatsColumn)
-        End Function
-
-        Public Sub SetFastKilometerSatsNull()
-            Me(Me.tableChaufforList.FastKilometerSatsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFastTimeSatsIDNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.FastTimeSatsIDColumn)
-        End Function
-
-        Public Sub SetFastTimeSatsIDNull()
-            Me(Me.tableChaufforList.FastTimeSatsIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFastTimeSatsNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.FastTimeSatsColumn)
-        End Function
-
-        Public Sub SetFastTimeSatsNull()
-            Me(Me.tableChaufforList.FastTimeSatsColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -3437,22 +2245,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Function IsUserNavnNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforLogin.UserNavnColumn)
-        End Function
-
-        Public Sub SetUserNavnNull()
-            Me(Me.tableChaufforLogin.UserNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPasswordNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforLogin.PasswordColumn)
-        End Function
-
-        Public Sub SetPasswordNull()
-            Me(Me.tableChaufforLogin.PasswordColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -3466,36 +2258,6 @@ Partial Public Class dsChaufforSetup
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tablechAfregningGruppe = CType(Me.Table,chAfregningGruppeDataTable)
-        End Sub
-
-        Public Property chAfregningGruppeID() As Integer
-            Get
-                Return CType(Me(Me.tablechAfregningGruppe.chAfregningGruppeIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tablechAfregningGruppe.chAfregningGruppeIDColumn) = value
-            End Set
-        End Property
-
-        Public Property chAfregningGruppe() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablechAfregningGruppe.chAfregningGruppeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAfregningGruppe' in table 'chAfregningGruppe' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablechAfregningGruppe.chAfregningGruppeColumn) = value
-            End Set
-        End Property
-
-        Public Function IschAfregningGruppeNull() As Boolean
-            Return Me.IsNull(Me.tablechAfregningGruppe.chAfregningGruppeColumn)
-        End Function
-
-        Public Sub SetchAfregningGruppeNull()
-            Me(Me.tablechAfregningGruppe.chAfregningGruppeColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -3513,28 +2275,6 @@ Partial Public Class dsChaufforSetup
             Me.tablechKilometerSatser = CType(Me.Table,chKilometerSatserDataTable)
         End Sub
 
-        Public Property chKilometerSatsID() As Integer
-            Get
-                Return CType(Me(Me.tablechKilometerSatser.chKilometerSatsIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tablechKilometerSatser.chKilometerSatsIDColumn) = value
-            End Set
-        End Property
-
-        Public Property chAfregningGruppe() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablechKilometerSatser.chAfregningGruppeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAfregningGruppe' in table 'chKilometerSatser' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablechKilometerSatser.chAfregningGruppeColumn) = value
-            End Set
-        End Property
-
         Public Property Satstype() As String
             Get
                 Try 
@@ -3547,14 +2287,6 @@ Partial Public Class dsChaufforSetup
                 Me(Me.tablechKilometerSatser.SatstypeColumn) = value
             End Set
         End Property
-
-        Public Function IschAfregningGruppeNull() As Boolean
-            Return Me.IsNull(Me.tablechKilometerSatser.chAfregningGruppeColumn)
-        End Function
-
-        Public Sub SetchAfregningGruppeNull()
-            Me(Me.tablechKilometerSatser.chAfregningGruppeColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsSatstypeNull() As Boolean
             Return Me.IsNull(Me.tablechKilometerSatser.SatstypeColumn)
@@ -3579,28 +2311,6 @@ Partial Public Class dsChaufforSetup
             Me.tablechKilometerSatserEdit = CType(Me.Table,chKilometerSatserEditDataTable)
         End Sub
 
-        Public Property chKilometerSatsID() As Integer
-            Get
-                Return CType(Me(Me.tablechKilometerSatserEdit.chKilometerSatsIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tablechKilometerSatserEdit.chKilometerSatsIDColumn) = value
-            End Set
-        End Property
-
-        Public Property chAfregningGruppe() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tablechKilometerSatserEdit.chAfregningGruppeColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAfregningGruppe' in table 'chKilometerSatserEdit' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablechKilometerSatserEdit.chAfregningGruppeColumn) = value
-            End Set
-        End Property
-
         Public Property SatsType() As Integer
             Get
                 Try 
@@ -3613,14 +2323,6 @@ Partial Public Class dsChaufforSetup
                 Me(Me.tablechKilometerSatserEdit.SatsTypeColumn) = value
             End Set
         End Property
-
-        Public Function IschAfregningGruppeNull() As Boolean
-            Return Me.IsNull(Me.tablechKilometerSatserEdit.chAfregningGruppeColumn)
-        End Function
-
-        Public Sub SetchAfregningGruppeNull()
-            Me(Me.tablechKilometerSatserEdit.chAfregningGruppeColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsSatsTypeNull() As Boolean
             Return Me.IsNull(Me.tablechKilometerSatserEdit.SatsTypeColumn)
@@ -3688,14 +2390,6 @@ Partial Public Class dsChaufforSetup
             Me(Me.tableChaufforKorselTimeSatser.SatstypeColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsSatsTypeGruppeNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforKorselTimeSatser.SatsTypeGruppeColumn)
-        End Function
-
-        Public Sub SetSatsTypeGruppeNull()
-            Me(Me.tableChaufforKorselTimeSatser.SatsTypeGruppeColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -3715,238 +2409,6 @@ Partial Public Class dsChaufforSetup
         End Sub
 
         Public ReadOnly Property Row() As ChaufforRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class UserRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As UserRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As UserRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As UserRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class ChaufforTimeSatsRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As ChaufforTimeSatsRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As ChaufforTimeSatsRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As ChaufforTimeSatsRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class ChaufforListRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As ChaufforListRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As ChaufforListRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As ChaufforListRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class ChaufforLoginRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As ChaufforLoginRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As ChaufforLoginRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As ChaufforLoginRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class chAfregningGruppeRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As chAfregningGruppeRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As chAfregningGruppeRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As chAfregningGruppeRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class chKilometerSatserRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As chKilometerSatserRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As chKilometerSatserRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As chKilometerSatserRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class chKilometerSatserEditRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As chKilometerSatserEditRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As chKilometerSatserEditRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As chKilometerSatserEditRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class ChaufforKorselTimeSatserRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As ChaufforKorselTimeSatserRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As ChaufforKorselTimeSatserRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As ChaufforKorselTimeSatserRow
             Get
                 Return Me.eventRow
             End Get

@@ -1,4 +1,4 @@
-Partial Public Class dsDagensPriser
+﻿Partial Public Class dsDagensPriser
     Inherits Global.System.Data.DataSet
     
     Partial Public Class dagensTureDataTable
@@ -513,4 +513,1130 @@ Partial Public Class dsDagensPriser
         
     End Class
     
+End Class
+
+Partial Public Class dsDagensPriser
+    Private tabledagensTure As dagensTureDataTable
+
+    Private tableVogne As VogneDataTable
+
+    Private tablePrisKode As PrisKodeDataTable
+
+    Private tableKontantType As KontantTypeDataTable
+
+    Private tableDagensPassagerer As DagensPassagererDataTable
+
+    Private relationdagensTure_DagensPassagerer As Global.System.Data.DataRelation
+
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property dagensTure() As dagensTureDataTable
+        Get
+            Return Me.tabledagensTure
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Vogne() As VogneDataTable
+        Get
+            Return Me.tableVogne
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property PrisKode() As PrisKodeDataTable
+        Get
+            Return Me.tablePrisKode
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property KontantType() As KontantTypeDataTable
+        Get
+            Return Me.tableKontantType
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property DagensPassagerer() As DagensPassagererDataTable
+        Get
+            Return Me.tableDagensPassagerer
+        End Get
+    End Property
+
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As dsDagensPriser = CType(MyBase.Clone,dsDagensPriser)
+        cln.InitVars
+        Return cln
+    End Function
+
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tabledagensTure = CType(MyBase.Tables("dagensTure"),dagensTureDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tabledagensTure) Is Nothing) Then
+                Me.tabledagensTure.InitVars
+            End If
+        End If
+        Me.tableVogne = CType(MyBase.Tables("Vogne"),VogneDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableVogne) Is Nothing) Then
+                Me.tableVogne.InitVars
+            End If
+        End If
+        Me.tablePrisKode = CType(MyBase.Tables("PrisKode"),PrisKodeDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePrisKode) Is Nothing) Then
+                Me.tablePrisKode.InitVars
+            End If
+        End If
+        Me.tableKontantType = CType(MyBase.Tables("KontantType"),KontantTypeDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableKontantType) Is Nothing) Then
+                Me.tableKontantType.InitVars
+            End If
+        End If
+        Me.tableDagensPassagerer = CType(MyBase.Tables("DagensPassagerer"),DagensPassagererDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDagensPassagerer) Is Nothing) Then
+                Me.tableDagensPassagerer.InitVars
+            End If
+        End If
+        Me.relationdagensTure_DagensPassagerer = Me.Relations("dagensTure_DagensPassagerer")
+    End Sub
+
+    Private Sub InitClass()
+        Me.DataSetName = "dsDagensPriser"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/dsDagensPriser.xsd"
+        Me.EnforceConstraints = true
+        Me.tabledagensTure = New dagensTureDataTable()
+        MyBase.Tables.Add(Me.tabledagensTure)
+        Me.tableVogne = New VogneDataTable()
+        MyBase.Tables.Add(Me.tableVogne)
+        Me.tablePrisKode = New PrisKodeDataTable()
+        MyBase.Tables.Add(Me.tablePrisKode)
+        Me.tableKontantType = New KontantTypeDataTable()
+        MyBase.Tables.Add(Me.tableKontantType)
+        Me.tableDagensPassagerer = New DagensPassagererDataTable()
+        MyBase.Tables.Add(Me.tableDagensPassagerer)
+        Me.relationdagensTure_DagensPassagerer = New Global.System.Data.DataRelation("dagensTure_DagensPassagerer", New Global.System.Data.DataColumn() {Me.tabledagensTure.KoreTurIDColumn}, New Global.System.Data.DataColumn() {Me.tableDagensPassagerer.KoreTurIdentColumn}, false)
+        Me.Relations.Add(Me.relationdagensTure_DagensPassagerer)
+    End Sub
+
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+
+    Public Delegate Sub dagensTureRowChangeEventHandler(ByVal sender As Object, ByVal e As dagensTureRowChangeEvent)
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class dagensTureDataTable
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "dagensTure"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property AfgangTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangTid
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstTid
+            End Get
+        End Property
+
+        Public ReadOnly Property AfgangStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangSted
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstSted
+            End Get
+        End Property
+
+        Public ReadOnly Property BemarkningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBemarkning
+            End Get
+        End Property
+
+        Public ReadOnly Property KoreTurIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoreTurID
+            End Get
+        End Property
+
+        Public ReadOnly Property DatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDato
+            End Get
+        End Property
+
+        Public ReadOnly Property VagtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVagt
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPris
+            End Get
+        End Property
+
+        Public ReadOnly Property DistanceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDistance
+            End Get
+        End Property
+
+        Public ReadOnly Property VognNummerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVognNummer
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisKodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrisKode
+            End Get
+        End Property
+
+        Public ReadOnly Property FakturaSatsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFakturaSats
+            End Get
+        End Property
+
+        Public ReadOnly Property RekvirentNavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRekvirentNavn
+            End Get
+        End Property
+
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+
+        Public ReadOnly Property BeregnetTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBeregnetTid
+            End Get
+        End Property
+
+        Public ReadOnly Property SatsTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSatsTypeID
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisKodeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrisKodeID
+            End Get
+        End Property
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class VogneDataTable
+        Inherits Global.System.Data.TypedTableBase(Of VogneRow)
+
+        Private columnVognID As Global.System.Data.DataColumn
+
+        Private columnVogn As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Vogne"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property VognIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVognID
+            End Get
+        End Property
+
+        Public ReadOnly Property VognColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVogn
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As VogneRow
+            Get
+                Return CType(Me.Rows(index),VogneRow)
+            End Get
+        End Property
+
+        Public Overloads Sub AddVogneRow(ByVal row As VogneRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function FindByVognID(ByVal VognID As Integer) As VogneRow
+            Return CType(Me.Rows.Find(New Object() {VognID}),VogneRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As VogneDataTable = CType(MyBase.Clone,VogneDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New VogneDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnVognID = MyBase.Columns("VognID")
+            Me.columnVogn = MyBase.Columns("Vogn")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnVognID = New Global.System.Data.DataColumn("VognID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVognID)
+            Me.columnVogn = New Global.System.Data.DataColumn("Vogn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVogn)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnVognID}, true))
+            Me.columnVognID.AllowDBNull = false
+            Me.columnVognID.Unique = true
+            Me.columnVogn.MaxLength = 50
+        End Sub
+
+        Public Function NewVogneRow() As VogneRow
+            Return CType(Me.NewRow,VogneRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New VogneRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(VogneRow)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class PrisKodeDataTable
+        Inherits Global.System.Data.TypedTableBase(Of PrisKodeRow)
+
+        Private columnPrisKodeID As Global.System.Data.DataColumn
+
+        Private columnPrisKode As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PrisKode"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property PrisKodeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrisKodeID
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisKodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrisKode
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As PrisKodeRow
+            Get
+                Return CType(Me.Rows(index),PrisKodeRow)
+            End Get
+        End Property
+
+        Public Overloads Sub AddPrisKodeRow(ByVal row As PrisKodeRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As PrisKodeDataTable = CType(MyBase.Clone,PrisKodeDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New PrisKodeDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnPrisKodeID = MyBase.Columns("PrisKodeID")
+            Me.columnPrisKode = MyBase.Columns("PrisKode")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnPrisKodeID = New Global.System.Data.DataColumn("PrisKodeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrisKodeID)
+            Me.columnPrisKode = New Global.System.Data.DataColumn("PrisKode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrisKode)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnPrisKodeID}, true))
+            Me.columnPrisKodeID.AllowDBNull = false
+            Me.columnPrisKodeID.Unique = true
+            Me.columnPrisKode.MaxLength = 50
+        End Sub
+
+        Public Function NewPrisKodeRow() As PrisKodeRow
+            Return CType(Me.NewRow,PrisKodeRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New PrisKodeRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(PrisKodeRow)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class KontantTypeDataTable
+        Private columnKontantTypeID As Global.System.Data.DataColumn
+
+        Private columnKontantType As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "KontantType"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property KontantTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKontantTypeID
+            End Get
+        End Property
+
+        Public ReadOnly Property KontantTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKontantType
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As KontantTypeRow
+            Get
+                Return CType(Me.Rows(index),KontantTypeRow)
+            End Get
+        End Property
+
+        Public Overloads Sub AddKontantTypeRow(ByVal row As KontantTypeRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As KontantTypeDataTable = CType(MyBase.Clone,KontantTypeDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New KontantTypeDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnKontantTypeID = MyBase.Columns("KontantTypeID")
+            Me.columnKontantType = MyBase.Columns("KontantType")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnKontantTypeID = New Global.System.Data.DataColumn("KontantTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKontantTypeID)
+            Me.columnKontantType = New Global.System.Data.DataColumn("KontantType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKontantType)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnKontantTypeID}, true))
+            Me.columnKontantTypeID.AllowDBNull = false
+            Me.columnKontantTypeID.Unique = true
+            Me.columnKontantType.MaxLength = 32
+        End Sub
+
+        Public Function NewKontantTypeRow() As KontantTypeRow
+            Return CType(Me.NewRow,KontantTypeRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New KontantTypeRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(KontantTypeRow)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class DagensPassagererDataTable
+        Inherits Global.System.Data.TypedTableBase(Of DagensPassagererRow)
+
+        Private columnPassagerID As Global.System.Data.DataColumn
+
+        Private columnKoreTurIdent As Global.System.Data.DataColumn
+
+        Private columnKundeNavn As Global.System.Data.DataColumn
+
+        Private columnStatus As Global.System.Data.DataColumn
+
+        Private columnPris As Global.System.Data.DataColumn
+
+        Private columnRekvirentNavn As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DagensPassagerer"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property PassagerIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPassagerID
+            End Get
+        End Property
+
+        Public ReadOnly Property KoreTurIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoreTurIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property KundeNavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKundeNavn
+            End Get
+        End Property
+
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPris
+            End Get
+        End Property
+
+        Public ReadOnly Property RekvirentNavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRekvirentNavn
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As DagensPassagererRow
+            Get
+                Return CType(Me.Rows(index),DagensPassagererRow)
+            End Get
+        End Property
+
+        Public Function FindByPassagerID(ByVal PassagerID As Long) As DagensPassagererRow
+            Return CType(Me.Rows.Find(New Object() {PassagerID}),DagensPassagererRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As DagensPassagererDataTable = CType(MyBase.Clone,DagensPassagererDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New DagensPassagererDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnPassagerID = MyBase.Columns("PassagerID")
+            Me.columnKoreTurIdent = MyBase.Columns("KoreTurIdent")
+            Me.columnKundeNavn = MyBase.Columns("KundeNavn")
+            Me.columnStatus = MyBase.Columns("Status")
+            Me.columnPris = MyBase.Columns("Pris")
+            Me.columnRekvirentNavn = MyBase.Columns("RekvirentNavn")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnPassagerID = New Global.System.Data.DataColumn("PassagerID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPassagerID)
+            Me.columnKoreTurIdent = New Global.System.Data.DataColumn("KoreTurIdent", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKoreTurIdent)
+            Me.columnKundeNavn = New Global.System.Data.DataColumn("KundeNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKundeNavn)
+            Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatus)
+            Me.columnPris = New Global.System.Data.DataColumn("Pris", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPris)
+            Me.columnRekvirentNavn = New Global.System.Data.DataColumn("RekvirentNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRekvirentNavn)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnPassagerID}, true))
+            Me.columnPassagerID.AutoIncrement = true
+            Me.columnPassagerID.AutoIncrementSeed = -1
+            Me.columnPassagerID.AutoIncrementStep = -1
+            Me.columnPassagerID.AllowDBNull = false
+            Me.columnPassagerID.ReadOnly = true
+            Me.columnPassagerID.Unique = true
+            Me.columnKundeNavn.MaxLength = 50
+            Me.columnStatus.MaxLength = 16
+            Me.columnRekvirentNavn.MaxLength = 50
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DagensPassagererRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DagensPassagererRow)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class dagensTureRow
+        Public Property gpsDistance() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tabledagensTure.gpsDistanceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'gpsDistance' in table 'dagensTure' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledagensTure.gpsDistanceColumn) = value
+            End Set
+        End Property
+
+        Public Function IsAfgangTidNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.AfgangTidColumn)
+        End Function
+
+        Public Sub SetAfgangTidNull()
+            Me(Me.tabledagensTure.AfgangTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstTidNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.AnkomstTidColumn)
+        End Function
+
+        Public Sub SetAnkomstTidNull()
+            Me(Me.tabledagensTure.AnkomstTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAfgangStedNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.AfgangStedColumn)
+        End Function
+
+        Public Sub SetAfgangStedNull()
+            Me(Me.tabledagensTure.AfgangStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstStedNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.AnkomstStedColumn)
+        End Function
+
+        Public Sub SetAnkomstStedNull()
+            Me(Me.tabledagensTure.AnkomstStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBemarkningNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.BemarkningColumn)
+        End Function
+
+        Public Sub SetBemarkningNull()
+            Me(Me.tabledagensTure.BemarkningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDatoNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.DatoColumn)
+        End Function
+
+        Public Sub SetDatoNull()
+            Me(Me.tabledagensTure.DatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVagtNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.VagtColumn)
+        End Function
+
+        Public Sub SetVagtNull()
+            Me(Me.tabledagensTure.VagtColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.PrisColumn)
+        End Function
+
+        Public Sub SetPrisNull()
+            Me(Me.tabledagensTure.PrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDistanceNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.DistanceColumn)
+        End Function
+
+        Public Sub SetDistanceNull()
+            Me(Me.tabledagensTure.DistanceColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVognNummerNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.VognNummerColumn)
+        End Function
+
+        Public Sub SetVognNummerNull()
+            Me(Me.tabledagensTure.VognNummerColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisKodeNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.PrisKodeColumn)
+        End Function
+
+        Public Function IsRekvirentNavnNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.RekvirentNavnColumn)
+        End Function
+
+        Public Function IsStatusNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.StatusColumn)
+        End Function
+
+        Public Function IsBeregnetTidNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.BeregnetTidColumn)
+        End Function
+
+        Public Sub SetBeregnetTidNull()
+            Me(Me.tabledagensTure.BeregnetTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisKodeIDNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.PrisKodeIDColumn)
+        End Function
+
+        Public Function IsChaufforSatsNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.ChaufforSatsColumn)
+        End Function
+
+        Public Function IschDistanceNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.chDistanceColumn)
+        End Function
+
+        Public Sub SetchDistanceNull()
+            Me(Me.tabledagensTure.chDistanceColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschPrisNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.chPrisColumn)
+        End Function
+
+        Public Sub SetchPrisNull()
+            Me(Me.tabledagensTure.chPrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschFlexNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.chFlexColumn)
+        End Function
+
+        Public Sub SetchFlexNull()
+            Me(Me.tabledagensTure.chFlexColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschFlexBrugerBetalingNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.chFlexBrugerBetalingColumn)
+        End Function
+
+        Public Sub SetchFlexBrugerBetalingNull()
+            Me(Me.tabledagensTure.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVognNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.VognColumn)
+        End Function
+
+        Public Sub SetVognNull()
+            Me(Me.tabledagensTure.VognColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsChaufforNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.ChaufforColumn)
+        End Function
+
+        Public Sub SetChaufforNull()
+            Me(Me.tabledagensTure.ChaufforColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsRekvirentIdentNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.RekvirentIdentColumn)
+        End Function
+
+        Public Sub SetRekvirentIdentNull()
+            Me(Me.tabledagensTure.RekvirentIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschPrisTypeNull() As Boolean
+            Return Me.IsNull(Me.tabledagensTure.chPrisTypeColumn)
+        End Function
+
+        Public Sub SetchPrisTypeNull()
+            Me(Me.tabledagensTure.chPrisTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class VogneRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableVogne As VogneDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableVogne = CType(Me.Table,VogneDataTable)
+        End Sub
+
+        Public Property VognID() As Integer
+            Get
+                Return CType(Me(Me.tableVogne.VognIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableVogne.VognIDColumn) = value
+            End Set
+        End Property
+
+        Public Property Vogn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVogne.VognColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Vogn' in table 'Vogne' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVogne.VognColumn) = value
+            End Set
+        End Property
+
+        Public Function IsVognNull() As Boolean
+            Return Me.IsNull(Me.tableVogne.VognColumn)
+        End Function
+
+        Public Sub SetVognNull()
+            Me(Me.tableVogne.VognColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class PrisKodeRow
+        Inherits Global.System.Data.DataRow
+
+        Private tablePrisKode As PrisKodeDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePrisKode = CType(Me.Table,PrisKodeDataTable)
+        End Sub
+
+        Public Property PrisKodeID() As Integer
+            Get
+                Return CType(Me(Me.tablePrisKode.PrisKodeIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablePrisKode.PrisKodeIDColumn) = value
+            End Set
+        End Property
+
+        Public Property PrisKode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePrisKode.PrisKodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrisKode' in table 'PrisKode' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePrisKode.PrisKodeColumn) = value
+            End Set
+        End Property
+
+        Public Function IsPrisKodeNull() As Boolean
+            Return Me.IsNull(Me.tablePrisKode.PrisKodeColumn)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class KontantTypeRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableKontantType As KontantTypeDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableKontantType = CType(Me.Table,KontantTypeDataTable)
+        End Sub
+
+        Public Property KontantTypeID() As Integer
+            Get
+                Return CType(Me(Me.tableKontantType.KontantTypeIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableKontantType.KontantTypeIDColumn) = value
+            End Set
+        End Property
+
+        Public Property KontantType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKontantType.KontantTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KontantType' in table 'KontantType' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKontantType.KontantTypeColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class DagensPassagererRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableDagensPassagerer As DagensPassagererDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDagensPassagerer = CType(Me.Table,DagensPassagererDataTable)
+        End Sub
+
+        Public Property PassagerID() As Long
+            Get
+                Return CType(Me(Me.tableDagensPassagerer.PassagerIDColumn),Long)
+            End Get
+            Set
+                Me(Me.tableDagensPassagerer.PassagerIDColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreTurIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableDagensPassagerer.KoreTurIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KoreTurIdent' in table 'DagensPassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDagensPassagerer.KoreTurIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property KundeNavn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDagensPassagerer.KundeNavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KundeNavn' in table 'DagensPassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDagensPassagerer.KundeNavnColumn) = value
+            End Set
+        End Property
+
+        Public Property Status() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDagensPassagerer.StatusColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Status' in table 'DagensPassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDagensPassagerer.StatusColumn) = value
+            End Set
+        End Property
+
+        Public Property Pris() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDagensPassagerer.PrisColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pris' in table 'DagensPassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDagensPassagerer.PrisColumn) = value
+            End Set
+        End Property
+
+        Public Property RekvirentNavn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDagensPassagerer.RekvirentNavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RekvirentNavn' in table 'DagensPassagerer' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDagensPassagerer.RekvirentNavnColumn) = value
+            End Set
+        End Property
+
+        Public Property dagensTureRow() As dagensTureRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("dagensTure_DagensPassagerer")),dagensTureRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("dagensTure_DagensPassagerer"))
+            End Set
+        End Property
+
+        Public Function IsKundeNavnNull() As Boolean
+            Return Me.IsNull(Me.tableDagensPassagerer.KundeNavnColumn)
+        End Function
+
+        Public Sub SetKundeNavnNull()
+            Me(Me.tableDagensPassagerer.KundeNavnColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStatusNull() As Boolean
+            Return Me.IsNull(Me.tableDagensPassagerer.StatusColumn)
+        End Function
+
+        Public Function IsPrisNull() As Boolean
+            Return Me.IsNull(Me.tableDagensPassagerer.PrisColumn)
+        End Function
+
+        Public Sub SetPrisNull()
+            Me(Me.tableDagensPassagerer.PrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsRekvirentNavnNull() As Boolean
+            Return Me.IsNull(Me.tableDagensPassagerer.RekvirentNavnColumn)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class dagensTureRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As dagensTureRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As dagensTureRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As dagensTureRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

@@ -60,10 +60,6 @@ Partial Public Class dsFeriePlan
         MyBase.Tables.Add(Me.tableFeriePlan)
     End Sub
 
-    Private Function ShouldSerializeFeriePlan() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -76,8 +72,6 @@ Partial Public Class dsFeriePlan
             Me.InitVars
         End If
     End Sub
-
-    Public Delegate Sub FeriePlanRowChangeEventHandler(ByVal sender As Object, ByVal e As FeriePlanRowChangeEvent)
 
     '''<summary>
     '''Represents the strongly named DataTable class.
@@ -98,28 +92,6 @@ Partial Public Class dsFeriePlan
             Me.InitClass
             Me.EndInit
         End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnID
-            End Get
-        End Property
 
         Public ReadOnly Property StartDatoColumn() As Global.System.Data.DataColumn
             Get
@@ -145,30 +117,6 @@ Partial Public Class dsFeriePlan
                 Return CType(Me.Rows(index),FeriePlanRow)
             End Get
         End Property
-
-        Public Event FeriePlanRowChanging As FeriePlanRowChangeEventHandler
-
-        Public Event FeriePlanRowChanged As FeriePlanRowChangeEventHandler
-
-        Public Event FeriePlanRowDeleting As FeriePlanRowChangeEventHandler
-
-        Public Event FeriePlanRowDeleted As FeriePlanRowChangeEventHandler
-
-        Public Overloads Sub AddFeriePlanRow(ByVal row As FeriePlanRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddFeriePlanRow(ByVal StartDato As Date, ByVal SlutDato As Date) As FeriePlanRow
-            Dim rowFeriePlanRow As FeriePlanRow = CType(Me.NewRow,FeriePlanRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, StartDato, SlutDato}
-            rowFeriePlanRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowFeriePlanRow)
-            Return rowFeriePlanRow
-        End Function
-
-        Public Function FindByID(ByVal ID As Integer) As FeriePlanRow
-            Return CType(Me.Rows.Find(New Object() {ID}),FeriePlanRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As FeriePlanDataTable = CType(MyBase.Clone,FeriePlanDataTable)
@@ -202,10 +150,6 @@ Partial Public Class dsFeriePlan
             Me.columnID.Unique = true
         End Sub
 
-        Public Function NewFeriePlanRow() As FeriePlanRow
-            Return CType(Me.NewRow,FeriePlanRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New FeriePlanRow(builder)
         End Function
@@ -213,30 +157,6 @@ Partial Public Class dsFeriePlan
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(FeriePlanRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent FeriePlanRowChanged(Me, New FeriePlanRowChangeEvent(CType(e.Row,FeriePlanRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent FeriePlanRowChanging(Me, New FeriePlanRowChangeEvent(CType(e.Row,FeriePlanRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent FeriePlanRowDeleted(Me, New FeriePlanRowChangeEvent(CType(e.Row,FeriePlanRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent FeriePlanRowDeleting(Me, New FeriePlanRowChangeEvent(CType(e.Row,FeriePlanRow), e.Action))
-        End Sub
-
-        Public Sub RemoveFeriePlanRow(ByVal row As FeriePlanRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -252,15 +172,6 @@ Partial Public Class dsFeriePlan
             MyBase.New(rb)
             Me.tableFeriePlan = CType(Me.Table,FeriePlanDataTable)
         End Sub
-
-        Public Property ID() As Integer
-            Get
-                Return CType(Me(Me.tableFeriePlan.IDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableFeriePlan.IDColumn) = value
-            End Set
-        End Property
 
         Public Property StartDato() As Date
             Get
@@ -292,10 +203,6 @@ Partial Public Class dsFeriePlan
             Return Me.IsNull(Me.tableFeriePlan.StartDatoColumn)
         End Function
 
-        Public Sub SetStartDatoNull()
-            Me(Me.tableFeriePlan.StartDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsSlutDatoNull() As Boolean
             Return Me.IsNull(Me.tableFeriePlan.SlutDatoColumn)
         End Function
@@ -304,35 +211,6 @@ Partial Public Class dsFeriePlan
             Me(Me.tableFeriePlan.SlutDatoColumn) = Global.System.Convert.DBNull
         End Sub
 
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class FeriePlanRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As FeriePlanRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As FeriePlanRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As FeriePlanRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

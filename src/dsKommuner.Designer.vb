@@ -60,10 +60,6 @@ Partial Public Class dsKommuner
         MyBase.Tables.Add(Me.tableKommuner)
     End Sub
 
-    Private Function ShouldSerializeKommuner() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -76,8 +72,6 @@ Partial Public Class dsKommuner
             Me.InitVars
         End If
     End Sub
-
-    Public Delegate Sub KommunerRowChangeEventHandler(ByVal sender As Object, ByVal e As KommunerRowChangeEvent)
 
     '''<summary>
     '''Represents the strongly named DataTable class.
@@ -95,22 +89,6 @@ Partial Public Class dsKommuner
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property KommuneNrColumn() As Global.System.Data.DataColumn
@@ -137,30 +115,6 @@ Partial Public Class dsKommuner
                 Return CType(Me.Rows(index),KommunerRow)
             End Get
         End Property
-
-        Public Event KommunerRowChanging As KommunerRowChangeEventHandler
-
-        Public Event KommunerRowChanged As KommunerRowChangeEventHandler
-
-        Public Event KommunerRowDeleting As KommunerRowChangeEventHandler
-
-        Public Event KommunerRowDeleted As KommunerRowChangeEventHandler
-
-        Public Overloads Sub AddKommunerRow(ByVal row As KommunerRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddKommunerRow(ByVal KommuneNr As String, ByVal KommuneNavn As String) As KommunerRow
-            Dim rowKommunerRow As KommunerRow = CType(Me.NewRow,KommunerRow)
-            Dim columnValuesArray() As Object = New Object() {KommuneNr, KommuneNavn}
-            rowKommunerRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowKommunerRow)
-            Return rowKommunerRow
-        End Function
-
-        Public Function FindByKommuneNr(ByVal KommuneNr As String) As KommunerRow
-            Return CType(Me.Rows.Find(New Object() {KommuneNr}),KommunerRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KommunerDataTable = CType(MyBase.Clone,KommunerDataTable)
@@ -189,10 +143,6 @@ Partial Public Class dsKommuner
             Me.columnKommuneNavn.MaxLength = 36
         End Sub
 
-        Public Function NewKommunerRow() As KommunerRow
-            Return CType(Me.NewRow,KommunerRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KommunerRow(builder)
         End Function
@@ -200,30 +150,6 @@ Partial Public Class dsKommuner
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(KommunerRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent KommunerRowChanged(Me, New KommunerRowChangeEvent(CType(e.Row,KommunerRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent KommunerRowChanging(Me, New KommunerRowChangeEvent(CType(e.Row,KommunerRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent KommunerRowDeleted(Me, New KommunerRowChangeEvent(CType(e.Row,KommunerRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent KommunerRowDeleting(Me, New KommunerRowChangeEvent(CType(e.Row,KommunerRow), e.Action))
-        End Sub
-
-        Public Sub RemoveKommunerRow(ByVal row As KommunerRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -262,43 +188,6 @@ Partial Public Class dsKommuner
             End Set
         End Property
 
-        Public Function IsKommuneNavnNull() As Boolean
-            Return Me.IsNull(Me.tableKommuner.KommuneNavnColumn)
-        End Function
-
-        Public Sub SetKommuneNavnNull()
-            Me(Me.tableKommuner.KommuneNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class KommunerRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As KommunerRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As KommunerRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As KommunerRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -1,4 +1,4 @@
-Option Compare Text
+﻿Option Compare Text
 Option Strict Off
 Option Explicit On
 
@@ -516,4 +516,1340 @@ Partial Public Class dsKoreTurEdit
         
     End Class
     
+End Class
+
+Partial Public Class dsKoreTurEdit
+    Private tableKoreTur As KoreTurDataTable
+
+    Private tableKoreTurRekvirent As KoreTurRekvirentDataTable
+
+    Private tablePassager As PassagerDataTable
+
+    Private relationFK_KorePlan_Rekvirent As Global.System.Data.DataRelation
+
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property KoreTur() As KoreTurDataTable
+        Get
+            Return Me.tableKoreTur
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property KoreTurRekvirent() As KoreTurRekvirentDataTable
+        Get
+            Return Me.tableKoreTurRekvirent
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Passager() As PassagerDataTable
+        Get
+            Return Me.tablePassager
+        End Get
+    End Property
+
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As dsKoreTurEdit = CType(MyBase.Clone,dsKoreTurEdit)
+        cln.InitVars
+        Return cln
+    End Function
+
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableKoreTur = CType(MyBase.Tables("KoreTur"),KoreTurDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableKoreTur) Is Nothing) Then
+                Me.tableKoreTur.InitVars
+            End If
+        End If
+        Me.tableKoreTurRekvirent = CType(MyBase.Tables("KoreTurRekvirent"),KoreTurRekvirentDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableKoreTurRekvirent) Is Nothing) Then
+                Me.tableKoreTurRekvirent.InitVars
+            End If
+        End If
+        Me.tablePassager = CType(MyBase.Tables("Passager"),PassagerDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePassager) Is Nothing) Then
+                Me.tablePassager.InitVars
+            End If
+        End If
+        Me.relationFK_KorePlan_Rekvirent = Me.Relations("FK_KorePlan_Rekvirent")
+    End Sub
+
+    Private Sub InitClass()
+        Me.DataSetName = "dsKoreTurEdit"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/dsKoreTurEdit.xsd"
+        Me.EnforceConstraints = true
+        Me.tableKoreTur = New KoreTurDataTable()
+        MyBase.Tables.Add(Me.tableKoreTur)
+        Me.tableKoreTurRekvirent = New KoreTurRekvirentDataTable()
+        MyBase.Tables.Add(Me.tableKoreTurRekvirent)
+        Me.tablePassager = New PassagerDataTable()
+        MyBase.Tables.Add(Me.tablePassager)
+        Me.relationFK_KorePlan_Rekvirent = New Global.System.Data.DataRelation("FK_KorePlan_Rekvirent", New Global.System.Data.DataColumn() {Me.tableKoreTurRekvirent.RekvirentIDColumn}, New Global.System.Data.DataColumn() {Me.tableKoreTur.RekvirentIdentColumn}, false)
+        Me.Relations.Add(Me.relationFK_KorePlan_Rekvirent)
+    End Sub
+
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+
+    Public Delegate Sub KoreTurRowChangeEventHandler(ByVal sender As Object, ByVal e As KoreTurRowChangeEvent)
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class KoreTurDataTable
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "KoreTur"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property KoreTurIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoreTurID
+            End Get
+        End Property
+
+        Public ReadOnly Property DatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDato
+            End Get
+        End Property
+
+        Public ReadOnly Property VognNummerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVognNummer
+            End Get
+        End Property
+
+        Public ReadOnly Property KorselIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKorselIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property AutoDatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAutoDato
+            End Get
+        End Property
+
+        Public ReadOnly Property MasterKoreTurIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMasterKoreTurIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property AfgangTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangTid
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstTid
+            End Get
+        End Property
+
+        Public ReadOnly Property AfgangStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangSted
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstSted
+            End Get
+        End Property
+
+        Public ReadOnly Property BemarkningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBemarkning
+            End Get
+        End Property
+
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPris
+            End Get
+        End Property
+
+        Public ReadOnly Property DistanceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDistance
+            End Get
+        End Property
+
+        Public ReadOnly Property RekvirentIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRekvirentIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property UgedagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUgedag
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisKodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrisKode
+            End Get
+        End Property
+
+        Public ReadOnly Property KoreUgerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoreUger
+            End Get
+        End Property
+
+        Public ReadOnly Property ManualChangedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnManualChanged
+            End Get
+        End Property
+
+        Public ReadOnly Property VognColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVogn
+            End Get
+        End Property
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class KoreTurRekvirentDataTable
+        Inherits Global.System.Data.TypedTableBase(Of KoreTurRekvirentRow)
+
+        Private columnRekvirentID As Global.System.Data.DataColumn
+
+        Private columnRekvirentNavn As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "KoreTurRekvirent"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property RekvirentIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRekvirentID
+            End Get
+        End Property
+
+        Public ReadOnly Property RekvirentNavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRekvirentNavn
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As KoreTurRekvirentRow
+            Get
+                Return CType(Me.Rows(index),KoreTurRekvirentRow)
+            End Get
+        End Property
+
+        Public Function FindByRekvirentID(ByVal RekvirentID As Long) As KoreTurRekvirentRow
+            Return CType(Me.Rows.Find(New Object() {RekvirentID}),KoreTurRekvirentRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As KoreTurRekvirentDataTable = CType(MyBase.Clone,KoreTurRekvirentDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New KoreTurRekvirentDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnRekvirentID = MyBase.Columns("RekvirentID")
+            Me.columnRekvirentNavn = MyBase.Columns("RekvirentNavn")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnRekvirentID = New Global.System.Data.DataColumn("RekvirentID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRekvirentID)
+            Me.columnRekvirentNavn = New Global.System.Data.DataColumn("RekvirentNavn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRekvirentNavn)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnRekvirentID}, true))
+            Me.columnRekvirentID.AllowDBNull = false
+            Me.columnRekvirentID.Unique = true
+            Me.columnRekvirentNavn.MaxLength = 50
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New KoreTurRekvirentRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(KoreTurRekvirentRow)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class PassagerDataTable
+        Public ReadOnly Property KundeIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKundeIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property AntalPassagererColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAntalPassagerer
+            End Get
+        End Property
+
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+
+        Public ReadOnly Property AfgangTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangTid
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstTid
+            End Get
+        End Property
+
+        Public ReadOnly Property AfgangstedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangsted
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstSted
+            End Get
+        End Property
+
+        Public ReadOnly Property BemærkningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBemærkning
+            End Get
+        End Property
+
+        Public ReadOnly Property DistanceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDistance
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPris
+            End Get
+        End Property
+
+        Public ReadOnly Property BagageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBagage
+            End Get
+        End Property
+
+        Public ReadOnly Property Status1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus1
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As PassagerRow
+            Get
+                Return CType(Me.Rows(index),PassagerRow)
+            End Get
+        End Property
+
+        Public Function FindByPassagerID(ByVal PassagerID As Long) As PassagerRow
+            Return CType(Me.Rows.Find(New Object() {PassagerID}),PassagerRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As PassagerDataTable = CType(MyBase.Clone,PassagerDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New PassagerDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnPassagerID = MyBase.Columns("PassagerID")
+            Me.columnKoreTurIdent = MyBase.Columns("KoreTurIdent")
+            Me.columnKorselIdent = MyBase.Columns("KorselIdent")
+            Me.columnMasterPassagerIdent = MyBase.Columns("MasterPassagerIdent")
+            Me.columnRekvirentIdent = MyBase.Columns("RekvirentIdent")
+            Me.columnKundeIdent = MyBase.Columns("KundeIdent")
+            Me.columnAntalPassagerer = MyBase.Columns("AntalPassagerer")
+            Me.columnStatus = MyBase.Columns("Status")
+            Me.columnAfgangTid = MyBase.Columns("AfgangTid")
+            Me.columnAnkomstTid = MyBase.Columns("AnkomstTid")
+            Me.columnAfgangsted = MyBase.Columns("Afgangsted")
+            Me.columnAnkomstSted = MyBase.Columns("AnkomstSted")
+            Me.columnBemærkning = MyBase.Columns("Bemærkning")
+            Me.columnDistance = MyBase.Columns("Distance")
+            Me.columnPris = MyBase.Columns("Pris")
+            Me.columnBagage = MyBase.Columns("Bagage")
+            Me.columnStatus1 = MyBase.Columns("Status1")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnPassagerID = New Global.System.Data.DataColumn("PassagerID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPassagerID)
+            Me.columnKoreTurIdent = New Global.System.Data.DataColumn("KoreTurIdent", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKoreTurIdent)
+            Me.columnKorselIdent = New Global.System.Data.DataColumn("KorselIdent", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKorselIdent)
+            Me.columnMasterPassagerIdent = New Global.System.Data.DataColumn("MasterPassagerIdent", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMasterPassagerIdent)
+            Me.columnRekvirentIdent = New Global.System.Data.DataColumn("RekvirentIdent", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRekvirentIdent)
+            Me.columnKundeIdent = New Global.System.Data.DataColumn("KundeIdent", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKundeIdent)
+            Me.columnAntalPassagerer = New Global.System.Data.DataColumn("AntalPassagerer", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAntalPassagerer)
+            Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatus)
+            Me.columnAfgangTid = New Global.System.Data.DataColumn("AfgangTid", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAfgangTid)
+            Me.columnAnkomstTid = New Global.System.Data.DataColumn("AnkomstTid", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAnkomstTid)
+            Me.columnAfgangsted = New Global.System.Data.DataColumn("Afgangsted", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAfgangsted)
+            Me.columnAnkomstSted = New Global.System.Data.DataColumn("AnkomstSted", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAnkomstSted)
+            Me.columnBemærkning = New Global.System.Data.DataColumn("Bemærkning", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBemærkning)
+            Me.columnDistance = New Global.System.Data.DataColumn("Distance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDistance)
+            Me.columnPris = New Global.System.Data.DataColumn("Pris", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPris)
+            Me.columnBagage = New Global.System.Data.DataColumn("Bagage", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBagage)
+            Me.columnStatus1 = New Global.System.Data.DataColumn("Status1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatus1)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnPassagerID}, true))
+            Me.columnPassagerID.AutoIncrement = true
+            Me.columnPassagerID.AutoIncrementSeed = -1
+            Me.columnPassagerID.AutoIncrementStep = -1
+            Me.columnPassagerID.AllowDBNull = false
+            Me.columnPassagerID.ReadOnly = true
+            Me.columnPassagerID.Unique = true
+            Me.columnKoreTurIdent.AllowDBNull = false
+            Me.columnAfgangTid.MaxLength = 5
+            Me.columnAnkomstTid.MaxLength = 5
+            Me.columnAfgangsted.MaxLength = 50
+            Me.columnAnkomstSted.MaxLength = 50
+            Me.columnBemærkning.MaxLength = 256
+            Me.columnBagage.MaxLength = 24
+            Me.columnStatus1.MaxLength = 16
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New PassagerRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(PassagerRow)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class KoreTurRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableKoreTur As KoreTurDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableKoreTur = CType(Me.Table,KoreTurDataTable)
+        End Sub
+
+        Public Property KoreTurID() As Long
+            Get
+                Return CType(Me(Me.tableKoreTur.KoreTurIDColumn),Long)
+            End Get
+            Set
+                Me(Me.tableKoreTur.KoreTurIDColumn) = value
+            End Set
+        End Property
+
+        Public Property Dato() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.DatoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dato' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.DatoColumn) = value
+            End Set
+        End Property
+
+        Public Property VognNummer() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.VognNummerColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VognNummer' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.VognNummerColumn) = value
+            End Set
+        End Property
+
+        Public Property KorselIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.KorselIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KorselIdent' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.KorselIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property AutoDato() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.AutoDatoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.AutoDatoColumn) = value
+            End Set
+        End Property
+
+        Public Property MasterKoreTurIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.MasterKoreTurIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterKoreTurIdent' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.MasterKoreTurIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property AfgangTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.AfgangTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AfgangTid' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.AfgangTidColumn) = value
+            End Set
+        End Property
+
+        Public Property AnkomstTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.AnkomstTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AnkomstTid' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.AnkomstTidColumn) = value
+            End Set
+        End Property
+
+        Public Property AfgangSted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.AfgangStedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AfgangSted' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.AfgangStedColumn) = value
+            End Set
+        End Property
+
+        Public Property AnkomstSted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.AnkomstStedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AnkomstSted' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.AnkomstStedColumn) = value
+            End Set
+        End Property
+
+        Public Property Bemarkning() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.BemarkningColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Bemarkning' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.BemarkningColumn) = value
+            End Set
+        End Property
+
+        Public Property Status() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.StatusColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Status' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.StatusColumn) = value
+            End Set
+        End Property
+
+        Public Property Pris() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.PrisColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pris' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.PrisColumn) = value
+            End Set
+        End Property
+
+        Public Property Distance() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.DistanceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Distance' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.DistanceColumn) = value
+            End Set
+        End Property
+
+        Public Property RekvirentIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.RekvirentIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RekvirentIdent' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.RekvirentIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property Ugedag() As Byte
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.UgedagColumn),Byte)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ugedag' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.UgedagColumn) = value
+            End Set
+        End Property
+
+        Public Property PrisKode() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.PrisKodeColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrisKode' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.PrisKodeColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreUger() As Integer
+            Get
+                Return CType(Me(Me.tableKoreTur.KoreUgerColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableKoreTur.KoreUgerColumn) = value
+            End Set
+        End Property
+
+        Public Property ManualChanged() As Boolean
+            Get
+                Return CType(Me(Me.tableKoreTur.ManualChangedColumn),Boolean)
+            End Get
+            Set
+                Me(Me.tableKoreTur.ManualChangedColumn) = value
+            End Set
+        End Property
+
+        Public Property Vogn() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.VognColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Vogn' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.VognColumn) = value
+            End Set
+        End Property
+
+        Public Property Chauffor() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.ChaufforColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Chauffor' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.ChaufforColumn) = value
+            End Set
+        End Property
+
+        Public Property Vagt() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTur.VagtColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Vagt' in table 'KoreTur' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTur.VagtColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreTurRekvirentRow() As KoreTurRekvirentRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_KorePlan_Rekvirent")),KoreTurRekvirentRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_KorePlan_Rekvirent"))
+            End Set
+        End Property
+
+        Public Function IsDatoNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.DatoColumn)
+        End Function
+
+        Public Sub SetDatoNull()
+            Me(Me.tableKoreTur.DatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVognNummerNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.VognNummerColumn)
+        End Function
+
+        Public Sub SetVognNummerNull()
+            Me(Me.tableKoreTur.VognNummerColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKorselIdentNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.KorselIdentColumn)
+        End Function
+
+        Public Sub SetKorselIdentNull()
+            Me(Me.tableKoreTur.KorselIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAutoDatoNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.AutoDatoColumn)
+        End Function
+
+        Public Sub SetAutoDatoNull()
+            Me(Me.tableKoreTur.AutoDatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsMasterKoreTurIdentNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.MasterKoreTurIdentColumn)
+        End Function
+
+        Public Sub SetMasterKoreTurIdentNull()
+            Me(Me.tableKoreTur.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAfgangTidNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.AfgangTidColumn)
+        End Function
+
+        Public Sub SetAfgangTidNull()
+            Me(Me.tableKoreTur.AfgangTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstTidNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.AnkomstTidColumn)
+        End Function
+
+        Public Sub SetAnkomstTidNull()
+            Me(Me.tableKoreTur.AnkomstTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAfgangStedNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.AfgangStedColumn)
+        End Function
+
+        Public Sub SetAfgangStedNull()
+            Me(Me.tableKoreTur.AfgangStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstStedNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.AnkomstStedColumn)
+        End Function
+
+        Public Sub SetAnkomstStedNull()
+            Me(Me.tableKoreTur.AnkomstStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBemarkningNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.BemarkningColumn)
+        End Function
+
+        Public Sub SetBemarkningNull()
+            Me(Me.tableKoreTur.BemarkningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStatusNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.StatusColumn)
+        End Function
+
+        Public Function IsPrisNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.PrisColumn)
+        End Function
+
+        Public Sub SetPrisNull()
+            Me(Me.tableKoreTur.PrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDistanceNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.DistanceColumn)
+        End Function
+
+        Public Sub SetDistanceNull()
+            Me(Me.tableKoreTur.DistanceColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsRekvirentIdentNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.RekvirentIdentColumn)
+        End Function
+
+        Public Sub SetRekvirentIdentNull()
+            Me(Me.tableKoreTur.RekvirentIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisKodeNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.PrisKodeColumn)
+        End Function
+
+        Public Function IsVognNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.VognColumn)
+        End Function
+
+        Public Sub SetVognNull()
+            Me(Me.tableKoreTur.VognColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsChaufforNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.ChaufforColumn)
+        End Function
+
+        Public Sub SetChaufforNull()
+            Me(Me.tableKoreTur.ChaufforColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVagtNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTur.VagtColumn)
+        End Function
+
+        Public Sub SetVagtNull()
+            Me(Me.tableKoreTur.VagtColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class KoreTurRekvirentRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableKoreTurRekvirent As KoreTurRekvirentDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableKoreTurRekvirent = CType(Me.Table,KoreTurRekvirentDataTable)
+        End Sub
+
+        Public Property RekvirentID() As Long
+            Get
+                Return CType(Me(Me.tableKoreTurRekvirent.RekvirentIDColumn),Long)
+            End Get
+            Set
+                Me(Me.tableKoreTurRekvirent.RekvirentIDColumn) = value
+            End Set
+        End Property
+
+        Public Property RekvirentNavn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableKoreTurRekvirent.RekvirentNavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RekvirentNavn' in table 'KoreTurRekvirent' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableKoreTurRekvirent.RekvirentNavnColumn) = value
+            End Set
+        End Property
+
+        Public Function IsRekvirentNavnNull() As Boolean
+            Return Me.IsNull(Me.tableKoreTurRekvirent.RekvirentNavnColumn)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class PassagerRow
+        Inherits Global.System.Data.DataRow
+
+        Private tablePassager As PassagerDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePassager = CType(Me.Table,PassagerDataTable)
+        End Sub
+
+        Public Property PassagerID() As Long
+            Get
+                Return CType(Me(Me.tablePassager.PassagerIDColumn),Long)
+            End Get
+            Set
+                Me(Me.tablePassager.PassagerIDColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreTurIdent() As Long
+            Get
+                Return CType(Me(Me.tablePassager.KoreTurIdentColumn),Long)
+            End Get
+            Set
+                Me(Me.tablePassager.KoreTurIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property KorselIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.KorselIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KorselIdent' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.KorselIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property MasterPassagerIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.MasterPassagerIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterPassagerIdent' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.MasterPassagerIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property RekvirentIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.RekvirentIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RekvirentIdent' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.RekvirentIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property KundeIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.KundeIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KundeIdent' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.KundeIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property AntalPassagerer() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.AntalPassagererColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AntalPassagerer' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.AntalPassagererColumn) = value
+            End Set
+        End Property
+
+        Public Property Status() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.StatusColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Status' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.StatusColumn) = value
+            End Set
+        End Property
+
+        Public Property AfgangTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.AfgangTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AfgangTid' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.AfgangTidColumn) = value
+            End Set
+        End Property
+
+        Public Property AnkomstTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.AnkomstTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AnkomstTid' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.AnkomstTidColumn) = value
+            End Set
+        End Property
+
+        Public Property Afgangsted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.AfgangstedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Afgangsted' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.AfgangstedColumn) = value
+            End Set
+        End Property
+
+        Public Property AnkomstSted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.AnkomstStedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AnkomstSted' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.AnkomstStedColumn) = value
+            End Set
+        End Property
+
+        Public Property Bemærkning() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.BemærkningColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Bemærkning' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.BemærkningColumn) = value
+            End Set
+        End Property
+
+        Public Property Distance() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.DistanceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Distance' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.DistanceColumn) = value
+            End Set
+        End Property
+
+        Public Property Pris() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.PrisColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pris' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.PrisColumn) = value
+            End Set
+        End Property
+
+        Public Property Bagage() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePassager.BagageColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Bagage' in table 'Passager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePassager.BagageColumn) = value
+            End Set
+        End Property
+
+        Public Function IsKorselIdentNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.KorselIdentColumn)
+        End Function
+
+        Public Sub SetKorselIdentNull()
+            Me(Me.tablePassager.KorselIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsMasterPassagerIdentNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.MasterPassagerIdentColumn)
+        End Function
+
+        Public Sub SetMasterPassagerIdentNull()
+            Me(Me.tablePassager.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsRekvirentIdentNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.RekvirentIdentColumn)
+        End Function
+
+        Public Sub SetRekvirentIdentNull()
+            Me(Me.tablePassager.RekvirentIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKundeIdentNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.KundeIdentColumn)
+        End Function
+
+        Public Sub SetKundeIdentNull()
+            Me(Me.tablePassager.KundeIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAntalPassagererNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.AntalPassagererColumn)
+        End Function
+
+        Public Sub SetAntalPassagererNull()
+            Me(Me.tablePassager.AntalPassagererColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStatusNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.StatusColumn)
+        End Function
+
+        Public Function IsAfgangTidNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.AfgangTidColumn)
+        End Function
+
+        Public Sub SetAfgangTidNull()
+            Me(Me.tablePassager.AfgangTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstTidNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.AnkomstTidColumn)
+        End Function
+
+        Public Sub SetAnkomstTidNull()
+            Me(Me.tablePassager.AnkomstTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAfgangstedNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.AfgangstedColumn)
+        End Function
+
+        Public Sub SetAfgangstedNull()
+            Me(Me.tablePassager.AfgangstedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstStedNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.AnkomstStedColumn)
+        End Function
+
+        Public Sub SetAnkomstStedNull()
+            Me(Me.tablePassager.AnkomstStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBemærkningNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.BemærkningColumn)
+        End Function
+
+        Public Sub SetBemærkningNull()
+            Me(Me.tablePassager.BemærkningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDistanceNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.DistanceColumn)
+        End Function
+
+        Public Sub SetDistanceNull()
+            Me(Me.tablePassager.DistanceColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.PrisColumn)
+        End Function
+
+        Public Sub SetPrisNull()
+            Me(Me.tablePassager.PrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBagageNull() As Boolean
+            Return Me.IsNull(Me.tablePassager.BagageColumn)
+        End Function
+
+        Public Sub SetBagageNull()
+            Me(Me.tablePassager.BagageColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class KoreTurRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As KoreTurRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As KoreTurRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As KoreTurRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

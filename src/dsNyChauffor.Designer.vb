@@ -78,14 +78,6 @@ Partial Public Class dsNyChauffor
         MyBase.Tables.Add(Me.tableDeaktChauffor)
     End Sub
 
-    Private Function ShouldSerializeChauffor() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeDeaktChauffor() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -100,8 +92,6 @@ Partial Public Class dsNyChauffor
     End Sub
 
     Public Delegate Sub ChaufforRowChangeEventHandler(ByVal sender As Object, ByVal e As ChaufforRowChangeEvent)
-
-    Public Delegate Sub DeaktChaufforRowChangeEventHandler(ByVal sender As Object, ByVal e As DeaktChaufforRowChangeEvent)
 
     '''<summary>
     '''Represents the strongly named DataTable class.
@@ -382,26 +372,6 @@ Partial Public Class dsNyChauffor
             Return GetType(ChaufforRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ChaufforRowChanged(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ChaufforRowChanging(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ChaufforRowDeleted(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ChaufforRowDeleting(Me, New ChaufforRowChangeEvent(CType(e.Row,ChaufforRow), e.Action))
-        End Sub
-
         Public Sub RemoveChaufforRow(ByVal row As ChaufforRow)
             Me.Rows.Remove(row)
         End Sub
@@ -424,22 +394,6 @@ Partial Public Class dsNyChauffor
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property ChaufforIDColumn() As Global.System.Data.DataColumn
@@ -466,26 +420,6 @@ Partial Public Class dsNyChauffor
                 Return CType(Me.Rows(index),DeaktChaufforRow)
             End Get
         End Property
-
-        Public Event DeaktChaufforRowChanging As DeaktChaufforRowChangeEventHandler
-
-        Public Event DeaktChaufforRowChanged As DeaktChaufforRowChangeEventHandler
-
-        Public Event DeaktChaufforRowDeleting As DeaktChaufforRowChangeEventHandler
-
-        Public Event DeaktChaufforRowDeleted As DeaktChaufforRowChangeEventHandler
-
-        Public Overloads Sub AddDeaktChaufforRow(ByVal row As DeaktChaufforRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddDeaktChaufforRow(ByVal ChaufforID As Integer, ByVal ChaufforNavn As String) As DeaktChaufforRow
-            Dim rowDeaktChaufforRow As DeaktChaufforRow = CType(Me.NewRow,DeaktChaufforRow)
-            Dim columnValuesArray() As Object = New Object() {ChaufforID, ChaufforNavn}
-            rowDeaktChaufforRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowDeaktChaufforRow)
-            Return rowDeaktChaufforRow
-        End Function
 
         Public Function FindByChaufforID(ByVal ChaufforID As Integer) As DeaktChaufforRow
             Return CType(Me.Rows.Find(New Object() {ChaufforID}),DeaktChaufforRow)
@@ -517,10 +451,6 @@ Partial Public Class dsNyChauffor
             Me.columnChaufforNavn.MaxLength = 50
         End Sub
 
-        Public Function NewDeaktChaufforRow() As DeaktChaufforRow
-            Return CType(Me.NewRow,DeaktChaufforRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New DeaktChaufforRow(builder)
         End Function
@@ -528,30 +458,6 @@ Partial Public Class dsNyChauffor
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(DeaktChaufforRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent DeaktChaufforRowChanged(Me, New DeaktChaufforRowChangeEvent(CType(e.Row,DeaktChaufforRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent DeaktChaufforRowChanging(Me, New DeaktChaufforRowChangeEvent(CType(e.Row,DeaktChaufforRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent DeaktChaufforRowDeleted(Me, New DeaktChaufforRowChangeEvent(CType(e.Row,DeaktChaufforRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent DeaktChaufforRowDeleting(Me, New DeaktChaufforRowChangeEvent(CType(e.Row,DeaktChaufforRow), e.Action))
-        End Sub
-
-        Public Sub RemoveDeaktChaufforRow(ByVal row As DeaktChaufforRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -776,105 +682,9 @@ Partial Public Class dsNyChauffor
             Return Me.IsNull(Me.tableChauffor.ChaufforNavnColumn)
         End Function
 
-        Public Sub SetChaufforNavnNull()
-            Me(Me.tableChauffor.ChaufforNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPriskodeNull() As Boolean
             Return Me.IsNull(Me.tableChauffor.PriskodeColumn)
         End Function
-
-        Public Sub SetPriskodeNull()
-            Me(Me.tableChauffor.PriskodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKmSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.KmSatsTypeColumn)
-        End Function
-
-        Public Sub SetKmSatsTypeNull()
-            Me(Me.tableChauffor.KmSatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsProvisionNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.ProvisionColumn)
-        End Function
-
-        Public Sub SetProvisionNull()
-            Me(Me.tableChauffor.ProvisionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKorselTimeSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.KorselTimeSatsTypeColumn)
-        End Function
-
-        Public Sub SetKorselTimeSatsTypeNull()
-            Me(Me.tableChauffor.KorselTimeSatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVarkstedTimeSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.VarkstedTimeSatsTypeColumn)
-        End Function
-
-        Public Sub SetVarkstedTimeSatsTypeNull()
-            Me(Me.tableChauffor.VarkstedTimeSatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAndetTimeSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.AndetTimeSatsTypeColumn)
-        End Function
-
-        Public Sub SetAndetTimeSatsTypeNull()
-            Me(Me.tableChauffor.AndetTimeSatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKmProvisionNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.KmProvisionColumn)
-        End Function
-
-        Public Sub SetKmProvisionNull()
-            Me(Me.tableChauffor.KmProvisionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFastKilometerAfregningNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.FastKilometerAfregningColumn)
-        End Function
-
-        Public Sub SetFastKilometerAfregningNull()
-            Me(Me.tableChauffor.FastKilometerAfregningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFastKilometerSatsNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.FastKilometerSatsColumn)
-        End Function
-
-        Public Sub SetFastKilometerSatsNull()
-            Me(Me.tableChauffor.FastKilometerSatsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFastTimeAfregningNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.FastTimeAfregningColumn)
-        End Function
-
-        Public Sub SetFastTimeAfregningNull()
-            Me(Me.tableChauffor.FastTimeAfregningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFastTimeSatsNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.FastTimeSatsColumn)
-        End Function
-
-        Public Sub SetFastTimeSatsNull()
-            Me(Me.tableChauffor.FastTimeSatsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentAfregningNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.RekvirentAfregningColumn)
-        End Function
-
-        Public Sub SetRekvirentAfregningNull()
-            Me(Me.tableChauffor.RekvirentAfregningColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsAktivNull() As Boolean
             Return Me.IsNull(Me.tableChauffor.AktivColumn)
@@ -882,14 +692,6 @@ Partial Public Class dsNyChauffor
 
         Public Sub SetAktivNull()
             Me(Me.tableChauffor.AktivColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAflonningNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.AflonningColumn)
-        End Function
-
-        Public Sub SetAflonningNull()
-            Me(Me.tableChauffor.AflonningColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -933,10 +735,6 @@ Partial Public Class dsNyChauffor
             Return Me.IsNull(Me.tableDeaktChauffor.ChaufforNavnColumn)
         End Function
 
-        Public Sub SetChaufforNavnNull()
-            Me(Me.tableDeaktChauffor.ChaufforNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -956,35 +754,6 @@ Partial Public Class dsNyChauffor
         End Sub
 
         Public ReadOnly Property Row() As ChaufforRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class DeaktChaufforRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As DeaktChaufforRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As DeaktChaufforRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As DeaktChaufforRow
             Get
                 Return Me.eventRow
             End Get

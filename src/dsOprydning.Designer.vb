@@ -65,18 +65,6 @@ Partial Public Class dsOprydning
         MyBase.Tables.Add(Me.tableKunder)
     End Sub
 
-    Private Function ShouldSerializeRekvirent() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerialize_PrisKode_1() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeKunder() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -89,10 +77,6 @@ Partial Public Class dsOprydning
             Me.InitVars
         End If
     End Sub
-
-    Public Delegate Sub RekvirentRowChangeEventHandler(ByVal sender As Object, ByVal e As RekvirentRowChangeEvent)
-
-    Public Delegate Sub _PrisKode_1RowChangeEventHandler(ByVal sender As Object, ByVal e As _PrisKode_1RowChangeEvent)
 
     Public Delegate Sub KunderRowChangeEventHandler(ByVal sender As Object, ByVal e As KunderRowChangeEvent)
 
@@ -163,26 +147,6 @@ Partial Public Class dsOprydning
             End Get
         End Property
 
-        Public Event RekvirentRowChanging As RekvirentRowChangeEventHandler
-
-        Public Event RekvirentRowChanged As RekvirentRowChangeEventHandler
-
-        Public Event RekvirentRowDeleting As RekvirentRowChangeEventHandler
-
-        Public Event RekvirentRowDeleted As RekvirentRowChangeEventHandler
-
-        Public Overloads Sub AddRekvirentRow(ByVal row As RekvirentRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddRekvirentRow(ByVal RekvirentID As Long, ByVal Priskode As Integer, ByVal SatsType As Integer) As RekvirentRow
-            Dim rowRekvirentRow As RekvirentRow = CType(Me.NewRow,RekvirentRow)
-            Dim columnValuesArray() As Object = New Object() {RekvirentID, Priskode, SatsType}
-            rowRekvirentRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowRekvirentRow)
-            Return rowRekvirentRow
-        End Function
-
         Public Function FindByRekvirentID(ByVal RekvirentID As Long) As RekvirentRow
             Return CType(Me.Rows.Find(New Object() {RekvirentID}),RekvirentRow)
         End Function
@@ -215,10 +179,6 @@ Partial Public Class dsOprydning
             Me.columnRekvirentID.Unique = true
         End Sub
 
-        Public Function NewRekvirentRow() As RekvirentRow
-            Return CType(Me.NewRow,RekvirentRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New RekvirentRow(builder)
         End Function
@@ -226,30 +186,6 @@ Partial Public Class dsOprydning
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(RekvirentRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent RekvirentRowChanged(Me, New RekvirentRowChangeEvent(CType(e.Row,RekvirentRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent RekvirentRowChanging(Me, New RekvirentRowChangeEvent(CType(e.Row,RekvirentRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent RekvirentRowDeleted(Me, New RekvirentRowChangeEvent(CType(e.Row,RekvirentRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent RekvirentRowDeleting(Me, New RekvirentRowChangeEvent(CType(e.Row,RekvirentRow), e.Action))
-        End Sub
-
-        Public Sub RemoveRekvirentRow(ByVal row As RekvirentRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -266,22 +202,6 @@ Partial Public Class dsOprydning
         Private columnFakturaSats As Global.System.Data.DataColumn
 
         Private columnRekvirentIdent As Global.System.Data.DataColumn
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
 
         Public ReadOnly Property KoreTurIDColumn() As Global.System.Data.DataColumn
             Get
@@ -326,26 +246,6 @@ Partial Public Class dsOprydning
             End Get
         End Property
 
-        Public Event _PrisKode_1RowChanging As _PrisKode_1RowChangeEventHandler
-
-        Public Event _PrisKode_1RowChanged As _PrisKode_1RowChangeEventHandler
-
-        Public Event _PrisKode_1RowDeleting As _PrisKode_1RowChangeEventHandler
-
-        Public Event _PrisKode_1RowDeleted As _PrisKode_1RowChangeEventHandler
-
-        Public Overloads Sub Add_PrisKode_1Row(ByVal row As _PrisKode_1Row)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function Add_PrisKode_1Row(ByVal Dato As Date, ByVal PrisKode As Short, ByVal FakturaSats As Integer, ByVal RekvirentIdent As Long) As _PrisKode_1Row
-            Dim row_PrisKode_1Row As _PrisKode_1Row = CType(Me.NewRow,_PrisKode_1Row)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Dato, PrisKode, FakturaSats, RekvirentIdent}
-            row_PrisKode_1Row.ItemArray = columnValuesArray
-            Me.Rows.Add(row_PrisKode_1Row)
-            Return row_PrisKode_1Row
-        End Function
-
         Public Function FindByKoreTurID(ByVal KoreTurID As Long) As _PrisKode_1Row
             Return CType(Me.Rows.Find(New Object() {KoreTurID}),_PrisKode_1Row)
         End Function
@@ -388,10 +288,6 @@ Partial Public Class dsOprydning
             Me.columnKoreTurID.Unique = true
         End Sub
 
-        Public Function New_PrisKode_1Row() As _PrisKode_1Row
-            Return CType(Me.NewRow,_PrisKode_1Row)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New _PrisKode_1Row(builder)
         End Function
@@ -399,30 +295,6 @@ Partial Public Class dsOprydning
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(_PrisKode_1Row)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent _PrisKode_1RowChanged(Me, New _PrisKode_1RowChangeEvent(CType(e.Row,_PrisKode_1Row), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent _PrisKode_1RowChanging(Me, New _PrisKode_1RowChangeEvent(CType(e.Row,_PrisKode_1Row), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent _PrisKode_1RowDeleted(Me, New _PrisKode_1RowChangeEvent(CType(e.Row,_PrisKode_1Row), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent _PrisKode_1RowDeleting(Me, New _PrisKode_1RowChangeEvent(CType(e.Row,_PrisKode_1Row), e.Action))
-        End Sub
-
-        Public Sub Remove_PrisKode_1Row(ByVal row As _PrisKode_1Row)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -516,18 +388,6 @@ Partial Public Class dsOprydning
             End Get
         End Property
 
-        Public ReadOnly Property UgeplanColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnUgeplan
-            End Get
-        End Property
-
-        Public ReadOnly Property DagsplanColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDagsplan
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -552,14 +412,6 @@ Partial Public Class dsOprydning
         Public Overloads Sub AddKunderRow(ByVal row As KunderRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddKunderRow(ByVal KundeNummer As String, ByVal KundeNavn As String, ByVal KundeAdresse1 As String, ByVal KundePostNr As String, ByVal StartDato As Date, ByVal SlutDato As Date, ByVal Ugeplan As Integer, ByVal Dagsplan As Integer) As KunderRow
-            Dim rowKunderRow As KunderRow = CType(Me.NewRow,KunderRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, KundeNummer, KundeNavn, KundeAdresse1, KundePostNr, StartDato, SlutDato, Ugeplan, Dagsplan}
-            rowKunderRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowKunderRow)
-            Return rowKunderRow
-        End Function
 
         Public Function FindByKundeID(ByVal KundeID As Long) As KunderRow
             Return CType(Me.Rows.Find(New Object() {KundeID}),KunderRow)
@@ -629,26 +481,6 @@ Partial Public Class dsOprydning
             Return GetType(KunderRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent KunderRowChanged(Me, New KunderRowChangeEvent(CType(e.Row,KunderRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent KunderRowChanging(Me, New KunderRowChangeEvent(CType(e.Row,KunderRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent KunderRowDeleted(Me, New KunderRowChangeEvent(CType(e.Row,KunderRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent KunderRowDeleting(Me, New KunderRowChangeEvent(CType(e.Row,KunderRow), e.Action))
-        End Sub
-
         Public Sub RemoveKunderRow(ByVal row As KunderRow)
             Me.Rows.Remove(row)
         End Sub
@@ -706,10 +538,6 @@ Partial Public Class dsOprydning
         Public Function IsPriskodeNull() As Boolean
             Return Me.IsNull(Me.tableRekvirent.PriskodeColumn)
         End Function
-
-        Public Sub SetPriskodeNull()
-            Me(Me.tableRekvirent.PriskodeColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsSatsTypeNull() As Boolean
             Return Me.IsNull(Me.tableRekvirent.SatsTypeColumn)
@@ -807,18 +635,6 @@ Partial Public Class dsOprydning
             Return Me.IsNull(Me.table_PrisKode_1.PrisKodeColumn)
         End Function
 
-        Public Sub SetPrisKodeNull()
-            Me(Me.table_PrisKode_1.PrisKodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFakturaSatsNull() As Boolean
-            Return Me.IsNull(Me.table_PrisKode_1.FakturaSatsColumn)
-        End Function
-
-        Public Sub SetFakturaSatsNull()
-            Me(Me.table_PrisKode_1.FakturaSatsColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsRekvirentIdentNull() As Boolean
             Return Me.IsNull(Me.table_PrisKode_1.RekvirentIdentColumn)
         End Function
@@ -877,19 +693,6 @@ Partial Public Class dsOprydning
             End Set
         End Property
 
-        Public Property KundeAdresse1() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableKunder.KundeAdresse1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'KundeAdresse1' in table 'Kunder' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKunder.KundeAdresse1Column) = value
-            End Set
-        End Property
-
         Public Property KundePostNr() As String
             Get
                 Try 
@@ -929,32 +732,6 @@ Partial Public Class dsOprydning
             End Set
         End Property
 
-        Public Property Ugeplan() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableKunder.UgeplanColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ugeplan' in table 'Kunder' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKunder.UgeplanColumn) = value
-            End Set
-        End Property
-
-        Public Property Dagsplan() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableKunder.DagsplanColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dagsplan' in table 'Kunder' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKunder.DagsplanColumn) = value
-            End Set
-        End Property
-
         Public Function IsKundeNummerNull() As Boolean
             Return Me.IsNull(Me.tableKunder.KundeNummerColumn)
         End Function
@@ -971,29 +748,13 @@ Partial Public Class dsOprydning
             Me(Me.tableKunder.KundeNavnColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsKundeAdresse1Null() As Boolean
-            Return Me.IsNull(Me.tableKunder.KundeAdresse1Column)
-        End Function
-
-        Public Sub SetKundeAdresse1Null()
-            Me(Me.tableKunder.KundeAdresse1Column) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsKundePostNrNull() As Boolean
             Return Me.IsNull(Me.tableKunder.KundePostNrColumn)
         End Function
 
-        Public Sub SetKundePostNrNull()
-            Me(Me.tableKunder.KundePostNrColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsStartDatoNull() As Boolean
             Return Me.IsNull(Me.tableKunder.StartDatoColumn)
         End Function
-
-        Public Sub SetStartDatoNull()
-            Me(Me.tableKunder.StartDatoColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsSlutDatoNull() As Boolean
             Return Me.IsNull(Me.tableKunder.SlutDatoColumn)
@@ -1003,80 +764,6 @@ Partial Public Class dsOprydning
             Me(Me.tableKunder.SlutDatoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsUgeplanNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.UgeplanColumn)
-        End Function
-
-        Public Sub SetUgeplanNull()
-            Me(Me.tableKunder.UgeplanColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDagsplanNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.DagsplanColumn)
-        End Function
-
-        Public Sub SetDagsplanNull()
-            Me(Me.tableKunder.DagsplanColumn) = Global.System.Convert.DBNull
-        End Sub
-
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class RekvirentRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As RekvirentRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As RekvirentRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As RekvirentRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class _PrisKode_1RowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As _PrisKode_1Row
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As _PrisKode_1Row, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As _PrisKode_1Row
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>

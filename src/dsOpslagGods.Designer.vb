@@ -60,10 +60,6 @@ Partial Public Class dsOpslagGods
         MyBase.Tables.Add(Me.tableGods)
     End Sub
 
-    Private Function ShouldSerializeGods() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -76,8 +72,6 @@ Partial Public Class dsOpslagGods
             Me.InitVars
         End If
     End Sub
-
-    Public Delegate Sub GodsRowChangeEventHandler(ByVal sender As Object, ByVal e As GodsRowChangeEvent)
 
     '''<summary>
     '''Represents the strongly named DataTable class.
@@ -97,34 +91,6 @@ Partial Public Class dsOpslagGods
             Me.EndInit
         End Sub
 
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Public ReadOnly Property GodsIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnGodsID
-            End Get
-        End Property
-
-        Public ReadOnly Property GodsNavnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnGodsNavn
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -137,22 +103,6 @@ Partial Public Class dsOpslagGods
                 Return CType(Me.Rows(index),GodsRow)
             End Get
         End Property
-
-        Public Event GodsRowChanging As GodsRowChangeEventHandler
-
-        Public Event GodsRowChanged As GodsRowChangeEventHandler
-
-        Public Event GodsRowDeleting As GodsRowChangeEventHandler
-
-        Public Event GodsRowDeleted As GodsRowChangeEventHandler
-
-        Public Overloads Sub AddGodsRow(ByVal row As GodsRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Function FindByGodsID(ByVal GodsID As Integer) As GodsRow
-            Return CType(Me.Rows.Find(New Object() {GodsID}),GodsRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As GodsDataTable = CType(MyBase.Clone,GodsDataTable)
@@ -184,10 +134,6 @@ Partial Public Class dsOpslagGods
             Me.columnGodsNavn.MaxLength = 50
         End Sub
 
-        Public Function NewGodsRow() As GodsRow
-            Return CType(Me.NewRow,GodsRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New GodsRow(builder)
         End Function
@@ -195,30 +141,6 @@ Partial Public Class dsOpslagGods
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(GodsRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent GodsRowChanged(Me, New GodsRowChangeEvent(CType(e.Row,GodsRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent GodsRowChanging(Me, New GodsRowChangeEvent(CType(e.Row,GodsRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent GodsRowDeleted(Me, New GodsRowChangeEvent(CType(e.Row,GodsRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent GodsRowDeleting(Me, New GodsRowChangeEvent(CType(e.Row,GodsRow), e.Action))
-        End Sub
-
-        Public Sub RemoveGodsRow(ByVal row As GodsRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -235,65 +157,6 @@ Partial Public Class dsOpslagGods
             Me.tableGods = CType(Me.Table,GodsDataTable)
         End Sub
 
-        Public Property GodsID() As Integer
-            Get
-                Return CType(Me(Me.tableGods.GodsIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableGods.GodsIDColumn) = value
-            End Set
-        End Property
-
-        Public Property GodsNavn() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableGods.GodsNavnColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'GodsNavn' in table 'Gods' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableGods.GodsNavnColumn) = value
-            End Set
-        End Property
-
-        Public Function IsGodsNavnNull() As Boolean
-            Return Me.IsNull(Me.tableGods.GodsNavnColumn)
-        End Function
-
-        Public Sub SetGodsNavnNull()
-            Me(Me.tableGods.GodsNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class GodsRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As GodsRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As GodsRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As GodsRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -60,10 +60,6 @@ Partial Public Class dsPostNummer
         MyBase.Tables.Add(Me.tablePostNr)
     End Sub
 
-    Private Function ShouldSerializePostNr() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -76,8 +72,6 @@ Partial Public Class dsPostNummer
             Me.InitVars
         End If
     End Sub
-
-    Public Delegate Sub PostNrRowChangeEventHandler(ByVal sender As Object, ByVal e As PostNrRowChangeEvent)
 
     '''<summary>
     '''Represents the strongly named DataTable class.
@@ -95,22 +89,6 @@ Partial Public Class dsPostNummer
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property PostNrColumn() As Global.System.Data.DataColumn
@@ -137,30 +115,6 @@ Partial Public Class dsPostNummer
                 Return CType(Me.Rows(index),PostNrRow)
             End Get
         End Property
-
-        Public Event PostNrRowChanging As PostNrRowChangeEventHandler
-
-        Public Event PostNrRowChanged As PostNrRowChangeEventHandler
-
-        Public Event PostNrRowDeleting As PostNrRowChangeEventHandler
-
-        Public Event PostNrRowDeleted As PostNrRowChangeEventHandler
-
-        Public Overloads Sub AddPostNrRow(ByVal row As PostNrRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddPostNrRow(ByVal PostNr As String, ByVal ByNavn As String) As PostNrRow
-            Dim rowPostNrRow As PostNrRow = CType(Me.NewRow,PostNrRow)
-            Dim columnValuesArray() As Object = New Object() {PostNr, ByNavn}
-            rowPostNrRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowPostNrRow)
-            Return rowPostNrRow
-        End Function
-
-        Public Function FindByPostNr(ByVal PostNr As String) As PostNrRow
-            Return CType(Me.Rows.Find(New Object() {PostNr}),PostNrRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PostNrDataTable = CType(MyBase.Clone,PostNrDataTable)
@@ -189,10 +143,6 @@ Partial Public Class dsPostNummer
             Me.columnByNavn.MaxLength = 255
         End Sub
 
-        Public Function NewPostNrRow() As PostNrRow
-            Return CType(Me.NewRow,PostNrRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New PostNrRow(builder)
         End Function
@@ -200,30 +150,6 @@ Partial Public Class dsPostNummer
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(PostNrRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent PostNrRowChanged(Me, New PostNrRowChangeEvent(CType(e.Row,PostNrRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent PostNrRowChanging(Me, New PostNrRowChangeEvent(CType(e.Row,PostNrRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent PostNrRowDeleted(Me, New PostNrRowChangeEvent(CType(e.Row,PostNrRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent PostNrRowDeleting(Me, New PostNrRowChangeEvent(CType(e.Row,PostNrRow), e.Action))
-        End Sub
-
-        Public Sub RemovePostNrRow(ByVal row As PostNrRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -262,43 +188,6 @@ Partial Public Class dsPostNummer
             End Set
         End Property
 
-        Public Function IsByNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePostNr.ByNavnColumn)
-        End Function
-
-        Public Sub SetByNavnNull()
-            Me(Me.tablePostNr.ByNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class PostNrRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As PostNrRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As PostNrRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As PostNrRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -1,4 +1,4 @@
-Option Strict Off
+﻿Option Strict Off
 Option Explicit On
 
 Partial Public Class dsRekvirentTurePeriode
@@ -443,4 +443,1800 @@ Partial Public Class dsRekvirentTurePeriode
         End Function
     End Class
     
+End Class
+
+Partial Public Class dsRekvirentTurePeriode
+    Private tablePeriodeTureBilag As PeriodeTureBilagDataTable
+
+    Private tablePeriodeTureBilag1 As PeriodeTureBilag1DataTable
+
+    Private tableBilagPeriodePassager As BilagPeriodePassagerDataTable
+
+    Private tablePeriodeTure As PeriodeTureDataTable
+
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property PeriodeTureBilag() As PeriodeTureBilagDataTable
+        Get
+            Return Me.tablePeriodeTureBilag
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property PeriodeTureBilag1() As PeriodeTureBilag1DataTable
+        Get
+            Return Me.tablePeriodeTureBilag1
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property BilagPeriodePassager() As BilagPeriodePassagerDataTable
+        Get
+            Return Me.tableBilagPeriodePassager
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property PeriodeTure() As PeriodeTureDataTable
+        Get
+            Return Me.tablePeriodeTure
+        End Get
+    End Property
+
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As dsRekvirentTurePeriode = CType(MyBase.Clone,dsRekvirentTurePeriode)
+        cln.InitVars
+        Return cln
+    End Function
+
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tablePeriodeTureBilag = CType(MyBase.Tables("PeriodeTureBilag"),PeriodeTureBilagDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePeriodeTureBilag) Is Nothing) Then
+                Me.tablePeriodeTureBilag.InitVars
+            End If
+        End If
+        Me.tablePeriodeTureBilag1 = CType(MyBase.Tables("PeriodeTureBilag1"),PeriodeTureBilag1DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePeriodeTureBilag1) Is Nothing) Then
+                Me.tablePeriodeTureBilag1.InitVars
+            End If
+        End If
+        Me.tableBilagPeriodePassager = CType(MyBase.Tables("BilagPeriodePassager"),BilagPeriodePassagerDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableBilagPeriodePassager) Is Nothing) Then
+                Me.tableBilagPeriodePassager.InitVars
+            End If
+        End If
+        Me.tablePeriodeTure = CType(MyBase.Tables("PeriodeTure"),PeriodeTureDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePeriodeTure) Is Nothing) Then
+                Me.tablePeriodeTure.InitVars
+            End If
+        End If
+    End Sub
+
+    Private Sub InitClass()
+        Me.DataSetName = "dsRekvirentTurePeriode"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/dsRekvirentTurePeriode.xsd"
+        Me.EnforceConstraints = true
+        Me.tablePeriodeTureBilag = New PeriodeTureBilagDataTable()
+        MyBase.Tables.Add(Me.tablePeriodeTureBilag)
+        Me.tablePeriodeTureBilag1 = New PeriodeTureBilag1DataTable()
+        MyBase.Tables.Add(Me.tablePeriodeTureBilag1)
+        Me.tableBilagPeriodePassager = New BilagPeriodePassagerDataTable()
+        MyBase.Tables.Add(Me.tableBilagPeriodePassager)
+        Me.tablePeriodeTure = New PeriodeTureDataTable()
+        MyBase.Tables.Add(Me.tablePeriodeTure)
+    End Sub
+
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+
+    Public Delegate Sub PeriodeTureBilagRowChangeEventHandler(ByVal sender As Object, ByVal e As PeriodeTureBilagRowChangeEvent)
+
+    Public Delegate Sub PeriodeTureBilag1RowChangeEventHandler(ByVal sender As Object, ByVal e As PeriodeTureBilag1RowChangeEvent)
+
+    Public Delegate Sub BilagPeriodePassagerRowChangeEventHandler(ByVal sender As Object, ByVal e As BilagPeriodePassagerRowChangeEvent)
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class PeriodeTureBilagDataTable
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PeriodeTureBilag"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property AnkomstStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstSted
+            End Get
+        End Property
+
+        Public ReadOnly Property chDistanceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchDistance
+            End Get
+        End Property
+
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+
+        Public ReadOnly Property KoreTurIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoreTurID
+            End Get
+        End Property
+
+        Public ReadOnly Property KoreTurIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoreTurIdent
+            End Get
+        End Property
+
+        Public ReadOnly Property KundeNavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKundeNavn
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPris
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisKodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrisKode
+            End Get
+        End Property
+
+        Public ReadOnly Property FakturaSatsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFakturaSats
+            End Get
+        End Property
+
+        Public ReadOnly Property chPrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchPris
+            End Get
+        End Property
+
+        Public ReadOnly Property chFlexColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchFlex
+            End Get
+        End Property
+
+        Public ReadOnly Property chPrisTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchPrisType
+            End Get
+        End Property
+
+        Public ReadOnly Property AfgangTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangTid
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstTid
+            End Get
+        End Property
+
+        Public ReadOnly Property SamKorselColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSamKorsel
+            End Get
+        End Property
+
+        Public ReadOnly Property BemærkningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBemærkning
+            End Get
+        End Property
+
+        Public ReadOnly Property BagageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBagage
+            End Get
+        End Property
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class PeriodeTureBilag1DataTable
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PeriodeTureBilag1"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property AfgangStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangSted
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstSted
+            End Get
+        End Property
+
+        Public ReadOnly Property chDistanceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchDistance
+            End Get
+        End Property
+
+        Public ReadOnly Property KoreTurIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoreTurID
+            End Get
+        End Property
+
+        Public ReadOnly Property FakturaSatsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFakturaSats
+            End Get
+        End Property
+
+        Public ReadOnly Property chPrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchPris
+            End Get
+        End Property
+
+        Public ReadOnly Property chFlexColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchFlex
+            End Get
+        End Property
+
+        Public ReadOnly Property SamKorselColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSamKorsel
+            End Get
+        End Property
+
+        Public ReadOnly Property DatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDato
+            End Get
+        End Property
+
+        Public ReadOnly Property ChaufforNavnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChaufforNavn
+            End Get
+        End Property
+
+        Public ReadOnly Property VognColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVogn
+            End Get
+        End Property
+
+        Public ReadOnly Property ChaufforSatsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChaufforSats
+            End Get
+        End Property
+
+        Public ReadOnly Property BeregnetTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBeregnetTid
+            End Get
+        End Property
+
+        Public ReadOnly Property ChaufforPrisKodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChaufforPrisKode
+            End Get
+        End Property
+
+        Public ReadOnly Property calcChaufforPrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncalcChaufforPris
+            End Get
+        End Property
+
+        Public ReadOnly Property KmProvisionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKmProvision
+            End Get
+        End Property
+
+        Public ReadOnly Property ProvisionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProvision
+            End Get
+        End Property
+
+        Public ReadOnly Property calcFakturaPrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncalcFakturaPris
+            End Get
+        End Property
+
+        Public ReadOnly Property chFlexBrugerBetalingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchFlexBrugerBetaling
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisKodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrisKode
+            End Get
+        End Property
+
+        Public ReadOnly Property RekvirentIdentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRekvirentIdent
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As PeriodeTureBilag1Row
+            Get
+                Return CType(Me.Rows(index),PeriodeTureBilag1Row)
+            End Get
+        End Property
+
+        Public Event PeriodeTureBilag1RowChanging As PeriodeTureBilag1RowChangeEventHandler
+
+        Public Event PeriodeTureBilag1RowChanged As PeriodeTureBilag1RowChangeEventHandler
+
+        Public Event PeriodeTureBilag1RowDeleting As PeriodeTureBilag1RowChangeEventHandler
+
+        Public Event PeriodeTureBilag1RowDeleted As PeriodeTureBilag1RowChangeEventHandler
+
+        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As PeriodeTureBilag1Row
+            Return CType(Me.Rows.Find(New Object() {KoreTurID}),PeriodeTureBilag1Row)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As PeriodeTureBilag1DataTable = CType(MyBase.Clone,PeriodeTureBilag1DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New PeriodeTureBilag1DataTable()
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class PeriodeTureDataTable
+        Inherits Global.System.Data.TypedTableBase(Of PeriodeTureRow)
+
+        Private columnDato As Global.System.Data.DataColumn
+
+        Private columnAfgangSted As Global.System.Data.DataColumn
+
+        Private columnAnkomstSted As Global.System.Data.DataColumn
+
+        Private columnchDistance As Global.System.Data.DataColumn
+
+        Private columnchPris As Global.System.Data.DataColumn
+
+        Private columnchPrisType As Global.System.Data.DataColumn
+
+        Private columnchFlex As Global.System.Data.DataColumn
+
+        Private columnchFlexBrugerBetaling As Global.System.Data.DataColumn
+
+        Private columnPrisKode As Global.System.Data.DataColumn
+
+        Private columnSatstype As Global.System.Data.DataColumn
+
+        Private columnSatsTypeID As Global.System.Data.DataColumn
+
+        Private columnPrisKodeID As Global.System.Data.DataColumn
+
+        Private columnBeregnetTid As Global.System.Data.DataColumn
+
+        Private columnSatsBelob As Global.System.Data.DataColumn
+
+        Private columnPris As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PeriodeTure"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property DatoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDato
+            End Get
+        End Property
+
+        Public ReadOnly Property AfgangStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAfgangSted
+            End Get
+        End Property
+
+        Public ReadOnly Property AnkomstStedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnkomstSted
+            End Get
+        End Property
+
+        Public ReadOnly Property chDistanceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchDistance
+            End Get
+        End Property
+
+        Public ReadOnly Property chPrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchPris
+            End Get
+        End Property
+
+        Public ReadOnly Property chPrisTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchPrisType
+            End Get
+        End Property
+
+        Public ReadOnly Property chFlexColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchFlex
+            End Get
+        End Property
+
+        Public ReadOnly Property chFlexBrugerBetalingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnchFlexBrugerBetaling
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisKodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrisKode
+            End Get
+        End Property
+
+        Public ReadOnly Property SatstypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSatstype
+            End Get
+        End Property
+
+        Public ReadOnly Property SatsTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSatsTypeID
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisKodeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrisKodeID
+            End Get
+        End Property
+
+        Public ReadOnly Property BeregnetTidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBeregnetTid
+            End Get
+        End Property
+
+        Public ReadOnly Property SatsBelobColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSatsBelob
+            End Get
+        End Property
+
+        Public ReadOnly Property PrisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPris
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As PeriodeTureRow
+            Get
+                Return CType(Me.Rows(index),PeriodeTureRow)
+            End Get
+        End Property
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As PeriodeTureDataTable = CType(MyBase.Clone,PeriodeTureDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New PeriodeTureDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnDato = MyBase.Columns("Dato")
+            Me.columnAfgangSted = MyBase.Columns("AfgangSted")
+            Me.columnAnkomstSted = MyBase.Columns("AnkomstSted")
+            Me.columnchDistance = MyBase.Columns("chDistance")
+            Me.columnchPris = MyBase.Columns("chPris")
+            Me.columnchPrisType = MyBase.Columns("chPrisType")
+            Me.columnchFlex = MyBase.Columns("chFlex")
+            Me.columnchFlexBrugerBetaling = MyBase.Columns("chFlexBrugerBetaling")
+            Me.columnPrisKode = MyBase.Columns("PrisKode")
+            Me.columnSatstype = MyBase.Columns("Satstype")
+            Me.columnSatsTypeID = MyBase.Columns("SatsTypeID")
+            Me.columnPrisKodeID = MyBase.Columns("PrisKodeID")
+            Me.columnBeregnetTid = MyBase.Columns("BeregnetTid")
+            Me.columnSatsBelob = MyBase.Columns("SatsBelob")
+            Me.columnPris = MyBase.Columns("Pris")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnDato = New Global.System.Data.DataColumn("Dato", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDato)
+            Me.columnAfgangSted = New Global.System.Data.DataColumn("AfgangSted", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAfgangSted)
+            Me.columnAnkomstSted = New Global.System.Data.DataColumn("AnkomstSted", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAnkomstSted)
+            Me.columnchDistance = New Global.System.Data.DataColumn("chDistance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchDistance)
+            Me.columnchPris = New Global.System.Data.DataColumn("chPris", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchPris)
+            Me.columnchPrisType = New Global.System.Data.DataColumn("chPrisType", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchPrisType)
+            Me.columnchFlex = New Global.System.Data.DataColumn("chFlex", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchFlex)
+            Me.columnchFlexBrugerBetaling = New Global.System.Data.DataColumn("chFlexBrugerBetaling", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchFlexBrugerBetaling)
+            Me.columnPrisKode = New Global.System.Data.DataColumn("PrisKode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrisKode)
+            Me.columnSatstype = New Global.System.Data.DataColumn("Satstype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSatstype)
+            Me.columnSatsTypeID = New Global.System.Data.DataColumn("SatsTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSatsTypeID)
+            Me.columnPrisKodeID = New Global.System.Data.DataColumn("PrisKodeID", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrisKodeID)
+            Me.columnBeregnetTid = New Global.System.Data.DataColumn("BeregnetTid", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBeregnetTid)
+            Me.columnSatsBelob = New Global.System.Data.DataColumn("SatsBelob", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSatsBelob)
+            Me.columnPris = New Global.System.Data.DataColumn("Pris", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPris)
+            Me.columnAfgangSted.MaxLength = 50
+            Me.columnAnkomstSted.MaxLength = 50
+            Me.columnPrisKode.MaxLength = 50
+            Me.columnSatstype.MaxLength = 64
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New PeriodeTureRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(PeriodeTureRow)
+        End Function
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class PeriodeTureBilagRow
+        Inherits Global.System.Data.DataRow
+
+        Private tablePeriodeTureBilag As PeriodeTureBilagDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePeriodeTureBilag = CType(Me.Table,PeriodeTureBilagDataTable)
+        End Sub
+
+        Public Property AnkomstSted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.AnkomstStedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AnkomstSted' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.AnkomstStedColumn) = value
+            End Set
+        End Property
+
+        Public Property chDistance() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.chDistanceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chDistance' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.chDistanceColumn) = value
+            End Set
+        End Property
+
+        Public Property Status() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.StatusColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Status' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.StatusColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreTurID() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.KoreTurIDColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KoreTurID' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.KoreTurIDColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreTurIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.KoreTurIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KoreTurIdent' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.KoreTurIdentColumn) = value
+            End Set
+        End Property
+
+        Public Property KundeNavn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.KundeNavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KundeNavn' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.KundeNavnColumn) = value
+            End Set
+        End Property
+
+        Public Property Pris() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.PrisColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pris' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.PrisColumn) = value
+            End Set
+        End Property
+
+        Public Property PrisKode() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.PrisKodeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrisKode' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.PrisKodeColumn) = value
+            End Set
+        End Property
+
+        Public Property FakturaSats() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.FakturaSatsColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FakturaSats' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.FakturaSatsColumn) = value
+            End Set
+        End Property
+
+        Public Property chPris() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.chPrisColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chPris' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.chPrisColumn) = value
+            End Set
+        End Property
+
+        Public Property chFlex() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.chFlexColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chFlex' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.chFlexColumn) = value
+            End Set
+        End Property
+
+        Public Property chPrisType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.chPrisTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chPrisType' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.chPrisTypeColumn) = value
+            End Set
+        End Property
+
+        Public Property AfgangTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.AfgangTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AfgangTid' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.AfgangTidColumn) = value
+            End Set
+        End Property
+
+        Public Property AnkomstTid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.AnkomstTidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AnkomstTid' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.AnkomstTidColumn) = value
+            End Set
+        End Property
+
+        Public Property Bemærkning() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.BemærkningColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Bemærkning' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.BemærkningColumn) = value
+            End Set
+        End Property
+
+        Public Property Bagage() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.BagageColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Bagage' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.BagageColumn) = value
+            End Set
+        End Property
+
+        Public Property chFlexBrugerBetaling() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.chFlexBrugerBetalingColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chFlexBrugerBetaling' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.chFlexBrugerBetalingColumn) = value
+            End Set
+        End Property
+
+        Public Property BeregnetTid() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.BeregnetTidColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BeregnetTid' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.BeregnetTidColumn) = value
+            End Set
+        End Property
+
+        Public Property Vogn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.VognColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Vogn' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.VognColumn) = value
+            End Set
+        End Property
+
+        Public Property Chauffor() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.ChaufforColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Chauffor' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.ChaufforColumn) = value
+            End Set
+        End Property
+
+        Public Property Dato() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.DatoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dato' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.DatoColumn) = value
+            End Set
+        End Property
+
+        Public Property Afgangsted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag.AfgangstedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Afgangsted' in table 'PeriodeTureBilag' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag.AfgangstedColumn) = value
+            End Set
+        End Property
+
+        Public Function IsAnkomstStedNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.AnkomstStedColumn)
+        End Function
+
+        Public Sub SetAnkomstStedNull()
+            Me(Me.tablePeriodeTureBilag.AnkomstStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschDistanceNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.chDistanceColumn)
+        End Function
+
+        Public Sub SetchDistanceNull()
+            Me(Me.tablePeriodeTureBilag.chDistanceColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStatusNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.StatusColumn)
+        End Function
+
+        Public Function IsKundeNavnNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.KundeNavnColumn)
+        End Function
+
+        Public Sub SetKundeNavnNull()
+            Me(Me.tablePeriodeTureBilag.KundeNavnColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.PrisColumn)
+        End Function
+
+        Public Sub SetPrisNull()
+            Me(Me.tablePeriodeTureBilag.PrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisKodeNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.PrisKodeColumn)
+        End Function
+
+        Public Function IschPrisNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.chPrisColumn)
+        End Function
+
+        Public Sub SetchPrisNull()
+            Me(Me.tablePeriodeTureBilag.chPrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschFlexNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.chFlexColumn)
+        End Function
+
+        Public Sub SetchFlexNull()
+            Me(Me.tablePeriodeTureBilag.chFlexColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschPrisTypeNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.chPrisTypeColumn)
+        End Function
+
+        Public Sub SetchPrisTypeNull()
+            Me(Me.tablePeriodeTureBilag.chPrisTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAfgangTidNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.AfgangTidColumn)
+        End Function
+
+        Public Sub SetAfgangTidNull()
+            Me(Me.tablePeriodeTureBilag.AfgangTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstTidNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.AnkomstTidColumn)
+        End Function
+
+        Public Sub SetAnkomstTidNull()
+            Me(Me.tablePeriodeTureBilag.AnkomstTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBemærkningNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.BemærkningColumn)
+        End Function
+
+        Public Sub SetBemærkningNull()
+            Me(Me.tablePeriodeTureBilag.BemærkningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBagageNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.BagageColumn)
+        End Function
+
+        Public Sub SetBagageNull()
+            Me(Me.tablePeriodeTureBilag.BagageColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschFlexBrugerBetalingNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.chFlexBrugerBetalingColumn)
+        End Function
+
+        Public Sub SetchFlexBrugerBetalingNull()
+            Me(Me.tablePeriodeTureBilag.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBeregnetTidNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.BeregnetTidColumn)
+        End Function
+
+        Public Sub SetBeregnetTidNull()
+            Me(Me.tablePeriodeTureBilag.BeregnetTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsVognNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.VognColumn)
+        End Function
+
+        Public Sub SetVognNull()
+            Me(Me.tablePeriodeTureBilag.VognColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsChaufforNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.ChaufforColumn)
+        End Function
+
+        Public Sub SetChaufforNull()
+            Me(Me.tablePeriodeTureBilag.ChaufforColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDatoNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.DatoColumn)
+        End Function
+
+        Public Sub SetDatoNull()
+            Me(Me.tablePeriodeTureBilag.DatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAfgangstedNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag.AfgangstedColumn)
+        End Function
+
+        Public Sub SetAfgangstedNull()
+            Me(Me.tablePeriodeTureBilag.AfgangstedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class PeriodeTureBilag1Row
+        Inherits Global.System.Data.DataRow
+
+        Private tablePeriodeTureBilag1 As PeriodeTureBilag1DataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePeriodeTureBilag1 = CType(Me.Table,PeriodeTureBilag1DataTable)
+        End Sub
+
+        Public Property AfgangSted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.AfgangStedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AfgangSted' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.AfgangStedColumn) = value
+            End Set
+        End Property
+
+        Public Property AnkomstSted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.AnkomstStedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AnkomstSted' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.AnkomstStedColumn) = value
+            End Set
+        End Property
+
+        Public Property chDistance() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.chDistanceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chDistance' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.chDistanceColumn) = value
+            End Set
+        End Property
+
+        Public Property KoreTurID() As Long
+            Get
+                Return CType(Me(Me.tablePeriodeTureBilag1.KoreTurIDColumn),Long)
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.KoreTurIDColumn) = value
+            End Set
+        End Property
+
+        Public Property FakturaSats() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.FakturaSatsColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FakturaSats' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.FakturaSatsColumn) = value
+            End Set
+        End Property
+
+        Public Property chPris() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.chPrisColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chPris' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.chPrisColumn) = value
+            End Set
+        End Property
+
+        Public Property chFlex() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.chFlexColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chFlex' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.chFlexColumn) = value
+            End Set
+        End Property
+
+        Public Property Dato() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.DatoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dato' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.DatoColumn) = value
+            End Set
+        End Property
+
+        Public Property ChaufforNavn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.ChaufforNavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ChaufforNavn' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.ChaufforNavnColumn) = value
+            End Set
+        End Property
+
+        Public Property Vogn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.VognColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Vogn' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.VognColumn) = value
+            End Set
+        End Property
+
+        Public Property ChaufforSats() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.ChaufforSatsColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ChaufforSats' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.ChaufforSatsColumn) = value
+            End Set
+        End Property
+
+        Public Property BeregnetTid() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.BeregnetTidColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BeregnetTid' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.BeregnetTidColumn) = value
+            End Set
+        End Property
+
+        Public Property ChaufforPrisKode() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.ChaufforPrisKodeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ChaufforPrisKode' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.ChaufforPrisKodeColumn) = value
+            End Set
+        End Property
+
+        Public Property KmProvision() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.KmProvisionColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KmProvision' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.KmProvisionColumn) = value
+            End Set
+        End Property
+
+        Public Property Provision() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.ProvisionColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Provision' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.ProvisionColumn) = value
+            End Set
+        End Property
+
+        Public Property chFlexBrugerBetaling() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.chFlexBrugerBetalingColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chFlexBrugerBetaling' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.chFlexBrugerBetalingColumn) = value
+            End Set
+        End Property
+
+        Public Property PrisKode() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.PrisKodeColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrisKode' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.PrisKodeColumn) = value
+            End Set
+        End Property
+
+        Public Property RekvirentIdent() As Long
+            Get
+                Try 
+                    Return CType(Me(Me.tablePeriodeTureBilag1.RekvirentIdentColumn),Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RekvirentIdent' in table 'PeriodeTureBilag1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePeriodeTureBilag1.RekvirentIdentColumn) = value
+            End Set
+        End Property
+
+        Public Function IsAfgangStedNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.AfgangStedColumn)
+        End Function
+
+        Public Sub SetAfgangStedNull()
+            Me(Me.tablePeriodeTureBilag1.AfgangStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstStedNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.AnkomstStedColumn)
+        End Function
+
+        Public Sub SetAnkomstStedNull()
+            Me(Me.tablePeriodeTureBilag1.AnkomstStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschDistanceNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.chDistanceColumn)
+        End Function
+
+        Public Sub SetchDistanceNull()
+            Me(Me.tablePeriodeTureBilag1.chDistanceColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschPrisNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.chPrisColumn)
+        End Function
+
+        Public Sub SetchPrisNull()
+            Me(Me.tablePeriodeTureBilag1.chPrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschFlexNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.chFlexColumn)
+        End Function
+
+        Public Sub SetchFlexNull()
+            Me(Me.tablePeriodeTureBilag1.chFlexColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDatoNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.DatoColumn)
+        End Function
+
+        Public Sub SetDatoNull()
+            Me(Me.tablePeriodeTureBilag1.DatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsChaufforNavnNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.ChaufforNavnColumn)
+        End Function
+
+        Public Function IsVognNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.VognColumn)
+        End Function
+
+        Public Sub SetVognNull()
+            Me(Me.tablePeriodeTureBilag1.VognColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsChaufforSatsNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.ChaufforSatsColumn)
+        End Function
+
+        Public Function IsBeregnetTidNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.BeregnetTidColumn)
+        End Function
+
+        Public Sub SetBeregnetTidNull()
+            Me(Me.tablePeriodeTureBilag1.BeregnetTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsChaufforPrisKodeNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.ChaufforPrisKodeColumn)
+        End Function
+
+        Public Function IschFlexBrugerBetalingNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.chFlexBrugerBetalingColumn)
+        End Function
+
+        Public Sub SetchFlexBrugerBetalingNull()
+            Me(Me.tablePeriodeTureBilag1.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisKodeNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.PrisKodeColumn)
+        End Function
+
+        Public Function IsRekvirentIdentNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTureBilag1.RekvirentIdentColumn)
+        End Function
+
+        Public Sub SetRekvirentIdentNull()
+            Me(Me.tablePeriodeTureBilag1.RekvirentIdentColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class BilagPeriodePassagerRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableBilagPeriodePassager As BilagPeriodePassagerDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableBilagPeriodePassager = CType(Me.Table,BilagPeriodePassagerDataTable)
+        End Sub
+
+        Public Property KundeNavn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableBilagPeriodePassager.KundeNavnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KundeNavn' in table 'BilagPeriodePassager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBilagPeriodePassager.KundeNavnColumn) = value
+            End Set
+        End Property
+
+        Public Property Afgangsted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableBilagPeriodePassager.AfgangstedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Afgangsted' in table 'BilagPeriodePassager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBilagPeriodePassager.AfgangstedColumn) = value
+            End Set
+        End Property
+
+        Public Property AnkomstSted() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableBilagPeriodePassager.AnkomstStedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AnkomstSted' in table 'BilagPeriodePassager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBilagPeriodePassager.AnkomstStedColumn) = value
+            End Set
+        End Property
+
+        Public Property Pris() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableBilagPeriodePassager.PrisColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pris' in table 'BilagPeriodePassager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBilagPeriodePassager.PrisColumn) = value
+            End Set
+        End Property
+
+        Public Property PassagerID() As Long
+            Get
+                Return CType(Me(Me.tableBilagPeriodePassager.PassagerIDColumn),Long)
+            End Get
+            Set
+                Me(Me.tableBilagPeriodePassager.PassagerIDColumn) = value
+            End Set
+        End Property
+
+        Public Property KundeNummer() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableBilagPeriodePassager.KundeNummerColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KundeNummer' in table 'BilagPeriodePassager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBilagPeriodePassager.KundeNummerColumn) = value
+            End Set
+        End Property
+
+        Public Property Dato() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableBilagPeriodePassager.DatoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dato' in table 'BilagPeriodePassager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBilagPeriodePassager.DatoColumn) = value
+            End Set
+        End Property
+
+        Public Property KommuneNr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableBilagPeriodePassager.KommuneNrColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KommuneNr' in table 'BilagPeriodePassager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBilagPeriodePassager.KommuneNrColumn) = value
+            End Set
+        End Property
+
+        Public Property Opdeling() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableBilagPeriodePassager.OpdelingColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Opdeling' in table 'BilagPeriodePassager' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBilagPeriodePassager.OpdelingColumn) = value
+            End Set
+        End Property
+
+        Public Function IsKundeNavnNull() As Boolean
+            Return Me.IsNull(Me.tableBilagPeriodePassager.KundeNavnColumn)
+        End Function
+
+        Public Sub SetKundeNavnNull()
+            Me(Me.tableBilagPeriodePassager.KundeNavnColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAfgangstedNull() As Boolean
+            Return Me.IsNull(Me.tableBilagPeriodePassager.AfgangstedColumn)
+        End Function
+
+        Public Sub SetAfgangstedNull()
+            Me(Me.tableBilagPeriodePassager.AfgangstedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstStedNull() As Boolean
+            Return Me.IsNull(Me.tableBilagPeriodePassager.AnkomstStedColumn)
+        End Function
+
+        Public Sub SetAnkomstStedNull()
+            Me(Me.tableBilagPeriodePassager.AnkomstStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisNull() As Boolean
+            Return Me.IsNull(Me.tableBilagPeriodePassager.PrisColumn)
+        End Function
+
+        Public Sub SetPrisNull()
+            Me(Me.tableBilagPeriodePassager.PrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKundeNummerNull() As Boolean
+            Return Me.IsNull(Me.tableBilagPeriodePassager.KundeNummerColumn)
+        End Function
+
+        Public Sub SetKundeNummerNull()
+            Me(Me.tableBilagPeriodePassager.KundeNummerColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDatoNull() As Boolean
+            Return Me.IsNull(Me.tableBilagPeriodePassager.DatoColumn)
+        End Function
+
+        Public Sub SetDatoNull()
+            Me(Me.tableBilagPeriodePassager.DatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsKommuneNrNull() As Boolean
+            Return Me.IsNull(Me.tableBilagPeriodePassager.KommuneNrColumn)
+        End Function
+
+        Public Sub SetKommuneNrNull()
+            Me(Me.tableBilagPeriodePassager.KommuneNrColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class PeriodeTureRow
+        Public Function IsDatoNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTure.DatoColumn)
+        End Function
+
+        Public Sub SetDatoNull()
+            Me(Me.tablePeriodeTure.DatoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAfgangStedNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTure.AfgangStedColumn)
+        End Function
+
+        Public Sub SetAfgangStedNull()
+            Me(Me.tablePeriodeTure.AfgangStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAnkomstStedNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTure.AnkomstStedColumn)
+        End Function
+
+        Public Sub SetAnkomstStedNull()
+            Me(Me.tablePeriodeTure.AnkomstStedColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschDistanceNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTure.chDistanceColumn)
+        End Function
+
+        Public Sub SetchDistanceNull()
+            Me(Me.tablePeriodeTure.chDistanceColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschPrisNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTure.chPrisColumn)
+        End Function
+
+        Public Sub SetchPrisNull()
+            Me(Me.tablePeriodeTure.chPrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschPrisTypeNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTure.chPrisTypeColumn)
+        End Function
+
+        Public Sub SetchPrisTypeNull()
+            Me(Me.tablePeriodeTure.chPrisTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschFlexNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTure.chFlexColumn)
+        End Function
+
+        Public Sub SetchFlexNull()
+            Me(Me.tablePeriodeTure.chFlexColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IschFlexBrugerBetalingNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTure.chFlexBrugerBetalingColumn)
+        End Function
+
+        Public Sub SetchFlexBrugerBetalingNull()
+            Me(Me.tablePeriodeTure.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisKodeNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTure.PrisKodeColumn)
+        End Function
+
+        Public Function IsSatstypeNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTure.SatstypeColumn)
+        End Function
+
+        Public Sub SetSatstypeNull()
+            Me(Me.tablePeriodeTure.SatstypeColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisKodeIDNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTure.PrisKodeIDColumn)
+        End Function
+
+        Public Function IsBeregnetTidNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTure.BeregnetTidColumn)
+        End Function
+
+        Public Sub SetBeregnetTidNull()
+            Me(Me.tablePeriodeTure.BeregnetTidColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrisNull() As Boolean
+            Return Me.IsNull(Me.tablePeriodeTure.PrisColumn)
+        End Function
+
+        Public Sub SetPrisNull()
+            Me(Me.tablePeriodeTure.PrisColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class PeriodeTureBilagRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As PeriodeTureBilagRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As PeriodeTureBilagRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As PeriodeTureBilagRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class PeriodeTureBilag1RowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As PeriodeTureBilag1Row
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As PeriodeTureBilag1Row, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As PeriodeTureBilag1Row
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class BilagPeriodePassagerRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As BilagPeriodePassagerRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As BilagPeriodePassagerRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As BilagPeriodePassagerRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

@@ -96,18 +96,6 @@ Partial Public Class dsSatser
         MyBase.Tables.Add(Me.tableDagsSatser)
     End Sub
 
-    Private Function ShouldSerializeSatsTyper() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeSatser() As Boolean
-        Return false
-    End Function
-
-    Private Function ShouldSerializeDagsSatser() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -120,12 +108,6 @@ Partial Public Class dsSatser
             Me.InitVars
         End If
     End Sub
-
-    Public Delegate Sub SatsTyperRowChangeEventHandler(ByVal sender As Object, ByVal e As SatsTyperRowChangeEvent)
-
-    Public Delegate Sub SatserRowChangeEventHandler(ByVal sender As Object, ByVal e As SatserRowChangeEvent)
-
-    Public Delegate Sub DagsSatserRowChangeEventHandler(ByVal sender As Object, ByVal e As DagsSatserRowChangeEvent)
 
     '''<summary>
     '''Represents the strongly named DataTable class.
@@ -145,22 +127,6 @@ Partial Public Class dsSatser
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property SatsTypeIDColumn() As Global.System.Data.DataColumn
@@ -194,25 +160,9 @@ Partial Public Class dsSatser
             End Get
         End Property
 
-        Public Event SatsTyperRowChanging As SatsTyperRowChangeEventHandler
-
-        Public Event SatsTyperRowChanged As SatsTyperRowChangeEventHandler
-
-        Public Event SatsTyperRowDeleting As SatsTyperRowChangeEventHandler
-
-        Public Event SatsTyperRowDeleted As SatsTyperRowChangeEventHandler
-
         Public Overloads Sub AddSatsTyperRow(ByVal row As SatsTyperRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddSatsTyperRow(ByVal Satstype As String, ByVal SatsTypeGruppe As String) As SatsTyperRow
-            Dim rowSatsTyperRow As SatsTyperRow = CType(Me.NewRow,SatsTyperRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Satstype, SatsTypeGruppe}
-            rowSatsTyperRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowSatsTyperRow)
-            Return rowSatsTyperRow
-        End Function
 
         Public Function FindBySatsTypeID(ByVal SatsTypeID As Integer) As SatsTyperRow
             Return CType(Me.Rows.Find(New Object() {SatsTypeID}),SatsTyperRow)
@@ -264,30 +214,6 @@ Partial Public Class dsSatser
             Return GetType(SatsTyperRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent SatsTyperRowChanged(Me, New SatsTyperRowChangeEvent(CType(e.Row,SatsTyperRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent SatsTyperRowChanging(Me, New SatsTyperRowChangeEvent(CType(e.Row,SatsTyperRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent SatsTyperRowDeleted(Me, New SatsTyperRowChangeEvent(CType(e.Row,SatsTyperRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent SatsTyperRowDeleting(Me, New SatsTyperRowChangeEvent(CType(e.Row,SatsTyperRow), e.Action))
-        End Sub
-
-        Public Sub RemoveSatsTyperRow(ByVal row As SatsTyperRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     '''<summary>
@@ -312,22 +238,6 @@ Partial Public Class dsSatser
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property SatsIDColumn() As Global.System.Data.DataColumn
@@ -373,25 +283,9 @@ Partial Public Class dsSatser
             End Get
         End Property
 
-        Public Event SatserRowChanging As SatserRowChangeEventHandler
-
-        Public Event SatserRowChanged As SatserRowChangeEventHandler
-
-        Public Event SatserRowDeleting As SatserRowChangeEventHandler
-
-        Public Event SatserRowDeleted As SatserRowChangeEventHandler
-
         Public Overloads Sub AddSatserRow(ByVal row As SatserRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddSatserRow(ByVal SatsType As Integer, ByVal Fra As Date, ByVal Til As Date, ByVal Sats As Decimal) As SatserRow
-            Dim rowSatserRow As SatserRow = CType(Me.NewRow,SatserRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, SatsType, Fra, Til, Sats}
-            rowSatserRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowSatserRow)
-            Return rowSatserRow
-        End Function
 
         Public Function FindBySatsID(ByVal SatsID As Integer) As SatserRow
             Return CType(Me.Rows.Find(New Object() {SatsID}),SatserRow)
@@ -447,30 +341,6 @@ Partial Public Class dsSatser
             Return GetType(SatserRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent SatserRowChanged(Me, New SatserRowChangeEvent(CType(e.Row,SatserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent SatserRowChanging(Me, New SatserRowChangeEvent(CType(e.Row,SatserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent SatserRowDeleted(Me, New SatserRowChangeEvent(CType(e.Row,SatserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent SatserRowDeleting(Me, New SatserRowChangeEvent(CType(e.Row,SatserRow), e.Action))
-        End Sub
-
-        Public Sub RemoveSatserRow(ByVal row As SatserRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     '''<summary>
@@ -491,22 +361,6 @@ Partial Public Class dsSatser
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property SatsIDColumn() As Global.System.Data.DataColumn
@@ -540,26 +394,6 @@ Partial Public Class dsSatser
             End Get
         End Property
 
-        Public Event DagsSatserRowChanging As DagsSatserRowChangeEventHandler
-
-        Public Event DagsSatserRowChanged As DagsSatserRowChangeEventHandler
-
-        Public Event DagsSatserRowDeleting As DagsSatserRowChangeEventHandler
-
-        Public Event DagsSatserRowDeleted As DagsSatserRowChangeEventHandler
-
-        Public Overloads Sub AddDagsSatserRow(ByVal row As DagsSatserRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddDagsSatserRow(ByVal SatsID As Integer, ByVal SatsType As Integer, ByVal Sats As Decimal) As DagsSatserRow
-            Dim rowDagsSatserRow As DagsSatserRow = CType(Me.NewRow,DagsSatserRow)
-            Dim columnValuesArray() As Object = New Object() {SatsID, SatsType, Sats}
-            rowDagsSatserRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowDagsSatserRow)
-            Return rowDagsSatserRow
-        End Function
-
         Public Function FindBySatsID(ByVal SatsID As Integer) As DagsSatserRow
             Return CType(Me.Rows.Find(New Object() {SatsID}),DagsSatserRow)
         End Function
@@ -592,10 +426,6 @@ Partial Public Class dsSatser
             Me.columnSatsID.Unique = true
         End Sub
 
-        Public Function NewDagsSatserRow() As DagsSatserRow
-            Return CType(Me.NewRow,DagsSatserRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New DagsSatserRow(builder)
         End Function
@@ -603,30 +433,6 @@ Partial Public Class dsSatser
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(DagsSatserRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent DagsSatserRowChanged(Me, New DagsSatserRowChangeEvent(CType(e.Row,DagsSatserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent DagsSatserRowChanging(Me, New DagsSatserRowChangeEvent(CType(e.Row,DagsSatserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent DagsSatserRowDeleted(Me, New DagsSatserRowChangeEvent(CType(e.Row,DagsSatserRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent DagsSatserRowDeleting(Me, New DagsSatserRowChangeEvent(CType(e.Row,DagsSatserRow), e.Action))
-        End Sub
-
-        Public Sub RemoveDagsSatserRow(ByVal row As DagsSatserRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -684,14 +490,6 @@ Partial Public Class dsSatser
 
         Public Sub SetSatstypeNull()
             Me(Me.tableSatsTyper.SatstypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSatsTypeGruppeNull() As Boolean
-            Return Me.IsNull(Me.tableSatsTyper.SatsTypeGruppeColumn)
-        End Function
-
-        Public Sub SetSatsTypeGruppeNull()
-            Me(Me.tableSatsTyper.SatsTypeGruppeColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -778,28 +576,8 @@ Partial Public Class dsSatser
             Me(Me.tableSatser.SatsTypeColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsFraNull() As Boolean
-            Return Me.IsNull(Me.tableSatser.FraColumn)
-        End Function
-
-        Public Sub SetFraNull()
-            Me(Me.tableSatser.FraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTilNull() As Boolean
-            Return Me.IsNull(Me.tableSatser.TilColumn)
-        End Function
-
         Public Sub SetTilNull()
             Me(Me.tableSatser.TilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSatsNull() As Boolean
-            Return Me.IsNull(Me.tableSatser.SatsColumn)
-        End Function
-
-        Public Sub SetSatsNull()
-            Me(Me.tableSatser.SatsColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -860,101 +638,6 @@ Partial Public Class dsSatser
             Me(Me.tableDagsSatser.SatsTypeColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsSatsNull() As Boolean
-            Return Me.IsNull(Me.tableDagsSatser.SatsColumn)
-        End Function
-
-        Public Sub SetSatsNull()
-            Me(Me.tableDagsSatser.SatsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class SatsTyperRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As SatsTyperRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As SatsTyperRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As SatsTyperRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class SatserRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As SatserRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As SatserRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As SatserRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    Public Class DagsSatserRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As DagsSatserRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As DagsSatserRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As DagsSatserRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -5,7 +5,7 @@ Partial Public Class formKundeKort
     ''' Every adapter gets the configured connection string before any Fill runs. This form's
     ''' adapters do not rely on a connection set at design time.
     ''' </summary>
-    Private Sub formKundeKort_Load(sender As Object, e As EventArgs)
+    Private Sub formKundeKort_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.KommunerTableAdapter.Connection.ConnectionString = rdSettings.Settings.rdConnStr
         Me.RekvirentTableAdapter.Connection.ConnectionString = rdSettings.Settings.rdConnStr
         Me.KunderTableAdapter.Connection.ConnectionString = rdSettings.Settings.rdConnStr
@@ -21,7 +21,7 @@ Partial Public Class formKundeKort
         End If
         Me.BindingSource1.Position = Me.BindingSource1.Find("KundeID", currKundeID)
     End Sub
-    Private Sub formKundeKort_Activated(sender As Object, e As EventArgs)
+    Private Sub formKundeKort_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' The window is reset to one week back and three weeks ahead every time the form is
         ' activated, so dates the user picked are replaced when they return to the form.
         KalenderFra.Value = Today.AddDays(-7)

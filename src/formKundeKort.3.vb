@@ -9,6 +9,7 @@ Partial Public Class formKundeKort
     ''' Shared, so every instance of the form sees the same value.
     ''' </summary>
     Public Shared currPassagerID As Long
+    Public Shared currKundeID As Long
 
     Private Sub btnSletKunde_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSletKunde.Click
         If Not Kunde Is Nothing Then

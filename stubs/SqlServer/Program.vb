@@ -1,20 +1,32 @@
+' Stand-in for SQL Server: a TDS 7.4 listener on 127.0.0.1 that hands every statement to SQLite, one SQLite file per
+' catalog in --data, created on first use from <catalog>.sql in --schema.
+' Usage: SqlServer [--port N (default 1433; 0 = any free port)] [--data DIR] [--schema DIR]
+Imports System.Globalization
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading
+
 Module Program
-    Sub Main()
-        Using c As New SqliteConnection("Data Source=:memory:")
-            c.Open()
-            Dim cmd = c.CreateCommand()
-            cmd.CommandText = "CREATE TABLE t(ID INTEGER PRIMARY KEY AUTOINCREMENT, n nvarchar(50) COLLATE NOCASE, p decimal(10,2), d datetime, ts timestamp DEFAULT (randomblob(8)));INSERT INTO t(n,p,d) VALUES('a',1.5,'2026-01-01 00:00:00.000')"
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = "SELECT t.ID, t.n AS Navn, t.p, t.d, t.ts, COUNT(*) AS c, (SELECT n FROM t AS q) AS sub FROM t AS x JOIN t ON x.ID=t.ID"
-            Dim sw = Diagnostics.Stopwatch.StartNew()
-            Using r = cmd.ExecuteReader()
-                Dim st = r.GetSchemaTable()
-                For Each row As Data.DataRow In st.Rows
-                    Console.WriteLine($"{row("ColumnName")} base={row("BaseTableName")}.{row("BaseColumnName")} type={row("DataTypeName")} {r.GetDataTypeName(CInt(row("ColumnOrdinal")))}")
-                Next
-            End Using
-            Console.WriteLine(sw.ElapsedMilliseconds)
-            Console.WriteLine(SQLitePCL.raw.sqlite3_libversion().utf8_to_string())
-        End Using
-    End Sub
+    Function Main(args As String()) As Integer
+        Dim opt As New Dictionary(Of String, String) From {{"--port", "1433"}, {"--data", "data"}, {"--schema", "."}}
+        For i = 0 To args.Length - 2 Step 2
+            opt(args(i)) = args(i + 1)
+        Next
+        CultureInfo.DefaultThreadCurrentCulture = CultureInfo.InvariantCulture
+        CultureInfo.CurrentCulture = CultureInfo.InvariantCulture
+        Encoding.RegisterProvider(CodePagesEncodingProvider.Instance)
+        Directory.CreateDirectory(opt("--data"))
+        Dim catalogs As New Catalogs(opt("--data"), opt("--schema"))
+        Dim listener As New TcpListener(IPAddress.Loopback, CInt(opt("--port")))
+        listener.Start()
+        Console.WriteLine($"listening on 127.0.0.1:{CType(listener.LocalEndpoint, IPEndPoint).Port}")
+        Console.Out.Flush()
+        Do
+            Dim client = listener.AcceptTcpClient()
+            client.NoDelay = True
+            Dim conn As New TdsConnection(client, catalogs)
+            Dim t As New Thread(AddressOf conn.Run) With {.IsBackground = True}
+            t.Start()
+        Loop
+    End Function
 End Module

@@ -1,0 +1,343 @@
+﻿Option Strict Off
+Option Explicit On
+
+Namespace dsUgePlanTableAdapters
+    
+    '''<summary>
+    '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _updateOrder As UpdateOrderOption
+        
+        Private _korePlanTableAdapter As KorePlanTableAdapter
+        
+        Private _korePlanPassagerTableAdapter As KorePlanPassagerTableAdapter
+        
+        Private _korePlanPassagerEditTableAdapter As KorePlanPassagerEditTableAdapter
+        
+        Private _laastePassagererTableAdapter As LaastePassagererTableAdapter
+        
+        Private _backupDataSetBeforeUpdate As Boolean
+        
+        Private _connection As Global.System.Data.IDbConnection
+        
+        Public Property UpdateOrder() As UpdateOrderOption
+            Get
+                Return Me._updateOrder
+            End Get
+            Set
+                Me._updateOrder = value
+            End Set
+        End Property
+        
+        Public Property KorePlanTableAdapter() As KorePlanTableAdapter
+            Get
+                Return Me._korePlanTableAdapter
+            End Get
+            Set
+                Me._korePlanTableAdapter = value
+            End Set
+        End Property
+        
+        Public Property KorePlanPassagerTableAdapter() As KorePlanPassagerTableAdapter
+            Get
+                Return Me._korePlanPassagerTableAdapter
+            End Get
+            Set
+                Me._korePlanPassagerTableAdapter = value
+            End Set
+        End Property
+        
+        Public Property KorePlanPassagerEditTableAdapter() As KorePlanPassagerEditTableAdapter
+            Get
+                Return Me._korePlanPassagerEditTableAdapter
+            End Get
+            Set
+                Me._korePlanPassagerEditTableAdapter = value
+            End Set
+        End Property
+        
+        Public Property LaastePassagererTableAdapter() As LaastePassagererTableAdapter
+            Get
+                Return Me._laastePassagererTableAdapter
+            End Get
+            Set
+                Me._laastePassagererTableAdapter = value
+            End Set
+        End Property
+        
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+            Get
+                Return Me._backupDataSetBeforeUpdate
+            End Get
+            Set
+                Me._backupDataSetBeforeUpdate = value
+            End Set
+        End Property
+        
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public Property Connection() As Global.System.Data.IDbConnection
+            Get
+                If (Not (Me._connection) Is Nothing) Then
+                    Return Me._connection
+                End If
+                If ((Not (Me._korePlanTableAdapter) Is Nothing)  _
+                        AndAlso (Not (Me._korePlanTableAdapter.Connection) Is Nothing)) Then
+                    Return Me._korePlanTableAdapter.Connection
+                End If
+                If ((Not (Me._korePlanPassagerTableAdapter) Is Nothing)  _
+                        AndAlso (Not (Me._korePlanPassagerTableAdapter.Connection) Is Nothing)) Then
+                    Return Me._korePlanPassagerTableAdapter.Connection
+                End If
+                If ((Not (Me._korePlanPassagerEditTableAdapter) Is Nothing)  _
+                        AndAlso (Not (Me._korePlanPassagerEditTableAdapter.Connection) Is Nothing)) Then
+                    Return Me._korePlanPassagerEditTableAdapter.Connection
+                End If
+                If ((Not (Me._laastePassagererTableAdapter) Is Nothing)  _
+                        AndAlso (Not (Me._laastePassagererTableAdapter.Connection) Is Nothing)) Then
+                    Return Me._laastePassagererTableAdapter.Connection
+                End If
+                Return Nothing
+            End Get
+            Set
+                Me._connection = value
+            End Set
+        End Property
+        
+        Private Function UpdateUpdatedRows(ByVal dataSet As dsUgePlan, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
+            Dim result As Integer = 0
+            If (Not (Me._korePlanTableAdapter) Is Nothing) Then
+                Dim rows() As Global.System.Data.DataRow = dataSet.Tables("KorePlan").Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                If ((Not (rows) Is Nothing)  _
+                        AndAlso (0 < rows.Length)) Then
+                    result = (result + Me._korePlanTableAdapter.Update(rows))
+                    allChangedRows.AddRange(rows)
+                End If
+            End If
+            If (Not (Me._korePlanPassagerTableAdapter) Is Nothing) Then
+                Dim rows() As Global.System.Data.DataRow = dataSet.Tables("KorePlanPassager").Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                If ((Not (rows) Is Nothing)  _
+                        AndAlso (0 < rows.Length)) Then
+                    result = (result + Me._korePlanPassagerTableAdapter.Update(rows))
+                    allChangedRows.AddRange(rows)
+                End If
+            End If
+            If (Not (Me._korePlanPassagerEditTableAdapter) Is Nothing) Then
+                Dim rows() As Global.System.Data.DataRow = dataSet.Tables("KorePlanPassagerEdit").Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                If ((Not (rows) Is Nothing)  _
+                        AndAlso (0 < rows.Length)) Then
+                    result = (result + Me._korePlanPassagerEditTableAdapter.Update(rows))
+                    allChangedRows.AddRange(rows)
+                End If
+            End If
+            If (Not (Me._laastePassagererTableAdapter) Is Nothing) Then
+                Dim rows() As Global.System.Data.DataRow = dataSet.Tables("LaastePassagerer").Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                If ((Not (rows) Is Nothing)  _
+                        AndAlso (0 < rows.Length)) Then
+                    result = (result + Me._laastePassagererTableAdapter.Update(rows))
+                    allChangedRows.AddRange(rows)
+                End If
+            End If
+            Return result
+        End Function
+        
+        Private Function UpdateInsertedRows(ByVal dataSet As dsUgePlan, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
+            Dim result As Integer = 0
+            If (Not (Me._korePlanTableAdapter) Is Nothing) Then
+                Dim rows() As Global.System.Data.DataRow = dataSet.Tables("KorePlan").Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
+                If ((Not (rows) Is Nothing)  _
+                        AndAlso (0 < rows.Length)) Then
+                    result = (result + Me._korePlanTableAdapter.Update(rows))
+                    allChangedRows.AddRange(rows)
+                End If
+            End If
+            If (Not (Me._korePlanPassagerTableAdapter) Is Nothing) Then
+                Dim rows() As Global.System.Data.DataRow = dataSet.Tables("KorePlanPassager").Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
+                If ((Not (rows) Is Nothing)  _
+                        AndAlso (0 < rows.Length)) Then
+                    result = (result + Me._korePlanPassagerTableAdapter.Update(rows))
+                    allChangedRows.AddRange(rows)
+                End If
+            End If
+            If (Not (Me._korePlanPassagerEditTableAdapter) Is Nothing) Then
+                Dim rows() As Global.System.Data.DataRow = dataSet.Tables("KorePlanPassagerEdit").Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
+                If ((Not (rows) Is Nothing)  _
+                        AndAlso (0 < rows.Length)) Then
+                    result = (result + Me._korePlanPassagerEditTableAdapter.Update(rows))
+                    allChangedRows.AddRange(rows)
+                End If
+            End If
+            If (Not (Me._laastePassagererTableAdapter) Is Nothing) Then
+                Dim rows() As Global.System.Data.DataRow = dataSet.Tables("LaastePassagerer").Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
+                If ((Not (rows) Is Nothing)  _
+                        AndAlso (0 < rows.Length)) Then
+                    result = (result + Me._laastePassagererTableAdapter.Update(rows))
+                    allChangedRows.AddRange(rows)
+                End If
+            End If
+            Return result
+        End Function
+        
+        Private Function UpdateDeletedRows(ByVal dataSet As dsUgePlan, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
+            Dim result As Integer = 0
+            If (Not (Me._laastePassagererTableAdapter) Is Nothing) Then
+                Dim rows() As Global.System.Data.DataRow = dataSet.Tables("LaastePassagerer").Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+                If ((Not (rows) Is Nothing)  _
+                        AndAlso (0 < rows.Length)) Then
+                    result = (result + Me._laastePassagererTableAdapter.Update(rows))
+                    allChangedRows.AddRange(rows)
+                End If
+            End If
+            If (Not (Me._korePlanPassagerEditTableAdapter) Is Nothing) Then
+                Dim rows() As Global.System.Data.DataRow = dataSet.Tables("KorePlanPassagerEdit").Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+                If ((Not (rows) Is Nothing)  _
+                        AndAlso (0 < rows.Length)) Then
+                    result = (result + Me._korePlanPassagerEditTableAdapter.Update(rows))
+                    allChangedRows.AddRange(rows)
+                End If
+            End If
+            If (Not (Me._korePlanPassagerTableAdapter) Is Nothing) Then
+                Dim rows() As Global.System.Data.DataRow = dataSet.Tables("KorePlanPassager").Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+                If ((Not (rows) Is Nothing)  _
+                        AndAlso (0 < rows.Length)) Then
+                    result = (result + Me._korePlanPassagerTableAdapter.Update(rows))
+                    allChangedRows.AddRange(rows)
+                End If
+            End If
+            If (Not (Me._korePlanTableAdapter) Is Nothing) Then
+                Dim rows() As Global.System.Data.DataRow = dataSet.Tables("KorePlan").Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+                If ((Not (rows) Is Nothing)  _
+                        AndAlso (0 < rows.Length)) Then
+                    result = (result + Me._korePlanTableAdapter.Update(rows))
+                    allChangedRows.AddRange(rows)
+                End If
+            End If
+            Return result
+        End Function
+        
+        Public Overridable Function UpdateAll(ByVal dataSet As dsUgePlan) As Integer
+            If (dataSet Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("dataSet")
+            End If
+            If (dataSet.HasChanges = false) Then
+                Return 0
+            End If
+            Dim workConnection As Global.System.Data.IDbConnection = Me.Connection
+            If (workConnection Is Nothing) Then
+                Throw New Global.System.ApplicationException("TableAdapterManager contains no connection information. Set each TableAdapterManager TableAdapter property to a valid TableAdapter instance.")
+            End If
+            Dim workConnOpened As Boolean = false
+            If ((workConnection.State And Global.System.Data.ConnectionState.Broken)  _
+                    = Global.System.Data.ConnectionState.Broken) Then
+                workConnection.Close
+            End If
+            If (workConnection.State = Global.System.Data.ConnectionState.Closed) Then
+                workConnection.Open
+                workConnOpened = true
+            End If
+            Dim workTransaction As Global.System.Data.IDbTransaction = workConnection.BeginTransaction
+            Dim revertConnections As Global.System.Collections.Generic.Dictionary(Of Object, Global.System.Data.IDbConnection) = New Global.System.Collections.Generic.Dictionary(Of Object, Global.System.Data.IDbConnection)()
+            Dim adaptersWithAcceptChangesDuringUpdate As Global.System.Collections.Generic.List(Of Global.System.Data.Common.DataAdapter) = New Global.System.Collections.Generic.List(Of Global.System.Data.Common.DataAdapter)()
+            Dim result As Integer = 0
+            Dim backupDataSet As Global.System.Data.DataSet = Nothing
+            If Me.BackupDataSetBeforeUpdate Then
+                backupDataSet = New Global.System.Data.DataSet()
+                backupDataSet.Merge(dataSet)
+            End If
+            Try 
+                If (Not (Me._korePlanTableAdapter) Is Nothing) Then
+                    revertConnections.Add(Me._korePlanTableAdapter, Me._korePlanTableAdapter.Connection)
+                    Me._korePlanTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
+                    Me._korePlanTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
+                    If Me._korePlanTableAdapter.Adapter.AcceptChangesDuringUpdate Then
+                        Me._korePlanTableAdapter.Adapter.AcceptChangesDuringUpdate = false
+                        adaptersWithAcceptChangesDuringUpdate.Add(Me._korePlanTableAdapter.Adapter)
+                    End If
+                End If
+                If (Not (Me._korePlanPassagerTableAdapter) Is Nothing) Then
+                    revertConnections.Add(Me._korePlanPassagerTableAdapter, Me._korePlanPassagerTableAdapter.Connection)
+                    Me._korePlanPassagerTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
+                    Me._korePlanPassagerTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
+                    If Me._korePlanPassagerTableAdapter.Adapter.AcceptChangesDuringUpdate Then
+                        Me._korePlanPassagerTableAdapter.Adapter.AcceptChangesDuringUpdate = false
+                        adaptersWithAcceptChangesDuringUpdate.Add(Me._korePlanPassagerTableAdapter.Adapter)
+                    End If
+                End If
+                If (Not (Me._korePlanPassagerEditTableAdapter) Is Nothing) Then
+                    revertConnections.Add(Me._korePlanPassagerEditTableAdapter, Me._korePlanPassagerEditTableAdapter.Connection)
+                    Me._korePlanPassagerEditTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
+                    Me._korePlanPassagerEditTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
+                    If Me._korePlanPassagerEditTableAdapter.Adapter.AcceptChangesDuringUpdate Then
+                        Me._korePlanPassagerEditTableAdapter.Adapter.AcceptChangesDuringUpdate = false
+                        adaptersWithAcceptChangesDuringUpdate.Add(Me._korePlanPassagerEditTableAdapter.Adapter)
+                    End If
+                End If
+                If (Not (Me._laastePassagererTableAdapter) Is Nothing) Then
+                    revertConnections.Add(Me._laastePassagererTableAdapter, Me._laastePassagererTableAdapter.Connection)
+                    Me._laastePassagererTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
+                    Me._laastePassagererTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
+                    If Me._laastePassagererTableAdapter.Adapter.AcceptChangesDuringUpdate Then
+                        Me._laastePassagererTableAdapter.Adapter.AcceptChangesDuringUpdate = false
+                        adaptersWithAcceptChangesDuringUpdate.Add(Me._laastePassagererTableAdapter.Adapter)
+                    End If
+                End If
+                Dim allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow) = New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
+                If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
+                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows))
+                    result = (result + Me.UpdateInsertedRows(dataSet, allChangedRows))
+                Else
+                    result = (result + Me.UpdateInsertedRows(dataSet, allChangedRows))
+                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows))
+                End If
+                result = (result + Me.UpdateDeletedRows(dataSet, allChangedRows))
+                workTransaction.Commit
+                For Each row As Global.System.Data.DataRow In allChangedRows
+                    row.AcceptChanges
+                Next
+            Catch ex As Global.System.Exception
+                workTransaction.Rollback
+                If Me.BackupDataSetBeforeUpdate Then
+                    dataSet.Clear
+                    dataSet.Merge(backupDataSet)
+                End If
+                Throw ex
+            Finally
+                If workConnOpened Then
+                    workConnection.Close
+                End If
+                If (Not (Me._korePlanTableAdapter) Is Nothing) Then
+                    Me._korePlanTableAdapter.Connection = CType(revertConnections(Me._korePlanTableAdapter),Global.System.Data.SqlClient.SqlConnection)
+                    Me._korePlanTableAdapter.Transaction = Nothing
+                End If
+                If (Not (Me._korePlanPassagerTableAdapter) Is Nothing) Then
+                    Me._korePlanPassagerTableAdapter.Connection = CType(revertConnections(Me._korePlanPassagerTableAdapter),Global.System.Data.SqlClient.SqlConnection)
+                    Me._korePlanPassagerTableAdapter.Transaction = Nothing
+                End If
+                If (Not (Me._korePlanPassagerEditTableAdapter) Is Nothing) Then
+                    Me._korePlanPassagerEditTableAdapter.Connection = CType(revertConnections(Me._korePlanPassagerEditTableAdapter),Global.System.Data.SqlClient.SqlConnection)
+                    Me._korePlanPassagerEditTableAdapter.Transaction = Nothing
+                End If
+                If (Not (Me._laastePassagererTableAdapter) Is Nothing) Then
+                    Me._laastePassagererTableAdapter.Connection = CType(revertConnections(Me._laastePassagererTableAdapter),Global.System.Data.SqlClient.SqlConnection)
+                    Me._laastePassagererTableAdapter.Transaction = Nothing
+                End If
+                For Each adapter As Global.System.Data.Common.DataAdapter In adaptersWithAcceptChangesDuringUpdate
+                    adapter.AcceptChangesDuringUpdate = true
+                Next
+            End Try
+            Return result
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            InsertUpdateDelete = 0
+            UpdateInsertDelete = 1
+        End Enum
+    End Class
+End Namespace

@@ -1,0 +1,215 @@
+' Stand-in for SQL Server: one SQLite file per catalog, created on first use from <schema dir>/<catalog>.sql,
+' and the T-SQL built-in functions that the program's SQL calls, registered on every SQLite connection.
+Imports System.Globalization
+
+Public Class Catalogs
+    ReadOnly dataDir, schemaDir As String
+    ReadOnly loaded As New Dictionary(Of String, Db)(StringComparer.OrdinalIgnoreCase)
+
+    Sub New(dataDir As String, schemaDir As String)
+        Me.dataDir = dataDir : Me.schemaDir = schemaDir
+    End Sub
+
+    ''' <summary>The catalog's database, created from its schema file the first time; Nothing when there is no such catalog.</summary>
+    Function GetDb(name As String) As Db
+        SyncLock loaded
+            Dim db As Db = Nothing
+            If loaded.TryGetValue(name, db) Then Return db
+            Dim script = If(Directory.Exists(schemaDir), Directory.GetFiles(schemaDir, "*.sql").FirstOrDefault(
+                Function(f) Path.GetFileNameWithoutExtension(f).Equals(name, StringComparison.OrdinalIgnoreCase)), Nothing)
+            db = New Db With {.Name = name, .File = Path.Combine(dataDir, name & ".db")}
+            If script Is Nothing AndAlso Not File.Exists(db.File) Then Return Nothing
+            If script IsNot Nothing Then
+                Dim stmts = SqlTranslate.Translate(File.ReadAllText(script), db.Schema)
+                If Not File.Exists(db.File) Then db.Create(stmts)
+            End If
+            loaded(name) = db
+            Return db
+        End SyncLock
+    End Function
+End Class
+
+Public Class Db
+    Public Name As String, File As String
+    Public ReadOnly Schema As New Schema
+
+    Function Open() As SqliteConnection
+        Dim c = Connect(File)
+        Exec(c, "PRAGMA foreign_keys = ON; PRAGMA journal_mode = WAL")
+        Return c
+    End Function
+
+    Sub Create(stmts As List(Of Stmt))
+        Dim tmp = File & ".new"
+        IO.File.Delete(tmp)
+        Using c = Connect(tmp)
+            Exec(c, "BEGIN")
+            For Each s In stmts.Where(Function(x) Not IsNoOp(x.Verb))
+                Try
+                    Exec(c, s.Sql)
+                Catch ex As SqliteException
+                    Throw New InvalidDataException($"{Name}.sql: {ex.Message} in: {s.Sql}", ex)
+                End Try
+            Next
+            Exec(c, "COMMIT")
+        End Using
+        IO.File.Move(tmp, File)
+    End Sub
+
+    Private Shared Function Connect(file As String) As SqliteConnection
+        Dim c As New SqliteConnection(New SqliteConnectionStringBuilder With {.DataSource = file, .Pooling = False}.ToString())
+        c.Open()
+        SqlFunctions.Register(c)
+        Return c
+    End Function
+
+    Shared Sub Exec(c As SqliteConnection, sql As String)
+        Using cmd = c.CreateCommand()
+            cmd.CommandText = sql
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Shared Function IsNoOp(verb As String) As Boolean
+        Return {"SET", "USE", "PRINT"}.Contains(verb)
+    End Function
+End Class
+
+''' <summary>Dates are stored as text 'yyyy-MM-dd HH:mm:ss.fff' (sortable), at SQL Server's datetime step of 1/300 s.</summary>
+Public Module SqlFunctions
+    ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
+    ReadOnly Danish As CompareInfo = CultureInfo.GetCultureInfo("da-DK").CompareInfo
+    ReadOnly Formats As String() = {"yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm", "yyyy-MM-dd",
+        "yyyy-MM-ddTHH:mm:ss.FFFFFFF", "yyyy-MM-ddTHH:mm:ss", "yyyyMMdd", "yyyyMMdd HH:mm:ss", "dd-MM-yyyy", "dd.MM.yyyy"}
+
+    Sub Register(c As SqliteConnection)
+        ' SQL Server's default collation: case-insensitive, trailing spaces ignored
+        c.CreateCollation("NOCASE", Function(a As String, b As String) Danish.Compare(a.TrimEnd(), b.TrimEnd(), CompareOptions.IgnoreCase))
+        c.CreateFunction("GETDATE", Function() Canon(DateTime.Now))
+        c.CreateFunction(Of Object, Object)("TODATE", Function(v) If(AsDate(v).HasValue, Canon(AsDate(v).Value), v))
+        c.CreateFunction(Of String, Object, Object, Object)("DATEADD", AddressOf DateAdd)
+        c.CreateFunction(Of String, Object, Object, Object)("DATEDIFF", AddressOf DateDiff)
+        c.CreateFunction(Of String, Object, Object)("DATEPART", AddressOf DatePart)
+        c.CreateFunction(Of String, Object, Object)("DATENAME", Function(p, d) If(p.ToLowerInvariant().StartsWith("m") AndAlso AsDate(d).HasValue,
+                                                                                AsDate(d).Value.ToString("MMMM", Inv), DatePart(p, d)))
+        c.CreateFunction(Of Object, Object)("YEAR", Function(d) DatePart("year", d))
+        c.CreateFunction(Of Object, Object)("MONTH", Function(d) DatePart("month", d))
+        c.CreateFunction(Of Object, Object)("DAY", Function(d) DatePart("day", d))
+        c.CreateFunction(Of String, Object, Object)("CONVERT", Function(t, v) Convert(t, v, Nothing))
+        c.CreateFunction(Of String, Object, Object, Object)("CONVERT", AddressOf Convert)
+        c.CreateFunction(Of Object, Object)("LEN", Function(v) If(IsNull(v), Nothing, CObj(CStr(v).TrimEnd().Length)))
+    End Sub
+
+    Function IsNull(v As Object) As Boolean
+        Return v Is Nothing OrElse TypeOf v Is DBNull
+    End Function
+
+    Function Canon(d As DateTime) As String
+        Dim step300 = Math.Round(d.TimeOfDay.Ticks * 3 / 100000.0)
+        Return d.Date.AddTicks(CLng(step300 * 100000 / 3)).ToString("yyyy-MM-dd HH:mm:ss.fff", Inv)
+    End Function
+
+    Function AsDate(v As Object) As DateTime?
+        Dim d As DateTime
+        If TypeOf v Is DateTime Then Return CDate(v)
+        If TypeOf v Is String AndAlso DateTime.TryParseExact(CStr(v).Trim(), Formats, Inv, DateTimeStyles.None, d) Then Return d
+        Return Nothing
+    End Function
+
+    Private Function DateAdd(part As String, n As Object, d As Object) As Object
+        Dim dt = AsDate(d)
+        If IsNull(n) OrElse Not dt.HasValue Then Return Nothing
+        Dim k = CInt(Math.Truncate(CDbl(n))), v = dt.Value
+        Select Case part.ToLowerInvariant()
+            Case "yy", "yyyy", "year" : v = v.AddYears(k)
+            Case "q", "qq", "quarter" : v = v.AddMonths(3 * k)
+            Case "m", "mm", "month" : v = v.AddMonths(k)
+            Case "wk", "ww", "week" : v = v.AddDays(7 * k)
+            Case "hh", "hour" : v = v.AddHours(k)
+            Case "mi", "n", "minute" : v = v.AddMinutes(k)
+            Case "ss", "s", "second" : v = v.AddSeconds(k)
+            Case "ms", "millisecond" : v = v.AddMilliseconds(k)
+            Case Else : v = v.AddDays(k)
+        End Select
+        Return Canon(v)
+    End Function
+
+    ''' <summary>Number of part boundaries crossed from a to b, as SQL Server counts them.</summary>
+    Private Function DateDiff(part As String, a As Object, b As Object) As Object
+        Dim x = AsDate(a), y = AsDate(b)
+        If Not x.HasValue OrElse Not y.HasValue Then Return Nothing
+        Dim d1 = x.Value, d2 = y.Value
+        Select Case part.ToLowerInvariant()
+            Case "yy", "yyyy", "year" : Return CLng(d2.Year - d1.Year)
+            Case "q", "qq", "quarter" : Return CLng((d2.Year - d1.Year) * 4 + (d2.Month - 1) \ 3 - (d1.Month - 1) \ 3)
+            Case "m", "mm", "month" : Return CLng((d2.Year - d1.Year) * 12 + d2.Month - d1.Month)
+            Case "wk", "ww", "week" : Return CLng((d2.Date.AddDays(-d2.DayOfWeek) - d1.Date.AddDays(-d1.DayOfWeek)).Days \ 7)
+            Case "hh", "hour" : Return CLng((d2.Date.AddHours(d2.Hour) - d1.Date.AddHours(d1.Hour)).TotalHours)
+            Case "mi", "n", "minute" : Return CLng(Math.Floor((d2 - d1).TotalMinutes + (d1.Second - d2.Second) / 60.0 + 0.000001))
+            Case "ss", "s", "second" : Return CLng(Math.Floor((d2 - d1).TotalSeconds))
+            Case Else : Return CLng((d2.Date - d1.Date).Days)
+        End Select
+    End Function
+
+    Private Function DatePart(part As String, d As Object) As Object
+        Dim x = AsDate(d)
+        If Not x.HasValue Then Return Nothing
+        Dim v = x.Value
+        Select Case part.ToLowerInvariant()
+            Case "yy", "yyyy", "year" : Return CLng(v.Year)
+            Case "q", "qq", "quarter" : Return CLng((v.Month - 1) \ 3 + 1)
+            Case "m", "mm", "month" : Return CLng(v.Month)
+            Case "dy", "y", "dayofyear" : Return CLng(v.DayOfYear)
+            Case "wk", "ww", "week" : Return CLng((v.DayOfYear - 1 + New DateTime(v.Year, 1, 1).DayOfWeek) \ 7 + 1)
+            Case "isowk", "isoww", "iso_week" : Return CLng(ISOWeek.GetWeekOfYear(v))
+            Case "dw", "w", "weekday" : Return CLng(v.DayOfWeek) + 1
+            Case "hh", "hour" : Return CLng(v.Hour)
+            Case "mi", "n", "minute" : Return CLng(v.Minute)
+            Case "ss", "s", "second" : Return CLng(v.Second)
+            Case "ms", "millisecond" : Return CLng(v.Millisecond)
+            Case Else : Return CLng(v.Day)
+        End Select
+    End Function
+
+    ''' <summary>CONVERT(type, value [, style]) and CAST(value AS type).</summary>
+    Private Function Convert(typ As String, v As Object, style As Object) As Object
+        If IsNull(v) Then Return Nothing
+        Dim t = SqlType.Parse(typ), d = AsDate(v)
+        If t.IsDate() Then
+            If Not d.HasValue AndAlso (TypeOf v Is Long OrElse TypeOf v Is Double) Then d = New DateTime(1900, 1, 1).AddDays(CDbl(v))
+            Return If(Not d.HasValue, Nothing, If(t.Name = "date", Canon(d.Value.Date), Canon(d.Value)))
+        End If
+        If t.IsText() Then
+            If d.HasValue AndAlso TypeOf v Is String AndAlso (Not IsNull(style) OrElse CStr(v).Length = 23) Then
+                Dim f = "MMM dd yyyy h:mmtt"
+                Select Case If(IsNull(style), 0, CInt(style))
+                    Case 101 : f = "MM/dd/yyyy"
+                    Case 103 : f = "dd/MM/yyyy"
+                    Case 104 : f = "dd.MM.yyyy"
+                    Case 105 : f = "dd-MM-yyyy"
+                    Case 112 : f = "yyyyMMdd"
+                    Case 23 : f = "yyyy-MM-dd"
+                    Case 108 : f = "HH:mm:ss"
+                    Case 20, 120 : f = "yyyy-MM-dd HH:mm:ss"
+                    Case 21, 121 : f = "yyyy-MM-dd HH:mm:ss.fff"
+                End Select
+                Return d.Value.ToString(f, Inv)
+            End If
+            Return If(TypeOf v Is Double, CDbl(v).ToString(Inv), v.ToString())
+        End If
+        Dim num As Double
+        If TypeOf v Is String Then
+            If Not Double.TryParse(CStr(v), NumberStyles.Float, Inv, num) Then Return Nothing
+        ElseIf TypeOf v Is Byte() Then
+            Return v
+        Else
+            num = CDbl(v)
+        End If
+        Select Case t.Name
+            Case "bigint", "int", "smallint", "tinyint" : Return CLng(Math.Truncate(num))
+            Case "bit" : Return If(num <> 0, 1L, 0L)
+            Case "decimal" : Return Math.Round(num, t.Scale, MidpointRounding.AwayFromZero)
+            Case Else : Return num
+        End Select
+    End Function
+End Module
