@@ -204,7 +204,7 @@ Public Class FormChauffor
 
         hentIndberettedeTure()
         ' ShowTestID shows or hides the internal id columns in all three grids.
-        ChaufforTurPassagererDataGridView.Columns("KoreturIdent").Visible = My.Settings.ShowTestID
+        ChaufforTurPassagererDataGridView.Columns("KoreTurIdent").Visible = My.Settings.ShowTestID
         ChaufforTurPassagererDataGridView.Columns("PassagerID").Visible = My.Settings.ShowTestID
         GetTureDataGridView.Columns("KoreTurIDDataGridViewTextBoxColumn").Visible = My.Settings.ShowTestID
         ChIndberettedeTureDataGridView.Columns("DataGridViewTextBoxColumn15").Visible = My.Settings.ShowTestID

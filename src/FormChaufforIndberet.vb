@@ -52,7 +52,7 @@ Public Class FormChaufforIndberet
         Tur.Vogn = Vogn
         KoreTurTableAdapter.Update(DsKoreTurEdit.KoreTur)
         PassagerTableAdapter.Update(DsKoreTurEdit.Passager)
-        KoreTurTableAdapter.Indberet(currChauffor.FastTimeSats, CDec(TextBoxKm.Text), CDec(TextBoxKontant.Text), CDec(TextBoxFlex.Text), CDec(TextBoxTimer.Text), KoreturID)
+        KoreTurTableAdapter.Indberet(If(currChauffor.IsFastTimeSatsNull, 0, currChauffor.FastTimeSats), CDec(TextBoxKm.Text), CDec(TextBoxKontant.Text), CDec(TextBoxFlex.Text), CDec(TextBoxTimer.Text), KoreturID)
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub

@@ -2844,6 +2844,10 @@ Partial Public Class dsChauffor
             Return Me.IsNull(Me.tableChauffor.ChaufforNavnColumn)
         End Function
 
+        Public Function IsFastTimeSatsNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.FastTimeSatsColumn)
+        End Function
+
     End Class
 
     '''<summary>

@@ -1449,11 +1449,11 @@ Partial Public Class dsChaufforSetup
     Partial Public Class ChaufforKorselTimeSatserDataTable
         Inherits Global.System.Data.TypedTableBase(Of ChaufforKorselTimeSatserRow)
 
-        Private columnSatsTypeID As Global.System.Data.DataColumn
+        Private columnID As Global.System.Data.DataColumn
 
-        Private columnSatstype As Global.System.Data.DataColumn
+        Private columnChaufforID As Global.System.Data.DataColumn
 
-        Private columnSatsTypeGruppe As Global.System.Data.DataColumn
+        Private columnSatsType As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -1463,21 +1463,15 @@ Partial Public Class dsChaufforSetup
             Me.EndInit
         End Sub
 
-        Public ReadOnly Property SatsTypeIDColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property ChaufforIDColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnSatsTypeID
+                Return Me.columnChaufforID
             End Get
         End Property
 
-        Public ReadOnly Property SatstypeColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property SatsTypeColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnSatstype
-            End Get
-        End Property
-
-        Public ReadOnly Property SatsTypeGruppeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSatsTypeGruppe
+                Return Me.columnSatsType
             End Get
         End Property
 
@@ -1494,10 +1488,6 @@ Partial Public Class dsChaufforSetup
             End Get
         End Property
 
-        Public Function FindBySatsTypeID(ByVal SatsTypeID As Integer) As ChaufforKorselTimeSatserRow
-            Return CType(Me.Rows.Find(New Object() {SatsTypeID}),ChaufforKorselTimeSatserRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ChaufforKorselTimeSatserDataTable = CType(MyBase.Clone,ChaufforKorselTimeSatserDataTable)
             cln.InitVars
@@ -1509,27 +1499,25 @@ Partial Public Class dsChaufforSetup
         End Function
 
         Friend Sub InitVars()
-            Me.columnSatsTypeID = MyBase.Columns("SatsTypeID")
-            Me.columnSatstype = MyBase.Columns("Satstype")
-            Me.columnSatsTypeGruppe = MyBase.Columns("SatsTypeGruppe")
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnChaufforID = MyBase.Columns("ChaufforID")
+            Me.columnSatsType = MyBase.Columns("SatsType")
         End Sub
 
         Private Sub InitClass()
-            Me.columnSatsTypeID = New Global.System.Data.DataColumn("SatsTypeID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSatsTypeID)
-            Me.columnSatstype = New Global.System.Data.DataColumn("Satstype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSatstype)
-            Me.columnSatsTypeGruppe = New Global.System.Data.DataColumn("SatsTypeGruppe", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSatsTypeGruppe)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSatsTypeID}, true))
-            Me.columnSatsTypeID.AutoIncrement = true
-            Me.columnSatsTypeID.AutoIncrementSeed = -1
-            Me.columnSatsTypeID.AutoIncrementStep = -1
-            Me.columnSatsTypeID.AllowDBNull = false
-            Me.columnSatsTypeID.ReadOnly = true
-            Me.columnSatsTypeID.Unique = true
-            Me.columnSatstype.MaxLength = 64
-            Me.columnSatsTypeGruppe.MaxLength = 1
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.columnChaufforID = New Global.System.Data.DataColumn("ChaufforID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChaufforID)
+            Me.columnSatsType = New Global.System.Data.DataColumn("SatsType", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSatsType)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
+            Me.columnID.AutoIncrement = true
+            Me.columnID.AutoIncrementSeed = -1
+            Me.columnID.AutoIncrementStep = -1
+            Me.columnID.AllowDBNull = false
+            Me.columnID.ReadOnly = true
+            Me.columnID.Unique = true
         End Sub
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -1817,6 +1805,10 @@ Partial Public Class dsChaufforSetup
 
         Public Function IsPriskodeNull() As Boolean
             Return Me.IsNull(Me.tableChauffor.PriskodeColumn)
+        End Function
+
+        Public Function IsFastTimeSatsNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.FastTimeSatsColumn)
         End Function
 
         Public Function IsAktivNull() As Boolean
@@ -2195,6 +2187,10 @@ Partial Public Class dsChaufforSetup
             Return Me.IsNull(Me.tableChaufforList.ChaufforNavnColumn)
         End Function
 
+        Public Function IsFastTimeSatsNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforList.FastTimeSatsColumn)
+        End Function
+
     End Class
 
     '''<summary>
@@ -2347,47 +2343,42 @@ Partial Public Class dsChaufforSetup
             Me.tableChaufforKorselTimeSatser = CType(Me.Table,ChaufforKorselTimeSatserDataTable)
         End Sub
 
-        Public Property SatsTypeID() As Integer
-            Get
-                Return CType(Me(Me.tableChaufforKorselTimeSatser.SatsTypeIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableChaufforKorselTimeSatser.SatsTypeIDColumn) = value
-            End Set
-        End Property
-
-        Public Property Satstype() As String
+        Public Property ChaufforID() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableChaufforKorselTimeSatser.SatstypeColumn),String)
+                    Return CType(Me(Me.tableChaufforKorselTimeSatser.ChaufforIDColumn),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Satstype' in table 'ChaufforKorselTimeSatser' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ChaufforID' in table 'ChaufforKorselTimeSatser' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableChaufforKorselTimeSatser.SatstypeColumn) = value
+                Me(Me.tableChaufforKorselTimeSatser.ChaufforIDColumn) = value
             End Set
         End Property
 
-        Public Property SatsTypeGruppe() As String
+        Public Property SatsType() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableChaufforKorselTimeSatser.SatsTypeGruppeColumn),String)
+                    Return CType(Me(Me.tableChaufforKorselTimeSatser.SatsTypeColumn),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SatsTypeGruppe' in table 'ChaufforKorselTimeSatser' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SatsType' in table 'ChaufforKorselTimeSatser' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableChaufforKorselTimeSatser.SatsTypeGruppeColumn) = value
+                Me(Me.tableChaufforKorselTimeSatser.SatsTypeColumn) = value
             End Set
         End Property
 
-        Public Function IsSatstypeNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforKorselTimeSatser.SatstypeColumn)
+        Public Sub SetChaufforIDNull()
+            Me(Me.tableChaufforKorselTimeSatser.ChaufforIDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsSatsTypeNull() As Boolean
+            Return Me.IsNull(Me.tableChaufforKorselTimeSatser.SatsTypeColumn)
         End Function
 
-        Public Sub SetSatstypeNull()
-            Me(Me.tableChaufforKorselTimeSatser.SatstypeColumn) = Global.System.Convert.DBNull
+        Public Sub SetSatsTypeNull()
+            Me(Me.tableChaufforKorselTimeSatser.SatsTypeColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class

@@ -678,12 +678,12 @@ Partial Public Class dsRekvirent
             Me.columnRekvirentAdresse2.MaxLength = 50
             Me.columnRekvirentAdresse3.MaxLength = 50
             Me.columnRekvirentPostNr.MaxLength = 4
-            Me.columnRekvirentTelefon1.MaxLength = 11
-            Me.columnRekvirentTelefon2.MaxLength = 11
+            Me.columnRekvirentTelefon1.MaxLength = 20
+            Me.columnRekvirentTelefon2.MaxLength = 20
             Me.columnRekvirentMail.MaxLength = 100
             Me.columnEANNummer.MaxLength = 13
             Me.columnSagsBehandler.MaxLength = 50
-            Me.columnSamkorselKode.MaxLength = 10
+            Me.columnSamkorselKode.MaxLength = 3
         End Sub
 
         Public Function NewRekvirentEditRow() As RekvirentEditRow

@@ -132,9 +132,8 @@ Namespace dsChaufforTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT        KorePlanPassager.PassagerID, KorePlanPassager.KoreTurIdent, KorePlanPassager.Status, Kunder.KundeNavn, KorePlanPassager.Afgangsted, KorePlanPassager.AnkomstSted, KorePlanPassager.Dato"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
-                "FROM            KorePlanPassager LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
-                "Kunder ON KorePlanPassager.KundeIdent = Kunder.KundeID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
+            Me._commandCollection(0).CommandText = "SELECT        KorePlanPassager.PassagerID, KorePlanPassager.KoreTurIdent, KorePlanPassager.Status, KorePlanPassager.KundeNavn, KorePlanPassager.Afgangsted, KorePlanPassager.AnkomstSted, KorePlanPassager.Dato"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
+                "FROM            KorePlanPassager"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "WHERE        (KorePlanPassager.KoreTurIdent = @KoreTurIdent) AND (KorePlanPassager.Dato IS NULL) AND (KorePlanPassager.KoreUger IN (1, @KoreUger)) AND (KorePlanPassager.MasterStartDato IS NULL OR"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "KorePlanPassager.MasterStartDato <= @Dato) AND (KorePlanPassager.MasterSlutDato IS NULL OR KorePlanPassager.MasterSlutDato >= @Dato) OR"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "(KorePlanPassager.KoreTurIdent = @KoreTurIdent) AND (KorePlanPassager.Dato = @Dato)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _

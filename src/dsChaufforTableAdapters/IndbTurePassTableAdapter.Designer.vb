@@ -135,10 +135,9 @@ Namespace dsChaufforTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT        KorePlanPassager.PassagerID, KorePlanPassager.KoreTurIdent, KorePlanPassager.Status, Kunder.KundeNavn, KorePlanPassager.Afgangsted, KorePlanPassager.AnkomstSted, KorePlanPassager.Dato, KorePlanPassager.AfgangTid,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
+            Me._commandCollection(0).CommandText = "SELECT        KorePlanPassager.PassagerID, KorePlanPassager.KoreTurIdent, KorePlanPassager.Status, KorePlanPassager.KundeNavn, KorePlanPassager.Afgangsted, KorePlanPassager.AnkomstSted, KorePlanPassager.Dato, KorePlanPassager.AfgangTid,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "KorePlanPassager.AnkomstTid, COALESCE (KorePlanPassager.Pris, 0) AS Expr1"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
-                "FROM            KorePlanPassager LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
-                "Kunder ON KorePlanPassager.KundeIdent = Kunder.KundeID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
+                "FROM            KorePlanPassager"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "WHERE        (KorePlanPassager.KoreTurIdent = @KoreTurIdent) AND (KorePlanPassager.Dato = @Dato)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "ORDER BY KorePlanPassager.AfgangTid"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text

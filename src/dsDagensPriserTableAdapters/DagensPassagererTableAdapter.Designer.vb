@@ -131,9 +131,8 @@ Namespace dsDagensPriserTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT        KorePlanPassager.PassagerID, KorePlanPassager.KoreTurIdent, Kunder.KundeNavn, Status.Status, KorePlanPassager.Pris, Rekvirent.RekvirentNavn"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
+            Me._commandCollection(0).CommandText = "SELECT        KorePlanPassager.PassagerID, KorePlanPassager.KoreTurIdent, KorePlanPassager.KundeNavn, Status.Status, KorePlanPassager.Pris, Rekvirent.RekvirentNavn"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "FROM            KorePlanPassager LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
-                "Kunder ON KorePlanPassager.KundeIdent = Kunder.KundeID LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "Status ON KorePlanPassager.Status = Status.StatusID LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "Rekvirent ON KorePlanPassager.RekvirentIdent = Rekvirent.RekvirentID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "WHERE        (KorePlanPassager.Dato BETWEEN @Start AND @Slut)"

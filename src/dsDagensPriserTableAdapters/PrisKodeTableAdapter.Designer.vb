@@ -129,6 +129,7 @@ Namespace dsDagensPriserTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT        PrisKodeID, PrisKode"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "FROM            PrisKode"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
+                "WHERE        (PrisKodeID > 0)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "ORDER BY PrisKodeID"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub

@@ -1,6 +1,8 @@
 ' Stand-in for SQL Server: one SQLite file per catalog, created on first use from <schema dir>/<catalog>.sql,
 ' and the T-SQL built-in functions that the program's SQL calls, registered on every SQLite connection.
+Imports System.Collections
 Imports System.Globalization
+Imports System.Text.RegularExpressions
 
 Public Class Catalogs
     ReadOnly dataDir, schemaDir As String
@@ -78,13 +80,15 @@ End Class
 ''' <summary>Dates are stored as text 'yyyy-MM-dd HH:mm:ss.fff' (sortable), at SQL Server's datetime step of 1/300 s.</summary>
 Public Module SqlFunctions
     ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
-    ReadOnly Danish As CompareInfo = CultureInfo.GetCultureInfo("da-DK").CompareInfo
+    ReadOnly Ci As CompareInfo = CultureInfo.InvariantCulture.CompareInfo
     ReadOnly Formats As String() = {"yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm", "yyyy-MM-dd",
         "yyyy-MM-ddTHH:mm:ss.FFFFFFF", "yyyy-MM-ddTHH:mm:ss", "yyyyMMdd", "yyyyMMdd HH:mm:ss", "dd-MM-yyyy", "dd.MM.yyyy"}
 
     Sub Register(c As SqliteConnection)
         ' SQL Server's default collation: case-insensitive, trailing spaces ignored
-        c.CreateCollation("NOCASE", Function(a As String, b As String) Danish.Compare(a.TrimEnd(), b.TrimEnd(), CompareOptions.IgnoreCase))
+        c.CreateCollation("NOCASE", Function(a As String, b As String) Ci.Compare(a.TrimEnd(), b.TrimEnd(), CompareOptions.IgnoreCase))
+        ' LIKE ignores case beyond ASCII too, and knows [a-z] sets
+        c.CreateFunction(Of String, Object, Boolean)("like", Function(pattern, v) Not IsNull(v) AndAlso pattern IsNot Nothing AndAlso LikeRegex(pattern).IsMatch(v.ToString()))
         c.CreateFunction("GETDATE", Function() Canon(DateTime.Now))
         c.CreateFunction(Of Object, Object)("TODATE", Function(v) If(AsDate(v).HasValue, Canon(AsDate(v).Value), v))
         c.CreateFunction(Of String, Object, Object, Object)("DATEADD", AddressOf DateAdd)
@@ -99,6 +103,14 @@ Public Module SqlFunctions
         c.CreateFunction(Of String, Object, Object, Object)("CONVERT", AddressOf Convert)
         c.CreateFunction(Of Object, Object)("LEN", Function(v) If(IsNull(v), Nothing, CObj(CStr(v).TrimEnd().Length)))
     End Sub
+
+    ReadOnly LikeCache As New Concurrent.ConcurrentDictionary(Of String, Regex)
+
+    Private Function LikeRegex(pattern As String) As Regex
+        Return LikeCache.GetOrAdd(pattern, Function(p) New Regex("^" & Regex.Replace(p, "%|_|\[[^\]]*\]|[^%_\[]+",
+            Function(m) If(m.Value = "%", ".*", If(m.Value = "_", ".", If(m.Value.StartsWith("["), m.Value, Regex.Escape(m.Value))))) & "$",
+            RegexOptions.IgnoreCase Or RegexOptions.Singleline Or RegexOptions.CultureInvariant))
+    End Function
 
     Function IsNull(v As Object) As Boolean
         Return v Is Nothing OrElse TypeOf v Is DBNull

@@ -4,6 +4,7 @@ Imports System.Text.RegularExpressions
 
 Public Class Session
     Implements IDisposable
+    Public Shared Trace As Boolean
     ReadOnly db As Db, conn As SqliteConnection
     Dim inTran As Boolean
 
@@ -58,14 +59,16 @@ Public Class Session
             Tran(If(s.Verb = "BEGIN", "BEGIN", s.Verb))
             Return (0, -1L)
         End If
+        If Trace Then Console.Error.WriteLine(s.Sql)
         Using cmd = conn.CreateCommand()
             cmd.CommandText = s.Sql
             For Each p In pars
                 cmd.Parameters.AddWithValue(p.Key, p.Value)
             Next
             Using r = cmd.ExecuteReader()
-                Dim curCmd = Array.IndexOf({"SELECT", "", "INSERT", "DELETE", "UPDATE"}, s.Verb) + &HC1
-                If r.FieldCount = 0 Then Return (If(curCmd > &HC1, curCmd, 0), If(curCmd > &HC1, CLng(r.RecordsAffected), -1L))
+                ' the row count of INSERT (0xC3), DELETE (0xC4), UPDATE (0xC5); SELECT is 0xC1
+                Dim curCmd = If(s.Verb = "INSERT", &HC3, If(s.Verb = "DELETE", &HC4, If(s.Verb = "UPDATE", &HC5, 0)))
+                If r.FieldCount = 0 Then Return (curCmd, If(curCmd > 0, CLng(r.RecordsAffected), -1L))
                 Dim cols = Describe(r), rows As New List(Of Object())
                 While r.Read()
                     Dim v(r.FieldCount - 1) As Object
@@ -75,7 +78,7 @@ Public Class Session
                 For i = 0 To cols.Count - 1
                     Dim k = i
                     Dim values = rows.Select(Function(x) x(k)).Where(Function(x) Not SqlFunctions.IsNull(x)).ToList()
-                    cols(i).Type = Fit(cols(i).Type, values)
+                    cols(i).Type = Fit(If(cols(i).Type, Named(cols(i).Name, values)), values)
                 Next
                 flush()
                 w.ColMetadata(cols)
@@ -94,6 +97,14 @@ Public Class Session
             cols.Add(New Column With {.Name = If(Regex.IsMatch(name, "^[\p{L}_][\p{L}\p{N}_$#@]*$"), name, ""), .Type = t})
         Next
         Return cols
+    End Function
+
+    ''' <summary>For an expression column "... AS Pris": the declared type of a column of that name, when the values fit it.</summary>
+    Private Function Named(name As String, values As List(Of Object)) As SqlType
+        Dim known = db.Schema.ByName(name)
+        If values.Count = 0 Then Return known.FirstOrDefault()
+        If Not values.All(Function(v) TypeOf v Is Long OrElse TypeOf v Is Double) Then Return Nothing
+        Return If(known.FirstOrDefault(Function(t) TdsWriter.Tds(t) = &H6A), known.FirstOrDefault(Function(t) TdsWriter.Tds(t) = &H26 OrElse TdsWriter.Tds(t) = &H68))
     End Function
 
     ''' <summary>The type to send: the declared one widened to the values, or for an expression one inferred from them.</summary>
@@ -115,7 +126,7 @@ Public Class Session
             t = New SqlType With {.Name = t.Name, .Size = Math.Max(t.Size, values.Max(Function(v) v.ToString().Length))}
         End If
         If t.Name = "decimal" AndAlso values.Count > 0 Then
-            Dim digits = values.Max(Function(v) Math.Truncate(Math.Abs(CDbl(v))).ToString("0").Length)
+            Dim digits = values.Max(Function(v) If(TypeOf v Is Long OrElse TypeOf v Is Double, Math.Truncate(Math.Abs(CDbl(v))).ToString("0").Length, 1))
             t = New SqlType With {.Name = "decimal", .Scale = t.Scale, .Prec = Math.Min(38, Math.Max(t.Prec, digits + t.Scale))}
         End If
         Return t

@@ -1,6 +1,5 @@
 ' Stand-in for SQL Server: rewrites the T-SQL that the program sends (and the schema files) into SQLite's dialect,
 ' only as far as the program's SQL needs it.
-Imports System.Globalization
 Imports System.Text.RegularExpressions
 
 ''' <summary>A declared column type, e.g. nvarchar(50), decimal(10,2), bigint.</summary>
@@ -42,6 +41,11 @@ Public Class Schema
         Return Nothing
     End Function
 
+    ''' <summary>The declared types of the columns of that name in any table.</summary>
+    Public Function ByName(column As String) As List(Of SqlType)
+        Return Tables.Values.Where(Function(c) c.ContainsKey(column)).Select(Function(c) c(column)).ToList()
+    End Function
+
     Public Function IsTextColumn(column As String) As Boolean
         Return Tables.Values.Any(Function(c) c.ContainsKey(column) AndAlso c(column).IsText())
     End Function
@@ -50,7 +54,7 @@ End Class
 Public Class Tok
     Public Kind As Char   ' i identifier, q [quoted] identifier, s string, n number, p @parameter, o operator
     Public Text As String
-    Public Function Is_(ParamArray words As String()) As Boolean
+    Public Function IsWord(ParamArray words As String()) As Boolean
         Return Kind = "i"c AndAlso words.Any(Function(w) String.Equals(w, Text, StringComparison.OrdinalIgnoreCase))
     End Function
     Public ReadOnly Property Name As String
@@ -76,7 +80,7 @@ Public Module SqlTranslate
         Dim result As New List(Of Stmt)
         For Each st In SplitStatements(Tokenize(sql))
             Dim verb = st(0).Text.ToUpperInvariant()
-            If verb = "CREATE" AndAlso st.Count > 1 AndAlso st(1).Is_("TABLE") Then
+            If verb = "CREATE" AndAlso st.Count > 1 AndAlso st(1).IsWord("TABLE") Then
                 For Each s In CreateTable(st, schema)
                     result.Add(New Stmt With {.Verb = "CREATE", .Sql = s})
                 Next
@@ -217,7 +221,7 @@ Public Module SqlTranslate
             If tk.Kind = "p"c AndAlso tk.Text.Equals("@@IDENTITY", StringComparison.OrdinalIgnoreCase) Then
                 toks(i) = T("last_insert_rowid") : toks.InsertRange(i + 1, {T("("), T(")")})
             End If
-            If tk.Is_("CURRENT_TIMESTAMP") Then toks(i) = T("GETDATE") : toks.InsertRange(i + 1, {T("("), T(")")})
+            If tk.IsWord("CURRENT_TIMESTAMP") Then toks(i) = T("GETDATE") : toks.InsertRange(i + 1, {T("("), T(")")})
             If tk.Kind = "i"c AndAlso Nxt(toks, i) = "(" Then
                 Select Case tk.Text.ToUpperInvariant()
                     Case "SCOPE_IDENTITY" : tk.Text = "last_insert_rowid"
@@ -235,7 +239,7 @@ Public Module SqlTranslate
                         For j = i + 2 To c - 1
                             If toks(j).Text = "(" Then d += 1
                             If toks(j).Text = ")" Then d -= 1
-                            If d = 0 AndAlso toks(j).Is_("AS") Then asAt = j
+                            If d = 0 AndAlso toks(j).IsWord("AS") Then asAt = j
                         Next
                         If asAt > 0 Then
                             Dim typ = String.Concat(toks.Skip(asAt + 1).Take(c - asAt - 1).Select(Function(x) x.Name))
@@ -246,17 +250,17 @@ Public Module SqlTranslate
                 End Select
             End If
             ' GETDATE() - 1: datetime arithmetic in days
-            If tk.Is_("GETDATE") AndAlso Nxt(toks, i) = "(" AndAlso i + 4 < toks.Count AndAlso toks(i + 2).Text = ")" AndAlso
+            If tk.IsWord("GETDATE") AndAlso Nxt(toks, i) = "(" AndAlso i + 4 < toks.Count AndAlso toks(i + 2).Text = ")" AndAlso
                (toks(i + 3).Text = "+" OrElse toks(i + 3).Text = "-") AndAlso toks(i + 4).Kind = "n"c Then
                 Dim n = If(toks(i + 3).Text = "-", "-", "") & toks(i + 4).Text
                 toks.RemoveRange(i, 5)
                 toks.InsertRange(i, {T("DATEADD"), T("("), T("'dd'", "s"c), T(","), T(n, "n"c), T(","), T("GETDATE"), T("("), T(")"), T(")")})
             End If
             ' SELECT TOP n ... -> SELECT ... LIMIT n
-            If tk.Is_("SELECT") Then
+            If tk.IsWord("SELECT") Then
                 Dim j = i + 1
-                If j < toks.Count AndAlso toks(j).Is_("DISTINCT", "ALL") Then j += 1
-                If j < toks.Count AndAlso toks(j).Is_("TOP") Then
+                If j < toks.Count AndAlso toks(j).IsWord("DISTINCT", "ALL") Then j += 1
+                If j < toks.Count AndAlso toks(j).IsWord("TOP") Then
                     Dim paren = Nxt(toks, j) = "("
                     Dim n = toks(j + If(paren, 2, 1)).Text
                     toks.RemoveRange(j, If(paren, 4, 2))
@@ -274,7 +278,7 @@ Public Module SqlTranslate
         Concat(toks, 0, toks.Count, schema)
         i = 0
         While i < toks.Count
-            If toks(i).Is_("FROM") Then NestedJoins(toks, i + 1)
+            If toks(i).IsWord("FROM") Then NestedJoins(toks, i + 1)
             i += 1
         End While
     End Sub
@@ -355,7 +359,7 @@ Public Module SqlTranslate
     End Class
 
     Private Function IsJoinWord(toks As List(Of Tok), i As Integer) As Boolean
-        Return toks(i).Is_("JOIN", "INNER", "LEFT", "RIGHT", "FULL", "CROSS", "OUTER") AndAlso Nxt(toks, i) <> "("
+        Return toks(i).IsWord("JOIN", "INNER", "LEFT", "RIGHT", "FULL", "CROSS", "OUTER") AndAlso Nxt(toks, i) <> "("
     End Function
 
     Private Sub NestedJoins(toks As List(Of Tok), start As Integer)
@@ -380,20 +384,20 @@ Public Module SqlTranslate
 
     Private Function ParseSource(toks As List(Of Tok), ByRef pos As Integer, till As Integer) As Src
         Dim left As New Src
-        While pos < till AndAlso toks(pos).Text <> "," AndAlso Not toks(pos).Is_("ON") AndAlso Not IsJoinWord(toks, pos)
+        While pos < till AndAlso toks(pos).Text <> "," AndAlso Not toks(pos).IsWord("ON") AndAlso Not IsJoinWord(toks, pos)
             Dim e = If(toks(pos).Text = "(", Close(toks, pos), pos)
             left.Toks.AddRange(toks.Skip(pos).Take(e - pos + 1))
             pos = e + 1
         End While
         While pos < till AndAlso IsJoinWord(toks, pos)
             Dim j As New Src With {.Left = left, .JoinWords = New List(Of Tok)}
-            While pos < till AndAlso Not toks(pos).Is_("JOIN") : j.JoinWords.Add(toks(pos)) : pos += 1 : End While
+            While pos < till AndAlso Not toks(pos).IsWord("JOIN") : j.JoinWords.Add(toks(pos)) : pos += 1 : End While
             j.JoinWords.Add(toks(pos)) : pos += 1
             j.Right = ParseSource(toks, pos, till)
-            If pos < till AndAlso toks(pos).Is_("ON") Then
+            If pos < till AndAlso toks(pos).IsWord("ON") Then
                 pos += 1
                 j.Cond = New List(Of Tok)
-                While pos < till AndAlso toks(pos).Text <> "," AndAlso Not toks(pos).Is_("ON") AndAlso Not IsJoinWord(toks, pos)
+                While pos < till AndAlso toks(pos).Text <> "," AndAlso Not toks(pos).IsWord("ON") AndAlso Not IsJoinWord(toks, pos)
                     Dim e = If(toks(pos).Text = "(", Close(toks, pos), pos)
                     j.Cond.AddRange(toks.Skip(pos).Take(e - pos + 1))
                     pos = e + 1
@@ -423,8 +427,8 @@ Public Module SqlTranslate
         End While
         Dim defs As New List(Of String)
         For Each part In parts
-            part.RemoveAll(Function(x) x.Is_("CLUSTERED", "NONCLUSTERED"))
-            If part(0).Is_("CONSTRAINT", "PRIMARY", "FOREIGN", "UNIQUE", "CHECK") Then
+            part.RemoveAll(Function(x) x.IsWord("CLUSTERED", "NONCLUSTERED"))
+            If part(0).IsWord("CONSTRAINT", "PRIMARY", "FOREIGN", "UNIQUE", "CHECK") Then
                 Rewrite(part, Nothing)
                 defs.Add(Emit(part))
                 Continue For
@@ -433,15 +437,15 @@ Public Module SqlTranslate
             Dim typ = SqlType.Parse(String.Concat(part.Skip(1).Take(tEnd).Select(Function(x) x.Name)))
             cols(col) = typ
             Dim rest = part.Skip(tEnd + 1).ToList()
-            Dim ident = rest.FindIndex(Function(x) x.Is_("IDENTITY"))
+            Dim ident = rest.FindIndex(Function(x) x.IsWord("IDENTITY"))
             If ident >= 0 Then
                 identity = col
                 defs.Add($"[{col}] INTEGER PRIMARY KEY AUTOINCREMENT")
                 Continue For
             End If
-            Dim coll = rest.FindIndex(Function(x) x.Is_("COLLATE"))
+            Dim coll = rest.FindIndex(Function(x) x.IsWord("COLLATE"))
             If coll >= 0 Then rest.RemoveRange(coll, 2)
-            Dim dflt = rest.FindIndex(Function(x) x.Is_("DEFAULT"))
+            Dim dflt = rest.FindIndex(Function(x) x.IsWord("DEFAULT"))
             If dflt >= 0 AndAlso dflt + 1 < rest.Count AndAlso rest(dflt + 1).Kind = "i"c AndAlso Nxt(rest, dflt + 1) = "(" Then
                 rest.Insert(Close(rest, dflt + 2) + 1, T(")")) : rest.Insert(dflt + 1, T("("))
             End If

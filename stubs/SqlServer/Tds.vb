@@ -111,41 +111,48 @@ Public Class TdsWriter
         Next
     End Sub
 
-    ''' <summary>One column value of a ROW, converted from what SQLite holds to the column's declared type.</summary>
+    ''' <summary>One column value of a ROW, converted from what SQLite holds to the column's declared type
+    ''' (a value that does not convert is sent as NULL).</summary>
     Sub Value(t As SqlType, v As Object)
-        Dim kind = Tds(t), isNull = SqlFunctions.IsNull(v)
+        Dim kind = Tds(t)
+        Try
+            Select Case kind
+                Case &H26 : v = If(TypeOf v Is Long, v, CLng(Math.Truncate(CDbl(v))))
+                Case &H68 : v = CDbl(v) <> 0
+                Case &H6D : v = CDbl(v)
+                Case &H6A : v = Math.Round(CDec(v), t.Scale, MidpointRounding.AwayFromZero)
+                Case &H6F : v = SqlFunctions.AsDate(v)
+                Case &HE7 : v = If(TypeOf v Is Double, CDbl(v).ToString(Globalization.CultureInfo.InvariantCulture), v.ToString())
+                Case Else : v = If(TypeOf v Is Byte(), v, Encoding.UTF8.GetBytes(v.ToString()))
+            End Select
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
+            v = Nothing
+        End Try
         Dim isPlp = (kind = &HE7 AndAlso (t.Size < 0 OrElse t.Size > 4000)) OrElse (kind = &HA5 AndAlso (t.Size < 0 OrElse t.Size > 8000))
-        If kind = &H6F AndAlso Not isNull Then
-            Dim d = SqlFunctions.AsDate(v)
-            If d.HasValue Then v = d.Value Else isNull = True
-        End If
-        If isNull Then
+        If SqlFunctions.IsNull(v) Then
             If isPlp Then I64(-1) Else If kind = &HE7 OrElse kind = &HA5 Then U16(&HFFFF) Else U8(0)
             Return
         End If
         Select Case kind
             Case &H26
-                Dim n = CLng(Math.Truncate(CDbl(v))), size = IntSize(t)
-                U8(size)
-                Bytes(BitConverter.GetBytes(n).Take(size).ToArray())
-            Case &H68 : U8(1) : U8(If(CDbl(v) <> 0, 1, 0))
+                U8(IntSize(t)) : Bytes(BitConverter.GetBytes(CLng(v)).Take(IntSize(t)).ToArray())
+            Case &H68 : U8(1) : U8(If(CBool(v), 1, 0))
             Case &H6D : U8(8) : w.Write(CDbl(v))
             Case &H6F
                 Dim d = CDate(v), step300 = CLng(Math.Round(d.TimeOfDay.Ticks * 3 / 100000.0)), days = (d.Date - New DateTime(1900, 1, 1)).Days
                 If step300 >= 25920000 Then step300 = 0 : days += 1
                 U8(8) : I32(days) : I32(CInt(step300))
             Case &H6A
-                Dim m = BigInteger.Abs(New BigInteger(Math.Round(CDec(v), t.Scale, MidpointRounding.AwayFromZero) * CDec(Math.Pow(10, t.Scale))))
-                Dim size = DecSize(t.Prec), mag = m.ToByteArray()
-                U8(size) : U8(If(CDec(v) < 0, 0, 1))
-                Bytes(mag.Concat(New Byte(16) {}).Take(size - 1).ToArray())
+                Dim m = BigInteger.Abs(New BigInteger(CDec(v) * CDec(Math.Pow(10, t.Scale))))
+                U8(DecSize(t.Prec)) : U8(If(CDec(v) < 0, 0, 1))
+                Bytes(m.ToByteArray().Concat(New Byte(16) {}).Take(DecSize(t.Prec) - 1).ToArray())
             Case &HE7
-                Dim s = If(TypeOf v Is Double, CDbl(v).ToString(Globalization.CultureInfo.InvariantCulture), v.ToString())
-                If t.Name.EndsWith("char") AndAlso Not t.Name.Contains("var") AndAlso t.Size > 0 Then s = s.PadRight(t.Size)
+                Dim s = CStr(v)
+                If t.Name.EndsWith("char") AndAlso Not t.Name.StartsWith("var") AndAlso Not t.Name.StartsWith("nvar") AndAlso t.Size > 0 Then s = s.PadRight(t.Size)
                 Dim b = Encoding.Unicode.GetBytes(s)
                 If isPlp Then Plp(b) Else U16(b.Length) : Bytes(b)
             Case Else
-                Dim b = If(TypeOf v Is Byte(), CType(v, Byte()), Encoding.UTF8.GetBytes(v.ToString()))
+                Dim b = CType(v, Byte())
                 If isPlp Then Plp(b) Else U16(b.Length) : Bytes(b)
         End Select
     End Sub

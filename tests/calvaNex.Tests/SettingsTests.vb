@@ -42,7 +42,7 @@ Public Class SettingsTests
         Dim f = Vis(Of formcalvaNexSettings)()
         Assert.Equal("calvaNex", f.lbProduct.Text)
         f.FirmaNavnTextBox.Text = "Fjord Taxa"
-        f.DsFeriePlan.FeriePlan.AddFeriePlanRow(#7/1/2026#, #7/21/2026#)
+        f.DsFeriePlan.FeriePlan.Rows.Add(Nothing, #7/1/2026#, #7/21/2026#)
         f.tbKalAntalDageFrem.Text = "14"
         f.GemKoreplanMaander.Value = 6
         f.CheckBoxAutolock.Checked = True
@@ -73,11 +73,11 @@ Public Class SettingsTests
     <Fact>
     Public Sub Goods_are_added_and_one_in_use_is_not_deleted()
         Dim f = Vis(Of formOpslagGods)()
-        f.DsOpslagGods.Gods.AddGodsRow("Kørestol")
+        f.DsOpslagGods.Gods.Rows.Add(Nothing, "Prøvegods")
         f.btnGem.PerformClick()
-        Dim id = CInt(Scalar("calvaNexPlan", "SELECT GodsID FROM Gods WHERE GodsNavn = 'Kørestol'"))
+        Dim id = CInt(Scalar("calvaNexPlan", "SELECT GodsID FROM Gods WHERE GodsNavn = 'Prøvegods'"))
         Scalar("calvaNexPlan", "INSERT INTO PassagerGods(KundeIdent, GodsIdent) VALUES(1, @p0)", id)
-        f.DsOpslagGods.Gods.FindByGodsID(id).Delete()
+        f.DsOpslagGods.Gods.Select("GodsID = " & id)(0).Delete()
         Using answer As New DialogAnswerer(DialogResult.OK)
             f.btnGem.PerformClick()
             Assert.Contains("anvendes fortsat", String.Join("|", answer.Seen))
@@ -89,10 +89,10 @@ Public Class SettingsTests
     <Fact>
     Public Sub Municipalities_and_postcodes_are_saved()
         Dim k = Vis(Of Kommuner)()
-        k.DsKommuner.Kommuner.AddKommunerRow("999", "Prøvekommune")
+        k.DsKommuner.Kommuner.Rows.Add("999", "Prøvekommune")
         k.btnGem.PerformClick()
         Dim p = Vis(Of Postnumre)()
-        p.DsPostNummer.PostNr.AddPostNrRow("9990", "Prøveby")
+        p.DsPostNummer.PostNr.Rows.Add("9990", "Prøveby")
         p.btnGem.PerformClick()
         Assert.Equal("Prøvekommune", Scalar("calvaNexPlan", "SELECT KommuneNavn FROM Kommuner WHERE KommuneNr = '999'"))
         Assert.Equal("Prøveby", Scalar("calvaNexPlan", "SELECT ByNavn FROM PostNr WHERE PostNr = '9990'"))
@@ -132,8 +132,9 @@ Public Class SettingsTests
     <Fact>
     Public Sub A_rate_may_not_start_before_the_open_rate()
         Dim r As New FormRedigerSats With {.minDato = Today}
-        Dim tbl As New dsSatser.SatserDataTable
-        r.Sats = tbl.AddSatserRow(1, Today, Nothing, 10D)
+        r.Sats = New dsSatser.SatserDataTable().NewSatserRow()
+        r.Sats.Fra = Today
+        r.Sats.Sats = 10D
         r.Show()
         r.DateTimePickerFra.Value = Today.AddDays(-3)
         Using answer As New DialogAnswerer(DialogResult.OK)
@@ -249,7 +250,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub Shift_type_hours_are_saved()
         Dim f = Vis(Of FormVagtTyper)()
-        f.DsVagtTyper.VagtTyper.FindByVagtTypeID(-100).LonTimer = 7.4D
+        f.DsVagtTyper.VagtTyper.Select("VagtTypeID = -100")(0)("LonTimer") = 7.4D
         f.ButtonGem.PerformClick()
         Assert.Equal(7.4D, CDec(Scalar("calvaNexPlan", "SELECT LonTimer FROM VagtTyper WHERE VagtTypeID = -100")))
     End Sub

@@ -28,6 +28,34 @@ Public Class SqlStandIn
         Return "Data Source=127.0.0.1," & Port & ";Initial Catalog=" & catalog & ";User ID=calvaNex;Password=calvaNex"
     End Function
 
+    ''' <summary>
+    ''' Starts the program's main window as the program does (My.Forms.TaxaPlan, Show) and answers its
+    ''' login dialog behind the login: sets what a successful login sets and closes formLogin with OK.
+    ''' Returns when TaxaPlan_Shown has run (the title shows the firm).
+    ''' </summary>
+    Public Function StartBehindLogin(userId As Integer, Optional chaufforId As Integer = 0, Optional rekvirentId As Integer = 0) As TaxaPlan
+        Dim login As Action(Of Form) =
+            Sub(f As Form)
+                rdSettings.Settings.rdConnStr = ConnStr("calvaNexPlan")
+                My.Settings.UserID = userId
+                My.Settings.ChaufforID = chaufforId
+                My.Settings.RekvirentID = rekvirentId
+                My.Settings.FirmaNavn = "Taxa Test ApS"
+                f.DialogResult = DialogResult.OK
+            End Sub
+        Dim main = My.Forms.TaxaPlan
+        Using New DialogAnswerer(login)
+            main.Show()
+            Dim until = Now.AddSeconds(30)
+            Do Until main.Text.Contains(" - ") OrElse Now > until
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            Loop
+        End Using
+        Application.DoEvents()
+        Return main
+    End Function
+
     ''' <summary>The folder that holds src/calvaNex.vbproj, found upwards from the test assembly.</summary>
     Public Shared Function FindRoot() As String
         Dim d = New DirectoryInfo(Path.GetDirectoryName(New Uri(GetType(SqlStandIn).Assembly.CodeBase).LocalPath))

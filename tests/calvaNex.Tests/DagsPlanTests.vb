@@ -1,0 +1,346 @@
+Imports System.Drawing
+Imports System.Reflection
+
+''' <summary>
+''' DagsPlan (formPlanner) and its dialogs, run through the form against the SQL stand-in, behind the
+''' login. Each test plans its own trips and passengers for today on the seeded shift 1 (Vogn 1).
+''' </summary>
+<Collection("calvaNex")>
+Public Class DagsPlanTests
+    Private ReadOnly db As SqlStandIn
+    Private Shared ReadOnly Ugedag As Integer = Weekday(Today, FirstDayOfWeek.Sunday)
+    Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+
+    Public Sub New(db As SqlStandIn)
+        Me.db = db
+        My.Settings.AutoLock = False
+        My.Settings.AutoLockDays = 1
+        My.Settings.showResetBtn = True
+        My.Settings.syncWorkDate = False
+    End Sub
+
+    Private Function Sql(ByVal text As String, ParamArray args() As Object) As Object
+        Using cn As New SqlClient.SqlConnection(db.ConnStr("calvaNexPlan")), cmd As New SqlClient.SqlCommand(text, cn)
+            For i = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, If(args(i), DBNull.Value))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>A trip on a shift; Dato Nothing makes it a weekly master for today's weekday.</summary>
+    Private Function NyTur(vagt As Long, dato As Object, Optional rekvirent As Long = 1, Optional dag As Integer = 0) As Long
+        Return CLng(Sql("INSERT INTO KorePlan(Dato, AutoType, KoreUger, AfgangTid, AnkomstTid, AfgangSted, AnkomstSted, Status, Pris, PrisKode, RekvirentIdent, ManualChanged, Vagt) " &
+                        "VALUES(@p0, @p1, 1, '08:00', '08:30', 'Hjem', 'Skole', 0, 0, 1, @p2, 0, @p3); SELECT SCOPE_IDENTITY()", dato, If(dag = 0, Ugedag, dag), rekvirent, vagt))
+    End Function
+
+    ''' <summary>A customer and its passenger on a trip (0 = unplanned); Dato Nothing makes it a master.</summary>
+    Private Function NyPassager(tur As Long, navn As String, dato As Object, Optional dag As Integer = 0) As Long
+        Dim kunde = Sql("INSERT INTO Kunder(KundeNavn, RekvirentIdent, Aktiv) VALUES(@p0, 1, 1); SELECT SCOPE_IDENTITY()", navn)
+        Return CLng(Sql("INSERT INTO KorePlanPassager(KoreTurIdent, Dato, AutoType, KoreUger, RekvirentIdent, KundeIdent, Status, AfgangTid, AnkomstTid, Afgangsted, AnkomstSted, Pris, Distance, Gruppe) " &
+                        "VALUES(@p0, @p1, @p2, 1, 1, @p3, 0, '08:00', '08:30', 'Hjem', 'Skole', 0, 0, 0); SELECT SCOPE_IDENTITY()", tur, dato, If(dag = 0, Ugedag, dag), kunde))
+    End Function
+
+    ''' <summary>Opens DagsPlan on today (the picker starts at the time of day, so this is a change of date).</summary>
+    Private Shared Function Planner() As formPlanner
+        Dim f As New formPlanner
+        f.Show()
+        Application.DoEvents()
+        f.Plandato.Value = Today
+        Return f
+    End Function
+
+    ''' <summary>Types into a bound control and leaves it, so its binding writes the value to the row.</summary>
+    Private Shared Sub Tast(c As Control, tekst As Object)
+        If TypeOf c Is ComboBox Then CType(c, ComboBox).SelectedValue = tekst Else c.Text = CStr(tekst)
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    Private Shared Function Node(tree As TreeView, name As String) As TreeNode
+        Return tree.Nodes.Find(name, True).FirstOrDefault()
+    End Function
+
+    Private Shared Function Vaelg(tree As TreeView, name As String) As TreeNode
+        tree.SelectedNode = Node(tree, name)
+        Assert.NotNull(tree.SelectedNode)
+        Return tree.SelectedNode
+    End Function
+
+    ''' <summary>
+    ''' A drag as the user does it: what ItemDrag records about the dragged node (DoDragDrop itself
+    ''' waits for the mouse), then the target tree's DragOver and DragDrop at the drop point.
+    ''' </summary>
+    Private Shared Sub Traek(f As formPlanner, dragged As TreeNode, target As TreeView, onto As TreeNode)
+        Dim kind = dragged.Name.Substring(0, 1)
+        Dim tur As Long = 0, vagt As Integer = 0
+        If dragged.TreeView Is f.TreeViewPlan Then
+            Dim trip = If(kind = "T", dragged, dragged.Parent)
+            tur = CLng(trip.Name.Substring(1)) : vagt = CInt(trip.Parent.Name.Substring(1))
+        ElseIf dragged.TreeView Is f.TreeViewUnplanTure Then
+            tur = CLng(If(kind = "T", dragged, dragged.Parent).Name.Substring(1))
+        End If
+        Dim felt = Sub(navn As String, v As Object) GetType(formPlanner).GetField(navn, Flags).SetValue(f, v)
+        felt("draggedNode", dragged) : felt("draggedNodeTree", dragged.TreeView) : felt("draggedNodeType", kind)
+        felt("AfgivendeTur", tur) : felt("AfgivendeVagt", vagt)
+        If onto IsNot Nothing Then onto.EnsureVisible()
+        Dim p = If(onto Is Nothing, New Point(5, target.ClientSize.Height - 5), New Point(onto.Bounds.X + 5, onto.Bounds.Y + onto.Bounds.Height \ 2))
+        p = target.PointToScreen(p)
+        Dim e As New DragEventArgs(New DataObject(dragged), 0, p.X, p.Y, DragDropEffects.Move, DragDropEffects.None)
+        GetType(formPlanner).GetMethod(target.Name & "_DragOver", Flags).Invoke(f, {target, e})
+        Assert.Equal(DragDropEffects.Move, e.Effect)
+        GetType(formPlanner).GetMethod(target.Name & "_DragDrop", Flags).Invoke(f, {target, e})
+    End Sub
+
+    Private Function Status(passager As Long) As Integer
+        Return CInt(Sql("SELECT Status FROM KorePlanPassager WHERE PassagerID = @p0", passager))
+    End Function
+
+    ''' <summary>The dated (locked) copy of a master trip or passenger for today.</summary>
+    Private Function Kopi(tabel As String, master As Long) As Long
+        Dim sqlText = If(tabel = "KorePlan", "SELECT KoreTurID FROM KorePlan WHERE MasterKoreTurIdent = @p0 AND Dato = @p1",
+                         "SELECT PassagerID FROM KorePlanPassager WHERE MasterPassagerIdent = @p0 AND Dato = @p1")
+        Dim id = Sql(sqlText, master, Today)
+        Return If(id Is Nothing, 0L, CLng(id))
+    End Function
+
+    <Fact>
+    Public Sub Picking_the_date_locks_the_masters_with_AutoLock_and_shows_the_plan()
+        Dim tur = NyTur(1, Nothing)
+        Dim pas = NyPassager(tur, "Anna Auto", Nothing)
+        My.Settings.AutoLock = True
+        Dim f = Planner()
+        Dim laastTur = Kopi("KorePlan", tur), laastPas = Kopi("KorePlanPassager", pas)
+        Assert.NotEqual(0L, laastTur)
+        Assert.Equal(laastTur, CLng(Sql("SELECT KoreTurIdent FROM KorePlanPassager WHERE PassagerID = @p0", laastPas)))
+        Assert.Equal("V1", Node(f.TreeViewPlan, "T" & laastTur).Parent.Name)
+        Assert.Contains("Anna Auto", Node(f.TreeViewPlan, "P" & laastPas).Text)
+        Assert.Null(Node(f.TreeViewPlan, "T" & tur))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_master_shows_on_its_weekday_only_and_a_date_beyond_AutoLockDays_is_not_locked()
+        Dim dag = Weekday(Today.AddDays(2), FirstDayOfWeek.Sunday)
+        Dim tur = NyTur(1, Nothing, dag:=dag)
+        Dim pas = NyPassager(tur, "Bo Master", Nothing, dag)
+        Dim f = Planner()
+        Assert.Null(Node(f.TreeViewPlan, "P" & pas))
+        f.Plandato.Value = Today.AddDays(2)
+        Assert.Equal("V1", Node(f.TreeViewPlan, "P" & pas).Parent.Parent.Name)
+        f.btnOpdaterPlan.PerformClick()
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM KorePlan WHERE MasterKoreTurIdent = @p0", tur)))
+        Assert.NotNull(Node(f.TreeViewPlan, "T" & tur))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub The_day_is_planned_by_drag_and_drop()
+        Dim pas = NyPassager(0, "Carl Drag", Today)
+        Dim f = Planner()
+        ' unplanned passenger onto vehicle 1: a new trip on that shift
+        Traek(f, Node(f.TreeViewUnplanned, "P" & pas), f.TreeViewPlan, Node(f.TreeViewPlan, "V1"))
+        Dim tur = CLng(Sql("SELECT KoreTurIdent FROM KorePlanPassager WHERE PassagerID = @p0", pas))
+        Assert.Equal(1L, CLng(Sql("SELECT Vagt FROM KorePlan WHERE KoreTurID = @p0", tur)))
+        Assert.Equal("V1", Node(f.TreeViewPlan, "T" & tur).Parent.Name)
+        ' the trip into the group area: no shift
+        Traek(f, Node(f.TreeViewPlan, "T" & tur), f.TreeViewUnplanTure, Nothing)
+        Assert.Equal(0L, CLng(Sql("SELECT Vagt FROM KorePlan WHERE KoreTurID = @p0", tur)))
+        Assert.NotNull(Node(f.TreeViewUnplanTure, "T" & tur))
+        ' a second passenger onto that trip, then the first back to unplanned: the trip is recalculated
+        Dim pas2 = NyPassager(0, "Dora Drag", Today)
+        Sql("UPDATE KorePlanPassager SET AfgangTid = '07:45' WHERE PassagerID = @p0", pas2)
+        f.btnOpdaterPlan.PerformClick()
+        Traek(f, Node(f.TreeViewUnplanned, "P" & pas2), f.TreeViewUnplanTure, Node(f.TreeViewUnplanTure, "T" & tur))
+        Assert.Equal("07:45", Sql("SELECT AfgangTid FROM KorePlan WHERE KoreTurID = @p0", tur).ToString.Trim)
+        Traek(f, Node(f.TreeViewUnplanTure, "P" & pas2), f.TreeViewUnplanned, Nothing)
+        Assert.Equal(0L, CLng(Sql("SELECT KoreTurIdent FROM KorePlanPassager WHERE PassagerID = @p0", pas2)))
+        Assert.Equal("08:00", Sql("SELECT AfgangTid FROM KorePlan WHERE KoreTurID = @p0", tur).ToString.Trim)
+        Assert.NotNull(Node(f.TreeViewUnplanned, "P" & pas2))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Status_is_set_on_a_passenger_and_on_a_whole_trip()
+        Dim tur = NyTur(1, Today)
+        Dim p1 = NyPassager(tur, "Eva Status", Today), p2 = NyPassager(tur, "Finn Status", Today)
+        Dim f = Planner()
+        Vaelg(f.TreeViewPlan, "P" & p1)
+        f.btnUdeblevet.PerformClick()
+        Assert.Equal(2, Status(p1))
+        Vaelg(f.TreeViewPlan, "P" & p1)
+        f.btnForgaeves.PerformClick()
+        Assert.Equal(3, Status(p1))
+        Vaelg(f.TreeViewPlan, "T" & tur)
+        f.btnAflyst.PerformClick()
+        Assert.Equal(1, Status(p1))
+        Assert.Equal(1, Status(p2))
+        Assert.Equal(1, CInt(Sql("SELECT Status FROM KorePlan WHERE KoreTurID = @p0", tur)))
+        Vaelg(f.TreeViewPlan, "P" & p2)
+        f.btnKoert.PerformClick()
+        Assert.Equal(0, Status(p2))
+        Assert.Equal(0, CInt(Sql("SELECT Status FROM KorePlan WHERE KoreTurID = @p0", tur)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Status_is_set_in_the_unplanned_and_group_trees_and_all_trips_are_cancelled()
+        Dim los = NyPassager(0, "Gitte Los", Today)
+        Dim gruppe = NyTur(0, Today)
+        Dim gp = NyPassager(gruppe, "Hans Gruppe", Today)
+        Dim f = Planner()
+        Vaelg(f.TreeViewUnplanned, "P" & los)
+        Using New DialogAnswerer(DialogResult.Yes)
+            f.btnIPUdeblevet.PerformClick()
+        End Using
+        Assert.Equal(2, Status(los))
+        Vaelg(f.TreeViewUnplanTure, "P" & gp)
+        f.btnGroupAflys.PerformClick()
+        Assert.Equal(1, Status(gp))
+        Vaelg(f.TreeViewUnplanTure, "P" & gp)
+        f.btnGroupKoert.PerformClick()
+        Assert.Equal(0, Status(gp))
+        Using New DialogAnswerer(DialogResult.Yes)
+            f.btnCancelAll.PerformClick()
+        End Using
+        Assert.Equal(1, Status(los))
+        Assert.Equal(1, Status(gp))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_passenger_for_the_day_is_created_edited_and_deleted_again()
+        Dim f = Planner()
+        Dim fyld = Sub(d As Form)
+                       Dim r = CType(d, FormRedigerPassager)
+                       r.RadioButtonAntalPassagerer.Checked = True
+                       Tast(r.AntalPassagererTextBox, "3")
+                       Tast(r.AfgangstedTextBox, "Banegården")
+                       Tast(r.AnkomstStedTextBox, "Lufthavnen")
+                       Tast(r.RekvirentIdentComboBox, 1L)
+                       r.ButtonGem.PerformClick()
+                   End Sub
+        Using New DialogAnswerer(fyld)
+            f.btnIPNy.PerformClick()
+        End Using
+        Dim pas = CLng(Sql("SELECT MAX(PassagerID) FROM KorePlanPassager WHERE Afgangsted = 'Banegården' AND Dato = @p0", Today))
+        Assert.Equal(0L, CLng(Sql("SELECT KoreTurIdent FROM KorePlanPassager WHERE PassagerID = @p0", pas)))
+        Assert.Equal(3, CInt(Sql("SELECT AntalPassagerer FROM KorePlanPassager WHERE PassagerID = @p0", pas)))
+        Assert.NotNull(Node(f.TreeViewUnplanned, "P" & pas))
+        Vaelg(f.TreeViewUnplanned, "P" & pas)
+        Using New DialogAnswerer(Sub(d As Form)
+                                     Tast(CType(d, FormRedigerPassager).BemærkningTextBox, "Kuffert")
+                                     CType(d, FormRedigerPassager).ButtonGem.PerformClick()
+                                 End Sub)
+            f.btnIPEditPassenger.PerformClick()
+        End Using
+        Assert.Equal("Kuffert", Sql("SELECT Bemærkning FROM KorePlanPassager WHERE PassagerID = @p0", pas))
+        Vaelg(f.TreeViewUnplanned, "P" & pas)
+        Using answer As New DialogAnswerer(DialogResult.Yes)
+            f.btnIPReset.PerformClick()
+            Assert.Contains("slette", String.Join("|", answer.Seen))
+        End Using
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM KorePlanPassager WHERE PassagerID = @p0", pas)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Editing_a_planned_master_passenger_makes_a_dated_copy_and_reset_returns_to_the_master()
+        Dim tur = NyTur(1, Nothing)
+        Dim pas = NyPassager(tur, "Ida Master", Nothing)
+        Dim f = Planner()
+        Vaelg(f.TreeViewPlan, "P" & pas)
+        Using New DialogAnswerer(Sub(d As Form)
+                                     Tast(CType(d, FormRedigerPassager).AfgangstedTextBox, "Lægen")
+                                     CType(d, FormRedigerPassager).ButtonGem.PerformClick()
+                                 End Sub)
+            f.btnEditPassager.PerformClick()
+        End Using
+        Dim laast = Kopi("KorePlanPassager", pas)
+        Assert.Equal("Lægen", Sql("SELECT Afgangsted FROM KorePlanPassager WHERE PassagerID = @p0", laast))
+        Assert.Equal("Hjem", Sql("SELECT Afgangsted FROM KorePlanPassager WHERE PassagerID = @p0", pas))
+        Assert.Equal(Kopi("KorePlan", tur), CLng(Sql("SELECT KoreTurIdent FROM KorePlanPassager WHERE PassagerID = @p0", laast)))
+        Vaelg(f.TreeViewPlan, "P" & laast)
+        Using answer As New DialogAnswerer(DialogResult.Yes)
+            f.btnReset.PerformClick()
+            Assert.Contains("master", String.Join("|", answer.Seen))
+        End Using
+        Assert.Equal(0L, Kopi("KorePlanPassager", pas))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_cash_price_is_set_on_a_trip_of_a_cash_account_only()
+        Dim tur = NyTur(1, Nothing)
+        NyPassager(tur, "Jens Kontant", Nothing)
+        Dim f = Planner()
+        Vaelg(f.TreeViewPlan, "T" & tur)
+        Using New DialogAnswerer(Sub(d As Form)
+                                     CType(d, FormPrisSaetKontantTur).PrisTextBox.Text = "125,50"
+                                     CType(d, FormPrisSaetKontantTur).ButtonGem.PerformClick()
+                                 End Sub)
+            f.btnKontantPris.PerformClick()
+        End Using
+        Assert.Equal(125.5D, CDec(Sql("SELECT Pris FROM KorePlan WHERE KoreTurID = @p0", Kopi("KorePlan", tur))))
+        Assert.Equal(0D, CDec(Sql("SELECT Pris FROM KorePlan WHERE KoreTurID = @p0", tur)))
+        ' an account with price code 0 is not settled in cash
+        Dim rekv = CLng(Sql("INSERT INTO Rekvirent(RekvirentNavn, Priskode) VALUES('Kommunen', 0); SELECT SCOPE_IDENTITY()"))
+        Dim tur2 = NyTur(1, Today, rekv)
+        NyPassager(tur2, "Kim Konto", Today)
+        f.btnOpdaterPlan.PerformClick()
+        Vaelg(f.TreeViewPlan, "T" & tur2)
+        Using answer As New DialogAnswerer(DialogResult.OK)
+            f.btnKontantPris.PerformClick()
+            Assert.Contains("ikke kontant", String.Join("|", answer.Seen))
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Time_is_blocked_on_a_vehicle()
+        Dim f = Planner()
+        Vaelg(f.TreeViewPlan, "V2")
+        Using New DialogAnswerer(Sub(d As Form)
+                                     CType(d, FormSetSpaerring).AfgangTidMaskedTextBox.Text = "12:00"
+                                     CType(d, FormSetSpaerring).AnkomstTidMaskedTextBox.Text = "13:00"
+                                     CType(d, FormSetSpaerring).ButtonGem.PerformClick()
+                                 End Sub)
+            f.btnSpaerring.PerformClick()
+        End Using
+        Dim pas = CLng(Sql("SELECT MAX(PassagerID) FROM KorePlanPassager WHERE Afgangsted = 'SPÆRRET ...' AND Dato = @p0", Today))
+        Dim tur = CLng(Sql("SELECT KoreTurIdent FROM KorePlanPassager WHERE PassagerID = @p0", pas))
+        Assert.Equal(2L, CLng(Sql("SELECT Vagt FROM KorePlan WHERE KoreTurID = @p0", tur)))
+        Assert.Equal("V2", Node(f.TreeViewPlan, "P" & pas).Parent.Parent.Name)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Dan_bilag_locks_every_trip_of_a_later_day()
+        Dim tur = NyTur(1, Nothing)
+        NyPassager(tur, "Lis Bilag", Nothing)
+        Dim f = Planner()
+        f.Plandato.Value = Today.AddDays(7)
+        f.btnDanBilag.PerformClick()
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM KorePlan WHERE MasterKoreTurIdent = @p0 AND Dato = @p1", tur, Today.AddDays(7))))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Passengers_are_found_by_text_and_the_views_expand()
+        Dim tur = NyTur(1, Today)
+        Dim pas = NyPassager(tur, "Søren Søgbar", Today)
+        Dim f = Planner()
+        f.btnShowVogne.PerformClick()
+        f.TextBoxSoegPass.Text = "søgbar"
+        f.ButtonSoegPass.PerformClick()
+        Assert.Equal(Color.Yellow, Node(f.TreeViewPlan, "P" & pas).BackColor)
+        Assert.True(Node(f.TreeViewPlan, "T" & tur).IsExpanded)
+        f.ButtonClearSoegPass.PerformClick()
+        Assert.Equal(Color.White, Node(f.TreeViewPlan, "P" & pas).BackColor)
+        f.btnShowPassagerer.PerformClick()
+        Assert.True(Node(f.TreeViewPlan, "V1").IsExpanded)
+        f.Close()
+    End Sub
+End Class
