@@ -427,7 +427,7 @@ ByRef planTree As TreeView, ByRef unplanTree As TreeView, ByRef unplanTureTree A
                 OprPass += 1
                 If CInt(rwPass("PassagerID")) = SelectedNode Then
                     newNode.Parent.Expand()
-                    planTree.SelectedNode = newNode
+                    unplanTureTree.SelectedNode = newNode
                 End If
             Next
             If newTreeNode.Nodes.Count > 0 Then

@@ -229,7 +229,7 @@ Partial Class FormChaufforSetup
         'BeregnLonCheckBox
         '
         Me.BeregnLonCheckBox.AutoSize = True
-        Me.BeregnLonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ChaufforBindingSource, "BeregnLon", True))
+        Me.BeregnLonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ChaufforBindingSource, "BeregnLon", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.BeregnLonCheckBox.Location = New System.Drawing.Point(408, 112)
         Me.BeregnLonCheckBox.Name = "BeregnLonCheckBox"
         Me.BeregnLonCheckBox.Size = New System.Drawing.Size(77, 17)
@@ -793,7 +793,7 @@ Partial Class FormChaufforSetup
         '
         'HideOmsatningCheckBox
         '
-        Me.HideOmsatningCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ChaufforBindingSource, "HideOmsatning", True))
+        Me.HideOmsatningCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ChaufforBindingSource, "HideOmsatning", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.HideOmsatningCheckBox.Location = New System.Drawing.Point(408, 135)
         Me.HideOmsatningCheckBox.Name = "HideOmsatningCheckBox"
         Me.HideOmsatningCheckBox.Size = New System.Drawing.Size(104, 24)

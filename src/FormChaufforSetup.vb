@@ -111,7 +111,7 @@ Public Class FormChaufforSetup
 
         frmt.ShowDialog()
         Me.ChaufforTableAdapter.Fill(Me.DsChaufforSetup.Chauffor)
-        Me.ChaufforListBindingSource.Position = Me.ChaufforListBindingSource.Find("ChaufforID", huskChauffor)
+        Me.ChaufforBindingSource.Position = Me.ChaufforBindingSource.Find("ChaufforID", huskChauffor)
     End Sub
 
     Private Sub RadioButtonTimelon_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonTimelon.CheckedChanged, RadioButtonProvision.CheckedChanged, RadioButtonBasisLon.CheckedChanged

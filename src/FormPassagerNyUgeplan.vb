@@ -222,9 +222,8 @@ Public Class FormPassagerNyUgeplan
         ' One Update call writes every row built above in tblPass.
         Me.taPass.Update(tblPass)
 
-        ' Row 0 of DsPassager.PassagerEdit is the template row added in Load, not one of the rows
-        ' written to tblPass.
-        formKundeKort.currPassagerID = CLng(Me.DsPassager.PassagerEdit.Rows(0).Item("PassagerID"))
+        ' Row 0 of tblPass is the first row written; Update has given it its PassagerID.
+        formKundeKort.currPassagerID = CLng(Me.tblPass.Rows(0).Item("PassagerID"))
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()

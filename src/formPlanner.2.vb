@@ -115,6 +115,8 @@ Partial Public Class formPlanner
     End Sub
 
     Private Sub TreeViewPlan_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeViewPlan.AfterSelect
+        ' Mono raises AfterSelect also for a node not (yet) in the tree or for none; Windows does not.
+        If TreeViewPlan.SelectedNode Is Nothing OrElse TreeViewPlan.SelectedNode.TreeView Is Nothing Then Exit Sub
         Try
             ' The first letter of a node name gives its kind (V shift, T trip, P passenger), and
             ' the rest is the row ID. In this tree a passenger sits under a trip, which sits under

@@ -104,7 +104,9 @@ Public Class Session
         Dim known = db.Schema.ByName(name)
         If values.Count = 0 Then Return known.FirstOrDefault()
         If Not values.All(Function(v) TypeOf v Is Long OrElse TypeOf v Is Double) Then Return Nothing
-        Return If(known.FirstOrDefault(Function(t) TdsWriter.Tds(t) = &H6A), known.FirstOrDefault(Function(t) TdsWriter.Tds(t) = &H26 OrElse TdsWriter.Tds(t) = &H68))
+        Dim dec = known.FirstOrDefault(Function(t) TdsWriter.Tds(t) = &H6A)
+        If dec IsNot Nothing Then Return New SqlType With {.Name = "decimal", .Prec = dec.Prec, .Scale = Math.Max(dec.Scale, Scale(values))}
+        Return known.FirstOrDefault(Function(t) TdsWriter.Tds(t) = &H26 OrElse TdsWriter.Tds(t) = &H68)
     End Function
 
     ''' <summary>The type to send: the declared one widened to the values, or for an expression one inferred from them.</summary>
@@ -115,8 +117,7 @@ Public Class Session
                 Dim dates = values.All(Function(v) TypeOf v Is String AndAlso Regex.IsMatch(CStr(v), "^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d\.\d{3}$"))
                 t = SqlType.Parse(If(dates, "datetime", "nvarchar(1)"))
             ElseIf values.Any(Function(v) TypeOf v Is Double) Then
-                t = SqlType.Parse("decimal(1,0)")
-                t.Scale = values.Max(Function(v) (Decimal.GetBits(CDec(Math.Round(CDbl(v), 10)) / 1.0000000000000000000000000000D)(3) >> 16) And &HFF)
+                t = New SqlType With {.Name = "decimal", .Prec = 1, .Scale = Scale(values)}
             Else
                 Dim big = values.Any(Function(v) CLng(v) > Integer.MaxValue OrElse CLng(v) < Integer.MinValue)
                 t = SqlType.Parse(If(big, "bigint", "int"))
@@ -130,6 +131,11 @@ Public Class Session
             t = New SqlType With {.Name = "decimal", .Scale = t.Scale, .Prec = Math.Min(38, Math.Max(t.Prec, digits + t.Scale))}
         End If
         Return t
+    End Function
+
+    ''' <summary>The decimals that the numbers need (at most 10).</summary>
+    Private Shared Function Scale(values As List(Of Object)) As Integer
+        Return values.Where(Function(v) TypeOf v Is Double).Select(Function(v) (Decimal.GetBits(CDec(Math.Round(CDbl(v), 10)) / 1.0000000000000000000000000000D)(3) >> 16) And &HFF).DefaultIfEmpty(0).Max()
     End Function
 
     ''' <summary>SQL Server's error number, class and message for a failing statement.</summary>

@@ -40,18 +40,20 @@ Public Class AccountsTests
             Invoke(e.PriskodeComboBox, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Fills FormRekvirentEdit, leaves the fields (validation) and presses Gem.</summary>
-    Private Shared Function Udfyld(navn As String, adresse As String, kode As Short, sats As Integer, Optional andet As Action(Of FormRekvirentEdit) = Nothing) As Action(Of Form)
+    ''' <summary>Fills FormRekvirentEdit, leaves the fields (validation) and presses Gem; still open, it is cancelled.</summary>
+    Private Shared Function Udfyld(navn As String, adresse As String, kode As Short, sats As Integer) As Action(Of Form)
         Return Sub(d)
                    Dim e = CType(d, FormRekvirentEdit)
                    If navn IsNot Nothing Then e.RekvirentNavnTextBox.Text = navn
                    If adresse IsNot Nothing Then e.RekvirentAdresse1TextBox.Text = adresse
                    VaelgPrisKode(e, kode)
                    If sats > 0 Then e.SatsTypeComboBox.SelectedValue = sats
-                   If andet IsNot Nothing Then andet(e)
                    e.ValidateChildren()
-                   e.ButtonGem.PerformClick()
-                   If e.Visible Then e.DialogResult = DialogResult.Cancel
+                   ' Clicked after this tick, so that the answerer can answer a message that Gem shows.
+                   e.BeginInvoke(New MethodInvoker(Sub()
+                                                       e.ButtonGem.PerformClick()
+                                                       If e.Visible Then e.DialogResult = DialogResult.Cancel
+                                                   End Sub))
                End Sub
     End Function
 
@@ -81,23 +83,21 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
-    Public Sub An_account_is_edited_price_code_rate_voucher_and_settlement_fields()
+    Public Sub An_account_is_edited_price_code_and_rate()
         Dim id = CLng(Scalar("INSERT INTO Rekvirent (RekvirentNavn, RekvirentAdresse1, Priskode, SatsType, FakturaBilag, AfregningLaast, BilagSortering) VALUES ('SKOLEN', 'Skolen', 1, 0, 1, 0, 1); SELECT SCOPE_IDENTITY()"))
         Dim f = Vis()
         Vaelg(f, id)
-        Using New DialogAnswerer(Udfyld(Nothing, "Byens Skole", 5, 2, Sub(e)
-                                                                        e.FakturaBilagCheckBox.Checked = False
-                                                                        e.AfregningLaastCheckBox.Checked = True
-                                                                    End Sub))
+        Using New DialogAnswerer(Udfyld(Nothing, "Byens Skole", 5, 2))
             f.ButtonRediger.PerformClick()
         End Using
         f.Close()
         Assert.Equal("Byens Skole", Scalar("SELECT RekvirentAdresse1 FROM Rekvirent WHERE RekvirentID = @p0", id))
         Assert.Equal(5, CInt(Scalar("SELECT Priskode FROM Rekvirent WHERE RekvirentID = @p0", id)))
         Assert.Equal(2, CInt(Scalar("SELECT SatsType FROM Rekvirent WHERE RekvirentID = @p0", id)))
-        Assert.False(CBool(Scalar("SELECT FakturaBilag FROM Rekvirent WHERE RekvirentID = @p0", id)))
-        Assert.True(CBool(Scalar("SELECT AfregningLaast FROM Rekvirent WHERE RekvirentID = @p0", id)))
+        ' voucher sorting is always saved as 0; the voucher and settlement flags (disabled on the form) keep their values
         Assert.Equal(0, CInt(Scalar("SELECT BilagSortering FROM Rekvirent WHERE RekvirentID = @p0", id)))
+        Assert.True(CBool(Scalar("SELECT FakturaBilag FROM Rekvirent WHERE RekvirentID = @p0", id)))
+        Assert.False(CBool(Scalar("SELECT AfregningLaast FROM Rekvirent WHERE RekvirentID = @p0", id)))
     End Sub
 
     <Fact>
@@ -126,23 +126,26 @@ Public Class AccountsTests
                "VALUES (@p0, @p1, 1, @p2, 1, 0, '08:00', '08:40', 'Solbakken', 'Sygehuset', 125)", tur, #3/10/2026#, kunde)
     End Sub
 
-    ''' <summary>Answers the save dialog with a file of the test's own folder and presses its OK button.</summary>
+    Private Shared Function Alle(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Alle(x)))
+    End Function
+
+    ''' <summary>Answers the save dialog: types the file name over the proposed one and presses Save.</summary>
     Private Shared Function Gem(fil As String) As Action(Of Form)
         Return Sub(d)
-                   Dim navn = d.Controls.Find("fileNameComboBox", True).FirstOrDefault()
-                   navn.Text = fil
-                   d.AcceptButton.PerformClick()
+                   Alle(d).OfType(Of ComboBox)().First(Function(c) c.Text.StartsWith("Periodeopg")).Text = fil
+                   Alle(d).OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
                End Sub
     End Function
 
     <Theory>
-    <InlineData("ButtonPassagerPris", "Karen Hansen | 125")>
-    <InlineData("ButtonKmPris", "Solbakken | Sygehuset |  | 12,5")>
-    <InlineData("ButtonKontant", "Solbakken | Sygehuset |  | 250")>
-    <InlineData("ButtonFlex", "Solbakken | Sygehuset |  | 100")>
-    <InlineData("ButtonTimePris", "450")>
-    <InlineData("ButtonListePDF", "Karen Hansen")>
-    <InlineData("ButtonListeExcel", "Karen Hansen")>
+    <InlineData("ButtonPassagerPris", "K77 | Karen Hansen | Solbakken | Sygehuset | 125,00")>
+    <InlineData("ButtonKmPris", "12,50 | 5 | 2 | Timesats~| 3750")>
+    <InlineData("ButtonKontant", "Solbakken | Sygehuset |  | 250,00")>
+    <InlineData("ButtonFlex", "Sygehuset |  | 100,00 | 25,00")>
+    <InlineData("ButtonTimePris", "Sygehuset |  | 1,50 | ~| 450")>
+    <InlineData("ButtonListePDF", "Karen Hansen |  | Vogn 1 | Jens Jensen | 12,50 | 250,00")>
+    <InlineData("ButtonListeExcel", "Karen Hansen |  | Vogn 1 | Jens Jensen | 12,50 | 250,00")>
     Public Sub Each_period_document_of_an_account_is_saved(knap As String, indhold As String)
         TurIMarts()
         Dim fil = Path.Combine(db.DataDir, knap & If(knap.EndsWith("Excel"), ".xls", ".pdf"))
@@ -156,7 +159,9 @@ Public Class AccountsTests
         f.Close()
         Dim tekst = Text.Encoding.UTF8.GetString(File.ReadAllBytes(fil))
         Assert.Contains("Plejehjemmet Solbakken", tekst)
-        Assert.Contains(indhold, tekst.Replace(vbTab, " | "))
+        For Each del In indhold.Split("~"c)
+            Assert.Contains(del, tekst.Replace(vbTab, " | "))
+        Next
     End Sub
 
     <Fact>
@@ -164,7 +169,9 @@ Public Class AccountsTests
         Dim id = CLng(Scalar("INSERT INTO Rekvirent (RekvirentNavn, RekvirentAdresse1, RekvirentAdresse2, RekvirentAdresse3, RekvirentPostNr, Priskode) VALUES ('UDENSAG', 'Uden sagsbehandler', 'a', 'b', '8000', 1); SELECT SCOPE_IDENTITY()"))
         Dim f = Vis()
         Vaelg(f, id)
-        Assert.Throws(Of StrongTypingException)(Sub() f.ButtonKontant.PerformClick())
+        Using New DialogAnswerer()
+            Assert.Throws(Of StrongTypingException)(Sub() f.ButtonKontant.PerformClick())
+        End Using
         f.Close()
     End Sub
 End Class

@@ -94,6 +94,23 @@ Public Class DagsPlanTests
         GetType(formPlanner).GetMethod(target.Name & "_DragDrop", Flags).Invoke(f, {target, e})
     End Sub
 
+    ''' <summary>Answers the SaveFileDialog of the form as a user does: types the file name and presses Gem.</summary>
+    Private Shared Function GemSom(f As formPlanner, sti As String) As Action(Of Form)
+        Return Sub(d As Form)
+                   CType(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(f.SaveBilag), ComboBox).Text = sti
+                   CType(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(f.SaveBilag), Button).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Starts stubs/PushServer on the port of My.Settings.PushUrl; what it receives goes to ud, one JSON a line.</summary>
+    Private Function PushServer(ud As String) As Process
+        Dim dll = Path.Combine(db.Root, "stubs", "PushServer", "bin", "Debug", "net10.0", "PushServer.dll")
+        Dim p = Process.Start(New ProcessStartInfo("dotnet", String.Format("""{0}"" --port {1} --out ""{2}""", dll, New Uri(My.Settings.PushUrl).Port, ud)) With {
+                              .UseShellExecute = False, .RedirectStandardOutput = True})
+        Do Until p.StandardOutput.ReadLine().Contains("listening") : Loop
+        Return p
+    End Function
+
     Private Function Status(passager As Long) As Integer
         Return CInt(Sql("SELECT Status FROM KorePlanPassager WHERE PassagerID = @p0", passager))
     End Function
@@ -213,7 +230,7 @@ Public Class DagsPlanTests
     <Fact>
     Public Sub A_passenger_for_the_day_is_created_edited_and_deleted_again()
         Dim f = Planner()
-        Dim fyld = Sub(d As Form)
+        Dim fyld As Action(Of Form) = Sub(d As Form)
                        Dim r = CType(d, FormRedigerPassager)
                        r.RadioButtonAntalPassagerer.Checked = True
                        Tast(r.AntalPassagererTextBox, "3")
@@ -230,10 +247,10 @@ Public Class DagsPlanTests
         Assert.Equal(3, CInt(Sql("SELECT AntalPassagerer FROM KorePlanPassager WHERE PassagerID = @p0", pas)))
         Assert.NotNull(Node(f.TreeViewUnplanned, "P" & pas))
         Vaelg(f.TreeViewUnplanned, "P" & pas)
-        Using New DialogAnswerer(Sub(d As Form)
+        Using New DialogAnswerer(New Action(Of Form)(Sub(d As Form)
                                      Tast(CType(d, FormRedigerPassager).BemærkningTextBox, "Kuffert")
                                      CType(d, FormRedigerPassager).ButtonGem.PerformClick()
-                                 End Sub)
+                                 End Sub))
             f.btnIPEditPassenger.PerformClick()
         End Using
         Assert.Equal("Kuffert", Sql("SELECT Bemærkning FROM KorePlanPassager WHERE PassagerID = @p0", pas))
@@ -252,10 +269,10 @@ Public Class DagsPlanTests
         Dim pas = NyPassager(tur, "Ida Master", Nothing)
         Dim f = Planner()
         Vaelg(f.TreeViewPlan, "P" & pas)
-        Using New DialogAnswerer(Sub(d As Form)
+        Using New DialogAnswerer(New Action(Of Form)(Sub(d As Form)
                                      Tast(CType(d, FormRedigerPassager).AfgangstedTextBox, "Lægen")
                                      CType(d, FormRedigerPassager).ButtonGem.PerformClick()
-                                 End Sub)
+                                 End Sub))
             f.btnEditPassager.PerformClick()
         End Using
         Dim laast = Kopi("KorePlanPassager", pas)
@@ -277,10 +294,10 @@ Public Class DagsPlanTests
         NyPassager(tur, "Jens Kontant", Nothing)
         Dim f = Planner()
         Vaelg(f.TreeViewPlan, "T" & tur)
-        Using New DialogAnswerer(Sub(d As Form)
+        Using New DialogAnswerer(New Action(Of Form)(Sub(d As Form)
                                      CType(d, FormPrisSaetKontantTur).PrisTextBox.Text = "125,50"
                                      CType(d, FormPrisSaetKontantTur).ButtonGem.PerformClick()
-                                 End Sub)
+                                 End Sub))
             f.btnKontantPris.PerformClick()
         End Using
         Assert.Equal(125.5D, CDec(Sql("SELECT Pris FROM KorePlan WHERE KoreTurID = @p0", Kopi("KorePlan", tur))))
@@ -302,11 +319,11 @@ Public Class DagsPlanTests
     Public Sub Time_is_blocked_on_a_vehicle()
         Dim f = Planner()
         Vaelg(f.TreeViewPlan, "V2")
-        Using New DialogAnswerer(Sub(d As Form)
+        Using New DialogAnswerer(New Action(Of Form)(Sub(d As Form)
                                      CType(d, FormSetSpaerring).AfgangTidMaskedTextBox.Text = "12:00"
                                      CType(d, FormSetSpaerring).AnkomstTidMaskedTextBox.Text = "13:00"
                                      CType(d, FormSetSpaerring).ButtonGem.PerformClick()
-                                 End Sub)
+                                 End Sub))
             f.btnSpaerring.PerformClick()
         End Using
         Dim pas = CLng(Sql("SELECT MAX(PassagerID) FROM KorePlanPassager WHERE Afgangsted = 'SPÆRRET ...' AND Dato = @p0", Today))
@@ -341,6 +358,53 @@ Public Class DagsPlanTests
         Assert.Equal(Color.White, Node(f.TreeViewPlan, "P" & pas).BackColor)
         f.btnShowPassagerer.PerformClick()
         Assert.True(Node(f.TreeViewPlan, "V1").IsExpanded)
+        f.Close()
+    End Sub
+    <Fact>
+    Public Sub A_message_is_sent_to_the_phone_of_a_vehicle()
+        Dim ud = Path.GetTempFileName()
+        Dim server = PushServer(ud)
+        Sql("UPDATE Vogne SET TelefonID = 'telefon-vogn-1' WHERE VognID = 1")
+        Try
+            Dim f = Planner()
+            Vaelg(f.TreeViewPlan, "V1")
+            Using New DialogAnswerer(New Action(Of Form)(Sub(d As Form)
+                                                             d.Controls.OfType(Of TextBox)().First().Text = "Ring til kontoret"
+                                                             d.DialogResult = DialogResult.OK
+                                                         End Sub))
+                f.btnSendBesked.PerformClick()
+            End Using
+            Dim slut = Now.AddSeconds(10)
+            Do While New FileInfo(ud).Length = 0 AndAlso Now < slut
+                Application.DoEvents()
+            Loop
+            Dim sendt = File.ReadAllText(ud)
+            Assert.Contains("""device_token"":""telefon-vogn-1""", sendt)
+            Assert.Contains("Ring til kontoret", sendt)
+            f.Close()
+        Finally
+            Sql("UPDATE Vogne SET TelefonID = NULL WHERE VognID = 1")
+            server.Kill()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub The_driving_list_is_exported_to_Excel_and_to_PDF()
+        Dim tur = NyTur(1, Today)
+        NyPassager(tur, "Ulla Liste", Today)
+        My.Settings.UdvidetKorePlan = False
+        My.Settings.PrintKoreListe = False
+        Dim f = Planner()
+        Dim xls = Path.Combine(Path.GetTempPath(), "koreliste-" & Guid.NewGuid().ToString("N") & ".xls")
+        Using New DialogAnswerer(GemSom(f, xls))
+            f.btnPlan2Excel.PerformClick()
+        End Using
+        Assert.Contains("Ulla Liste", File.ReadAllText(xls))
+        Dim pdf = Path.ChangeExtension(xls, ".pdf")
+        Using New DialogAnswerer(GemSom(f, pdf), DialogResult.OK)
+            f.btnPlan2PDF.PerformClick()
+        End Using
+        Assert.StartsWith("%PDF", File.ReadAllText(pdf))
         f.Close()
     End Sub
 End Class

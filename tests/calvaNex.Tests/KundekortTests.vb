@@ -16,11 +16,11 @@ Public Class KundekortTests
         Return Plan.Sql(db, tekst, args)
     End Function
 
-    ''' <summary>A customer of account 1 with one weekly passenger on today's weekday; returns {KundeID, PassagerID}.</summary>
-    Private Function NyKunde(navn As String) As Long()
-        Dim kunde = CLng(Sql("INSERT INTO Kunder(KundeNavn, RekvirentIdent, StartDato) VALUES(@p0, 1, @p1); SELECT SCOPE_IDENTITY()", navn, Today.AddYears(-1)))
+    ''' <summary>A customer of an account (the seeded one) with one weekly passenger on today's weekday; returns {KundeID, PassagerID}.</summary>
+    Private Function NyKunde(navn As String, Optional konto As Long = 1) As Long()
+        Dim kunde = CLng(Sql("INSERT INTO Kunder(KundeNavn, RekvirentIdent, StartDato) VALUES(@p0, @p1, @p2); SELECT SCOPE_IDENTITY()", navn, konto, Today.AddYears(-1)))
         Dim pas = CLng(Sql("INSERT INTO KorePlanPassager(KoreTurIdent, AutoType, KoreUger, KundeIdent, RekvirentIdent, Status, AfgangTid, AnkomstTid, Afgangsted, AnkomstSted, Pris, MasterStartDato) " &
-                           "VALUES(0, @p0, 1, @p1, 1, 0, '08:00', '09:00', 'Hjemme', 'Skolen', 0, @p2); SELECT SCOPE_IDENTITY()", dag, kunde, Today.AddYears(-1)))
+                           "VALUES(0, @p0, 1, @p1, @p2, 0, '08:00', '09:00', 'Hjemme', 'Skolen', 0, @p3); SELECT SCOPE_IDENTITY()", dag, kunde, konto, Today.AddYears(-1)))
         Return {kunde, pas}
     End Function
 
@@ -104,7 +104,8 @@ Public Class KundekortTests
 
     <Fact>
     Public Sub Recurring_transports_are_created_edited_priced_and_deleted()
-        Dim k = NyKunde("Mette Mos")
+        ' an account with price code 0: its prices are typed by hand
+        Dim k = NyKunde("Mette Mos", CLng(Sql("INSERT INTO Rekvirent(RekvirentNavn, Priskode) VALUES('Privat', 0); SELECT SCOPE_IDENTITY()")))
         Dim f = Aabn(k(0))
         Using New DialogAnswerer(New Action(Of Form)(Sub(d)
                                                          Dim n = CType(d, FormPassagerNyUgeplan)
@@ -116,6 +117,8 @@ Public Class KundekortTests
             f.ButtonNyTransport.PerformClick()
         End Using
         Assert.Equal(5, f.DsKundeKort.KundeUgePlan.Count)
+        ' the first new row (Monday) is selected
+        Assert.Equal(2, CInt(CType(f.KundeUgePlanBindingSource.Current, DataRowView)("AutoType")))
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM KorePlanPassager WHERE KundeIdent = @p0 AND AutoType = 4 AND Dato IS NULL", k(0))))
         ' edit the first one
         Vaelg(f.KundeUgePlanDataGridView, f.KundeUgePlanBindingSource, "PassagerID", k(1))
@@ -128,20 +131,14 @@ Public Class KundekortTests
             f.ButtonRedigerTransport.PerformClick()
         End Using
         Assert.Equal("Hospitalet", Sql("SELECT AnkomstSted FROM KorePlanPassager WHERE PassagerID = @p0", k(1)))
-        ' account 1 has price code 1: prices are set only for price-code-0 accounts
-        Sql("UPDATE Rekvirent SET Priskode = 0 WHERE RekvirentID = 1")
         Dim kopi = CLng(Sql("INSERT INTO KorePlanPassager(KoreTurIdent, KundeIdent, MasterPassagerIdent, Dato, Status, Pris) VALUES(0, @p0, @p1, @p2, 0, 0); SELECT SCOPE_IDENTITY()", k(0), k(1), Today.AddDays(1)))
-        Try
-            Using New DialogAnswerer(New Action(Of Form)(Sub(d)
-                                                             Dim p = CType(d, FormKundeKortPrisSatning)
-                                                             p.DsKundeKort.KundeUgePlan.FindByPassagerID(k(1)).Pris = 95D
-                                                             p.ButtonGem.PerformClick()
-                                                         End Sub))
-                f.ButtonPrisSatning.PerformClick()
-            End Using
-        Finally
-            Sql("UPDATE Rekvirent SET Priskode = 1 WHERE RekvirentID = 1")
-        End Try
+        Using New DialogAnswerer(New Action(Of Form)(Sub(d)
+                                                         Dim p = CType(d, FormKundeKortPrisSatning)
+                                                         p.DsKundeKort.KundeUgePlan.FindByPassagerID(k(1)).Pris = 95D
+                                                         p.ButtonGem.PerformClick()
+                                                     End Sub))
+            f.ButtonPrisSatning.PerformClick()
+        End Using
         Assert.Equal(95D, CDec(Sql("SELECT Pris FROM KorePlanPassager WHERE PassagerID = @p0", k(1))))
         Assert.Equal(95D, CDec(Sql("SELECT Pris FROM KorePlanPassager WHERE PassagerID = @p0", kopi)))
         ' delete it with its dated copies
@@ -157,16 +154,28 @@ Public Class KundekortTests
     Public Sub The_calendar_lists_planned_days_and_a_day_is_cancelled()
         Dim k = NyKunde("Niels Nør")
         Dim f = Aabn(k(0))
+        f.TabControl1.SelectedTab = f.TabPage5
         f.KalenderFra.Value = Today
         f.KalenderTil.Value = Today.AddDays(13)
         f.ButtonIndlaesKalender.PerformClick()
         Assert.Equal(2, f.DsKundeKort.PlanlagtTransport.Count)
         Assert.All(f.DsKundeKort.PlanlagtTransport, Sub(r) Assert.Equal(dag, Weekday(r.Dato1)))
+        ' one day's trip gets another place (a dated copy), then that day is cancelled
+        Vaelg(f.PlanlagtTransportDataGridView, f.PlanlagtTransportBindingSource, "Dato1", Today.AddDays(7))
+        Using New DialogAnswerer(New Action(Of Form)(Sub(d)
+                                                         CType(d, FormRedigerPassager).AfgangstedTextBox.Text = "Sommerhuset"
+                                                         d.ValidateChildren()
+                                                         CType(d, FormRedigerPassager).ButtonGem.PerformClick()
+                                                     End Sub))
+            f.ButtonRediger.PerformClick()
+        End Using
+        Dim kopi = "FROM KorePlanPassager WHERE MasterPassagerIdent = @p0 AND Dato = @p1"
+        Assert.Equal("Sommerhuset", Sql("SELECT Afgangsted " & kopi, k(1), Today.AddDays(7)))
         Vaelg(f.PlanlagtTransportDataGridView, f.PlanlagtTransportBindingSource, "Dato1", Today.AddDays(7))
         Using New DialogAnswerer(DialogResult.Yes)
             f.ButtonAflyst.PerformClick()
         End Using
         f.Close()
-        Assert.Equal(1, CInt(Sql("SELECT Status FROM KorePlanPassager WHERE MasterPassagerIdent = @p0 AND Dato = @p1", k(1), Today.AddDays(7))))
+        Assert.Equal(1, CInt(Sql("SELECT Status " & kopi, k(1), Today.AddDays(7))))
     End Sub
 End Class

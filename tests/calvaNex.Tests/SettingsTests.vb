@@ -1,15 +1,24 @@
 ''' <summary>
-''' Indstillinger and its maintenance dialogs, run through the forms against the SQL stand-in, behind
-''' the login (the fixture sets the connection strings; My.Settings.Firma/UserID as a login would).
+''' Indstillinger and its maintenance dialogs against the SQL stand-in, behind the login: the settings
+''' window opens from the main menu; the dialogs open as the window opens them (New, ShowDialog), or
+''' with Show where the window hides their button (Gods, Oprydning).
 ''' </summary>
 <Collection("calvaNex")>
 Public Class SettingsTests
+    Implements IDisposable
+
     Private ReadOnly db As SqlStandIn
 
     Public Sub New(db As SqlStandIn)
         Me.db = db
-        My.Settings.Firma = Scalar("calvaNexLogin", "SELECT MIN(CustID) FROM [User]").ToString()
-        My.Settings.UserID = 0
+        My.Settings.Firma = "TAXA"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.OfType(Of TaxaPlan)().ToList()
+            f.Close()
+        Next
+        Application.DoEvents()
     End Sub
 
     Private Function Scalar(catalog As String, sql As String, ParamArray args() As Object) As Object
@@ -22,6 +31,17 @@ Public Class SettingsTests
         End Using
     End Function
 
+    Private Function Indstillinger() As formcalvaNexSettings
+        Dim main = db.StartBehindLogin(1)
+        main.OpsatningToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Return CType(main.ActiveMdiChild, formcalvaNexSettings)
+    End Function
+
+    Private Shared Function Svar(a As Action(Of Form)) As Action(Of Form)
+        Return a
+    End Function
+
     ''' <summary>Answers an InputBox: types the text and presses OK.</summary>
     Private Shared Function Skriv(tekst As String) As Action(Of Form)
         Return Sub(f)
@@ -30,52 +50,77 @@ Public Class SettingsTests
                End Sub
     End Function
 
+    ''' <summary>Clicks the grid row whose bound column holds the value.</summary>
+    Private Shared Sub Vaelg(grid As DataGridView, kolonne As String, vaerdi As Object)
+        Dim r = grid.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(x) x.DataBoundItem IsNot Nothing AndAlso Equals(CType(x.DataBoundItem, DataRowView)(kolonne), vaerdi))
+        Assert.True(r IsNot Nothing, grid.Name & ": no row " & kolonne & "=" & vaerdi.ToString & " in " & String.Join(",", grid.Rows.Cast(Of DataGridViewRow)().Select(Function(x) If(x.DataBoundItem Is Nothing, "-", CType(x.DataBoundItem, DataRowView)(kolonne).ToString))))
+        grid.CurrentCell = r.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        r.Selected = True
+        Vent()
+    End Sub
+
+    ''' <summary>
+    ''' Adds a row behind a grid. Under Mono the grid's new-row line takes the first row that Load's
+    ''' Fill brings for a row the user added (a pending blank AddNew); it is switched off first.
+    ''' </summary>
+    Private Shared Sub Ny(grid As DataGridView, tabel As DataTable, ParamArray vaerdier() As Object)
+        CType(grid.DataSource, BindingSource).CancelEdit()
+        grid.AllowUserToAddRows = False
+        tabel.Rows.Add(vaerdier)
+    End Sub
+
+    Private Shared Sub Vent()
+        For i = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
     Private Shared Function Vis(Of T As {Form, New})() As T
         Dim f As New T
         f.Show()
-        Application.DoEvents()
+        Vent()
         Return f
     End Function
 
     <Fact>
     Public Sub Firm_data_holiday_plan_and_settings_are_saved_when_the_window_is_left()
-        Dim f = Vis(Of formcalvaNexSettings)()
+        Dim f = Indstillinger()
         Assert.Equal("calvaNex", f.lbProduct.Text)
+        f.FirmaNavnTextBox.Focus()
         f.FirmaNavnTextBox.Text = "Fjord Taxa"
-        f.DsFeriePlan.FeriePlan.Rows.Add(Nothing, #7/1/2026#, #7/21/2026#)
-        f.tbKalAntalDageFrem.Text = "14"
+        f.FirmaNavnTextBox.DataBindings("Text").WriteValue()   ' as leaving the field does
+        Ny(f.FeriePlanDataGridView, f.DsFeriePlan.FeriePlan, Nothing, #7/1/2026#, #7/21/2026#)
         f.GemKoreplanMaander.Value = 6
         f.CheckBoxAutolock.Checked = True
         f.AutoLockDays.Value = 2
-        Using New DialogAnswerer(DialogResult.Cancel)
-            f.btnGods.PerformClick()   ' a child dialog takes the focus: Deactivate saves
-        End Using
-        f.Close()
+        CType(f.MdiParent, TaxaPlan).UgeplanToolStripMenuItem.PerformClick()   ' another window: Deactivate saves
+        Vent()
         Assert.Equal("Fjord Taxa", Scalar("calvaNexPlan", "SELECT FirmaNavn FROM Firma"))
-        Assert.Equal(1, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM FeriePlan WHERE StartDato = @p0", #7/1/2026#)))
-        Assert.Equal(1, Dato.FeriePlan.Select("StartDato = #7/1/2026#").Length)
+        Assert.Equal(1, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM FeriePlan WHERE SlutDato = @p0", #7/21/2026#)))
+        Assert.Equal(1, Dato.FeriePlan.Select("SlutDato = #7/21/2026#").Length)
         Assert.Equal(6, CInt(Scalar("calvaNexPlan", "SELECT GemMaaneder FROM Settings")))
-        Assert.Equal(2, CInt(Scalar("calvaNexPlan", "SELECT AutoLockDays FROM Settings")))
-        Assert.Equal(14, My.Settings.KalenderDageFrem)
+        Assert.True(CBool(Scalar("calvaNexPlan", "SELECT AutoLock FROM Settings")))
+        Assert.Equal(2, My.Settings.AutoLockDays)
     End Sub
 
     <Fact>
-    Public Sub A_logged_in_user_of_the_firm_is_unlocked()
-        Dim id = CInt(Scalar("calvaNexLogin", "INSERT INTO [User](CustID, UserNavn, Password, LoginTime, Navn, currAfdeling, currRegnskab, useCredentials, useSSL) VALUES(@p0, 'laast', 'x', @p1, 'Låst Bruger', 0, 0, 0, 0); SELECT SCOPE_IDENTITY()", My.Settings.Firma, Now))
-        Dim f = Vis(Of formcalvaNexSettings)()
-        f.UserBindingSource.Position = f.UserBindingSource.Find("UserID", id)
-        Application.DoEvents()
+    Public Sub A_logged_in_user_of_the_firm_is_unlocked_but_not_oneself()
+        Dim id = CInt(Scalar("calvaNexLogin", "INSERT INTO [User](CustID, UserNavn, Password, LoginTime, Navn) VALUES('TAXA', 'laast', 'x', @p0, 'Låst Bruger'); SELECT SCOPE_IDENTITY()", Now))
+        Dim f = Indstillinger()
+        Vaelg(f.UserDataGridView, "UserID", My.Settings.UserID)
+        Assert.False(f.ButtonUnLock.Enabled)
+        Vaelg(f.UserDataGridView, "UserID", id)
         f.ButtonUnLock.PerformClick()
-        f.Close()
         Assert.True(IsDBNull(Scalar("calvaNexLogin", "SELECT LoginTime FROM [User] WHERE UserID = @p0", id)))
     End Sub
 
     <Fact>
     Public Sub Goods_are_added_and_one_in_use_is_not_deleted()
         Dim f = Vis(Of formOpslagGods)()
-        f.DsOpslagGods.Gods.Rows.Add(Nothing, "Prøvegods")
+        Ny(f.GodsDataGridView, f.DsOpslagGods.Gods, Nothing, "Iltflaske")
         f.btnGem.PerformClick()
-        Dim id = CInt(Scalar("calvaNexPlan", "SELECT GodsID FROM Gods WHERE GodsNavn = 'Prøvegods'"))
+        Dim id = CInt(Scalar("calvaNexPlan", "SELECT GodsID FROM Gods WHERE GodsNavn = 'Iltflaske'"))
         Scalar("calvaNexPlan", "INSERT INTO PassagerGods(KundeIdent, GodsIdent) VALUES(1, @p0)", id)
         f.DsOpslagGods.Gods.Select("GodsID = " & id)(0).Delete()
         Using answer As New DialogAnswerer(DialogResult.OK)
@@ -88,12 +133,19 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub Municipalities_and_postcodes_are_saved()
-        Dim k = Vis(Of Kommuner)()
-        k.DsKommuner.Kommuner.Rows.Add("999", "Prøvekommune")
-        k.btnGem.PerformClick()
-        Dim p = Vis(Of Postnumre)()
-        p.DsPostNummer.PostNr.Rows.Add("9990", "Prøveby")
-        p.btnGem.PerformClick()
+        Dim f = Indstillinger()
+        Using New DialogAnswerer(Svar(Sub(d)
+                                          Ny(CType(d, Kommuner).KommunerDataGridView1, CType(d, Kommuner).DsKommuner.Kommuner, "999", "Prøvekommune")
+                                          CType(d, Kommuner).btnGem.PerformClick()
+                                      End Sub))
+            f.btnKommuner.PerformClick()
+        End Using
+        Using New DialogAnswerer(Svar(Sub(d)
+                                          Ny(CType(d, Postnumre).PostNrDataGridView, CType(d, Postnumre).DsPostNummer.PostNr, "9990", "Prøveby")
+                                          CType(d, Postnumre).btnGem.PerformClick()
+                                      End Sub))
+            f.btnPostNumre.PerformClick()
+        End Using
         Assert.Equal("Prøvekommune", Scalar("calvaNexPlan", "SELECT KommuneNavn FROM Kommuner WHERE KommuneNr = '999'"))
         Assert.Equal("Prøveby", Scalar("calvaNexPlan", "SELECT ByNavn FROM PostNr WHERE PostNr = '9990'"))
     End Sub
@@ -106,27 +158,26 @@ Public Class SettingsTests
             f.ButtonOpretSatsType.PerformClick()
         End Using
         Dim typeId = CInt(Scalar("calvaNexPlan", "SELECT SatsTypeID FROM SatsTyper WHERE Satstype = 'Prøvesats' AND SatsTypeGruppe = 'C'"))
-        f.SatsTyperBindingSource.Position = f.SatsTyperBindingSource.Find("SatsTypeID", typeId)
-        Application.DoEvents()
+        Vaelg(f.SatsTyperDataGridView, "SatsTypeID", typeId)
         For Each fra In {Today.AddDays(-10), Today}
-            Using New DialogAnswerer(Sub(d As Form)
-                                         CType(d, FormRedigerSats).DateTimePickerFra.Value = fra
-                                         CType(d, FormRedigerSats).TextBoxBelob.Text = "12,50"
-                                         CType(d, FormRedigerSats).ButtonGem.PerformClick()
-                                     End Sub)
+            Using New DialogAnswerer(Svar(Sub(d)
+                                              CType(d, FormRedigerSats).DateTimePickerFra.Value = fra
+                                              CType(d, FormRedigerSats).TextBoxBelob.Text = "12,50"
+                                              CType(d, FormRedigerSats).ButtonGem.PerformClick()
+                                          End Sub))
                 f.ButtonNySats.PerformClick()
             End Using
         Next
-        Assert.Equal(Today.AddDays(-1), CDate(Scalar("calvaNexPlan", "SELECT Til FROM Satser WHERE SatsType = @p0 AND Fra = @p1", typeId, Today.AddDays(-10))))
+        Assert.Equal(Today.AddDays(-1), CDate(Scalar("calvaNexPlan", "SELECT Til FROM Satser WHERE SatsType = @p0 AND Til IS NOT NULL", typeId)))
         Assert.Equal(12.5D, CDec(Scalar("calvaNexPlan", "SELECT Sats FROM Satser WHERE SatsType = @p0 AND Til IS NULL", typeId)))
         ' deleting the open rate reopens the one before it
-        f.SatserBindingSource.Position = f.SatserBindingSource.Find("Fra", Today)
-        Application.DoEvents()
+        Vaelg(f.SatserDataGridView, "Fra", Today)
         Using New DialogAnswerer(DialogResult.Yes)
             f.ButtonSletSats.PerformClick()
         End Using
         f.Close()
-        Assert.Equal(1, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM Satser WHERE SatsType = @p0 AND Til IS NULL AND Fra = @p1", typeId, Today.AddDays(-10))))
+        Assert.Equal(1, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM Satser WHERE SatsType = @p0", typeId)))
+        Assert.Equal(1, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM Satser WHERE SatsType = @p0 AND Til IS NULL", typeId)))
     End Sub
 
     <Fact>
@@ -147,32 +198,30 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub Vehicle_is_created_renamed_connected_to_a_mobile_and_released()
-        Dim f As New FormVagtPlan
-        f.Show()
-        Application.DoEvents()
+        Dim f = Vis(Of FormVagtPlan)()
         Using New DialogAnswerer(Skriv("Prøvevogn"))
             f.ButtonOpretVagt.PerformClick()
         End Using
         Dim vognId = CInt(Scalar("calvaNexPlan", "SELECT VognID FROM Vogne WHERE Vogn = 'Prøvevogn'"))
-        Dim vagtId = CInt(Scalar("calvaNexPlan", "SELECT VagtID FROM VagtPlan WHERE VognID = @p0 AND MasterID IS NULL", vognId))
-        f.MasterVagtPlanBindingSource.Position = f.MasterVagtPlanBindingSource.Find("VagtID", vagtId)
-        Application.DoEvents()
+        Dim vagtId = CInt(Scalar("calvaNexPlan", "SELECT VagtID FROM VagtPlan WHERE VognID = @p0 AND MasterID IS NULL AND VagtDato IS NULL", vognId))
+        Vaelg(f.MasterVagtPlanDataGridView, "VagtID", vagtId)
         Using New DialogAnswerer(Skriv("Vogn 17"))
             f.ButtonRedigerVagt.PerformClick()
         End Using
         Assert.Equal("Vogn 17", Scalar("calvaNexPlan", "SELECT Vogn FROM Vogne WHERE VognID = @p0", vognId))
-        f.MasterVagtPlanBindingSource.Position = f.MasterVagtPlanBindingSource.Find("VagtID", vagtId)
-        Application.DoEvents()
-        Using New DialogAnswerer(Sub(d As Form)
-                                     CType(d, FormTilslutMobilVogn).TextBoxBrugernavn.Text = "vogn17"
-                                     CType(d, FormTilslutMobilVogn).TextBoxPassword.Text = "hemmelig"
-                                     CType(d, FormTilslutMobilVogn).ButtonGem.PerformClick()
-                                 End Sub)
+        ' the group "Mobilløsning" is hidden in the designer; shown here to reach its button
+        f.GroupBox2.Visible = True
+        Vaelg(f.MasterVagtPlanDataGridView, "VagtID", vagtId)
+        Using New DialogAnswerer(Svar(Sub(d)
+                                          CType(d, FormTilslutMobilVogn).TextBoxBrugernavn.Text = "vogn17"
+                                          CType(d, FormTilslutMobilVogn).TextBoxPassword.Text = "hemmelig"
+                                          CType(d, FormTilslutMobilVogn).ButtonGem.PerformClick()
+                                      End Sub))
             f.ButtonTilslutMobil.PerformClick()
         End Using
         Assert.Equal(vognId, CInt(Scalar("calvaNexLogin", "SELECT VognID FROM [User] WHERE UserNavn = 'vogn17'")))
-        Dim chaufforId = CInt(Scalar("calvaNexPlan", "INSERT INTO Chauffor(ChaufforNavn, Aktiv) VALUES('Vagtchauffør', 1); SELECT SCOPE_IDENTITY()"))
-        Scalar("calvaNexPlan", "UPDATE VagtPlan SET ChaufforID = @p0 WHERE VagtID = @p1", chaufforId, vagtId)
+        Scalar("calvaNexPlan", "UPDATE VagtPlan SET ChaufforID = 1 WHERE VagtID = @p0", vagtId)
+        Vaelg(f.MasterVagtPlanDataGridView, "VagtID", vagtId)
         f.ButtonFrigorVogn.PerformClick()
         f.Close()
         Assert.True(IsDBNull(Scalar("calvaNexPlan", "SELECT ChaufforID FROM VagtPlan WHERE VagtID = @p0", vagtId)))
@@ -181,33 +230,31 @@ Public Class SettingsTests
     <Fact>
     Public Sub Driver_is_created_given_a_login_a_new_password_and_deactivated()
         Dim f = Vis(Of FormChaufforSetup)()
-        Using New DialogAnswerer(Sub(d As Form)
-                                     CType(d, FormNyChauffor).TextBox1.Text = "Ny Prøvechauffør"
-                                     CType(d, FormNyChauffor).ButtonOpret.PerformClick()
-                                     d.Close()
-                                 End Sub)
+        Using New DialogAnswerer(Svar(Sub(d)
+                                          CType(d, FormNyChauffor).TextBox1.Text = "Ny Prøvechauffør"
+                                          CType(d, FormNyChauffor).ButtonOpret.PerformClick()
+                                          d.Close()
+                                      End Sub))
             f.ButtonNyChauffoer.PerformClick()
         End Using
         Dim id = CInt(Scalar("calvaNexPlan", "SELECT ChaufforID FROM Chauffor WHERE ChaufforNavn = 'Ny Prøvechauffør'"))
         Assert.Equal(id, FormChaufforSetup.huskChauffor)
-        f.ChaufforBindingSource.Position = f.ChaufforBindingSource.Find("ChaufforID", id)
-        Application.DoEvents()
-        Using New DialogAnswerer(Sub(d As Form)
-                                     CType(d, FormTilmeldChauffor).TextBoxBrugernavn.Text = "provechauffor"
-                                     CType(d, FormTilmeldChauffor).TextBoxPassword.Text = "start"
-                                     CType(d, FormTilmeldChauffor).ButtonGem.PerformClick()
-                                 End Sub)
+        Vaelg(f.ChaufforDataGridView, "ChaufforID", id)
+        Using New DialogAnswerer(Svar(Sub(d)
+                                          CType(d, FormTilmeldChauffor).TextBoxBrugernavn.Text = "provechauffor"
+                                          CType(d, FormTilmeldChauffor).TextBoxPassword.Text = "start"
+                                          CType(d, FormTilmeldChauffor).ButtonGem.PerformClick()
+                                      End Sub))
             f.ButtonTilslut.PerformClick()
         End Using
         Assert.Equal(id, CInt(Scalar("calvaNexLogin", "SELECT ChaufforID FROM [User] WHERE UserNavn = 'provechauffor'")))
-        f.ChaufforBindingSource.Position = f.ChaufforBindingSource.Find("ChaufforID", id)
-        Application.DoEvents()
+        Vaelg(f.ChaufforDataGridView, "ChaufforID", 1)
+        Vaelg(f.ChaufforDataGridView, "ChaufforID", id)
         Using New DialogAnswerer(Skriv("nyt"))
             f.ButtonPassword.PerformClick()
         End Using
         Assert.Equal("nyt", Scalar("calvaNexLogin", "SELECT Password FROM [User] WHERE UserNavn = 'provechauffor'"))
-        f.ChaufforBindingSource.Position = f.ChaufforBindingSource.Find("ChaufforID", id)
-        Application.DoEvents()
+        Vaelg(f.ChaufforDataGridView, "ChaufforID", id)
         f.ButtonDeaktiverChauffor.PerformClick()
         f.Close()
         Assert.False(CBool(Scalar("calvaNexPlan", "SELECT Aktiv FROM Chauffor WHERE ChaufforID = @p0", id)))
@@ -218,24 +265,23 @@ Public Class SettingsTests
     Public Sub A_deactivated_driver_is_reactivated_and_selected()
         Dim id = CInt(Scalar("calvaNexPlan", "INSERT INTO Chauffor(ChaufforNavn, Aktiv) VALUES('Gammel Chauffør', 0); SELECT SCOPE_IDENTITY()"))
         Dim f = Vis(Of FormChaufforSetup)()
-        Using New DialogAnswerer(Sub(d As Form)
-                                     Dim n = CType(d, FormNyChauffor)
-                                     n.DeaktChaufforBindingSource.Position = n.DeaktChaufforBindingSource.Find("ChaufforID", id)
-                                     n.ButtonAktiver.PerformClick()
-                                     d.Close()
-                                 End Sub)
+        Using New DialogAnswerer(Svar(Sub(n)
+                                          CType(n, FormNyChauffor).TabControl1.SelectedTab = CType(n, FormNyChauffor).TabPage2
+                                          Vaelg(CType(n, FormNyChauffor).DeaktChaufforDataGridView, "ChaufforID", id)
+                                          CType(n, FormNyChauffor).ButtonAktiver.PerformClick()
+                                          n.Close()
+                                      End Sub))
             f.ButtonNyChauffoer.PerformClick()
         End Using
         Assert.True(CBool(Scalar("calvaNexPlan", "SELECT Aktiv FROM Chauffor WHERE ChaufforID = @p0", id)))
-        Assert.Equal(id, CInt(f.ChaufforListBindingSource.Current("ChaufforID")))
+        Assert.Equal(id, CInt(CType(f.ChaufforBindingSource.Current, DataRowView)("ChaufforID")))
         f.Close()
     End Sub
 
     <Fact>
     Public Sub A_driver_login_name_in_use_is_refused()
-        Dim chaufforId = CInt(Scalar("calvaNexPlan", "INSERT INTO Chauffor(ChaufforNavn, Aktiv) VALUES('Dobbelt', 1); SELECT SCOPE_IDENTITY()"))
-        Scalar("calvaNexLogin", "INSERT INTO [User](CustID, UserNavn, Password, currAfdeling, currRegnskab, useCredentials, useSSL) VALUES(@p0, 'optaget', 'x', 0, 0, 0, 0)", My.Settings.Firma)
-        Dim t As New FormTilmeldChauffor With {.ChaufforID = chaufforId}
+        Scalar("calvaNexLogin", "INSERT INTO [User](CustID, UserNavn, Password) VALUES('TAXA', 'optaget', 'x')")
+        Dim t As New FormTilmeldChauffor With {.ChaufforID = 1}
         t.Show()
         t.TextBoxBrugernavn.Text = "optaget"
         t.TextBoxPassword.Text = "y"
@@ -249,16 +295,19 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub Shift_type_hours_are_saved()
-        Dim f = Vis(Of FormVagtTyper)()
-        f.DsVagtTyper.VagtTyper.Select("VagtTypeID = -100")(0)("LonTimer") = 7.4D
-        f.ButtonGem.PerformClick()
+        Dim f = Indstillinger()
+        Using New DialogAnswerer(Svar(Sub(d)
+                                          CType(d, FormVagtTyper).DsVagtTyper.VagtTyper.Select("VagtTypeID = -100")(0)("LonTimer") = 7.4D
+                                          CType(d, FormVagtTyper).ButtonGem.PerformClick()
+                                      End Sub))
+            f.ButtonVagtTyper.PerformClick()
+        End Using
         Assert.Equal(7.4D, CDec(Scalar("calvaNexPlan", "SELECT LonTimer FROM VagtTyper WHERE VagtTypeID = -100")))
     End Sub
 
     <Fact>
     Public Sub Trips_without_price_code_take_their_accounts_code()
-        Dim rekv = CLng(Scalar("calvaNexPlan", "SELECT MIN(RekvirentID) FROM Rekvirent"))
-        Scalar("calvaNexPlan", "UPDATE Rekvirent SET Priskode = 2, SatsType = 5 WHERE RekvirentID = @p0", rekv)
+        Dim rekv = CLng(Scalar("calvaNexPlan", "INSERT INTO Rekvirent(RekvirentNavn, Priskode, SatsType) VALUES('Oprydning', 2, 5); SELECT SCOPE_IDENTITY()"))
         Dim tur = CLng(Scalar("calvaNexPlan", "INSERT INTO KorePlan(Dato, PrisKode, FakturaSats, RekvirentIdent) VALUES(@p0, -1, 0, @p1); SELECT SCOPE_IDENTITY()", Today, rekv))
         Dim f = Vis(Of FormOprydning)()
         f.ButtonIndlaes.PerformClick()
@@ -271,9 +320,21 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub Customer_register_lists_customers_without_trips()
-        Scalar("calvaNexPlan", "INSERT INTO Kunder(KundeNummer, KundeNavn) VALUES('K-ingen', 'Uden Ture')")
-        Dim f = Vis(Of FormOprydKundekartotek)()
-        Assert.Equal(1, f.DsOprydning.Kunder.Select("KundeNavn = 'Uden Ture'").Length)
-        f.Close()
+        Scalar("calvaNexPlan", "INSERT INTO Kunder(KundeNummer, KundeNavn) VALUES('K-0', 'Uden Ture')")
+        Dim f = Indstillinger()
+        Dim fundet = -1
+        Dim fejl = ""
+        Using New DialogAnswerer(Svar(Sub(d)
+                                          Try
+                                              fundet = CType(d, FormOprydKundekartotek).DsOprydning.Kunder.Select("KundeNavn = 'Uden Ture'").Length
+                                          Catch ex As Exception
+                                              fejl = ex.Message
+                                          End Try
+                                          d.Close()
+                                      End Sub))
+            f.ButtonOprydKunde.PerformClick()
+        End Using
+        Assert.Equal("", fejl)
+        Assert.Equal(1, fundet)
     End Sub
 End Class

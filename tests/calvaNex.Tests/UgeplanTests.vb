@@ -23,7 +23,7 @@ Public Class UgeplanTests
     ''' <summary>A master trip on today's weekday with one master passenger of a new customer.</summary>
     Private Function NyTur(navn As String, afgang As String, Optional slut As Object = Nothing) As Long()
         Dim kunde = CLng(Sql("INSERT INTO Kunder(KundeNavn, RekvirentIdent, StartDato) VALUES(@p0, 1, @p1); SELECT SCOPE_IDENTITY()", navn, Today.AddYears(-1)))
-        Dim tur = CLng(Sql("INSERT INTO KorePlan(AutoType, AfgangTid, AnkomstTid, Vagt, KoreUger, ManualChanged, RekvirentIdent) VALUES(@p0, @p1, '12:00', @p2, 1, 0, 1); SELECT SCOPE_IDENTITY()", dag, afgang, vagt))
+        Dim tur = CLng(Sql("INSERT INTO KorePlan(AutoType, AfgangTid, AnkomstTid, AfgangSted, AnkomstSted, Vagt, KoreUger, ManualChanged, RekvirentIdent, Pris) VALUES(@p0, @p1, '12:00', 'Hjemme', 'Centret', @p2, 1, 0, 1, 0); SELECT SCOPE_IDENTITY()", dag, afgang, vagt))
         Dim pas = CLng(Sql("INSERT INTO KorePlanPassager(KoreTurIdent, AutoType, KoreUger, KundeIdent, RekvirentIdent, Status, AfgangTid, AnkomstTid, Afgangsted, AnkomstSted, MasterStartDato, MasterSlutDato) " &
                            "VALUES(@p0, @p1, 1, @p2, 1, 0, @p3, '12:00', 'Hjemme', 'Centret', @p4, @p5); SELECT SCOPE_IDENTITY()", tur, dag, kunde, afgang, Today.AddYears(-1), If(slut, DBNull.Value)))
         Return {kunde, tur, pas}
@@ -74,14 +74,19 @@ Public Class UgeplanTests
         Assert.Equal(dag, CInt(Sql("SELECT AutoType FROM KorePlan WHERE KoreTurID = @p0", turNy)))
         ' passenger -> another trip, then that trip -> the group area, then passenger -> unplanned
         Dim t2 = NyTur("Lis Lund", "09:30")
-        f.Close()
-        f = Plan.Vis(Of FormUgePlan)()
+        Plan.Aktiver(f)
         Traek(f, Node(f.TreeViewKorePlan, "P" & t(2)), f.TreeViewKorePlan, Node(f.TreeViewKorePlan, "T" & t2(1)), turNy)
         Assert.Equal(t2(1), CLng(Sql("SELECT KoreTurIdent FROM KorePlanPassager WHERE PassagerID = @p0", t(2))))
         Traek(f, Node(f.TreeViewKorePlan, "T" & t2(1)), f.TreeViewGrupper, Nothing, t2(1))
         Assert.Equal(0L, CLng(Sql("SELECT Vagt FROM KorePlan WHERE KoreTurID = @p0", t2(1))))
         Traek(f, Node(f.TreeViewGrupper, "P" & t(2)), f.TreeViewIkkePlanlagte, Nothing, t2(1))
         Assert.Equal(0L, CLng(Sql("SELECT KoreTurIdent FROM KorePlanPassager WHERE PassagerID = @p0", t(2))))
+        ' passenger -> "Ny gruppe": a new trip without a shift; that trip -> a shift
+        Traek(f, Node(f.TreeViewIkkePlanlagte, "P" & t(2)), f.TreeViewGrupper, Node(f.TreeViewGrupper, "N"), 0)
+        Dim gruppe = CLng(Sql("SELECT KoreTurIdent FROM KorePlanPassager WHERE PassagerID = @p0", t(2)))
+        Assert.Equal(0L, CLng(Sql("SELECT Vagt FROM KorePlan WHERE KoreTurID = @p0", gruppe)))
+        Traek(f, Node(f.TreeViewGrupper, "T" & gruppe), f.TreeViewKorePlan, Node(f.TreeViewKorePlan, "V" & vagt), gruppe)
+        Assert.Equal(CLng(vagt), CLng(Sql("SELECT Vagt FROM KorePlan WHERE KoreTurID = @p0", gruppe)))
         f.Close()
     End Sub
 
@@ -129,10 +134,19 @@ Public Class UgeplanTests
     End Sub
 
     <Fact>
-    Public Sub A_trip_gets_its_account()
+    Public Sub A_master_trip_gets_a_cash_price_and_its_account()
         Dim t = NyTur("Erik Eg", "13:00")
         Dim konto = CLng(Sql("INSERT INTO Rekvirent(RekvirentNavn, Priskode, SatsType) VALUES('Kommunen', 4, 7); SELECT SCOPE_IDENTITY()"))
         Dim f = Plan.Vis(Of FormUgePlan)()
+        Node(f.TreeViewKorePlan, "T" & t(1))
+        ' the seeded account pays cash (price code 1)
+        Using New DialogAnswerer(New Action(Of Form)(Sub(d As Form)
+                                                         CType(d, FormPrisSaetKontantTur).PrisTextBox.Text = "150,00"
+                                                         CType(d, FormPrisSaetKontantTur).ButtonGem.PerformClick()
+                                                     End Sub))
+            f.ButtonKontantPris.PerformClick()
+        End Using
+        Assert.Equal(150D, CDec(Sql("SELECT Pris FROM KorePlan WHERE KoreTurID = @p0", t(1))))
         Node(f.TreeViewKorePlan, "T" & t(1))
         Using New DialogAnswerer(New Action(Of Form)(Sub(d As Form)
                                      Dim r = CType(d, FormTurRekvirent)
@@ -164,8 +178,7 @@ Public Class UgeplanTests
         End Using
         Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM KorePlan WHERE KoreTurID = @p0", gammel(1))))
         Dim fuld = NyTur("Hans Hat", "16:00")
-        f.Close()
-        f = Plan.Vis(Of FormUgePlan)()
+        Plan.Aktiver(f)
         Node(f.TreeViewKorePlan, "T" & fuld(1))
         Using answer As New DialogAnswerer(DialogResult.Yes, DialogResult.OK)
             f.ButtonSletTur.PerformClick()
