@@ -20,10 +20,11 @@ Public Class FormPrisSaetKontantTur
             End If
             Dim Pk As Integer? = KorePlanTableAdapter.getPriskode(Tur.RekvirentIdent)
             ' Only price code 1 is accepted as a cash-paying ordering party.
-            If (Pk <> 1) Then
+            If (Pk.GetValueOrDefault <> 1) Then
                 MessageBox.Show("Rekvirenten afregnes ikke kontant.", My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                 DialogResult = Windows.Forms.DialogResult.Cancel
                 Close()
+                Exit Sub
             End If
 
         Else

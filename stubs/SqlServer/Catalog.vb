@@ -22,8 +22,14 @@ Public Class Catalogs
             db = New Db With {.Name = name, .File = Path.Combine(dataDir, name & ".db")}
             If script Is Nothing AndAlso Not File.Exists(db.File) Then Return Nothing
             If script IsNot Nothing Then
-                Dim stmts = SqlTranslate.Translate(File.ReadAllText(script), db.Schema)
-                If Not File.Exists(db.File) Then db.Create(stmts)
+                Dim text = File.ReadAllText(script)
+                Dim stmts = SqlTranslate.Translate(text, db.Schema)
+                Dim version = BitConverter.ToInt32(Security.Cryptography.SHA256.HashData(Encoding.UTF8.GetBytes(text)), 0) And &H7FFFFFFF
+                If Not File.Exists(db.File) Then
+                    db.Create(stmts, version)
+                ElseIf db.Version() <> version Then
+                    Console.Error.WriteLine($"{db.File} was made from an older {Path.GetFileName(script)}: delete it to make it anew")
+                End If
             End If
             loaded(name) = db
             Return db
@@ -41,7 +47,7 @@ Public Class Db
         Return c
     End Function
 
-    Sub Create(stmts As List(Of Stmt))
+    Sub Create(stmts As List(Of Stmt), version As Integer)
         Dim tmp = File & ".new"
         IO.File.Delete(tmp)
         Using c = Connect(tmp)
@@ -53,10 +59,19 @@ Public Class Db
                     Throw New InvalidDataException($"{Name}.sql: {ex.Message} in: {s.Sql}", ex)
                 End Try
             Next
+            Exec(c, $"PRAGMA user_version = {version}")
             Exec(c, "COMMIT")
         End Using
         IO.File.Move(tmp, File)
     End Sub
+
+    ''' <summary>The version of the schema file that the SQLite file was made from.</summary>
+    Function Version() As Integer
+        Using c = Connect(File), cmd = c.CreateCommand()
+            cmd.CommandText = "PRAGMA user_version"
+            Return CInt(cmd.ExecuteScalar())
+        End Using
+    End Function
 
     Private Shared Function Connect(file As String) As SqliteConnection
         Dim c As New SqliteConnection(New SqliteConnectionStringBuilder With {.DataSource = file, .Pooling = False}.ToString())

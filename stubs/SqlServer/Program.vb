@@ -7,7 +7,7 @@ Imports System.Net.Sockets
 Imports System.Threading
 
 Module Program
-    Function Main(args As String()) As Integer
+    Sub Main(args As String())
         Dim opt As New Dictionary(Of String, String) From {{"--port", "1433"}, {"--data", "data"}, {"--schema", "."}}
         For i = 0 To args.Length - 2 Step 2
             opt(args(i)) = args(i + 1)
@@ -29,5 +29,5 @@ Module Program
             Dim t As New Thread(AddressOf conn.Run) With {.IsBackground = True}
             t.Start()
         Loop
-    End Function
+    End Sub
 End Module

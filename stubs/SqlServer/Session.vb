@@ -94,7 +94,7 @@ Public Class Session
         For i = 0 To r.FieldCount - 1
             Dim name = r.GetName(i)
             Dim t = db.Schema.Find(TryCast(st.Rows(i)("BaseTableName"), String), TryCast(st.Rows(i)("BaseColumnName"), String))
-            cols.Add(New Column With {.Name = If(Regex.IsMatch(name, "^[\p{L}_][\p{L}\p{N}_$#@]*$"), name, ""), .Type = t})
+            cols.Add(New Column With {.Name = If(Regex.IsMatch(name, "^[\p{L}_#][^()+\-*/'|,=<>@]*$"), name, ""), .Type = t})   ' an expression without alias has no name
         Next
         Return cols
     End Function

@@ -116,13 +116,15 @@ Public Class TdsWriter
     Sub Value(t As SqlType, v As Object)
         Dim kind = Tds(t)
         Try
-            Select Case kind
+            If SqlFunctions.IsNull(v) Then v = Nothing
+            Select Case If(v Is Nothing, 0, kind)
                 Case &H26 : v = If(TypeOf v Is Long, v, CLng(Math.Truncate(CDbl(v))))
                 Case &H68 : v = CDbl(v) <> 0
                 Case &H6D : v = CDbl(v)
                 Case &H6A : v = Math.Round(CDec(v), t.Scale, MidpointRounding.AwayFromZero)
                 Case &H6F : v = SqlFunctions.AsDate(v)
                 Case &HE7 : v = If(TypeOf v Is Double, CDbl(v).ToString(Globalization.CultureInfo.InvariantCulture), v.ToString())
+                Case 0
                 Case Else : v = If(TypeOf v Is Byte(), v, Encoding.UTF8.GetBytes(v.ToString()))
             End Select
         Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
@@ -182,16 +184,23 @@ Public Class TdsConnection
                 Dim data = ReadMessage(type, status)
                 If data Is Nothing Then Exit Do
                 Dim w As New TdsWriter
-                If (status And &H18) <> 0 AndAlso session IsNot Nothing Then session.Reset((status And &H10) = 0)
-                Select Case type
-                    Case &H12 : Prelogin(w)
-                    Case &H10 : If Not Login(data, w) Then Send(w) : Exit Do
-                    Case 1 : session.Execute(Encoding.Unicode.GetString(data, Headers(data), data.Length - Headers(data)), New List(Of KeyValuePair(Of String, Object)), w, False)
-                    Case 3 : Rpc(data, w)
-                    Case &HE : Transaction(data, w)
-                    Case 6 : w.Done(TdsWriter.TDONE, TdsWriter.SATTN, 0, -1)
-                    Case Else : Exit Do
-                End Select
+                Try
+                    If (status And &H18) <> 0 AndAlso session IsNot Nothing Then session.Reset((status And &H10) = 0)
+                    Select Case type
+                        Case &H12 : Prelogin(w)
+                        Case &H10 : If Not Login(data, w) Then Send(w) : Exit Do
+                        Case 1 : session.Execute(Encoding.Unicode.GetString(data, Headers(data), data.Length - Headers(data)), New List(Of KeyValuePair(Of String, Object)), w, False)
+                        Case 3 : Rpc(data, w)
+                        Case &HE : Transaction(data, w)
+                        Case 6 : w.Done(TdsWriter.TDONE, TdsWriter.SATTN, 0, -1)
+                        Case Else : Exit Do
+                    End Select
+                Catch ex As Exception When Not TypeOf ex Is IOException
+                    Console.Error.WriteLine(ex.ToString())
+                    w = New TdsWriter
+                    w.Err(50000, 16, ex.Message)
+                    w.Done(TdsWriter.TDONE, TdsWriter.SERROR, 0, -1)
+                End Try
                 Send(w)
             Loop
         Catch ex As IOException
@@ -258,14 +267,15 @@ Public Class TdsConnection
     Function Login(data As Byte(), w As TdsWriter) As Boolean
         Dim size = BitConverter.ToInt32(data, 8)
         Dim catalog = Encoding.Unicode.GetString(data, BitConverter.ToUInt16(data, 68), BitConverter.ToUInt16(data, 70) * 2)
-        Dim db As Db = Nothing
+        Dim db As Db = Nothing, why = ""
         Try
             db = catalogs.GetDb(catalog)
         Catch ex As Exception
+            why = " " & ex.Message
             Console.Error.WriteLine(ex.Message)
         End Try
         If db Is Nothing Then
-            w.Err(4060, 11, $"Cannot open database ""{catalog}"" requested by the login. The login failed.")
+            w.Err(4060, 11, $"Cannot open database ""{catalog}"" requested by the login. The login failed.{why}")
             w.Done(TdsWriter.TDONE, TdsWriter.SERROR, 0, -1)
             Return False
         End If

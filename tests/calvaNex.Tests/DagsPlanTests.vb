@@ -139,12 +139,16 @@ Public Class DagsPlanTests
     End Sub
 
     <Fact>
-    Public Sub A_master_shows_on_its_weekday_only_and_a_date_beyond_AutoLockDays_is_not_locked()
+    Public Sub Refresh_locks_within_AutoLockDays_and_a_master_shows_on_its_weekday_only()
         Dim dag = Weekday(Today.AddDays(2), FirstDayOfWeek.Sunday)
         Dim tur = NyTur(1, Nothing, dag:=dag)
         Dim pas = NyPassager(tur, "Bo Master", Nothing, dag)
         Dim f = Planner()
         Assert.Null(Node(f.TreeViewPlan, "P" & pas))
+        Dim idag = NyTur(1, Nothing)
+        NyPassager(idag, "Bent Opdater", Nothing)
+        f.btnOpdaterPlan.PerformClick()
+        Assert.NotNull(Node(f.TreeViewPlan, "T" & Kopi("KorePlan", idag)))
         f.Plandato.Value = Today.AddDays(2)
         Assert.Equal("V1", Node(f.TreeViewPlan, "P" & pas).Parent.Parent.Name)
         f.btnOpdaterPlan.PerformClick()
@@ -302,16 +306,21 @@ Public Class DagsPlanTests
         End Using
         Assert.Equal(125.5D, CDec(Sql("SELECT Pris FROM KorePlan WHERE KoreTurID = @p0", Kopi("KorePlan", tur))))
         Assert.Equal(0D, CDec(Sql("SELECT Pris FROM KorePlan WHERE KoreTurID = @p0", tur)))
-        ' an account with price code 0 is not settled in cash
-        Dim rekv = CLng(Sql("INSERT INTO Rekvirent(RekvirentNavn, Priskode) VALUES('Kommunen', 0); SELECT SCOPE_IDENTITY()"))
-        Dim tur2 = NyTur(1, Today, rekv)
-        NyPassager(tur2, "Kim Konto", Today)
-        f.btnOpdaterPlan.PerformClick()
-        Vaelg(f.TreeViewPlan, "T" & tur2)
-        Using answer As New DialogAnswerer(DialogResult.OK)
-            f.btnKontantPris.PerformClick()
-            Assert.Contains("ikke kontant", String.Join("|", answer.Seen))
-        End Using
+        ' an account with another or no price code is not settled in cash; the trip keeps no price
+        For Each kode In {CObj(0), Nothing}
+            Dim rekv = CLng(Sql("INSERT INTO Rekvirent(RekvirentNavn, Priskode) VALUES('Kommunen', @p0); SELECT SCOPE_IDENTITY()", kode))
+            Dim tur2 = NyTur(1, Today, rekv)
+            Sql("UPDATE KorePlan SET Pris = NULL WHERE KoreTurID = @p0", tur2)
+            NyPassager(tur2, "Kim Konto", Today)
+            f.btnOpdaterPlan.PerformClick()
+            Vaelg(f.TreeViewPlan, "T" & tur2)
+            Using answer As New DialogAnswerer(DialogResult.OK, New Action(Of Form)(Sub(d) d.Close()))
+                f.btnKontantPris.PerformClick()
+                Assert.Equal(1, answer.Seen.Count)
+                Assert.Contains("ikke kontant", answer.Seen(0))
+            End Using
+            Assert.True(IsDBNull(Sql("SELECT Pris FROM KorePlan WHERE KoreTurID = @p0", tur2)))
+        Next
         f.Close()
     End Sub
 
