@@ -166,6 +166,8 @@ Public Class FormChauffor
     ''' chauffeur saved in Deactivate are restored.
     ''' </summary>
     Private Sub FormChauffor_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        ' Mono activates an MDI child before its Load has run; Load then activates it itself.
+        If DsChauffor.Vagtvogne.Rows.Count = 0 Then Return
         If My.Settings.syncWorkDate Then
             KoreDato.Value = TaxaPlan.masterDato
         End If
@@ -257,6 +259,7 @@ Public Class FormChauffor
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        FormChauffor_Activated(Me, EventArgs.Empty)
 
     End Sub
 

@@ -160,9 +160,9 @@ Namespace dsDagensPriserTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(2) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT        KorePlan.AfgangTid, KorePlan.AnkomstTid, KorePlan.AfgangSted, KorePlan.AnkomstSted, KorePlan.Bemarkning, KorePlan.KoreTurID, KorePlan.Dato, KorePlan.Vagt, KorePlan.Pris, KorePlan.Distance, KorePlan.VognNummer,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
-                "PrisKode.PrisKode, SatsTyper.Satstype AS FakturaSats, Rekvirent.RekvirentNavn, Status.Status, KorePlan.BeregnetTid, SatsTyper.SatsTypeID, KorePlan.PrisKode AS PrisKodeID, KorePlan.ChaufforSats, KorePlan.chDistance,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
-                "KorePlan.chPris, KorePlan.chFlex, KorePlan.chFlexBrugerBetaling, Vogne.Vogn, Chauffor.ChaufforNavn AS Chauffor, KorePlan.RekvirentIdent,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
+            Me._commandCollection(0).CommandText = "SELECT        KorePlan.AfgangTid, KorePlan.AnkomstTid, KorePlan.AfgangSted, KorePlan.AnkomstSted, KorePlan.Bemarkning, KorePlan.KoreTurID, KorePlan.Dato, KorePlan.Vagt, KorePlan.Pris, COALESCE (KorePlan.Distance, 0) AS Distance, KorePlan.VognNummer,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
+                "PrisKode.PrisKode, SatsTyper.Satstype AS FakturaSats, Rekvirent.RekvirentNavn, Status.Status, COALESCE (KorePlan.BeregnetTid, 0) AS BeregnetTid, SatsTyper.SatsTypeID, KorePlan.PrisKode AS PrisKodeID, KorePlan.ChaufforSats, KorePlan.chDistance,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
+                "COALESCE (KorePlan.chPris, 0) AS chPris, COALESCE (KorePlan.chFlex, 0) AS chFlex, KorePlan.chFlexBrugerBetaling, Vogne.Vogn, Chauffor.ChaufforNavn AS Chauffor, KorePlan.RekvirentIdent,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "(SELECT        Sats"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "FROM            Satser"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "WHERE        (SatsType = KorePlan.FakturaSats) AND (Fra <= KorePlan.Dato) AND (Til IS NULL OR"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
@@ -186,7 +186,7 @@ Namespace dsDagensPriserTableAdapters
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Slut", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT        Priskode"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
+            Me._commandCollection(1).CommandText = "SELECT        COALESCE (Priskode, - 1) AS Priskode"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "FROM            Rekvirent"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
                 "WHERE        (RekvirentID = @RekvirentID)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
