@@ -1,8 +1,5 @@
 ' Stand-in for SQL Server: one SQLite file per catalog, created on first use from <schema dir>/<catalog>.sql,
 ' and the T-SQL built-in functions that the program's SQL calls, registered on every SQLite connection.
-Imports System.Collections
-Imports System.Globalization
-Imports System.Text.RegularExpressions
 
 Public Class Catalogs
     ReadOnly dataDir, schemaDir As String

@@ -1,10 +1,6 @@
 ' Stand-in for SQL Server: a TDS 7.4 listener on 127.0.0.1 that hands every statement to SQLite, one SQLite file per
 ' catalog in --data, created on first use from <catalog>.sql in --schema.
 ' Usage: SqlServer [--port N (default 1433; 0 = any free port)] [--data DIR] [--schema DIR] [--trace 1 (statements to stderr)]
-Imports System.Globalization
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
 
 Module Program
     Sub Main(args As String())

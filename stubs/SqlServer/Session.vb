@@ -1,6 +1,5 @@
 ' Stand-in for SQL Server: one client session on a catalog. Runs each statement of a request on SQLite and writes
 ' its result set or row count, or SQL Server's error for a failing statement.
-Imports System.Text.RegularExpressions
 
 Public Class Session
     Implements IDisposable

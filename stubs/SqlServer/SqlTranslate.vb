@@ -1,6 +1,5 @@
 ' Stand-in for SQL Server: rewrites the T-SQL that the program sends (and the schema files) into SQLite's dialect,
 ' only as far as the program's SQL needs it.
-Imports System.Text.RegularExpressions
 
 ''' <summary>A declared column type, e.g. nvarchar(50), decimal(10,2), bigint.</summary>
 Public Class SqlType

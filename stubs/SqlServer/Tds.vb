@@ -1,8 +1,5 @@
 ' Stand-in for SQL Server: the TDS 7.4 side (MS-TDS): packets, PRELOGIN, LOGIN7, SQL batch, RPC sp_executesql,
 ' transaction manager requests, attention, and the reply tokens.
-Imports System.Net.Sockets
-Imports System.Numerics
-Imports System.Threading
 
 Public Class Column
     Public Name As String, Type As SqlType

@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports System.Reflection
-
 ''' <summary>
 ''' DagsPlan (formPlanner) and its dialogs, run through the form against the SQL stand-in, behind the
 ''' login. Each test plans its own trips and passengers for today on the seeded shift 1 (Vogn 1).
