@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Rekvirenter (Konti): the account list, creating and editing an account (FormRekvirentEdit) and the
 ''' seven period documents, through formRekvirent as the menu opens it, against the SQL stand-in,
 ''' behind the login (the fixture sets the connection strings).
@@ -12,13 +12,7 @@ Public Class AccountsTests
     End Sub
 
     Private Function Scalar(sql As String, ParamArray args() As Object) As Object
-        Using cn As New SqlClient.SqlConnection(db.ConnStr("calvaNexPlan")), cmd As New SqlClient.SqlCommand(sql, cn)
-            For i = 0 To args.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, args(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
+        Return db.Scalar("calvaNexPlan", sql, args)
     End Function
 
     Private Shared Function Vis() As formRekvirent

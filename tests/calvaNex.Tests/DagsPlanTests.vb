@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' DagsPlan (formPlanner) and its dialogs, run through the form against the SQL stand-in, behind the
 ''' login. Each test plans its own trips and passengers for today on the seeded shift 1 (Vogn 1).
 ''' </summary>
@@ -17,13 +17,7 @@ Public Class DagsPlanTests
     End Sub
 
     Private Function Sql(ByVal text As String, ParamArray args() As Object) As Object
-        Using cn As New SqlClient.SqlConnection(db.ConnStr("calvaNexPlan")), cmd As New SqlClient.SqlCommand(text, cn)
-            For i = 0 To args.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, If(args(i), DBNull.Value))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
+        Return db.Scalar("calvaNexPlan", text, args)
     End Function
 
     ''' <summary>A trip on a shift; Dato Nothing makes it a weekly master for today's weekday.</summary>

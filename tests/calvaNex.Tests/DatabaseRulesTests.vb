@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' What the adapters' saves rest on, through the program's own adapters against the SQL stand-in: the
 ''' identity of an inserted row comes back into it, and a row changed by someone else since it was read
 ''' is not overwritten (the TimeStamp compare of the designer's UPDATE).
@@ -13,13 +13,7 @@ Public Class DatabaseRulesTests
     End Sub
 
     Private Function Scalar(sql As String, ParamArray args() As Object) As Object
-        Using cn As New SqlClient.SqlConnection(db.ConnStr("calvaNexPlan")), cmd As New SqlClient.SqlCommand(sql, cn)
-            For i = 0 To args.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, args(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
+        Return db.Scalar("calvaNexPlan", sql, args)
     End Function
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Chauffør (FormChauffor with its report dialogs), Bilag (FormDagensPriser, FormPrisSaetTur),
 ''' Lønberegner (FormChaufforAfregning) and Overenskomst, through the forms against the SQL stand-in,
 ''' behind the login (the fixture sets the connection strings; the seed holds driver 1 on master shift 1).
@@ -15,13 +15,7 @@ Public Class DriverTests
     End Sub
 
     Private Function Scalar(sql As String, ParamArray args() As Object) As Object
-        Using cn As New SqlClient.SqlConnection(db.ConnStr("calvaNexPlan")), cmd As New SqlClient.SqlCommand(sql, cn)
-            For i = 0 To args.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, args(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
+        Return db.Scalar("calvaNexPlan", sql, args)
     End Function
 
     ''' <summary>A week-plan trip on master shift 1 for today's weekday, with one passenger; returns its KoreTurID.</summary>

@@ -1,4 +1,4 @@
-''' <summary>formLogin's own rules against the SQL stand-in's login catalog (firm TAXA, seeded users).</summary>
+﻿''' <summary>formLogin's own rules against the SQL stand-in's login catalog (firm TAXA, seeded users).</summary>
 <Collection("calvaNex")>
 Public Class LoginTests
     Private ReadOnly db As SqlStandIn
@@ -8,13 +8,7 @@ Public Class LoginTests
     End Sub
 
     Private Function Scalar(sql As String, ParamArray args() As Object) As Object
-        Using cn As New SqlClient.SqlConnection(db.ConnStr("calvaNexLogin")), cmd As New SqlClient.SqlCommand(sql, cn)
-            For i = 0 To args.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, args(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
+        Return db.Scalar("calvaNexLogin", sql, args)
     End Function
 
     ''' <summary>Types firm, user and password into the login dialog, presses Login and returns the messages shown.</summary>

@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Indstillinger and its maintenance dialogs against the SQL stand-in, behind the login: the settings
 ''' window opens from the main menu; the dialogs open as the window opens them (New, ShowDialog), or
 ''' with Show where the window hides their button (Gods, Oprydning).
@@ -22,13 +22,7 @@ Public Class SettingsTests
     End Sub
 
     Private Function Scalar(catalog As String, sql As String, ParamArray args() As Object) As Object
-        Using cn As New SqlClient.SqlConnection(db.ConnStr(catalog)), cmd As New SqlClient.SqlCommand(sql, cn)
-            For i = 0 To args.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, args(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
+        Return db.Scalar(catalog, sql, args)
     End Function
 
     Private Function Indstillinger() As formcalvaNexSettings

@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Collection fixture: starts the SQL Server stand-in (stubs/SqlServer) on a free port of 127.0.0.1
 ''' with fresh catalogs in a temp folder, and points the program's connection settings at it, as a
 ''' login would (rdSettings.Settings and the application-scope My.Settings connection strings).
@@ -26,6 +26,17 @@ Public Class SqlStandIn
 
     Public Function ConnStr(catalog As String) As String
         Return "Data Source=127.0.0.1," & Port & ";Initial Catalog=" & catalog & ";User ID=calvaNex;Password=calvaNex"
+    End Function
+
+    ''' <summary>Runs SQL on a catalog of the stand-in with @p0, @p1 ... for the arguments; returns the first value.</summary>
+    Public Function Scalar(catalog As String, sql As String, ParamArray args() As Object) As Object
+        Using cn As New SqlClient.SqlConnection(ConnStr(catalog)), cmd As New SqlClient.SqlCommand(sql, cn)
+            For i = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, If(args(i), DBNull.Value))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
     End Function
 
     ''' <summary>

@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' The program's start (TaxaPlan with its login dialog answered behind the login), the menus of
 ''' each role, a menu opening its form again after a close, and the exit's writes.
 ''' </summary>
@@ -14,13 +14,7 @@ Public Class TaxaPlanTests
     End Sub
 
     Private Function Scalar(catalog As String, sql As String, ParamArray args() As Object) As Object
-        Using cn As New SqlClient.SqlConnection(db.ConnStr(catalog)), cmd As New SqlClient.SqlCommand(sql, cn)
-            For i = 0 To args.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, args(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
+        Return db.Scalar(catalog, sql, args)
     End Function
 
     Private Shared Function Menus(main As TaxaPlan) As IEnumerable(Of ToolStripItem)

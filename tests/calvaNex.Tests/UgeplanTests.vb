@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Ugeplan (FormUgePlan and its dialogs), run through the forms against the SQL stand-in, behind the
 ''' login. Each test plans on today's weekday, which the form takes from TaxaPlan.masterDato.
 ''' </summary>
@@ -192,13 +192,7 @@ End Class
 ''' <summary>What the Ugeplan and Kundekort tests share: SQL on a stand-in catalog and showing a form.</summary>
 Friend Module Plan
     Public Function Sql(db As SqlStandIn, tekst As String, ParamArray args() As Object) As Object
-        Using cn As New SqlClient.SqlConnection(db.ConnStr("calvaNexPlan")), cmd As New SqlClient.SqlCommand(tekst, cn)
-            For i = 0 To args.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, args(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
+        Return db.Scalar("calvaNexPlan", tekst, args)
     End Function
 
     ''' <summary>Shows the form and activates it, as a click on the window would (Xvfb has no window manager to do it).</summary>
