@@ -4,6 +4,10 @@ Public Class Kommuner
         ' Set before Fill so the configured database is queried.
         Me.KommunerTableAdapter.Connection.ConnectionString = rdSettings.Settings.rdConnStr
         Me.KommunerTableAdapter.Fill(Me.DsKommuner.Kommuner)
+        ' Under Mono the grid has begun an AddNew on the still empty list before Fill: drop it and rebind, so the rows show and Gem saves no blank row.
+        Me.KommunerBindingSource.CancelEdit()
+        Me.KommunerDataGridView1.DataSource = Nothing
+        Me.KommunerDataGridView1.DataSource = Me.KommunerBindingSource
 
     End Sub
 

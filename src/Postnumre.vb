@@ -3,6 +3,10 @@ Public Class Postnumre
     Private Sub Postnumre_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.PostNrTableAdapter.Connection.ConnectionString = rdSettings.Settings.rdConnStr
         Me.PostNrTableAdapter.Fill(Me.DsPostNummer.PostNr)
+        ' Under Mono the grid has begun an AddNew on the still empty list before Fill: drop it and rebind, so the rows show and Gem saves no blank row.
+        Me.PostNrBindingSource.CancelEdit()
+        Me.PostNrDataGridView.DataSource = Nothing
+        Me.PostNrDataGridView.DataSource = Me.PostNrBindingSource
 
     End Sub
 

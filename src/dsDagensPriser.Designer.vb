@@ -1,4 +1,4 @@
-﻿Partial Public Class dsDagensPriser
+Partial Public Class dsDagensPriser
     Inherits Global.System.Data.DataSet
     
     Partial Public Class dagensTureDataTable

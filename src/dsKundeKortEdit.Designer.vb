@@ -1,4 +1,4 @@
-﻿Option Compare Text
+Option Compare Text
 
 Partial Public Class dsKundeKortEdit
     Inherits Global.System.Data.DataSet

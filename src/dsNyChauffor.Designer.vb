@@ -1,4 +1,4 @@
-﻿Option Strict Off
+Option Strict Off
 Option Explicit On
 
 '''<summary>
@@ -684,6 +684,10 @@ Partial Public Class dsNyChauffor
 
         Public Function IsPriskodeNull() As Boolean
             Return Me.IsNull(Me.tableChauffor.PriskodeColumn)
+        End Function
+
+        Public Function IsFastTimeSatsNull() As Boolean
+            Return Me.IsNull(Me.tableChauffor.FastTimeSatsColumn)
         End Function
 
         Public Function IsAktivNull() As Boolean

@@ -1,4 +1,4 @@
-﻿'''<summary>
+'''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
 <Global.System.Serializable(),  _

@@ -6,6 +6,10 @@ Public Class formOpslagGods
         ' Set the connection string before Fill so loading and saving use the configured database.
         GodsTableAdapter.Connection.ConnectionString = calvaNex.rdSettings.Settings.rdConnStr
         GodsTableAdapter.Fill(DsOpslagGods.Gods)
+        ' Under Mono the grid has begun an AddNew on the still empty list before Fill: drop it and rebind, so the rows show and Gem saves no blank row.
+        Me.GodsBindingSource.CancelEdit()
+        Me.GodsDataGridView.DataSource = Nothing
+        Me.GodsDataGridView.DataSource = Me.GodsBindingSource
     End Sub
 
     Private Sub btnFortryd_Click(sender As Object, e As EventArgs) Handles btnFortryd.Click

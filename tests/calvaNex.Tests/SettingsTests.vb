@@ -53,13 +53,8 @@ Public Class SettingsTests
         Vent()
     End Sub
 
-    ''' <summary>
-    ''' Adds a row behind a grid. Under Mono the grid's new-row line takes the first row that Load's
-    ''' Fill brings for a row the user added (a pending blank AddNew); it is switched off first.
-    ''' </summary>
-    Private Shared Sub Ny(grid As DataGridView, tabel As DataTable, ParamArray vaerdier() As Object)
-        CType(grid.DataSource, BindingSource).CancelEdit()
-        grid.AllowUserToAddRows = False
+    ''' <summary>Adds a row behind a grid, as a row typed into the grid's new-row line ends up.</summary>
+    Private Shared Sub Ny(tabel As DataTable, ParamArray vaerdier() As Object)
         tabel.Rows.Add(vaerdier)
     End Sub
 
@@ -84,7 +79,7 @@ Public Class SettingsTests
         f.FirmaNavnTextBox.Focus()
         f.FirmaNavnTextBox.Text = "Fjord Taxa"
         f.FirmaNavnTextBox.DataBindings("Text").WriteValue()   ' as leaving the field does
-        Ny(f.FeriePlanDataGridView, f.DsFeriePlan.FeriePlan, Nothing, #7/1/2026#, #7/21/2026#)
+        Ny(f.DsFeriePlan.FeriePlan, Nothing, #7/1/2026#, #7/21/2026#)
         f.GemKoreplanMaander.Value = 6
         f.CheckBoxAutolock.Checked = True
         f.AutoLockDays.Value = 2
@@ -112,7 +107,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub Goods_are_added_and_one_in_use_is_not_deleted()
         Dim f = Vis(Of formOpslagGods)()
-        Ny(f.GodsDataGridView, f.DsOpslagGods.Gods, Nothing, "Iltflaske")
+        Ny(f.DsOpslagGods.Gods, Nothing, "Iltflaske")
         f.btnGem.PerformClick()
         Dim id = CInt(Scalar("calvaNexPlan", "SELECT GodsID FROM Gods WHERE GodsNavn = 'Iltflaske'"))
         Scalar("calvaNexPlan", "INSERT INTO PassagerGods(KundeIdent, GodsIdent) VALUES(1, @p0)", id)
@@ -129,13 +124,13 @@ Public Class SettingsTests
     Public Sub Municipalities_and_postcodes_are_saved()
         Dim f = Indstillinger()
         Using New DialogAnswerer(Svar(Sub(d)
-                                          Ny(CType(d, Kommuner).KommunerDataGridView1, CType(d, Kommuner).DsKommuner.Kommuner, "999", "Prøvekommune")
+                                          Ny(CType(d, Kommuner).DsKommuner.Kommuner, "999", "Prøvekommune")
                                           CType(d, Kommuner).btnGem.PerformClick()
                                       End Sub))
             f.btnKommuner.PerformClick()
         End Using
         Using New DialogAnswerer(Svar(Sub(d)
-                                          Ny(CType(d, Postnumre).PostNrDataGridView, CType(d, Postnumre).DsPostNummer.PostNr, "9990", "Prøveby")
+                                          Ny(CType(d, Postnumre).DsPostNummer.PostNr, "9990", "Prøveby")
                                           CType(d, Postnumre).btnGem.PerformClick()
                                       End Sub))
             f.btnPostNumre.PerformClick()
