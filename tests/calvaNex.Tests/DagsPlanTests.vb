@@ -389,6 +389,13 @@ Public Class DagsPlanTests
     End Sub
 
     <Fact>
+    Public Sub A_note_for_another_day_or_without_a_phone_is_not_sent()
+        Dim tur = NyTur(1, Today)
+        Assert.Equal("", PushExpoNotes.PushNote(tur, 1, Today.AddDays(1)))
+        Assert.Equal("no recipient", PushExpoNotes.PushNote(tur, 1, Today))
+    End Sub
+
+    <Fact>
     Public Sub The_driving_list_is_exported_to_Excel_and_to_PDF()
         Dim tur = NyTur(1, Today)
         NyPassager(tur, "Ulla Liste", Today)
