@@ -338,9 +338,9 @@ Public Class FormChauffor
         Dim IndberetVagt As FormChaufforIndberetVagt
         If Not IsDBNull(ChIndberettedeTureDataGridView.SelectedRows(0).Cells("Vagt").Value) Then
             Dim i As Integer = CInt(ChIndberettedeTureDataGridView.SelectedRows(0).Cells("Vagt").Value)
-            ' A Vagt value of -100 marks a shift entry, and those open the shift dialog instead of
-            ' the trip dialog. Rows with a null Vagt are ignored.
-            If i = -100 Then
+            ' A negative Vagt (-100 shift, -200 day off, -300 holiday) marks a shift entry, and those
+            ' open the shift dialog instead of the trip dialog. Rows with a null Vagt are ignored.
+            If i < 0 Then
                 IndberetVagt = New FormChaufforIndberetVagt
                 IndberetVagt.VagtID = ChIndberettedeTureDataGridView.SelectedRows(0).Cells("DataGridViewTextBoxColumn15").Value
                 ' An existing shift is identified by VagtID here, while a new shift from
@@ -390,10 +390,10 @@ Public Class FormChauffor
             If Not IsDBNull(ChIndberettedeTureDataGridView.SelectedRows(0).Cells("Vagt").Value) Then
                 If MessageBox.Show("Vil du slette indberetningen ?", My.Settings.ProgNavn, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     Dim i As Integer = CInt(ChIndberettedeTureDataGridView.SelectedRows(0).Cells("Vagt").Value)
-                    ' Shift entries (-100) are removed with sletTur, and trip reports with
+                    ' Shift entries (Vagt < 0) are removed with sletTur, and trip reports with
                     ' sletIndberetning. Afterwards the unreported trips are reloaded, because a
                     ' deleted report can make its trip appear there again.
-                    If i = -100 Then
+                    If i < 0 Then
                         ChPeriodeTureTableAdapter.sletTur(ChIndberettedeTureDataGridView.SelectedRows(0).Cells("DataGridViewTextBoxColumn15").Value)
                     Else
                         ChPeriodeTureTableAdapter.sletIndberetning(ChIndberettedeTureDataGridView.SelectedRows(0).Cells("DataGridViewTextBoxColumn15").Value)

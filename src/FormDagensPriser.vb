@@ -104,6 +104,10 @@ Public Class FormDagensPriser
     ' Subtracting today's day number gives the last day of the previous month, e.g. the 17th minus
     ' 17 days.
     SlutDato.Value = Today.AddDays(-Today.Day)
+    ' Under Mono the relation list is dropped when set before the trips' list is filled: set it again.
+    DagensPassagererBindingSource.DataMember = "dagensTure_DagensPassagerer"
+    DagensPassagererDataGridView.DataSource = Nothing
+    DagensPassagererDataGridView.DataSource = DagensPassagererBindingSource
 
   End Sub
 
@@ -145,7 +149,7 @@ Public Class FormDagensPriser
     If CInt(ComboBoxVogne.SelectedValue) > 0 Then strFilter += "Vogn = '" & ComboBoxVogne.Text.Replace("'", "''") & "' AND "
     If CInt(ComboBoxPrisKode.SelectedValue) > 0 Then strFilter += "PrisKode = '" & ComboBoxPrisKode.Text.Replace("'", "''") & "' AND "
     If CInt(ComboBoxKontantType.SelectedValue) > 0 Then strFilter += "KontantPrisType = '" & ComboBoxKontantType.Text.Replace("'", "''") & "' AND "
-    If CheckBoxHideAflyste.Checked Then strFilter += "Status <> 'Aflyst' AND "
+    If CheckBoxHideAflyste.Checked Then strFilter += "ISNULL(Status, '') <> 'Aflyst' AND "
     ' More than 5 characters means at least one clause was added.
     If strFilter.Length > 5 Then
       DagensTureBindingSource.Filter = Mid(strFilter, 1, strFilter.Length - 5)

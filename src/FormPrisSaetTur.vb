@@ -118,6 +118,10 @@ Public Class FormPrisSaetTur
       Exit Sub
     End If
 
+    If PrisTextBox.Text = "" Then
+      PrisTextBox.Text = "0,00"
+    End If
+
     ' Writes straight to the database through the adapter, not through the DataSet, so values
     ' bound to KoreTurBindingSource are not saved unless they are passed here.
     KoreTurTableAdapter.UpdateKoretur(CType(PrisTextBox.Text, Decimal), CType(PrisKodeComboBox.SelectedValue, Short), CType(FakturaSatsComboBox.SelectedValue, Integer), CType(RekvirentIdentComboBox.SelectedValue, Integer), CType(ComboBoxVogne.SelectedValue, Integer), CType(TextBoxKm.Text, Decimal), CType(TextBoxKontant.Text, Decimal), CType(ComboBoxPrisType.SelectedValue, Integer), CType(TextBoxFlex.Text, Decimal), CType(TextBoxFlexBruger.Text, Decimal), CType(TextBoxTimer.Text, Decimal), CType(ComboBoxChauffører.SelectedValue, Integer), KoreTurID)

@@ -173,9 +173,7 @@ Module XportReport
             Dim parmRekvAdr3 As ReportParameter = New ReportParameter("parmRekvAdr3", Rekv.RekvirentPostNr & " " & Rekv.ByNavn)
             Dim parmFirmaNavn As ReportParameter = New ReportParameter("parmFirmaNavn", Firma.FirmaNavn)
             Dim parmFirmaAdr As ReportParameter = New ReportParameter("parmFirmaAdr", Firma.FirmaAdresse & " " & Firma.PostBy)
-            ' With the typed-DataSet default null handling, reading a DBNull column such as this
-            ' one throws StrongTypingException. That exception falls outside the Try and reaches
-            ' the caller.
+            ' The dataset reads a DBNull in this column, as in the address columns, as an empty string.
             Dim parmRekvSagsbeh As ReportParameter = New ReportParameter("parmRekvSagsbeh", Rekv.SagsBehandler)
             Dim parmRekvEAN As ReportParameter = New ReportParameter("parmRekvEAN", Rekv.EANNummer)
             .SetParameters(New ReportParameter() {parmStartDato, parmSlutDato, parmRekvNavn, parmRekvAdr1, parmRekvAdr2, parmRekvAdr3, parmFirmaNavn, parmFirmaAdr, parmRekvSagsbeh, parmRekvEAN})

@@ -1228,11 +1228,11 @@ Partial Public Class dsRekvirent
 
         Public Property RekvirentAdresse2() As String
             Get
-                Try 
+                If Me.IsNull(Me.tableRekvirent.RekvirentAdresse2Column) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableRekvirent.RekvirentAdresse2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'RekvirentAdresse2' in table 'Rekvirent' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableRekvirent.RekvirentAdresse2Column) = value
@@ -1241,11 +1241,11 @@ Partial Public Class dsRekvirent
 
         Public Property RekvirentAdresse3() As String
             Get
-                Try 
+                If Me.IsNull(Me.tableRekvirent.RekvirentAdresse3Column) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableRekvirent.RekvirentAdresse3Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'RekvirentAdresse3' in table 'Rekvirent' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableRekvirent.RekvirentAdresse3Column) = value
@@ -1254,11 +1254,11 @@ Partial Public Class dsRekvirent
 
         Public Property RekvirentPostNr() As String
             Get
-                Try 
+                If Me.IsNull(Me.tableRekvirent.RekvirentPostNrColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableRekvirent.RekvirentPostNrColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'RekvirentPostNr' in table 'Rekvirent' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableRekvirent.RekvirentPostNrColumn) = value
@@ -1267,11 +1267,11 @@ Partial Public Class dsRekvirent
 
         Public Property ByNavn() As String
             Get
-                Try 
+                If Me.IsNull(Me.tableRekvirent.ByNavnColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableRekvirent.ByNavnColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ByNavn' in table 'Rekvirent' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableRekvirent.ByNavnColumn) = value
@@ -1293,11 +1293,11 @@ Partial Public Class dsRekvirent
 
         Public Property SagsBehandler() As String
             Get
-                Try 
+                If Me.IsNull(Me.tableRekvirent.SagsBehandlerColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableRekvirent.SagsBehandlerColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SagsBehandler' in table 'Rekvirent' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableRekvirent.SagsBehandlerColumn) = value
@@ -1306,11 +1306,11 @@ Partial Public Class dsRekvirent
 
         Public Property EANNummer() As String
             Get
-                Try 
+                If Me.IsNull(Me.tableRekvirent.EANNummerColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableRekvirent.EANNummerColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EANNummer' in table 'Rekvirent' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableRekvirent.EANNummerColumn) = value

@@ -159,13 +159,17 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
-    Public Sub A_cash_voucher_needs_the_accounts_caseworker()
-        Dim id = CLng(Scalar("INSERT INTO Rekvirent (RekvirentNavn, RekvirentAdresse1, RekvirentAdresse2, RekvirentAdresse3, RekvirentPostNr, Priskode) VALUES ('UDENSAG', 'Uden sagsbehandler', 'a', 'b', '8000', 1); SELECT SCOPE_IDENTITY()"))
+    Public Sub The_vouchers_of_an_account_without_its_optional_fields_are_saved()
+        Dim id = CLng(Scalar("INSERT INTO Rekvirent (RekvirentNavn, RekvirentAdresse1, Priskode) VALUES ('KORT', 'Kun navn', 1); SELECT SCOPE_IDENTITY()"))
         Dim f = Vis()
         Vaelg(f, id)
-        Using New DialogAnswerer()
-            Assert.Throws(Of StrongTypingException)(Sub() f.ButtonKontant.PerformClick())
-        End Using
+        For Each knap In {"ButtonPassagerPris", "ButtonKmPris", "ButtonKontant", "ButtonFlex", "ButtonTimePris"}
+            Dim fil = Path.Combine(db.DataDir, "kort-" & knap & ".pdf")
+            Using New DialogAnswerer(Gem(fil))
+                CType(f.Controls(knap), Button).PerformClick()
+            End Using
+            Assert.Contains("Kun navn", File.ReadAllText(fil))
+        Next
         f.Close()
     End Sub
 End Class

@@ -169,6 +169,38 @@ Public Class DriverTests
     End Sub
 
     <Fact>
+    Public Sub A_day_off_is_edited_as_a_day_off_and_deleted()
+        Dim f = Vis(Of FormChauffor)()
+        Vaelg(f.ComboBoxChauffor, 1)
+        Using New DialogAnswerer(New Action(Of Form)(Sub(d)
+                                                         Dim v = CType(d, FormChaufforIndberetVagt)
+                                                         v.VagtTyperBindingSource.Position = v.VagtTyperBindingSource.Find("VagtTypeID", -200)
+                                                         Application.DoEvents()
+                                                         v.ButtonGem.PerformClick()
+                                                     End Sub))
+            f.ButtonIndberetVagt.PerformClick()
+        End Using
+        Dim fri = CLng(Scalar("SELECT KoreTurID FROM KorePlan WHERE Vagt = -200 AND Chauffor = 1"))
+        VaelgRaekke(f.ChIndberettedeTureDataGridView, "DataGridViewTextBoxColumn15", fri)
+        Dim aabnetSom As Object = Nothing
+        Using New DialogAnswerer(New Action(Of Form)(Sub(d)
+                                                         Dim v = CType(d, FormChaufforIndberetVagt)
+                                                         aabnetSom = v.VagtTyperDataGridView.SelectedRows(0).Cells("DataGridViewTextBoxColumn1").Value
+                                                         v.ButtonGem.PerformClick()
+                                                     End Sub))
+            f.ButtonRedigerIndberetning.PerformClick()
+        End Using
+        Assert.Equal(-200, CInt(aabnetSom))
+        Assert.Equal(-200, CInt(Scalar("SELECT Vagt FROM KorePlan WHERE KoreTurID = @p0", fri)))
+        VaelgRaekke(f.ChIndberettedeTureDataGridView, "DataGridViewTextBoxColumn15", fri)
+        Using New DialogAnswerer(DialogResult.Yes)
+            f.ButtonSletIndberetning.PerformClick()
+        End Using
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM KorePlan WHERE KoreTurID = @p0", fri)))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub The_period_statement_is_exported_to_PDF()
         Dim f = Vis(Of FormChauffor)()
         f.RadioButtonDennePeriode.Checked = True
@@ -211,18 +243,23 @@ Public Class DriverTests
         Scalar("INSERT INTO KorePlanPassager(KoreTurIdent, Dato, Pris, KoreUger) VALUES(@p0, @p1, 45, 1)", pass, dato)
         Dim aflyst = KortTur(dato, 1, 0, 50, 1)          ' fixed price: the cash amount
         Dim rekv = KortTur(dato, DBNull.Value, 0, 60, 0) ' no code: the account's code (1)
+        Scalar("UPDATE KorePlan SET Status = NULL WHERE KoreTurID = @p0", rekv)
         Dim f = Vis(Of FormDagensPriser)()
         Assert.Equal(100D, f.DsDagensPriser.dagensTure.FindByKoreTurID(km).Pris)
         Assert.Equal(75D, f.DsDagensPriser.dagensTure.FindByKoreTurID(pass).Pris)
         Assert.Equal(50D, f.DsDagensPriser.dagensTure.FindByKoreTurID(aflyst).Pris)
         Assert.Equal(60D, f.DsDagensPriser.dagensTure.FindByKoreTurID(rekv).Pris)
 
-        ' the filter the form builds (Mono's BindingSource drops it from the view while the passengers'
-        ' relation list is bound to it, so the rows themselves are not checked here)
+        Dim vist = Function() f.DagensTureBindingSource.Cast(Of DataRowView)().Select(Function(r) CLng(r("KoreTurID"))).ToList()
         f.CheckBoxHideAflyste.Checked = True
+        Assert.DoesNotContain(aflyst, vist())
+        Assert.Contains(rekv, vist())   ' a trip with no status is not cancelled
+        VaelgRaekke(f.DataGridView1, "KoreTurIDDataGridViewTextBoxColumn", pass)
+        Assert.Equal(2, f.DagensPassagererDataGridView.Rows.Count)
         Vaelg(f.ComboBoxPrisKode, 4)
-        Assert.Equal("PrisKode = 'Km-sats' AND Status <> 'Aflyst'", f.DagensTureBindingSource.Filter)
+        Assert.Equal({km}, vist())
 
+        Scalar("UPDATE KorePlan SET Pris = NULL WHERE KoreTurID = @p0", km)   ' no stored price: the box is empty
         VaelgRaekke(f.DataGridView1, "KoreTurIDDataGridViewTextBoxColumn", km)
         Using New DialogAnswerer(New Action(Of Form)(Sub(d)
                                                          Dim p = CType(d, FormPrisSaetTur)
@@ -240,6 +277,7 @@ Public Class DriverTests
         f.Close()
         Dim linjer = File.ReadAllLines(fil)
         Assert.Contains(linjer, Function(l) l.Contains(CStr(km)) AndAlso l.Contains("Km-sats"))
+        Assert.DoesNotContain(linjer, Function(l) l.Contains("Akkumuler"))
     End Sub
 
     <Fact>
