@@ -81,7 +81,11 @@ Public Class FormRedigerPassager
             Me.RekvirentIdentComboBox.Focus()
         Else
             ' Validate and EndEdit push the last typed values into Pass first, so the return copy
-            ' and the Update below see them.
+            ' and the Update below see them. Under Mono neither pushes what the customer pick
+            ' filled into fields that never had focus, so their bindings write it.
+            For Each c As Control In {AfgangstedTextBox, AnkomstStedTextBox, BemærkningTextBox, BagageTextBox, RekvirentIdentComboBox}
+                c.DataBindings(0).WriteValue()
+            Next
             Me.Validate()
             Me.KorePlanPassagerBindingSource.EndEdit()
             If CheckBoxReturkorsel.Checked Then

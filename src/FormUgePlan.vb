@@ -90,6 +90,8 @@ Public Class FormUgePlan
     ''' must run 1 = Sunday to 7 = Saturday for the selection to land.
     ''' </summary>
     Private Sub FormUgePlan_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+        ' Mono activates an MDI child before its Load has run; Load then activates it itself.
+        If DsUgePlan.Ugedag.Rows.Count = 0 Then Return
         Label3.Visible = My.Settings.ShowTestID
         Label4.Visible = My.Settings.ShowTestID
         Label5.Visible = My.Settings.ShowTestID
@@ -161,6 +163,7 @@ Public Class FormUgePlan
         Me.ButtonEditPass.ImageKey = "editDoc"
 
         Me.Cursor = Cursors.Default
+        FormUgePlan_Activated(Me, EventArgs.Empty)
 
     End Sub
 

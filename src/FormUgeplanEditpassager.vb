@@ -248,6 +248,11 @@ Public Class FormUgeplanEditpassager
             Exit Sub
         End If
         Cursor = Cursors.WaitCursor
+        ' Under Mono a field that the customer pick filled but that never had focus does not
+        ' reach the row by itself, so its binding writes it before the return row is built.
+        For Each c As Control In {AfgangstedTextBox, AnkomstStedTextBox, BemærkningTextBox, BagageTextBox, ComboBoxRekvirent}
+            c.DataBindings(0).WriteValue()
+        Next
         ' The dates are written before the return row is built, so the return copies the current
         ' range.
         If MasterStartDato.Checked Then

@@ -259,6 +259,25 @@ Public Class DagsPlanTests
     End Sub
 
     <Fact>
+    Public Sub A_customer_picked_for_a_new_passenger_gives_its_places_note_luggage_and_account_also_to_the_return()
+        Dim kunde = CLng(Sql("INSERT INTO Kunder(KundeNavn, RekvirentIdent, Aktiv, AfhAdresse, AflAdresse, Bemarkning, Bagage) VALUES('Ib Holm', 1, 1, 'Holmvej 1', 'Klinikken', 'Kørestol', 'Rollator'); SELECT SCOPE_IDENTITY()"))
+        Dim f = Planner()
+        Using New DialogAnswerer(New Action(Of Form)(Sub(d As Form)
+                                     Dim r = CType(d, FormRedigerPassager)
+                                     r.ComboBox1.SelectedValue = kunde
+                                     GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Flags).Invoke(r.ComboBox1, {EventArgs.Empty})
+                                     Tast(r.ComboBox1, kunde)   ' the pick leaves the box
+                                     r.CheckBoxReturkorsel.Checked = True
+                                     r.ButtonGem.PerformClick()
+                                 End Sub))
+            f.btnIPNy.PerformClick()
+        End Using
+        Assert.Equal("Kørestol|Rollator|1", Sql("SELECT Bemærkning || '|' || Bagage || '|' || RekvirentIdent FROM KorePlanPassager WHERE KundeIdent = @p0 AND Afgangsted = 'Holmvej 1' AND AnkomstSted = 'Klinikken'", kunde))
+        Assert.Equal("Kørestol|Rollator|1", Sql("SELECT Bemærkning || '|' || Bagage || '|' || RekvirentIdent FROM KorePlanPassager WHERE KundeIdent = @p0 AND Afgangsted = 'Klinikken' AND AnkomstSted = 'Holmvej 1'", kunde))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Editing_a_planned_master_passenger_makes_a_dated_copy_and_reset_returns_to_the_master()
         Dim tur = NyTur(1, Nothing)
         Dim pas = NyPassager(tur, "Ida Master", Nothing)

@@ -49,7 +49,9 @@ Public Class UgeplanTests
     <Fact>
     Public Sub A_weekday_shows_shift_trip_and_passenger_and_search_marks_the_passenger()
         Dim t = NyTur("Else Sørensen", "08:00")
-        Dim f = Plan.Vis(Of FormUgePlan)()
+        Dim main = db.StartBehindLogin(1)
+        main.UgeplanToolStripMenuItem.PerformClick()
+        Dim f = CType(main.ActiveMdiChild, FormUgePlan)
         Assert.Equal(dag, CInt(f.ComboBoxUgedag.SelectedValue))
         Dim p = Node(f.TreeViewKorePlan, "P" & t(2))
         Assert.Equal("T" & t(1), p.Parent.Name)
@@ -58,7 +60,7 @@ Public Class UgeplanTests
         f.TextBox1.Text = "else sør"
         f.ButtonSoeg.PerformClick()
         Assert.Equal(Drawing.Color.Yellow, p.BackColor)
-        f.Close()
+        main.Close()
     End Sub
 
     <Fact>
@@ -91,6 +93,17 @@ Public Class UgeplanTests
     End Sub
 
     <Fact>
+    Public Sub A_trip_moved_to_another_shift_keeps_what_was_recalculated_since_the_window_loaded()
+        Dim t = NyTur("Bent Berg", "07:40")
+        Dim f = Plan.Vis(Of FormUgePlan)()
+        Sql("UPDATE KorePlan SET AfgangTid = '07:30', AfgangSted = 'Torvet' WHERE KoreTurID = @p0", t(1))
+        Dim vagt2 = CInt(Sql("SELECT MAX(VagtID) FROM VagtPlan WHERE VagtDato IS NULL"))
+        Traek(f, Node(f.TreeViewKorePlan, "T" & t(1)), f.TreeViewKorePlan, Node(f.TreeViewKorePlan, "V" & vagt2), t(1))
+        f.Close()
+        Assert.Equal(vagt2 & "|07:30|Torvet", Sql("SELECT Vagt || '|' || AfgangTid || '|' || AfgangSted FROM KorePlan WHERE KoreTurID = @p0", t(1)))
+    End Sub
+
+    <Fact>
     Public Sub With_MasterOverWritePlan_a_move_is_pushed_to_the_locked_days()
         Dim fra = NyTur("Åse Ask", "10:00"), til = NyTur("Bo Bøg", "10:30")
         Dim dato = Today.AddDays(7)
@@ -107,19 +120,22 @@ Public Class UgeplanTests
     <Fact>
     Public Sub A_weekly_passenger_is_created_and_an_edit_recalculates_its_trip()
         Dim t = NyTur("Dorte Dahl", "11:00")
+        Sql("UPDATE Kunder SET AfhAdresse = 'Skolen', Bagage = 'Taske' WHERE KundeID = @p0", t(0))
         Dim f = Plan.Vis(Of FormUgePlan)()
         Using New DialogAnswerer(New Action(Of Form)(Sub(d As Form)
                                      Dim e = CType(d, FormUgeplanEditpassager)
+                                     ' the customer picked, then the time typed; each box written as it is left
                                      e.ComboBoxKunde.SelectedValue = t(0)
-                                     e.ComboBoxRekvirent.SelectedValue = 1L
+                                     GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(e.ComboBoxKunde, {EventArgs.Empty})
                                      e.AfgangTidMaskedTextBox.Text = "0715"
-                                     e.AfgangstedTextBox.Text = "Skolen"
-                                     e.ValidateChildren()
+                                     For Each c As Control In {e.ComboBoxKunde, e.AfgangTidMaskedTextBox}
+                                         c.DataBindings(0).WriteValue()
+                                     Next
                                      e.ButtonGem.PerformClick()
                                  End Sub))
             f.ButtonOpretPassager.PerformClick()
         End Using
-        Assert.Equal(dag, CInt(Sql("SELECT AutoType FROM KorePlanPassager WHERE Afgangsted = 'Skolen' AND KoreTurIdent = 0 AND Dato IS NULL")))
+        Assert.Equal(dag & "|1|Taske", Sql("SELECT AutoType || '|' || RekvirentIdent || '|' || Bagage FROM KorePlanPassager WHERE Afgangsted = 'Skolen' AND KoreTurIdent = 0 AND Dato IS NULL"))
         Node(f.TreeViewKorePlan, "P" & t(2))
         Using New DialogAnswerer(New Action(Of Form)(Sub(d As Form)
                                      Dim e = CType(d, FormUgeplanEditpassager)
