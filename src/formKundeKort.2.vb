@@ -73,8 +73,8 @@ Partial Public Class formKundeKort
             Else
                 Me.KunderTableAdapter.FillByRekvirent(Me.DsKundeKort.Kunder, My.Settings.RekvirentID, Today)
             End If
-            ' The list is repositioned by currKundeID, the same value used on load, not by the ID
-            ' of the customer that was just created.
+            ' The list is repositioned by currKundeID, where FormKundeKortEdit has put the ID of
+            ' the customer that was just saved.
             Me.BindingSource1.Position = Me.BindingSource1.Find("KundeID", currKundeID)
         End If
     End Sub

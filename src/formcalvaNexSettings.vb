@@ -30,6 +30,8 @@ Public Class formcalvaNexSettings
         ShowTestID.Checked = My.Settings.ShowTestID
         cbMasterOverWritePlan.Checked = My.Settings.MasterOverWritePlan
         CheckBoxshowGPSdata.Checked = My.Settings.showGPSdata
+        CheckBoxShowResetBtn.Checked = My.Settings.showResetBtn
+        CheckBoxSettingShowPassengers.Checked = My.Settings.ShowPassengers
 
         LabelBilagPath.Text = My.Settings.BilagPath
 
@@ -38,12 +40,13 @@ Public Class formcalvaNexSettings
 
     ''' <summary>
     ''' Also fires when a child dialog opens, so edits are stored before that dialog runs and are
-    ''' reloaded by Activated afterwards.
+    ''' reloaded by Activated afterwards. Validating saves too: under Mono a window brought back
+    ''' from its menu raises no Deactivate when the user switches away.
     ''' </summary>
-    Private Sub formcalvaNexSettings_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
-        ' Validate and EndEdit push pending text box edits into DsFirma; without them UpdateAll
-        ' misses the field last edited.
-        Me.Validate()
+    Private Sub formcalvaNexSettings_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate, Me.Validating
+        ' ValidateChildren and EndEdit push pending text box edits into DsFirma; without them
+        ' UpdateAll misses the field last edited.
+        Me.ValidateChildren()
         Me.FirmaBindingSource.EndEdit()
         ' TableAdapterManager has no UserTableAdapter, so only Firma rows are written here; user
         ' rows change only through unlockUser.

@@ -53,16 +53,13 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("calvaNex")>  _
-        Public Property ProgNavn() As String
+        Public ReadOnly Property ProgNavn() As String
             Get
                 Return CType(Me("ProgNavn"),String)
             End Get
-            Set
-                Me("ProgNavn") = value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -329,40 +326,31 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("1")>  _
-        Public Property ChaufforPeriodeStart() As Integer
+        Public ReadOnly Property ChaufforPeriodeStart() As Integer
             Get
                 Return CType(Me("ChaufforPeriodeStart"),Integer)
             End Get
-            Set
-                Me("ChaufforPeriodeStart") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
-        Public Property syncWorkDate() As Boolean
+        Public ReadOnly Property syncWorkDate() As Boolean
             Get
                 Return CType(Me("syncWorkDate"),Boolean)
             End Get
-            Set
-                Me("syncWorkDate") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public Property viewLåsteTurePlannerBagud() As Boolean
+        Public ReadOnly Property viewLåsteTurePlannerBagud() As Boolean
             Get
                 Return CType(Me("viewLåsteTurePlannerBagud"),Boolean)
             End Get
-            Set
-                Me("viewLåsteTurePlannerBagud") = value
-            End Set
         End Property
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _

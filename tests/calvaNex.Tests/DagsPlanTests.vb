@@ -13,7 +13,7 @@ Public Class DagsPlanTests
         My.Settings.AutoLock = False
         My.Settings.AutoLockDays = 1
         My.Settings.showResetBtn = True
-        My.Settings.syncWorkDate = False
+        My.Settings.Item("syncWorkDate") = False
     End Sub
 
     Private Function Sql(ByVal text As String, ParamArray args() As Object) As Object

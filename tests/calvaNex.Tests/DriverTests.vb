@@ -10,7 +10,7 @@ Public Class DriverTests
     Public Sub New(db As SqlStandIn)
         Me.db = db
         My.Settings.ChaufforID = 0
-        My.Settings.syncWorkDate = False
+        My.Settings.Item("syncWorkDate") = False
         My.Settings.BilagPath = ""
     End Sub
 

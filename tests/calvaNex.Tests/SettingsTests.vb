@@ -74,11 +74,13 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub Firm_data_holiday_plan_and_settings_are_saved_when_the_window_is_left()
+        My.Settings.showResetBtn = True
+        My.Settings.ShowPassengers = True
         Dim f = Indstillinger()
         Assert.Equal("calvaNex", f.lbProduct.Text)
+        Assert.True(f.CheckBoxShowResetBtn.Checked AndAlso f.CheckBoxSettingShowPassengers.Checked)
         f.FirmaNavnTextBox.Focus()
         f.FirmaNavnTextBox.Text = "Fjord Taxa"
-        f.FirmaNavnTextBox.DataBindings("Text").WriteValue()   ' as leaving the field does
         Ny(f.DsFeriePlan.FeriePlan, Nothing, #7/1/2026#, #7/21/2026#)
         f.GemKoreplanMaander.Value = 6
         f.CheckBoxAutolock.Checked = True
@@ -91,6 +93,17 @@ Public Class SettingsTests
         Assert.Equal(6, CInt(Scalar("calvaNexPlan", "SELECT GemMaaneder FROM Settings")))
         Assert.True(CBool(Scalar("calvaNexPlan", "SELECT AutoLock FROM Settings")))
         Assert.Equal(2, My.Settings.AutoLockDays)
+        ' a second visit through the menu; the field last typed in still has the focus at the switch
+        Dim main = CType(f.MdiParent, TaxaPlan)
+        main.OpsatningToolStripMenuItem.PerformClick()
+        Vent()
+        f.AutoLockDays.Value = 3
+        f.FirmaTelefon2TextBox.Focus()
+        f.FirmaTelefon2TextBox.Text = "87654321"
+        main.UgeplanToolStripMenuItem.PerformClick()
+        Vent()
+        Assert.Equal(3, My.Settings.AutoLockDays)
+        Assert.Equal("87654321", Scalar("calvaNexPlan", "SELECT FirmaTelefon2 FROM Firma"))
     End Sub
 
     <Fact>

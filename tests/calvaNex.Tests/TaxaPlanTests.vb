@@ -81,6 +81,15 @@ Public Class TaxaPlanTests
         Assert.Equal(1, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM KorePlanPassager WHERE KoreTurIdent = @p0", ture(1))))
     End Sub
 
+    <Fact>
+    Public Sub The_program_name_survives_the_settings_saved_at_exit()
+        ' a session that reads its user but shows no message, and saves its settings on exit (SaveMySettingsOnExit)
+        Dim sessionen As New My.MySettings
+        Dim bruger = sessionen.UserID
+        sessionen.Save()
+        Assert.Equal("calvaNex", New My.MySettings().ProgNavn)   ' the next start
+    End Sub
+
     ''' <summary>Each test leaves the program as a user would: the main window closed; the role back to office.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.OfType(Of TaxaPlan)().ToList()
