@@ -585,14 +585,6 @@ Partial Public Class Planner
 
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property LoesePassagerer() As LoesePassagererDataTable
-        Get
-            Return Me.tableLoesePassagerer
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property Vogne() As VogneDataTable
         Get
             Return Me.tableVogne
@@ -694,10 +686,6 @@ Partial Public Class Planner
         Me.Relations.Add(Me.relationKoreTur_Passagerer)
     End Sub
 
-    Private Function ShouldSerializeKorePlan() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -763,13 +751,6 @@ Partial Public Class Planner
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KunderRow
             Get
                 Return CType(Me.Rows(index),KunderRow)
@@ -783,10 +764,6 @@ Partial Public Class Planner
         Public Event KunderRowDeleting As KunderRowChangeEventHandler
 
         Public Event KunderRowDeleted As KunderRowChangeEventHandler
-
-        Public Overloads Sub AddKunderRow(ByVal row As KunderRow)
-            Me.Rows.Add(row)
-        End Sub
 
         Public Function FindByKundeID(ByVal KundeID As Long) As KunderRow
             Return CType(Me.Rows.Find(New Object() {KundeID}),KunderRow)
@@ -822,10 +799,6 @@ Partial Public Class Planner
             Me.columnNavn.MaxLength = 50
         End Sub
 
-        Public Function NewKunderRow() As KunderRow
-            Return CType(Me.NewRow,KunderRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KunderRow(builder)
         End Function
@@ -833,10 +806,6 @@ Partial Public Class Planner
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(KunderRow)
         End Function
-
-        Public Sub RemoveKunderRow(ByVal row As KunderRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -996,13 +965,6 @@ Partial Public Class Planner
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As LoesePassagererRow
             Get
                 Return CType(Me.Rows(index),LoesePassagererRow)
@@ -1051,26 +1013,11 @@ Partial Public Class Planner
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As VogneRow
             Get
                 Return CType(Me.Rows(index),VogneRow)
             End Get
         End Property
-
-        Public Overloads Sub AddVogneRow(ByVal row As VogneRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Function FindByVognID(ByVal VognID As Integer) As VogneRow
-            Return CType(Me.Rows.Find(New Object() {VognID}),VogneRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VogneDataTable = CType(MyBase.Clone,VogneDataTable)
@@ -1104,10 +1051,6 @@ Partial Public Class Planner
             Me.columnVognID.Unique = true
             Me.columnVogn.MaxLength = 50
         End Sub
-
-        Public Function NewVogneRow() As VogneRow
-            Return CType(Me.NewRow,VogneRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New VogneRow(builder)
@@ -1205,13 +1148,6 @@ Partial Public Class Planner
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KorePlanRow
             Get
                 Return CType(Me.Rows(index),KorePlanRow)
@@ -1225,14 +1161,6 @@ Partial Public Class Planner
         Public Event KorePlanRowDeleting As KorePlanRowChangeEventHandler
 
         Public Event KorePlanRowDeleted As KorePlanRowChangeEventHandler
-
-        Public Overloads Sub AddKorePlanRow(ByVal row As KorePlanRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As KorePlanRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),KorePlanRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KorePlanDataTable = CType(MyBase.Clone,KorePlanDataTable)
@@ -1282,10 +1210,6 @@ Partial Public Class Planner
             Me.columnAnkomstSted.MaxLength = 50
         End Sub
 
-        Public Function NewKorePlanRow() As KorePlanRow
-            Return CType(Me.NewRow,KorePlanRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KorePlanRow(builder)
         End Function
@@ -1293,10 +1217,6 @@ Partial Public Class Planner
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(KorePlanRow)
         End Function
-
-        Public Sub RemoveKorePlanRow(ByVal row As KorePlanRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -1330,22 +1250,11 @@ Partial Public Class Planner
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PassagererRow
             Get
                 Return CType(Me.Rows(index),PassagererRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As PassagererRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),PassagererRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PassagererDataTable = CType(MyBase.Clone,PassagererDataTable)
@@ -1417,22 +1326,11 @@ Partial Public Class Planner
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As VagterRow
             Get
                 Return CType(Me.Rows(index),VagterRow)
             End Get
         End Property
-
-        Public Function FindByVagtID(ByVal VagtID As Integer) As VagterRow
-            Return CType(Me.Rows.Find(New Object() {VagtID}),VagterRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VagterDataTable = CType(MyBase.Clone,VagterDataTable)
@@ -1512,10 +1410,6 @@ Partial Public Class Planner
         Public Function IsNavnNull() As Boolean
             Return Me.IsNull(Me.tableKunder.NavnColumn)
         End Function
-
-        Public Sub SetNavnNull()
-            Me(Me.tableKunder.NavnColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1599,19 +1493,6 @@ Partial Public Class Planner
             End Get
             Set
                 Me(Me.tableLoesePassagerer.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableLoesePassagerer.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'LoesePassagerer' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLoesePassagerer.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -1823,223 +1704,12 @@ Partial Public Class Planner
             End Set
         End Property
 
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tableLoesePassagerer.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tableLoesePassagerer.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableLoesePassagerer.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableLoesePassagerer.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tableLoesePassagerer.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableLoesePassagerer.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tableLoesePassagerer.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tableLoesePassagerer.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.StatusColumn)
-        End Function
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableLoesePassagerer.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableLoesePassagerer.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tableLoesePassagerer.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableLoesePassagerer.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tableLoesePassagerer.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableLoesePassagerer.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableLoesePassagerer.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGruppeNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.GruppeColumn)
-        End Function
-
-        Public Sub SetGruppeNull()
-            Me(Me.tableLoesePassagerer.GruppeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableLoesePassagerer.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tableLoesePassagerer.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableLoesePassagerer.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tableLoesePassagerer.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tableLoesePassagerer.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
     Partial Public Class KorePlanRow
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableKorePlan.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableKorePlan.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableKorePlan.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableKorePlan.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableKorePlan.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableKorePlan.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -2071,15 +1741,6 @@ Partial Public Class Planner
             End Get
             Set
                 Me(Me.tablePassagerer.KoreTurIdentColumn) = value
-            End Set
-        End Property
-
-        Public Property KorePlanRow() As KorePlanRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("KoreTur_Passagerer")),KorePlanRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("KoreTur_Passagerer"))
             End Set
         End Property
 
@@ -2120,10 +1781,6 @@ Partial Public Class Planner
             End Set
         End Property
 
-        Public Sub SetVagtTekstNull()
-            Me(Me.tableVagter.VagtTekstColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -2141,18 +1798,6 @@ Partial Public Class Planner
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KunderRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -2170,18 +1815,6 @@ Partial Public Class Planner
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As LoesePassagererRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -2199,18 +1832,6 @@ Partial Public Class Planner
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KorePlanRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -491,10 +491,6 @@ Partial Public Class PlannerKoreture
         MyBase.Tables.Add(Me.tableKorePlan)
     End Sub
 
-    Private Function ShouldSerializeKorePlan() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -822,10 +818,6 @@ Partial Public Class PlannerKoreture
             End Get
         End Property
 
-        Public Sub RemoveKorePlanRow(ByVal row As KorePlanRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     '''<summary>
@@ -876,19 +868,6 @@ Partial Public Class PlannerKoreture
             End Set
         End Property
 
-        Public Property MasterKoreTurIdent() As Long
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.MasterKoreTurIdentColumn),Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterKoreTurIdent' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.MasterKoreTurIdentColumn) = value
-            End Set
-        End Property
-
         Public Property AutoType() As Integer
             Get
                 Try 
@@ -899,19 +878,6 @@ Partial Public Class PlannerKoreture
             End Get
             Set
                 Me(Me.tableKorePlan.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -1045,15 +1011,6 @@ Partial Public Class PlannerKoreture
             End Set
         End Property
 
-        Public Property ManualChanged() As Boolean
-            Get
-                Return CType(Me(Me.tableKorePlan.ManualChangedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableKorePlan.ManualChangedColumn) = value
-            End Set
-        End Property
-
         Public Property VognNummer() As String
             Get
                 Try 
@@ -1180,58 +1137,6 @@ Partial Public Class PlannerKoreture
             End Set
         End Property
 
-        Public Property chStartTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.chStartTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chStartTid' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.chStartTidColumn) = value
-            End Set
-        End Property
-
-        Public Property chSlutTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.chSlutTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chSlutTid' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.chSlutTidColumn) = value
-            End Set
-        End Property
-
-        Public Property chAndetStartTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.chAndetStartTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAndetStartTid' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.chAndetStartTidColumn) = value
-            End Set
-        End Property
-
-        Public Property chAndetSlutTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.chAndetSlutTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAndetSlutTid' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.chAndetSlutTidColumn) = value
-            End Set
-        End Property
-
         Public Property BeregnetTid() As Decimal
             Get
                 Try 
@@ -1242,19 +1147,6 @@ Partial Public Class PlannerKoreture
             End Get
             Set
                 Me(Me.tableKorePlan.BeregnetTidColumn) = value
-            End Set
-        End Property
-
-        Public Property chTidType() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.chTidTypeColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chTidType' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.chTidTypeColumn) = value
             End Set
         End Property
 
@@ -1271,19 +1163,6 @@ Partial Public Class PlannerKoreture
             End Set
         End Property
 
-        Public Property ChaufforPrisKode() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.ChaufforPrisKodeColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ChaufforPrisKode' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.ChaufforPrisKodeColumn) = value
-            End Set
-        End Property
-
         Public Property ChaufforSats() As Integer
             Get
                 Try 
@@ -1297,32 +1176,6 @@ Partial Public Class PlannerKoreture
             End Set
         End Property
 
-        Public Property ChaufforFastPris() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.ChaufforFastPrisColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ChaufforFastPris' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.ChaufforFastPrisColumn) = value
-            End Set
-        End Property
-
-        Public Property chAfregning() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.chAfregningColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAfregning' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.chAfregningColumn) = value
-            End Set
-        End Property
-
         Public Property Omsatning() As Decimal
             Get
                 Try 
@@ -1333,32 +1186,6 @@ Partial Public Class PlannerKoreture
             End Get
             Set
                 Me(Me.tableKorePlan.OmsatningColumn) = value
-            End Set
-        End Property
-
-        Public Property TimeStamp() As Byte()
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.TimeStampColumn),Byte())
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.TimeStampColumn) = value
-            End Set
-        End Property
-
-        Public Property FakturaSatsBelob() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.FakturaSatsBelobColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FakturaSatsBelob' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.FakturaSatsBelobColumn) = value
             End Set
         End Property
 
@@ -1414,262 +1241,6 @@ Partial Public Class PlannerKoreture
             End Set
         End Property
 
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableKorePlan.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetNUNull()
-            Me(Me.tableKorePlan.NUColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tableKorePlan.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterKoreTurIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.MasterKoreTurIdentColumn)
-        End Function
-
-        Public Sub SetMasterKoreTurIdentNull()
-            Me(Me.tableKorePlan.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableKorePlan.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tableKorePlan.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableKorePlan.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableKorePlan.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableKorePlan.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableKorePlan.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.BemarkningColumn)
-        End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tableKorePlan.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.StatusColumn)
-        End Function
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableKorePlan.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.PrisKodeColumn)
-        End Function
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableKorePlan.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKorePlan.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNummerNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.VognNummerColumn)
-        End Function
-
-        Public Sub SetVognNummerNull()
-            Me(Me.tableKorePlan.VognNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableKorePlan.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.ChaufforColumn)
-        End Function
-
-        Public Sub SetChaufforNull()
-            Me(Me.tableKorePlan.ChaufforColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.VagtColumn)
-        End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tableKorePlan.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chDistanceColumn)
-        End Function
-
-        Public Sub SetchDistanceNull()
-            Me(Me.tableKorePlan.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chPrisColumn)
-        End Function
-
-        Public Sub SetchPrisNull()
-            Me(Me.tableKorePlan.chPrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisTypeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chPrisTypeColumn)
-        End Function
-
-        Public Sub SetchPrisTypeNull()
-            Me(Me.tableKorePlan.chPrisTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chFlexColumn)
-        End Function
-
-        Public Sub SetchFlexNull()
-            Me(Me.tableKorePlan.chFlexColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexBrugerBetalingNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chFlexBrugerBetalingColumn)
-        End Function
-
-        Public Sub SetchFlexBrugerBetalingNull()
-            Me(Me.tableKorePlan.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschStartTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chStartTidColumn)
-        End Function
-
-        Public Sub SetchStartTidNull()
-            Me(Me.tableKorePlan.chStartTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschSlutTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chSlutTidColumn)
-        End Function
-
-        Public Sub SetchSlutTidNull()
-            Me(Me.tableKorePlan.chSlutTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschAndetStartTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chAndetStartTidColumn)
-        End Function
-
-        Public Sub SetchAndetStartTidNull()
-            Me(Me.tableKorePlan.chAndetStartTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschAndetSlutTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chAndetSlutTidColumn)
-        End Function
-
-        Public Sub SetchAndetSlutTidNull()
-            Me(Me.tableKorePlan.chAndetSlutTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBeregnetTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.BeregnetTidColumn)
-        End Function
-
-        Public Sub SetBeregnetTidNull()
-            Me(Me.tableKorePlan.BeregnetTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.ChaufforPrisKodeColumn)
-        End Function
-
-        Public Function IsChaufforSatsNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.ChaufforSatsColumn)
-        End Function
-
-        Public Function IsChaufforFastPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.ChaufforFastPrisColumn)
-        End Function
-
-        Public Function IschAfregningNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chAfregningColumn)
-        End Function
-
-        Public Sub SetchAfregningNull()
-            Me(Me.tableKorePlan.chAfregningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsOmsatningNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.OmsatningColumn)
-        End Function
-
-        Public Sub SetOmsatningNull()
-            Me(Me.tableKorePlan.OmsatningColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -1687,18 +1258,6 @@ Partial Public Class PlannerKoreture
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KorePlanRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -78,10 +78,6 @@ Partial Public Class PlannerPassagerer
         MyBase.Tables.Add(Me.tableKunder)
     End Sub
 
-    Private Function ShouldSerializeKorePlanPassager() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -313,13 +309,6 @@ Partial Public Class PlannerPassagerer
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KorePlanPassagerRow
             Get
                 Return CType(Me.Rows(index),KorePlanPassagerRow)
@@ -337,10 +326,6 @@ Partial Public Class PlannerPassagerer
         Public Overloads Sub AddKorePlanPassagerRow(ByVal row As KorePlanPassagerRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As KorePlanPassagerRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),KorePlanPassagerRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KorePlanPassagerDataTable = CType(MyBase.Clone,KorePlanPassagerDataTable)
@@ -455,10 +440,6 @@ Partial Public Class PlannerPassagerer
             Return GetType(KorePlanPassagerRow)
         End Function
 
-        Public Sub RemoveKorePlanPassagerRow(ByVal row As KorePlanPassagerRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     '''<summary>
@@ -547,13 +528,6 @@ Partial Public Class PlannerPassagerer
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KunderRow
             Get
                 Return CType(Me.Rows(index),KunderRow)
@@ -567,10 +541,6 @@ Partial Public Class PlannerPassagerer
         Public Event KunderRowDeleting As KunderRowChangeEventHandler
 
         Public Event KunderRowDeleted As KunderRowChangeEventHandler
-
-        Public Overloads Sub AddKunderRow(ByVal row As KunderRow)
-            Me.Rows.Add(row)
-        End Sub
 
         Public Function FindByKundeID(ByVal KundeID As Long) As KunderRow
             Return CType(Me.Rows.Find(New Object() {KundeID}),KunderRow)
@@ -625,10 +595,6 @@ Partial Public Class PlannerPassagerer
             Me.columnBagage.MaxLength = 24
         End Sub
 
-        Public Function NewKunderRow() As KunderRow
-            Return CType(Me.NewRow,KunderRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KunderRow(builder)
         End Function
@@ -636,10 +602,6 @@ Partial Public Class PlannerPassagerer
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(KunderRow)
         End Function
-
-        Public Sub RemoveKunderRow(ByVal row As KunderRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -723,19 +685,6 @@ Partial Public Class PlannerPassagerer
             End Get
             Set
                 Me(Me.tableKorePlanPassager.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlanPassager.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'KorePlanPassager' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlanPassager.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -951,14 +900,6 @@ Partial Public Class PlannerPassagerer
             Return Me.IsNull(Me.tableKorePlanPassager.KorselIdentColumn)
         End Function
 
-        Public Sub SetKorselIdentNull()
-            Me(Me.tableKorePlanPassager.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.MasterPassagerIdentColumn)
-        End Function
-
         Public Sub SetMasterPassagerIdentNull()
             Me(Me.tableKorePlanPassager.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
         End Sub
@@ -967,52 +908,16 @@ Partial Public Class PlannerPassagerer
             Return Me.IsNull(Me.tableKorePlanPassager.DatoColumn)
         End Function
 
-        Public Sub SetDatoNull()
-            Me(Me.tableKorePlanPassager.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableKorePlanPassager.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.AutoDatoColumn)
-        End Function
-
         Public Sub SetAutoDatoNull()
             Me(Me.tableKorePlanPassager.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tableKorePlanPassager.KoreUgerColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function IsRekvirentIdentNull() As Boolean
             Return Me.IsNull(Me.tableKorePlanPassager.RekvirentIdentColumn)
         End Function
 
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKorePlanPassager.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsKundeIdentNull() As Boolean
             Return Me.IsNull(Me.tableKorePlanPassager.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tableKorePlanPassager.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.AntalPassagererColumn)
         End Function
 
         Public Sub SetAntalPassagererNull()
@@ -1023,17 +928,9 @@ Partial Public Class PlannerPassagerer
             Return Me.IsNull(Me.tableKorePlanPassager.StatusColumn)
         End Function
 
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.AfgangTidColumn)
-        End Function
-
         Public Sub SetAfgangTidNull()
             Me(Me.tableKorePlanPassager.AfgangTidColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.AnkomstTidColumn)
-        End Function
 
         Public Sub SetAnkomstTidNull()
             Me(Me.tableKorePlanPassager.AnkomstTidColumn) = Global.System.Convert.DBNull
@@ -1055,57 +952,17 @@ Partial Public Class PlannerPassagerer
             Me(Me.tableKorePlanPassager.AnkomstStedColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.BemærkningColumn)
-        End Function
-
         Public Sub SetBemærkningNull()
             Me(Me.tableKorePlanPassager.BemærkningColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableKorePlanPassager.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableKorePlanPassager.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGruppeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.GruppeColumn)
-        End Function
-
-        Public Sub SetGruppeNull()
-            Me(Me.tableKorePlanPassager.GruppeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.BagageColumn)
-        End Function
 
         Public Sub SetBagageNull()
             Me(Me.tableKorePlanPassager.BagageColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.KundeNummerColumn)
-        End Function
-
         Public Sub SetKundeNummerNull()
             Me(Me.tableKorePlanPassager.KundeNummerColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.KundeNavnColumn)
-        End Function
 
         Public Sub SetKundeNavnNull()
             Me(Me.tableKorePlanPassager.KundeNavnColumn) = Global.System.Convert.DBNull
@@ -1213,14 +1070,6 @@ Partial Public Class PlannerPassagerer
             End Set
         End Property
 
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableKunder.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAfhAdresseNull() As Boolean
             Return Me.IsNull(Me.tableKunder.AfhAdresseColumn)
         End Function
@@ -1233,25 +1082,13 @@ Partial Public Class PlannerPassagerer
             Return Me.IsNull(Me.tableKunder.BemarkningColumn)
         End Function
 
-        Public Sub SetBemarkningNull()
-            Me(Me.tableKunder.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsBagageNull() As Boolean
             Return Me.IsNull(Me.tableKunder.BagageColumn)
         End Function
 
-        Public Sub SetBagageNull()
-            Me(Me.tableKunder.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsRekvirentIdentNull() As Boolean
             Return Me.IsNull(Me.tableKunder.RekvirentIdentColumn)
         End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKunder.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1270,18 +1107,6 @@ Partial Public Class PlannerPassagerer
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KorePlanPassagerRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -1299,18 +1124,6 @@ Partial Public Class PlannerPassagerer
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KunderRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -375,13 +375,6 @@ Partial Public Class VagtPlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As UserRow
             Get
                 Return CType(Me.Rows(index),UserRow)
@@ -550,13 +543,6 @@ Partial Public Class VagtPlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As VogneRow
             Get
                 Return CType(Me.Rows(index),VogneRow)
@@ -566,10 +552,6 @@ Partial Public Class VagtPlan
         Public Overloads Sub AddVogneRow(ByVal row As VogneRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function FindByVognID(ByVal VognID As Integer) As VogneRow
-            Return CType(Me.Rows.Find(New Object() {VognID}),VogneRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VogneDataTable = CType(MyBase.Clone,VogneDataTable)
@@ -719,13 +701,6 @@ Partial Public Class VagtPlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As VagtRow
             Get
                 Return CType(Me.Rows(index),VagtRow)
@@ -735,10 +710,6 @@ Partial Public Class VagtPlan
         Public Overloads Sub AddVagtRow(ByVal row As VagtRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function FindByVagtID(ByVal VagtID As Integer) As VagtRow
-            Return CType(Me.Rows.Find(New Object() {VagtID}),VagtRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VagtDataTable = CType(MyBase.Clone,VagtDataTable)
@@ -880,22 +851,11 @@ Partial Public Class VagtPlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As VagtPlanRow
             Get
                 Return CType(Me.Rows(index),VagtPlanRow)
             End Get
         End Property
-
-        Public Function FindByVagtID(ByVal VagtID As Integer) As VagtPlanRow
-            Return CType(Me.Rows.Find(New Object() {VagtID}),VagtPlanRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VagtPlanDataTable = CType(MyBase.Clone,VagtPlanDataTable)
@@ -1041,22 +1001,11 @@ Partial Public Class VagtPlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As MasterVagtPlanRow
             Get
                 Return CType(Me.Rows(index),MasterVagtPlanRow)
             End Get
         End Property
-
-        Public Function FindByVagtID(ByVal VagtID As Integer) As MasterVagtPlanRow
-            Return CType(Me.Rows.Find(New Object() {VagtID}),MasterVagtPlanRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As MasterVagtPlanDataTable = CType(MyBase.Clone,MasterVagtPlanDataTable)
@@ -1141,13 +1090,6 @@ Partial Public Class VagtPlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As VognTyperRow
             Get
                 Return CType(Me.Rows(index),VognTyperRow)
@@ -1225,13 +1167,6 @@ Partial Public Class VagtPlan
         Public ReadOnly Property PasswordColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnPassword
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1325,13 +1260,6 @@ Partial Public Class VagtPlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforRow
             Get
                 Return CType(Me.Rows(index),ChaufforRow)
@@ -1345,14 +1273,6 @@ Partial Public Class VagtPlan
         Public Event ChaufforRowDeleting As ChaufforRowChangeEventHandler
 
         Public Event ChaufforRowDeleted As ChaufforRowChangeEventHandler
-
-        Public Overloads Sub AddChaufforRow(ByVal row As ChaufforRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Function FindByChaufforID(ByVal ChaufforID As Integer) As ChaufforRow
-            Return CType(Me.Rows.Find(New Object() {ChaufforID}),ChaufforRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ChaufforDataTable = CType(MyBase.Clone,ChaufforDataTable)
@@ -1384,10 +1304,6 @@ Partial Public Class VagtPlan
             Me.columnChaufforNavn.MaxLength = 50
         End Sub
 
-        Public Function NewChaufforRow() As ChaufforRow
-            Return CType(Me.NewRow,ChaufforRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ChaufforRow(builder)
         End Function
@@ -1395,10 +1311,6 @@ Partial Public Class VagtPlan
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(ChaufforRow)
         End Function
-
-        Public Sub RemoveChaufforRow(ByVal row As ChaufforRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -1547,14 +1459,6 @@ Partial Public Class VagtPlan
             Me(Me.tableUser.LastLoginTimeColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Sub SetChaufforIDNull()
-            Me(Me.tableUser.ChaufforIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNavnNull() As Boolean
-            Return Me.IsNull(Me.tableUser.NavnColumn)
-        End Function
-
         Public Sub SetNavnNull()
             Me(Me.tableUser.NavnColumn) = Global.System.Convert.DBNull
         End Sub
@@ -1585,10 +1489,6 @@ Partial Public Class VagtPlan
 
         Public Sub SetmailPwdNull()
             Me(Me.tableUser.mailPwdColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetVognIDNull()
-            Me(Me.tableUser.VognIDColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -1649,22 +1549,6 @@ Partial Public Class VagtPlan
                 Me(Me.tableVogne.VognTypeColumn) = value
             End Set
         End Property
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableVogne.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableVogne.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAktivNull() As Boolean
-            Return Me.IsNull(Me.tableVogne.AktivColumn)
-        End Function
-
-        Public Sub SetAktivNull()
-            Me(Me.tableVogne.AktivColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Sub SetSkrottetNull()
             Me(Me.tableVogne.SkrottetColumn) = Global.System.Convert.DBNull
@@ -1765,10 +1649,6 @@ Partial Public Class VagtPlan
 
         Public Sub SetVagtDatoNull()
             Me(Me.tableVagt.VagtDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetVognIDNull()
-            Me(Me.tableVagt.VognIDColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Sub SetVagtTekstNull()
@@ -1875,34 +1755,6 @@ Partial Public Class VagtPlan
                 Me(Me.tableVagtPlan.StartTidColumn) = value
             End Set
         End Property
-
-        Public Sub SetMasterIDNull()
-            Me(Me.tableVagtPlan.MasterIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetVognIDNull()
-            Me(Me.tableVagtPlan.VognIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetChaufforIDNull()
-            Me(Me.tableVagtPlan.ChaufforIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetVagtDatoNull()
-            Me(Me.tableVagtPlan.VagtDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetAjourDatoNull()
-            Me(Me.tableVagtPlan.AjourDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetVagtTekstNull()
-            Me(Me.tableVagtPlan.VagtTekstColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetStartTidNull()
-            Me(Me.tableVagtPlan.StartTidColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -2019,38 +1871,6 @@ Partial Public Class VagtPlan
             End Set
         End Property
 
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableMasterVagtPlan.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableMasterVagtPlan.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tableMasterVagtPlan.ChaufforNavnColumn)
-        End Function
-
-        Public Sub SetStartTidNull()
-            Me(Me.tableMasterVagtPlan.StartTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetVagtTekstNull()
-            Me(Me.tableMasterVagtPlan.VagtTekstColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetVagtDatoNull()
-            Me(Me.tableMasterVagtPlan.VagtDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetAjourDatoNull()
-            Me(Me.tableMasterVagtPlan.AjourDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetVognIDNull()
-            Me(Me.tableMasterVagtPlan.VognIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -2166,10 +1986,6 @@ Partial Public Class VagtPlan
             End Set
         End Property
 
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.ChaufforNavnColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -2187,18 +2003,6 @@ Partial Public Class VagtPlan
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As ChaufforRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -719,13 +719,6 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforRow
             Get
                 Return CType(Me.Rows(index),ChaufforRow)
@@ -739,18 +732,6 @@ Partial Public Class dsChauffor
         Public Event ChaufforRowDeleting As ChaufforRowChangeEventHandler
 
         Public Event ChaufforRowDeleted As ChaufforRowChangeEventHandler
-
-        Public Overloads Sub AddChaufforRow(ByVal row As ChaufforRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddChaufforRow(ByVal ChaufforNavn As String, ByVal Aflonning As Integer, ByVal FastTimeSats As Integer, ByVal HideOmsatning As Boolean) As ChaufforRow
-            Dim rowChaufforRow As ChaufforRow = CType(Me.NewRow,ChaufforRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, ChaufforNavn, Aflonning, FastTimeSats, HideOmsatning}
-            rowChaufforRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowChaufforRow)
-            Return rowChaufforRow
-        End Function
 
         Public Function FindByChaufforID(ByVal ChaufforID As Integer) As ChaufforRow
             Return CType(Me.Rows.Find(New Object() {ChaufforID}),ChaufforRow)
@@ -795,10 +776,6 @@ Partial Public Class dsChauffor
             Me.columnChaufforNavn.MaxLength = 50
         End Sub
 
-        Public Function NewChaufforRow() As ChaufforRow
-            Return CType(Me.NewRow,ChaufforRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ChaufforRow(builder)
         End Function
@@ -806,10 +783,6 @@ Partial Public Class dsChauffor
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(ChaufforRow)
         End Function
-
-        Public Sub RemoveChaufforRow(ByVal row As ChaufforRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -851,22 +824,11 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforIndberetRow
             Get
                 Return CType(Me.Rows(index),ChaufforIndberetRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As ChaufforIndberetRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),ChaufforIndberetRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ChaufforIndberetDataTable = CType(MyBase.Clone,ChaufforIndberetDataTable)
@@ -950,13 +912,6 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As chPrisTypeRow
             Get
                 Return CType(Me.Rows(index),chPrisTypeRow)
@@ -1032,13 +987,6 @@ Partial Public Class dsChauffor
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
 
         Public Default ReadOnly Property Item(ByVal index As Integer) As chAndetTypeRow
             Get
@@ -1120,22 +1068,11 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As AktuelVagtRow
             Get
                 Return CType(Me.Rows(index),AktuelVagtRow)
             End Get
         End Property
-
-        Public Function FindByVagtID(ByVal VagtID As Integer) As AktuelVagtRow
-            Return CType(Me.Rows.Find(New Object() {VagtID}),AktuelVagtRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AktuelVagtDataTable = CType(MyBase.Clone,AktuelVagtDataTable)
@@ -1211,22 +1148,11 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforTureRow
             Get
                 Return CType(Me.Rows(index),ChaufforTureRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As ChaufforTureRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),ChaufforTureRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ChaufforTureDataTable = CType(MyBase.Clone,ChaufforTureDataTable)
@@ -1307,13 +1233,6 @@ Partial Public Class dsChauffor
         Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnStatus
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1445,22 +1364,11 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforTurPassagererRow
             Get
                 Return CType(Me.Rows(index),ChaufforTurPassagererRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As ChaufforTurPassagererRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),ChaufforTurPassagererRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ChaufforTurPassagererDataTable = CType(MyBase.Clone,ChaufforTurPassagererDataTable)
@@ -1581,13 +1489,6 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As VagtvogneRow
             Get
                 Return CType(Me.Rows(index),VagtvogneRow)
@@ -1682,22 +1583,11 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As VagtVognTureRow
             Get
                 Return CType(Me.Rows(index),VagtVognTureRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As VagtVognTureRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),VagtVognTureRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VagtVognTureDataTable = CType(MyBase.Clone,VagtVognTureDataTable)
@@ -1773,22 +1663,11 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As chIndberettedeTureRow
             Get
                 Return CType(Me.Rows(index),chIndberettedeTureRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As chIndberettedeTureRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),chIndberettedeTureRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As chIndberettedeTureDataTable = CType(MyBase.Clone,chIndberettedeTureDataTable)
@@ -2000,13 +1879,6 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As chPeriodeTureRow
             Get
                 Return CType(Me.Rows(index),chPeriodeTureRow)
@@ -2016,10 +1888,6 @@ Partial Public Class dsChauffor
         Public Overloads Sub AddchPeriodeTureRow(ByVal row As chPeriodeTureRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As chPeriodeTureRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),chPeriodeTureRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As chPeriodeTureDataTable = CType(MyBase.Clone,chPeriodeTureDataTable)
@@ -2156,22 +2024,11 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As FastPrisRekvirentRow
             Get
                 Return CType(Me.Rows(index),FastPrisRekvirentRow)
             End Get
         End Property
-
-        Public Function FindByRekvirentID(ByVal RekvirentID As Long) As FastPrisRekvirentRow
-            Return CType(Me.Rows.Find(New Object() {RekvirentID}),FastPrisRekvirentRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As FastPrisRekvirentDataTable = CType(MyBase.Clone,FastPrisRekvirentDataTable)
@@ -2309,22 +2166,11 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As IndbTurePassRow
             Get
                 Return CType(Me.Rows(index),IndbTurePassRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As IndbTurePassRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),IndbTurePassRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As IndbTurePassDataTable = CType(MyBase.Clone,IndbTurePassDataTable)
@@ -2432,22 +2278,11 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As RekvAfregningRow
             Get
                 Return CType(Me.Rows(index),RekvAfregningRow)
             End Get
         End Property
-
-        Public Function FindByRekvirentID(ByVal RekvirentID As Long) As RekvAfregningRow
-            Return CType(Me.Rows.Find(New Object() {RekvirentID}),RekvAfregningRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As RekvAfregningDataTable = CType(MyBase.Clone,RekvAfregningDataTable)
@@ -2527,22 +2362,11 @@ Partial Public Class dsChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As RekvirentDagensSatsRow
             Get
                 Return CType(Me.Rows(index),RekvirentDagensSatsRow)
             End Get
         End Property
-
-        Public Function FindBySatsID(ByVal SatsID As Integer) As RekvirentDagensSatsRow
-            Return CType(Me.Rows.Find(New Object() {SatsID}),RekvirentDagensSatsRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As RekvirentDagensSatsDataTable = CType(MyBase.Clone,RekvirentDagensSatsDataTable)
@@ -2620,13 +2444,6 @@ Partial Public Class dsChauffor
         Public ReadOnly Property ProvisionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnProvision
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -2718,13 +2535,6 @@ Partial Public Class dsChauffor
         Public ReadOnly Property TimerColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnTimer
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -2840,10 +2650,6 @@ Partial Public Class dsChauffor
             End Set
         End Property
 
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.ChaufforNavnColumn)
-        End Function
-
         Public Function IsFastTimeSatsNull() As Boolean
             Return Me.IsNull(Me.tableChauffor.FastTimeSatsColumn)
         End Function
@@ -2908,14 +2714,6 @@ Partial Public Class dsChauffor
                 Me(Me.tablechPrisType.chPrisTypeColumn) = value
             End Set
         End Property
-
-        Public Function IschPrisTypeNull() As Boolean
-            Return Me.IsNull(Me.tablechPrisType.chPrisTypeColumn)
-        End Function
-
-        Public Sub SetchPrisTypeNull()
-            Me(Me.tablechPrisType.chPrisTypeColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -2995,15 +2793,6 @@ Partial Public Class dsChauffor
             Me.tableStatus = CType(Me.Table,StatusDataTable)
         End Sub
 
-        Public Property StatusID() As Integer
-            Get
-                Return CType(Me(Me.tableStatus.StatusIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableStatus.StatusIDColumn) = value
-            End Set
-        End Property
-
         Public Property Status() As String
             Get
                 Try 
@@ -3016,10 +2805,6 @@ Partial Public Class dsChauffor
                 Me(Me.tableStatus.StatusColumn) = value
             End Set
         End Property
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableStatus.StatusColumn)
-        End Function
 
     End Class
 
@@ -3123,42 +2908,6 @@ Partial Public Class dsChauffor
             End Set
         End Property
 
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforTurPassagerer.StatusColumn)
-        End Function
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforTurPassagerer.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableChaufforTurPassagerer.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforTurPassagerer.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tableChaufforTurPassagerer.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforTurPassagerer.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableChaufforTurPassagerer.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforTurPassagerer.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableChaufforTurPassagerer.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -3221,18 +2970,6 @@ Partial Public Class dsChauffor
                 Me(Me.tableVagtvogne.VognTypeColumn) = value
             End Set
         End Property
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableVagtvogne.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableVagtvogne.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetVognIDNull()
-            Me(Me.tableVagtvogne.VognIDColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -3527,104 +3264,28 @@ Partial Public Class dsChauffor
             End Set
         End Property
 
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tablechPeriodeTure.DatoColumn)
-        End Function
-
         Public Sub SetDatoNull()
             Me(Me.tablechPeriodeTure.DatoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tablechPeriodeTure.AfgangTidColumn)
-        End Function
 
         Public Sub SetAfgangTidNull()
             Me(Me.tablechPeriodeTure.AfgangTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tablechPeriodeTure.AnkomstTidColumn)
-        End Function
-
         Public Sub SetAnkomstTidNull()
             Me(Me.tablechPeriodeTure.AnkomstTidColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tablechPeriodeTure.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tablechPeriodeTure.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablechPeriodeTure.AnkomstStedColumn)
-        End Function
 
         Public Sub SetAnkomstStedNull()
             Me(Me.tablechPeriodeTure.AnkomstStedColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tablechPeriodeTure.ChaufforColumn)
-        End Function
-
         Public Sub SetChaufforNull()
             Me(Me.tablechPeriodeTure.ChaufforColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tablechPeriodeTure.VagtColumn)
-        End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tablechPeriodeTure.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetVognIDNull()
-            Me(Me.tablechPeriodeTure.VognIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tablechPeriodeTure.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tablechPeriodeTure.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsBeregnetTidNull() As Boolean
             Return Me.IsNull(Me.tablechPeriodeTure.BeregnetTidColumn)
-        End Function
-
-        Public Sub SetBeregnetTidNull()
-            Me(Me.tablechPeriodeTure.BeregnetTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforSatsNull() As Boolean
-            Return Me.IsNull(Me.tablechPeriodeTure.ChaufforSatsColumn)
-        End Function
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tablechPeriodeTure.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tablechPeriodeTure.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tablechPeriodeTure.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tablechPeriodeTure.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSatstypeNull() As Boolean
-            Return Me.IsNull(Me.tablechPeriodeTure.SatstypeColumn)
         End Function
 
         Public Sub SetSatstypeNull()
@@ -3783,58 +3444,6 @@ Partial Public Class dsChauffor
             End Set
         End Property
 
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableIndbTurePass.StatusColumn)
-        End Function
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableIndbTurePass.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableIndbTurePass.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tableIndbTurePass.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tableIndbTurePass.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableIndbTurePass.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableIndbTurePass.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableIndbTurePass.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableIndbTurePass.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableIndbTurePass.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableIndbTurePass.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableIndbTurePass.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableIndbTurePass.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -3982,18 +3591,6 @@ Partial Public Class dsChauffor
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As ChaufforRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -757,13 +757,6 @@ Partial Public Class dsChaufforAfregning
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforRow
             Get
                 Return CType(Me.Rows(index),ChaufforRow)
@@ -897,13 +890,6 @@ Partial Public Class dsChaufforAfregning
         Public ReadOnly Property TimelonColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnTimelon
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1074,13 +1060,6 @@ Partial Public Class dsChaufforAfregning
         Public ReadOnly Property BonusReduktionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnBonusReduktion
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1454,22 +1433,6 @@ Partial Public Class dsChaufforAfregning
             End Set
         End Property
 
-        Public Function IsOmsatningNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.OmsatningColumn)
-        End Function
-
-        Public Sub SetOmsatningNull()
-            Me(Me.tableChauffor.OmsatningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNavnNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.NavnColumn)
-        End Function
-
-        Public Sub SetNavnNull()
-            Me(Me.tableChauffor.NavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Sub SetBasisProvisionNull()
             Me(Me.tableChauffor.BasisProvisionColumn) = Global.System.Convert.DBNull
         End Sub
@@ -1622,62 +1585,6 @@ Partial Public Class dsChaufforAfregning
                 Me(Me.tableOmsatning.KorselColumn) = value
             End Set
         End Property
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableOmsatning.chDistanceColumn)
-        End Function
-
-        Public Sub SetchDistanceNull()
-            Me(Me.tableOmsatning.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisNull() As Boolean
-            Return Me.IsNull(Me.tableOmsatning.chPrisColumn)
-        End Function
-
-        Public Sub SetchPrisNull()
-            Me(Me.tableOmsatning.chPrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexNull() As Boolean
-            Return Me.IsNull(Me.tableOmsatning.chFlexColumn)
-        End Function
-
-        Public Sub SetchFlexNull()
-            Me(Me.tableOmsatning.chFlexColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSatstypeNull() As Boolean
-            Return Me.IsNull(Me.tableOmsatning.SatstypeColumn)
-        End Function
-
-        Public Sub SetSatstypeNull()
-            Me(Me.tableOmsatning.SatstypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableOmsatning.PrisKodeColumn)
-        End Function
-
-        Public Function IsPrisKodeIDNull() As Boolean
-            Return Me.IsNull(Me.tableOmsatning.PrisKodeIDColumn)
-        End Function
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableOmsatning.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableOmsatning.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsOmsatningNull() As Boolean
-            Return Me.IsNull(Me.tableOmsatning.OmsatningColumn)
-        End Function
-
-        Public Sub SetOmsatningNull()
-            Me(Me.tableOmsatning.OmsatningColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1930,22 +1837,6 @@ Partial Public Class dsChaufforAfregning
             End Set
         End Property
 
-        Public Function IsStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tableOverenskomst.StartDatoColumn)
-        End Function
-
-        Public Function IsSlutDatoNull() As Boolean
-            Return Me.IsNull(Me.tableOverenskomst.SlutDatoColumn)
-        End Function
-
-        Public Sub SetSlutDatoNull()
-            Me(Me.tableOverenskomst.SlutDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetBonusProvisionNull()
-            Me(Me.tableOverenskomst.BonusProvisionColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -1963,18 +1854,6 @@ Partial Public Class dsChaufforAfregning
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As ChaufforRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -1992,18 +1871,6 @@ Partial Public Class dsChaufforAfregning
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As OmsatningRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

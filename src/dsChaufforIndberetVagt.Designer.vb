@@ -415,13 +415,6 @@ Partial Public Class dsChaufforIndberetVagt
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As VagtRow
             Get
                 Return CType(Me.Rows(index),VagtRow)
@@ -431,10 +424,6 @@ Partial Public Class dsChaufforIndberetVagt
         Public Overloads Sub AddVagtRow(ByVal row As VagtRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As VagtRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),VagtRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VagtDataTable = CType(MyBase.Clone,VagtDataTable)
@@ -650,19 +639,6 @@ Partial Public Class dsChaufforIndberetVagt
             End Set
         End Property
 
-        Public Property MasterKoreTurIdent() As Long
-            Get
-                Try 
-                    Return CType(Me(Me.tableVagt.MasterKoreTurIdentColumn),Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterKoreTurIdent' in table 'Vagt' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVagt.MasterKoreTurIdentColumn) = value
-            End Set
-        End Property
-
         Public Property AutoType() As Integer
             Get
                 Try 
@@ -673,19 +649,6 @@ Partial Public Class dsChaufforIndberetVagt
             End Get
             Set
                 Me(Me.tableVagt.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableVagt.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'Vagt' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVagt.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -1006,32 +969,6 @@ Partial Public Class dsChaufforIndberetVagt
             End Set
         End Property
 
-        Public Property chStartTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVagt.chStartTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chStartTid' in table 'Vagt' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVagt.chStartTidColumn) = value
-            End Set
-        End Property
-
-        Public Property chSlutTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVagt.chSlutTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chSlutTid' in table 'Vagt' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVagt.chSlutTidColumn) = value
-            End Set
-        End Property
-
         Public Property chTidType() As Integer
             Get
                 Try 
@@ -1058,32 +995,6 @@ Partial Public Class dsChaufforIndberetVagt
             End Set
         End Property
 
-        Public Property chAndetStartTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVagt.chAndetStartTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAndetStartTid' in table 'Vagt' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVagt.chAndetStartTidColumn) = value
-            End Set
-        End Property
-
-        Public Property chAndetSlutTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVagt.chAndetSlutTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAndetSlutTid' in table 'Vagt' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVagt.chAndetSlutTidColumn) = value
-            End Set
-        End Property
-
         Public Property chAfregning() As Decimal
             Get
                 Try 
@@ -1097,252 +1008,64 @@ Partial Public Class dsChaufforIndberetVagt
             End Set
         End Property
 
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableVagt.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Sub SetNUNull()
             Me(Me.tableVagt.NUColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.KorselIdentColumn)
-        End Function
 
         Public Sub SetKorselIdentNull()
             Me(Me.tableVagt.KorselIdentColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsMasterKoreTurIdentNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.MasterKoreTurIdentColumn)
-        End Function
-
         Public Sub SetMasterKoreTurIdentNull()
             Me(Me.tableVagt.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.AutoTypeColumn)
-        End Function
 
         Public Sub SetAutoTypeNull()
             Me(Me.tableVagt.AutoTypeColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.AutoDatoColumn)
-        End Function
-
         Public Sub SetAutoDatoNull()
             Me(Me.tableVagt.AutoDatoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.AfgangTidColumn)
-        End Function
 
         Public Sub SetAfgangTidNull()
             Me(Me.tableVagt.AfgangTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.AnkomstTidColumn)
-        End Function
-
         Public Sub SetAnkomstTidNull()
             Me(Me.tableVagt.AnkomstTidColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableVagt.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.AnkomstStedColumn)
-        End Function
 
         Public Sub SetAnkomstStedNull()
             Me(Me.tableVagt.AnkomstStedColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.BemarkningColumn)
-        End Function
-
         Public Sub SetBemarkningNull()
             Me(Me.tableVagt.BemarkningColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.StatusColumn)
-        End Function
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableVagt.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.PrisKodeColumn)
-        End Function
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableVagt.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableVagt.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNummerNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.VognNummerColumn)
-        End Function
 
         Public Sub SetVognNummerNull()
             Me(Me.tableVagt.VognNummerColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.VognColumn)
-        End Function
-
         Public Sub SetVognNull()
             Me(Me.tableVagt.VognColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.ChaufforColumn)
-        End Function
-
-        Public Sub SetChaufforNull()
-            Me(Me.tableVagt.ChaufforColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.VagtColumn)
-        End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tableVagt.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.ChaufforPrisKodeColumn)
-        End Function
-
-        Public Function IsChaufforSatsNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.ChaufforSatsColumn)
-        End Function
-
-        Public Function IsChaufforFastPrisNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.ChaufforFastPrisColumn)
-        End Function
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.chDistanceColumn)
-        End Function
-
-        Public Sub SetchDistanceNull()
-            Me(Me.tableVagt.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.chPrisColumn)
-        End Function
-
-        Public Sub SetchPrisNull()
-            Me(Me.tableVagt.chPrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisTypeNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.chPrisTypeColumn)
-        End Function
-
-        Public Sub SetchPrisTypeNull()
-            Me(Me.tableVagt.chPrisTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.chFlexColumn)
-        End Function
-
-        Public Sub SetchFlexNull()
-            Me(Me.tableVagt.chFlexColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexBrugerBetalingNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.chFlexBrugerBetalingColumn)
-        End Function
-
-        Public Sub SetchFlexBrugerBetalingNull()
-            Me(Me.tableVagt.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschStartTidNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.chStartTidColumn)
-        End Function
 
         Public Sub SetchStartTidNull()
             Me(Me.tableVagt.chStartTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IschSlutTidNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.chSlutTidColumn)
-        End Function
-
         Public Sub SetchSlutTidNull()
             Me(Me.tableVagt.chSlutTidColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsBeregnetTidNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.BeregnetTidColumn)
-        End Function
-
-        Public Sub SetBeregnetTidNull()
-            Me(Me.tableVagt.BeregnetTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschAndetStartTidNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.chAndetStartTidColumn)
-        End Function
 
         Public Sub SetchAndetStartTidNull()
             Me(Me.tableVagt.chAndetStartTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IschAndetSlutTidNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.chAndetSlutTidColumn)
-        End Function
-
         Public Sub SetchAndetSlutTidNull()
             Me(Me.tableVagt.chAndetSlutTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschAfregningNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.chAfregningColumn)
-        End Function
-
-        Public Sub SetchAfregningNull()
-            Me(Me.tableVagt.chAfregningColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class

@@ -96,22 +96,6 @@ Partial Public Class dsChaufforSetup
         End Get
     End Property
 
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property chKilometerSatserEdit() As chKilometerSatserEditDataTable
-        Get
-            Return Me.tablechKilometerSatserEdit
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property ChaufforKorselTimeSatser() As ChaufforKorselTimeSatserDataTable
-        Get
-            Return Me.tableChaufforKorselTimeSatser
-        End Get
-    End Property
-
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As dsChaufforSetup = CType(MyBase.Clone,dsChaufforSetup)
         cln.InitVars
@@ -411,13 +395,6 @@ Partial Public Class dsChaufforSetup
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforRow
             Get
                 Return CType(Me.Rows(index),ChaufforRow)
@@ -431,18 +408,6 @@ Partial Public Class dsChaufforSetup
         Public Event ChaufforRowDeleting As ChaufforRowChangeEventHandler
 
         Public Event ChaufforRowDeleted As ChaufforRowChangeEventHandler
-
-        Public Overloads Sub AddChaufforRow(ByVal row As ChaufforRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddChaufforRow(ByVal ChaufforNavn As String, ByVal Priskode As Integer, ByVal KmSatsType As Integer, ByVal Provision As Integer, ByVal KorselTimeSatsType As Integer, ByVal VarkstedTimeSatsType As Integer, ByVal AndetTimeSatsType As Integer, ByVal KmProvision As Boolean, ByVal FastKilometerAfregning As Boolean, ByVal FastKilometerSats As Integer, ByVal FastTimeAfregning As Boolean, ByVal FastTimeSats As Integer, ByVal RekvirentAfregning As Boolean, ByVal Aktiv As Boolean, ByVal TimeStamp As Byte(), ByVal Aflonning As Integer, ByVal UgeVagter As Integer, ByVal UgeTimer As Decimal, ByVal BeregnLon As Boolean, ByVal HideOmsatning As Boolean) As ChaufforRow
-            Dim rowChaufforRow As ChaufforRow = CType(Me.NewRow,ChaufforRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, ChaufforNavn, Priskode, KmSatsType, Provision, KorselTimeSatsType, VarkstedTimeSatsType, AndetTimeSatsType, KmProvision, FastKilometerAfregning, FastKilometerSats, FastTimeAfregning, FastTimeSats, RekvirentAfregning, Aktiv, TimeStamp, Aflonning, UgeVagter, UgeTimer, BeregnLon, HideOmsatning}
-            rowChaufforRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowChaufforRow)
-            Return rowChaufforRow
-        End Function
 
         Public Function FindByChaufforID(ByVal ChaufforID As Integer) As ChaufforRow
             Return CType(Me.Rows.Find(New Object() {ChaufforID}),ChaufforRow)
@@ -536,10 +501,6 @@ Partial Public Class dsChaufforSetup
             Me.columnTimeStamp.ReadOnly = true
         End Sub
 
-        Public Function NewChaufforRow() As ChaufforRow
-            Return CType(Me.NewRow,ChaufforRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ChaufforRow(builder)
         End Function
@@ -547,10 +508,6 @@ Partial Public Class dsChaufforSetup
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(ChaufforRow)
         End Function
-
-        Public Sub RemoveChaufforRow(ByVal row As ChaufforRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -728,13 +685,6 @@ Partial Public Class dsChaufforSetup
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As UserRow
             Get
                 Return CType(Me.Rows(index),UserRow)
@@ -879,22 +829,11 @@ Partial Public Class dsChaufforSetup
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforTimeSatsRow
             Get
                 Return CType(Me.Rows(index),ChaufforTimeSatsRow)
             End Get
         End Property
-
-        Public Function FindBySatsTypeID(ByVal SatsTypeID As Integer) As ChaufforTimeSatsRow
-            Return CType(Me.Rows.Find(New Object() {SatsTypeID}),ChaufforTimeSatsRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ChaufforTimeSatsDataTable = CType(MyBase.Clone,ChaufforTimeSatsDataTable)
@@ -1032,22 +971,11 @@ Partial Public Class dsChaufforSetup
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforListRow
             Get
                 Return CType(Me.Rows(index),ChaufforListRow)
             End Get
         End Property
-
-        Public Function FindByChaufforID(ByVal ChaufforID As Integer) As ChaufforListRow
-            Return CType(Me.Rows.Find(New Object() {ChaufforID}),ChaufforListRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ChaufforListDataTable = CType(MyBase.Clone,ChaufforListDataTable)
@@ -1165,13 +1093,6 @@ Partial Public Class dsChaufforSetup
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforLoginRow
             Get
                 Return CType(Me.Rows(index),ChaufforLoginRow)
@@ -1233,13 +1154,6 @@ Partial Public Class dsChaufforSetup
             Me.InitClass
             Me.EndInit
         End Sub
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
 
         Public Default ReadOnly Property Item(ByVal index As Integer) As chAfregningGruppeRow
             Get
@@ -1306,13 +1220,6 @@ Partial Public Class dsChaufforSetup
         Public ReadOnly Property SatstypeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnSatstype
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1385,13 +1292,6 @@ Partial Public Class dsChaufforSetup
         Public ReadOnly Property SatsTypeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnSatsType
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1472,13 +1372,6 @@ Partial Public Class dsChaufforSetup
         Public ReadOnly Property SatsTypeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnSatsType
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1578,19 +1471,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Property KmSatsType() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableChauffor.KmSatsTypeColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'KmSatsType' in table 'Chauffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChauffor.KmSatsTypeColumn) = value
-            End Set
-        End Property
-
         Public Property Provision() As Integer
             Get
                 Try 
@@ -1656,19 +1536,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Property FastKilometerAfregning() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableChauffor.FastKilometerAfregningColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FastKilometerAfregning' in table 'Chauffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChauffor.FastKilometerAfregningColumn) = value
-            End Set
-        End Property
-
         Public Property FastKilometerSats() As Integer
             Get
                 Try 
@@ -1682,19 +1549,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Property FastTimeAfregning() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableChauffor.FastTimeAfregningColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FastTimeAfregning' in table 'Chauffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChauffor.FastTimeAfregningColumn) = value
-            End Set
-        End Property
-
         Public Property FastTimeSats() As Integer
             Get
                 Try 
@@ -1705,45 +1559,6 @@ Partial Public Class dsChaufforSetup
             End Get
             Set
                 Me(Me.tableChauffor.FastTimeSatsColumn) = value
-            End Set
-        End Property
-
-        Public Property RekvirentAfregning() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableChauffor.RekvirentAfregningColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'RekvirentAfregning' in table 'Chauffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChauffor.RekvirentAfregningColumn) = value
-            End Set
-        End Property
-
-        Public Property Aktiv() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableChauffor.AktivColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Aktiv' in table 'Chauffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChauffor.AktivColumn) = value
-            End Set
-        End Property
-
-        Public Property TimeStamp() As Byte()
-            Get
-                Try 
-                    Return CType(Me(Me.tableChauffor.TimeStampColumn),Byte())
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'Chauffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableChauffor.TimeStampColumn) = value
             End Set
         End Property
 
@@ -1798,26 +1613,6 @@ Partial Public Class dsChaufforSetup
                 Me(Me.tableChauffor.HideOmsatningColumn) = value
             End Set
         End Property
-
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.ChaufforNavnColumn)
-        End Function
-
-        Public Function IsPriskodeNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.PriskodeColumn)
-        End Function
-
-        Public Function IsFastTimeSatsNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.FastTimeSatsColumn)
-        End Function
-
-        Public Function IsAktivNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.AktivColumn)
-        End Function
-
-        Public Sub SetAktivNull()
-            Me(Me.tableChauffor.AktivColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1966,20 +1761,8 @@ Partial Public Class dsChaufforSetup
             Me(Me.tableUser.LastLoginTimeColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Sub SetChaufforIDNull()
-            Me(Me.tableUser.ChaufforIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Sub SetVognIDNull()
             Me(Me.tableUser.VognIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNavnNull() As Boolean
-            Return Me.IsNull(Me.tableUser.NavnColumn)
-        End Function
-
-        Public Sub SetNavnNull()
-            Me(Me.tableUser.NavnColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Sub SetTelefon1Null()
@@ -2046,14 +1829,6 @@ Partial Public Class dsChaufforSetup
                 Me(Me.tableChaufforTimeSats.SatstypeColumn) = value
             End Set
         End Property
-
-        Public Function IsSatstypeNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforTimeSats.SatstypeColumn)
-        End Function
-
-        Public Sub SetSatstypeNull()
-            Me(Me.tableChaufforTimeSats.SatstypeColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -2183,14 +1958,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.ChaufforNavnColumn)
-        End Function
-
-        Public Function IsFastTimeSatsNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforList.FastTimeSatsColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -2284,14 +2051,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Function IsSatstypeNull() As Boolean
-            Return Me.IsNull(Me.tablechKilometerSatser.SatstypeColumn)
-        End Function
-
-        Public Sub SetSatstypeNull()
-            Me(Me.tablechKilometerSatser.SatstypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -2319,14 +2078,6 @@ Partial Public Class dsChaufforSetup
                 Me(Me.tablechKilometerSatserEdit.SatsTypeColumn) = value
             End Set
         End Property
-
-        Public Function IsSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tablechKilometerSatserEdit.SatsTypeColumn)
-        End Function
-
-        Public Sub SetSatsTypeNull()
-            Me(Me.tablechKilometerSatserEdit.SatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -2369,18 +2120,6 @@ Partial Public Class dsChaufforSetup
             End Set
         End Property
 
-        Public Sub SetChaufforIDNull()
-            Me(Me.tableChaufforKorselTimeSatser.ChaufforIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableChaufforKorselTimeSatser.SatsTypeColumn)
-        End Function
-
-        Public Sub SetSatsTypeNull()
-            Me(Me.tableChaufforKorselTimeSatser.SatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -2398,18 +2137,6 @@ Partial Public Class dsChaufforSetup
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As ChaufforRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -808,13 +808,6 @@ Partial Public Class dsDagensPriser
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As VogneRow
             Get
                 Return CType(Me.Rows(index),VogneRow)
@@ -824,10 +817,6 @@ Partial Public Class dsDagensPriser
         Public Overloads Sub AddVogneRow(ByVal row As VogneRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function FindByVognID(ByVal VognID As Integer) As VogneRow
-            Return CType(Me.Rows.Find(New Object() {VognID}),VogneRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VogneDataTable = CType(MyBase.Clone,VogneDataTable)
@@ -896,13 +885,6 @@ Partial Public Class dsDagensPriser
         Public ReadOnly Property PrisKodeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnPrisKode
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -981,13 +963,6 @@ Partial Public Class dsDagensPriser
         Public ReadOnly Property KontantTypeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKontantType
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1103,22 +1078,11 @@ Partial Public Class dsDagensPriser
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As DagensPassagererRow
             Get
                 Return CType(Me.Rows(index),DagensPassagererRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As DagensPassagererRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),DagensPassagererRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DagensPassagererDataTable = CType(MyBase.Clone,DagensPassagererDataTable)
@@ -1191,177 +1155,17 @@ Partial Public Class dsDagensPriser
             End Set
         End Property
 
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tabledagensTure.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tabledagensTure.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tabledagensTure.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tabledagensTure.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.BemarkningColumn)
-        End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tabledagensTure.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tabledagensTure.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.VagtColumn)
-        End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tabledagensTure.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPrisNull() As Boolean
             Return Me.IsNull(Me.tabledagensTure.PrisColumn)
         End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tabledagensTure.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tabledagensTure.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNummerNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.VognNummerColumn)
-        End Function
-
-        Public Sub SetVognNummerNull()
-            Me(Me.tabledagensTure.VognNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.PrisKodeColumn)
-        End Function
-
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.RekvirentNavnColumn)
-        End Function
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.StatusColumn)
-        End Function
-
-        Public Function IsBeregnetTidNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.BeregnetTidColumn)
-        End Function
-
-        Public Sub SetBeregnetTidNull()
-            Me(Me.tabledagensTure.BeregnetTidColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsPrisKodeIDNull() As Boolean
             Return Me.IsNull(Me.tabledagensTure.PrisKodeIDColumn)
         End Function
 
-        Public Function IsChaufforSatsNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.ChaufforSatsColumn)
-        End Function
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.chDistanceColumn)
-        End Function
-
-        Public Sub SetchDistanceNull()
-            Me(Me.tabledagensTure.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.chPrisColumn)
-        End Function
-
-        Public Sub SetchPrisNull()
-            Me(Me.tabledagensTure.chPrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.chFlexColumn)
-        End Function
-
-        Public Sub SetchFlexNull()
-            Me(Me.tabledagensTure.chFlexColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexBrugerBetalingNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.chFlexBrugerBetalingColumn)
-        End Function
-
-        Public Sub SetchFlexBrugerBetalingNull()
-            Me(Me.tabledagensTure.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tabledagensTure.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.ChaufforColumn)
-        End Function
-
-        Public Sub SetChaufforNull()
-            Me(Me.tabledagensTure.ChaufforColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsRekvirentIdentNull() As Boolean
             Return Me.IsNull(Me.tabledagensTure.RekvirentIdentColumn)
         End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tabledagensTure.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisTypeNull() As Boolean
-            Return Me.IsNull(Me.tabledagensTure.chPrisTypeColumn)
-        End Function
-
-        Public Sub SetchPrisTypeNull()
-            Me(Me.tabledagensTure.chPrisTypeColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1400,14 +1204,6 @@ Partial Public Class dsDagensPriser
             End Set
         End Property
 
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableVogne.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableVogne.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -1444,10 +1240,6 @@ Partial Public Class dsDagensPriser
                 Me(Me.tablePrisKode.PrisKodeColumn) = value
             End Set
         End Property
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tablePrisKode.PrisKodeColumn)
-        End Function
 
     End Class
 
@@ -1575,39 +1367,6 @@ Partial Public Class dsDagensPriser
             End Set
         End Property
 
-        Public Property dagensTureRow() As dagensTureRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("dagensTure_DagensPassagerer")),dagensTureRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("dagensTure_DagensPassagerer"))
-            End Set
-        End Property
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableDagensPassagerer.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableDagensPassagerer.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableDagensPassagerer.StatusColumn)
-        End Function
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableDagensPassagerer.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableDagensPassagerer.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tableDagensPassagerer.RekvirentNavnColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -1625,18 +1384,6 @@ Partial Public Class dsDagensPriser
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As dagensTureRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

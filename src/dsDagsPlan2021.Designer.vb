@@ -34,30 +34,6 @@ Partial Public Class dsDagsPlan2021
 
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property DagsPlanKoreTure() As DagsPlanKoreTureDataTable
-        Get
-            Return Me.tableDagsPlanKoreTure
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property DagsPlanPassagerer() As DagsPlanPassagererDataTable
-        Get
-            Return Me.tableDagsPlanPassagerer
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property DagsplanVagter() As DagsplanVagterDataTable
-        Get
-            Return Me.tableDagsplanVagter
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property Kunder() As KunderDataTable
         Get
             Return Me.tableKunder
@@ -610,22 +586,11 @@ Partial Public Class dsDagsPlan2021
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As DagsplanVagterRow
             Get
                 Return CType(Me.Rows(index),DagsplanVagterRow)
             End Get
         End Property
-
-        Public Function FindByVagtID(ByVal VagtID As Integer) As DagsplanVagterRow
-            Return CType(Me.Rows.Find(New Object() {VagtID}),DagsplanVagterRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DagsplanVagterDataTable = CType(MyBase.Clone,DagsplanVagterDataTable)
@@ -733,13 +698,6 @@ Partial Public Class dsDagsPlan2021
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KunderRow
             Get
                 Return CType(Me.Rows(index),KunderRow)
@@ -753,10 +711,6 @@ Partial Public Class dsDagsPlan2021
         Public Event KunderRowDeleting As KunderRowChangeEventHandler
 
         Public Event KunderRowDeleted As KunderRowChangeEventHandler
-
-        Public Overloads Sub AddKunderRow(ByVal row As KunderRow)
-            Me.Rows.Add(row)
-        End Sub
 
         Public Function FindByKundeID(ByVal KundeID As Long) As KunderRow
             Return CType(Me.Rows.Find(New Object() {KundeID}),KunderRow)
@@ -798,10 +752,6 @@ Partial Public Class dsDagsPlan2021
             Me.columnKundeNavn.MaxLength = 50
         End Sub
 
-        Public Function NewKunderRow() As KunderRow
-            Return CType(Me.NewRow,KunderRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KunderRow(builder)
         End Function
@@ -809,10 +759,6 @@ Partial Public Class dsDagsPlan2021
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(KunderRow)
         End Function
-
-        Public Sub RemoveKunderRow(ByVal row As KunderRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -859,13 +805,6 @@ Partial Public Class dsDagsPlan2021
         Public ReadOnly Property SamkorselKodeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnSamkorselKode
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1067,65 +1006,9 @@ Partial Public Class dsDagsPlan2021
             End Set
         End Property
 
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanKoreTure.VagtColumn)
-        End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tableDagsPlanKoreTure.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanKoreTure.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableDagsPlanKoreTure.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanKoreTure.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableDagsPlanKoreTure.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanKoreTure.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableDagsPlanKoreTure.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanKoreTure.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableDagsPlanKoreTure.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanKoreTure.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableDagsPlanKoreTure.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsStatusNull() As Boolean
             Return Me.IsNull(Me.tableDagsPlanKoreTure.StatusColumn)
         End Function
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanKoreTure.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableDagsPlanKoreTure.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1333,101 +1216,9 @@ Partial Public Class dsDagsPlan2021
             Return Me.IsNull(Me.tableDagsPlanPassagerer.MasterPassagerIdentColumn)
         End Function
 
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tableDagsPlanPassagerer.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDatoNull() As Boolean
             Return Me.IsNull(Me.tableDagsPlanPassagerer.DatoColumn)
         End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableDagsPlanPassagerer.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanPassagerer.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableDagsPlanPassagerer.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanPassagerer.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableDagsPlanPassagerer.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanPassagerer.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tableDagsPlanPassagerer.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanPassagerer.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableDagsPlanPassagerer.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanPassagerer.StatusColumn)
-        End Function
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanPassagerer.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tableDagsPlanPassagerer.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanPassagerer.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tableDagsPlanPassagerer.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanPassagerer.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableDagsPlanPassagerer.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanPassagerer.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tableDagsPlanPassagerer.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanPassagerer.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableDagsPlanPassagerer.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableDagsPlanPassagerer.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableDagsPlanPassagerer.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1492,20 +1283,8 @@ Partial Public Class dsDagsPlan2021
             End Set
         End Property
 
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableDagsplanVagter.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableDagsplanVagter.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsChaufforNavnNull() As Boolean
             Return Me.IsNull(Me.tableDagsplanVagter.ChaufforNavnColumn)
-        End Function
-
-        Public Function IsTelefonIDNull() As Boolean
-            Return Me.IsNull(Me.tableDagsplanVagter.TelefonIDColumn)
         End Function
 
     End Class
@@ -1558,42 +1337,9 @@ Partial Public Class dsDagsPlan2021
             End Set
         End Property
 
-        Public Property Aktiv() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableKunder.AktivColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Aktiv' in table 'Kunder' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKunder.AktivColumn) = value
-            End Set
-        End Property
-
         Public Function IsKundeNavnNull() As Boolean
             Return Me.IsNull(Me.tableKunder.KundeNavnColumn)
         End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableKunder.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKunder.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAktivNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.AktivColumn)
-        End Function
-
-        Public Sub SetAktivNull()
-            Me(Me.tableKunder.AktivColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1653,18 +1399,6 @@ Partial Public Class dsDagsPlan2021
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KunderRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -553,86 +553,6 @@ Partial Public Class dsDagsplan
         Me.EndInit
     End Sub
 
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property TreeAabneVogne() As TreeAabneVogneDataTable
-        Get
-            Return Me.tableTreeAabneVogne
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property TreeAabneTure() As TreeAabneTureDataTable
-        Get
-            Return Me.tableTreeAabneTure
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property dynVagt() As dynVagtDataTable
-        Get
-            Return Me.tabledynVagt
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property dynDagsPlan() As dynDagsPlanDataTable
-        Get
-            Return Me.tabledynDagsPlan
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property dynTure() As dynTureDataTable
-        Get
-            Return Me.tabledynTure
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property NOTUSEDdynGrupper() As NOTUSEDdynGrupperDataTable
-        Get
-            Return Me.tableNOTUSEDdynGrupper
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property NOTUSEDGruppePassager() As NOTUSEDGruppePassagerDataTable
-        Get
-            Return Me.tableNOTUSEDGruppePassager
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property dynTureChuffor() As dynTureChufforDataTable
-        Get
-            Return Me.tabledynTureChuffor
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property dynDagsPlanVagter() As dynDagsPlanVagterDataTable
-        Get
-            Return Me.tabledynDagsPlanVagter
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property dynPassagererChauffor() As dynPassagererChaufforDataTable
-        Get
-            Return Me.tabledynPassagererChauffor
-        End Get
-    End Property
-
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As dsDagsplan = CType(MyBase.Clone,dsDagsplan)
         cln.InitVars
@@ -790,13 +710,6 @@ Partial Public Class dsDagsplan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As TreeAabneVogneRow
             Get
                 Return CType(Me.Rows(index),TreeAabneVogneRow)
@@ -882,13 +795,6 @@ Partial Public Class dsDagsplan
         Public ReadOnly Property KoreTurIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKoreTurID
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1205,22 +1111,11 @@ Partial Public Class dsDagsplan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As dynDagsPlanRow
             Get
                 Return CType(Me.Rows(index),dynDagsPlanRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As dynDagsPlanRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),dynDagsPlanRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As dynDagsPlanDataTable = CType(MyBase.Clone,dynDagsPlanDataTable)
@@ -1499,13 +1394,6 @@ Partial Public Class dsDagsplan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As dynTureRow
             Get
                 Return CType(Me.Rows(index),dynTureRow)
@@ -1780,22 +1668,11 @@ Partial Public Class dsDagsplan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As NOTUSEDGruppePassagerRow
             Get
                 Return CType(Me.Rows(index),NOTUSEDGruppePassagerRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As NOTUSEDGruppePassagerRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),NOTUSEDGruppePassagerRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As NOTUSEDGruppePassagerDataTable = CType(MyBase.Clone,NOTUSEDGruppePassagerDataTable)
@@ -2108,22 +1985,11 @@ Partial Public Class dsDagsplan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As dynTureChufforRow
             Get
                 Return CType(Me.Rows(index),dynTureChufforRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As dynTureChufforRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),dynTureChufforRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As dynTureChufforDataTable = CType(MyBase.Clone,dynTureChufforDataTable)
@@ -2438,22 +2304,11 @@ Partial Public Class dsDagsplan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As dynDagsPlanVagterRow
             Get
                 Return CType(Me.Rows(index),dynDagsPlanVagterRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As dynDagsPlanVagterRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),dynDagsPlanVagterRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As dynDagsPlanVagterDataTable = CType(MyBase.Clone,dynDagsPlanVagterDataTable)
@@ -2764,22 +2619,11 @@ Partial Public Class dsDagsplan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As dynPassagererChaufforRow
             Get
                 Return CType(Me.Rows(index),dynPassagererChaufforRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As dynPassagererChaufforRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),dynPassagererChaufforRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As dynPassagererChaufforDataTable = CType(MyBase.Clone,dynPassagererChaufforDataTable)
@@ -3040,34 +2884,6 @@ Partial Public Class dsDagsplan
             End Set
         End Property
 
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tabledynVagt.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tabledynVagt.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tabledynVagt.ChaufforNavnColumn)
-        End Function
-
-        Public Sub SetVagtTekstNull()
-            Me(Me.tabledynVagt.VagtTekstColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetStartTidNull()
-            Me(Me.tabledynVagt.StartTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetVagtDatoNull()
-            Me(Me.tabledynVagt.VagtDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefonIDNull() As Boolean
-            Return Me.IsNull(Me.tabledynVagt.TelefonIDColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -3150,19 +2966,6 @@ Partial Public Class dsDagsplan
             End Get
             Set
                 Me(Me.tabledynDagsPlan.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tabledynDagsPlan.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'dynDagsPlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabledynDagsPlan.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -3387,174 +3190,6 @@ Partial Public Class dsDagsplan
             End Set
         End Property
 
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tabledynDagsPlan.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tabledynDagsPlan.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tabledynDagsPlan.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tabledynDagsPlan.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tabledynDagsPlan.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tabledynDagsPlan.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tabledynDagsPlan.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tabledynDagsPlan.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tabledynDagsPlan.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tabledynDagsPlan.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tabledynDagsPlan.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tabledynDagsPlan.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tabledynDagsPlan.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tabledynDagsPlan.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tabledynDagsPlan.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tabledynDagsPlan.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGruppeNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.GruppeColumn)
-        End Function
-
-        Public Sub SetGruppeNull()
-            Me(Me.tabledynDagsPlan.GruppeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tabledynDagsPlan.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tabledynDagsPlan.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tabledynDagsPlan.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.StatusColumn)
-        End Function
-
-        Public Function IsSamkorselKodeNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlan.SamkorselKodeColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -3683,19 +3318,6 @@ Partial Public Class dsDagsplan
             End Set
         End Property
 
-        Public Property MasterKoreTurIdent() As Long
-            Get
-                Try 
-                    Return CType(Me(Me.tabledynTure.MasterKoreTurIdentColumn),Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterKoreTurIdent' in table 'dynTure' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabledynTure.MasterKoreTurIdentColumn) = value
-            End Set
-        End Property
-
         Public Property AutoType() As Integer
             Get
                 Try 
@@ -3706,19 +3328,6 @@ Partial Public Class dsDagsplan
             End Get
             Set
                 Me(Me.tabledynTure.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tabledynTure.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'dynTure' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabledynTure.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -3784,15 +3393,6 @@ Partial Public Class dsDagsplan
             End Get
             Set
                 Me(Me.tabledynTure.RekvirentIdentColumn) = value
-            End Set
-        End Property
-
-        Public Property ManualChanged() As Boolean
-            Get
-                Return CType(Me(Me.tabledynTure.ManualChangedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tabledynTure.ManualChangedColumn) = value
             End Set
         End Property
 
@@ -3882,154 +3482,6 @@ Partial Public Class dsDagsplan
                 Me(Me.tabledynTure.KoreturSlutTidColumn) = value
             End Set
         End Property
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tabledynTure.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tabledynTure.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tabledynTure.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tabledynTure.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.BemarkningColumn)
-        End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tabledynTure.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tabledynTure.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.VagtColumn)
-        End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tabledynTure.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tabledynTure.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterKoreTurIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.MasterKoreTurIdentColumn)
-        End Function
-
-        Public Sub SetMasterKoreTurIdentNull()
-            Me(Me.tabledynTure.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tabledynTure.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tabledynTure.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.StatusColumn)
-        End Function
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tabledynTure.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.PrisKodeColumn)
-        End Function
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tabledynTure.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tabledynTure.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNummerNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.VognNummerColumn)
-        End Function
-
-        Public Sub SetVognNummerNull()
-            Me(Me.tabledynTure.VognNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tabledynTure.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.ChaufforColumn)
-        End Function
-
-        Public Sub SetChaufforNull()
-            Me(Me.tabledynTure.ChaufforColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSamkorselKodeNull() As Boolean
-            Return Me.IsNull(Me.tabledynTure.SamkorselKodeColumn)
-        End Function
 
     End Class
 
@@ -4159,19 +3611,6 @@ Partial Public Class dsDagsplan
             End Set
         End Property
 
-        Public Property MasterKoreTurIdent() As Long
-            Get
-                Try 
-                    Return CType(Me(Me.tableNOTUSEDdynGrupper.MasterKoreTurIdentColumn),Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterKoreTurIdent' in table 'NOTUSEDdynGrupper' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNOTUSEDdynGrupper.MasterKoreTurIdentColumn) = value
-            End Set
-        End Property
-
         Public Property AutoType() As Integer
             Get
                 Try 
@@ -4182,19 +3621,6 @@ Partial Public Class dsDagsplan
             End Get
             Set
                 Me(Me.tableNOTUSEDdynGrupper.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableNOTUSEDdynGrupper.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'NOTUSEDdynGrupper' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNOTUSEDdynGrupper.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -4263,15 +3689,6 @@ Partial Public Class dsDagsplan
             End Set
         End Property
 
-        Public Property ManualChanged() As Boolean
-            Get
-                Return CType(Me(Me.tableNOTUSEDdynGrupper.ManualChangedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableNOTUSEDdynGrupper.ManualChangedColumn) = value
-            End Set
-        End Property
-
         Public Property VognNummer() As String
             Get
                 Try 
@@ -4319,150 +3736,6 @@ Partial Public Class dsDagsplan
                 Me(Me.tableNOTUSEDdynGrupper.ChaufforColumn) = value
             End Set
         End Property
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableNOTUSEDdynGrupper.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableNOTUSEDdynGrupper.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableNOTUSEDdynGrupper.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableNOTUSEDdynGrupper.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.BemarkningColumn)
-        End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tableNOTUSEDdynGrupper.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableNOTUSEDdynGrupper.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.VagtColumn)
-        End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tableNOTUSEDdynGrupper.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tableNOTUSEDdynGrupper.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterKoreTurIdentNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.MasterKoreTurIdentColumn)
-        End Function
-
-        Public Sub SetMasterKoreTurIdentNull()
-            Me(Me.tableNOTUSEDdynGrupper.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableNOTUSEDdynGrupper.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tableNOTUSEDdynGrupper.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.StatusColumn)
-        End Function
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableNOTUSEDdynGrupper.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.PrisKodeColumn)
-        End Function
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableNOTUSEDdynGrupper.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableNOTUSEDdynGrupper.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNummerNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.VognNummerColumn)
-        End Function
-
-        Public Sub SetVognNummerNull()
-            Me(Me.tableNOTUSEDdynGrupper.VognNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableNOTUSEDdynGrupper.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDdynGrupper.ChaufforColumn)
-        End Function
-
-        Public Sub SetChaufforNull()
-            Me(Me.tableNOTUSEDdynGrupper.ChaufforColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -4546,19 +3819,6 @@ Partial Public Class dsDagsplan
             End Get
             Set
                 Me(Me.tableNOTUSEDGruppePassager.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableNOTUSEDGruppePassager.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'NOTUSEDGruppePassager' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNOTUSEDGruppePassager.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -4770,170 +4030,6 @@ Partial Public Class dsDagsplan
             End Set
         End Property
 
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tableNOTUSEDGruppePassager.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tableNOTUSEDGruppePassager.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableNOTUSEDGruppePassager.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableNOTUSEDGruppePassager.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tableNOTUSEDGruppePassager.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableNOTUSEDGruppePassager.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tableNOTUSEDGruppePassager.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tableNOTUSEDGruppePassager.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableNOTUSEDGruppePassager.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableNOTUSEDGruppePassager.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tableNOTUSEDGruppePassager.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableNOTUSEDGruppePassager.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tableNOTUSEDGruppePassager.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableNOTUSEDGruppePassager.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableNOTUSEDGruppePassager.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGruppeNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.GruppeColumn)
-        End Function
-
-        Public Sub SetGruppeNull()
-            Me(Me.tableNOTUSEDGruppePassager.GruppeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableNOTUSEDGruppePassager.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tableNOTUSEDGruppePassager.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableNOTUSEDGruppePassager.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tableNOTUSEDGruppePassager.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableNOTUSEDGruppePassager.StatusColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -5062,19 +4158,6 @@ Partial Public Class dsDagsplan
             End Set
         End Property
 
-        Public Property MasterKoreTurIdent() As Long
-            Get
-                Try 
-                    Return CType(Me(Me.tabledynTureChuffor.MasterKoreTurIdentColumn),Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterKoreTurIdent' in table 'dynTureChuffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabledynTureChuffor.MasterKoreTurIdentColumn) = value
-            End Set
-        End Property
-
         Public Property AutoType() As Integer
             Get
                 Try 
@@ -5085,19 +4168,6 @@ Partial Public Class dsDagsplan
             End Get
             Set
                 Me(Me.tabledynTureChuffor.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tabledynTureChuffor.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'dynTureChuffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabledynTureChuffor.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -5166,15 +4236,6 @@ Partial Public Class dsDagsplan
             End Set
         End Property
 
-        Public Property ManualChanged() As Boolean
-            Get
-                Return CType(Me(Me.tabledynTureChuffor.ManualChangedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tabledynTureChuffor.ManualChangedColumn) = value
-            End Set
-        End Property
-
         Public Property VognNummer() As String
             Get
                 Try 
@@ -5235,154 +4296,6 @@ Partial Public Class dsDagsplan
                 Me(Me.tabledynTureChuffor.VagtTekstColumn) = value
             End Set
         End Property
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tabledynTureChuffor.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tabledynTureChuffor.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tabledynTureChuffor.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tabledynTureChuffor.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.BemarkningColumn)
-        End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tabledynTureChuffor.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tabledynTureChuffor.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.VagtColumn)
-        End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tabledynTureChuffor.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tabledynTureChuffor.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterKoreTurIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.MasterKoreTurIdentColumn)
-        End Function
-
-        Public Sub SetMasterKoreTurIdentNull()
-            Me(Me.tabledynTureChuffor.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tabledynTureChuffor.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tabledynTureChuffor.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.StatusColumn)
-        End Function
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tabledynTureChuffor.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.PrisKodeColumn)
-        End Function
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tabledynTureChuffor.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tabledynTureChuffor.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNummerNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.VognNummerColumn)
-        End Function
-
-        Public Sub SetVognNummerNull()
-            Me(Me.tabledynTureChuffor.VognNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tabledynTureChuffor.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tabledynTureChuffor.ChaufforColumn)
-        End Function
-
-        Public Sub SetChaufforNull()
-            Me(Me.tabledynTureChuffor.ChaufforColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetVagtTekstNull()
-            Me(Me.tabledynTureChuffor.VagtTekstColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -5466,19 +4379,6 @@ Partial Public Class dsDagsplan
             End Get
             Set
                 Me(Me.tabledynDagsPlanVagter.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tabledynDagsPlanVagter.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'dynDagsPlanVagter' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabledynDagsPlanVagter.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -5690,170 +4590,6 @@ Partial Public Class dsDagsplan
             End Set
         End Property
 
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tabledynDagsPlanVagter.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tabledynDagsPlanVagter.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tabledynDagsPlanVagter.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tabledynDagsPlanVagter.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tabledynDagsPlanVagter.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tabledynDagsPlanVagter.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tabledynDagsPlanVagter.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tabledynDagsPlanVagter.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tabledynDagsPlanVagter.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tabledynDagsPlanVagter.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tabledynDagsPlanVagter.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tabledynDagsPlanVagter.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tabledynDagsPlanVagter.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tabledynDagsPlanVagter.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tabledynDagsPlanVagter.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tabledynDagsPlanVagter.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGruppeNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.GruppeColumn)
-        End Function
-
-        Public Sub SetGruppeNull()
-            Me(Me.tabledynDagsPlanVagter.GruppeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tabledynDagsPlanVagter.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tabledynDagsPlanVagter.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tabledynDagsPlanVagter.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tabledynDagsPlanVagter.StatusColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -5936,19 +4672,6 @@ Partial Public Class dsDagsplan
             End Get
             Set
                 Me(Me.tabledynPassagererChauffor.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tabledynPassagererChauffor.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'dynPassagererChauffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabledynPassagererChauffor.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -6160,170 +4883,6 @@ Partial Public Class dsDagsplan
             End Set
         End Property
 
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tabledynPassagererChauffor.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tabledynPassagererChauffor.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tabledynPassagererChauffor.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tabledynPassagererChauffor.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tabledynPassagererChauffor.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tabledynPassagererChauffor.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tabledynPassagererChauffor.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tabledynPassagererChauffor.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tabledynPassagererChauffor.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tabledynPassagererChauffor.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tabledynPassagererChauffor.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tabledynPassagererChauffor.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tabledynPassagererChauffor.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tabledynPassagererChauffor.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tabledynPassagererChauffor.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tabledynPassagererChauffor.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGruppeNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.GruppeColumn)
-        End Function
-
-        Public Sub SetGruppeNull()
-            Me(Me.tabledynPassagererChauffor.GruppeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tabledynPassagererChauffor.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tabledynPassagererChauffor.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tabledynPassagererChauffor.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tabledynPassagererChauffor.StatusColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -6341,18 +4900,6 @@ Partial Public Class dsDagsplan
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As dynVagtRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -6370,18 +4917,6 @@ Partial Public Class dsDagsplan
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As dynTureRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -6399,18 +4934,6 @@ Partial Public Class dsDagsplan
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As NOTUSEDdynGrupperRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -105,13 +105,6 @@ Partial Public Class dsFeriePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As FeriePlanRow
             Get
                 Return CType(Me.Rows(index),FeriePlanRow)
@@ -198,18 +191,6 @@ Partial Public Class dsFeriePlan
                 Me(Me.tableFeriePlan.SlutDatoColumn) = value
             End Set
         End Property
-
-        Public Function IsStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tableFeriePlan.StartDatoColumn)
-        End Function
-
-        Public Function IsSlutDatoNull() As Boolean
-            Return Me.IsNull(Me.tableFeriePlan.SlutDatoColumn)
-        End Function
-
-        Public Sub SetSlutDatoNull()
-            Me(Me.tableFeriePlan.SlutDatoColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 

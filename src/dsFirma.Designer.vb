@@ -145,13 +145,6 @@ Partial Public Class dsFirma
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As FirmaRow
             Get
                 Return CType(Me.Rows(index),FirmaRow)
@@ -360,22 +353,11 @@ Partial Public Class dsFirma
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As UserRow
             Get
                 Return CType(Me.Rows(index),UserRow)
             End Get
         End Property
-
-        Public Overloads Sub AddUserRow(ByVal row As UserRow)
-            Me.Rows.Add(row)
-        End Sub
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As UserDataTable = CType(MyBase.Clone,UserDataTable)
@@ -443,10 +425,6 @@ Partial Public Class dsFirma
             Me.columnisChauffor.ReadOnly = true
         End Sub
 
-        Public Function NewUserRow() As UserRow
-            Return CType(Me.NewRow,UserRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New UserRow(builder)
         End Function
@@ -504,15 +482,6 @@ Partial Public Class dsFirma
             End Get
             Set
                 Me(Me.tableUser.UserIDColumn) = value
-            End Set
-        End Property
-
-        Public Property CustID() As String
-            Get
-                Return CType(Me(Me.tableUser.CustIDColumn),String)
-            End Get
-            Set
-                Me(Me.tableUser.CustIDColumn) = value
             End Set
         End Property
 
@@ -598,38 +567,6 @@ Partial Public Class dsFirma
                 Me(Me.tableUser.ProgVersionColumn) = value
             End Set
         End Property
-
-        Public Sub SetLoginTimeNull()
-            Me(Me.tableUser.LoginTimeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetLastLoginTimeNull()
-            Me(Me.tableUser.LastLoginTimeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetChaufforIDNull()
-            Me(Me.tableUser.ChaufforIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNavnNull() As Boolean
-            Return Me.IsNull(Me.tableUser.NavnColumn)
-        End Function
-
-        Public Sub SetNavnNull()
-            Me(Me.tableUser.NavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetTelefon1Null()
-            Me(Me.tableUser.Telefon1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetTelefon2Null()
-            Me(Me.tableUser.Telefon2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetMailNull()
-            Me(Me.tableUser.MailColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 

@@ -787,22 +787,11 @@ Partial Public Class dsKoreTurEdit
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KoreTurRekvirentRow
             Get
                 Return CType(Me.Rows(index),KoreTurRekvirentRow)
             End Get
         End Property
-
-        Public Function FindByRekvirentID(ByVal RekvirentID As Long) As KoreTurRekvirentRow
-            Return CType(Me.Rows.Find(New Object() {RekvirentID}),KoreTurRekvirentRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KoreTurRekvirentDataTable = CType(MyBase.Clone,KoreTurRekvirentDataTable)
@@ -916,22 +905,11 @@ Partial Public Class dsKoreTurEdit
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PassagerRow
             Get
                 Return CType(Me.Rows(index),PassagerRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As PassagerRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),PassagerRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PassagerDataTable = CType(MyBase.Clone,PassagerDataTable)
@@ -1083,32 +1061,6 @@ Partial Public Class dsKoreTurEdit
             End Get
             Set
                 Me(Me.tableKoreTur.KorselIdentColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableKoreTur.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'KoreTur' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKoreTur.AutoDatoColumn) = value
-            End Set
-        End Property
-
-        Public Property MasterKoreTurIdent() As Long
-            Get
-                Try 
-                    Return CType(Me(Me.tableKoreTur.MasterKoreTurIdentColumn),Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterKoreTurIdent' in table 'KoreTur' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKoreTur.MasterKoreTurIdentColumn) = value
             End Set
         End Property
 
@@ -1264,15 +1216,6 @@ Partial Public Class dsKoreTurEdit
             End Set
         End Property
 
-        Public Property ManualChanged() As Boolean
-            Get
-                Return CType(Me(Me.tableKoreTur.ManualChangedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableKoreTur.ManualChangedColumn) = value
-            End Set
-        End Property
-
         Public Property Vogn() As Integer
             Get
                 Try 
@@ -1325,137 +1268,13 @@ Partial Public Class dsKoreTurEdit
             Return Me.IsNull(Me.tableKoreTur.DatoColumn)
         End Function
 
-        Public Sub SetDatoNull()
-            Me(Me.tableKoreTur.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNummerNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.VognNummerColumn)
-        End Function
-
-        Public Sub SetVognNummerNull()
-            Me(Me.tableKoreTur.VognNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tableKoreTur.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tableKoreTur.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterKoreTurIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.MasterKoreTurIdentColumn)
-        End Function
-
-        Public Sub SetMasterKoreTurIdentNull()
-            Me(Me.tableKoreTur.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableKoreTur.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableKoreTur.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableKoreTur.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableKoreTur.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.BemarkningColumn)
-        End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tableKoreTur.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsStatusNull() As Boolean
             Return Me.IsNull(Me.tableKoreTur.StatusColumn)
         End Function
 
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableKoreTur.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableKoreTur.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsRekvirentIdentNull() As Boolean
             Return Me.IsNull(Me.tableKoreTur.RekvirentIdentColumn)
         End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKoreTur.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.PrisKodeColumn)
-        End Function
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableKoreTur.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.ChaufforColumn)
-        End Function
-
-        Public Sub SetChaufforNull()
-            Me(Me.tableKoreTur.ChaufforColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.VagtColumn)
-        End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tableKoreTur.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1493,10 +1312,6 @@ Partial Public Class dsKoreTurEdit
                 Me(Me.tableKoreTurRekvirent.RekvirentNavnColumn) = value
             End Set
         End Property
-
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurRekvirent.RekvirentNavnColumn)
-        End Function
 
     End Class
 
@@ -1713,114 +1528,6 @@ Partial Public Class dsKoreTurEdit
             End Set
         End Property
 
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tablePassager.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tablePassager.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tablePassager.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tablePassager.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tablePassager.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.StatusColumn)
-        End Function
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tablePassager.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tablePassager.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tablePassager.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablePassager.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tablePassager.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tablePassager.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tablePassager.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tablePassager.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -1838,18 +1545,6 @@ Partial Public Class dsKoreTurEdit
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KoreTurRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

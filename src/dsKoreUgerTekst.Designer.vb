@@ -91,13 +91,6 @@ Partial Public Class dsKoreUgerTekst
             Me.EndInit
         End Sub
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KoreUgerTekstRow
             Get
                 Return CType(Me.Rows(index),KoreUgerTekstRow)

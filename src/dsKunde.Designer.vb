@@ -153,13 +153,6 @@ Partial Public Class dsKunde
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KunderRow
             Get
                 Return CType(Me.Rows(index),KunderRow)
@@ -173,10 +166,6 @@ Partial Public Class dsKunde
         Public Event KunderRowDeleting As KunderRowChangeEventHandler
 
         Public Event KunderRowDeleted As KunderRowChangeEventHandler
-
-        Public Overloads Sub AddKunderRow(ByVal row As KunderRow)
-            Me.Rows.Add(row)
-        End Sub
 
         Public Function FindByKundeID(ByVal KundeID As Long) As KunderRow
             Return CType(Me.Rows.Find(New Object() {KundeID}),KunderRow)
@@ -227,10 +216,6 @@ Partial Public Class dsKunde
             Me.columnBagage.MaxLength = 24
         End Sub
 
-        Public Function NewKunderRow() As KunderRow
-            Return CType(Me.NewRow,KunderRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KunderRow(builder)
         End Function
@@ -238,10 +223,6 @@ Partial Public Class dsKunde
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(KunderRow)
         End Function
-
-        Public Sub RemoveKunderRow(ByVal row As KunderRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -332,21 +313,9 @@ Partial Public Class dsKunde
             End Set
         End Property
 
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableKunder.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsRekvirentIdentNull() As Boolean
             Return Me.IsNull(Me.tableKunder.RekvirentIdentColumn)
         End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKunder.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsAfhAdresseNull() As Boolean
             Return Me.IsNull(Me.tableKunder.AfhAdresseColumn)
@@ -359,10 +328,6 @@ Partial Public Class dsKunde
         Public Function IsBagageNull() As Boolean
             Return Me.IsNull(Me.tableKunder.BagageColumn)
         End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableKunder.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -381,18 +346,6 @@ Partial Public Class dsKunde
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KunderRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -485,22 +485,6 @@ Partial Public Class dsKundeKort
 
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property NU_KundePlan() As NU_KundePlanDataTable
-        Get
-            Return Me.tableNU_KundePlan
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property NU_KundeMasterPlan1() As NU_KundeMasterPlan1DataTable
-        Get
-            Return Me.tableNU_KundeMasterPlan1
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property Datoer() As DatoerDataTable
         Get
             Return Me.tableDatoer
@@ -979,13 +963,6 @@ Partial Public Class dsKundeKort
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KunderRow
             Get
                 Return CType(Me.Rows(index),KunderRow)
@@ -999,10 +976,6 @@ Partial Public Class dsKundeKort
         Public Event KunderRowDeleting As KunderRowChangeEventHandler
 
         Public Event KunderRowDeleted As KunderRowChangeEventHandler
-
-        Public Overloads Sub AddKunderRow(ByVal row As KunderRow)
-            Me.Rows.Add(row)
-        End Sub
 
         Public Function FindByKundeID(ByVal KundeID As Long) As KunderRow
             Return CType(Me.Rows.Find(New Object() {KundeID}),KunderRow)
@@ -1282,13 +1255,6 @@ Partial Public Class dsKundeKort
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As DatoerRow
             Get
                 Return CType(Me.Rows(index),DatoerRow)
@@ -1562,13 +1528,6 @@ Partial Public Class dsKundeKort
         Public ReadOnly Property PriskodeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnPriskode
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1871,13 +1830,6 @@ Partial Public Class dsKundeKort
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PlanlagtTransportRow
             Get
                 Return CType(Me.Rows(index),PlanlagtTransportRow)
@@ -2028,22 +1980,11 @@ Partial Public Class dsKundeKort
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As RekvirentRow
             Get
                 Return CType(Me.Rows(index),RekvirentRow)
             End Get
         End Property
-
-        Public Function FindByRekvirentID(ByVal RekvirentID As Long) As RekvirentRow
-            Return CType(Me.Rows.Find(New Object() {RekvirentID}),RekvirentRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As RekvirentDataTable = CType(MyBase.Clone,RekvirentDataTable)
@@ -2108,13 +2049,6 @@ Partial Public Class dsKundeKort
         Public ReadOnly Property KommuneNavnColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKommuneNavn
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -2216,90 +2150,6 @@ Partial Public Class dsKundeKort
                 Me(Me.tableKunder.KundeTypeColumn) = value
             End Set
         End Property
-
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tableKunder.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableKunder.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundePostNrNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.KundePostNrColumn)
-        End Function
-
-        Public Function IsAktivNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.AktivColumn)
-        End Function
-
-        Public Sub SetAktivNull()
-            Me(Me.tableKunder.AktivColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.BemarkningColumn)
-        End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tableKunder.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfhAdresseNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.AfhAdresseColumn)
-        End Function
-
-        Public Function IsAflAdresseNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.AflAdresseColumn)
-        End Function
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableKunder.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.RekvirentNavnColumn)
-        End Function
-
-        Public Function IsRekvirentAdresse1Null() As Boolean
-            Return Me.IsNull(Me.tableKunder.RekvirentAdresse1Column)
-        End Function
-
-        Public Function IsFodselsdagNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.FodselsdagColumn)
-        End Function
-
-        Public Sub SetFodselsdagNull()
-            Me(Me.tableKunder.FodselsdagColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStartdatoNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.StartdatoColumn)
-        End Function
-
-        Public Function IsSlutdatoNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.SlutdatoColumn)
-        End Function
-
-        Public Sub SetSlutdatoNull()
-            Me(Me.tableKunder.SlutdatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.PrisKodeColumn)
-        End Function
 
     End Class
 
@@ -2432,62 +2282,6 @@ Partial Public Class dsKundeKort
                 Me(Me.tableNU_KundePlan.AutoTypeColumn) = value
             End Set
         End Property
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundePlan.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableNU_KundePlan.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundePlan.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableNU_KundePlan.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundePlan.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableNU_KundePlan.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundePlan.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableNU_KundePlan.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundePlan.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tableNU_KundePlan.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundePlan.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tableNU_KundePlan.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundePlan.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableNU_KundePlan.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -2782,19 +2576,6 @@ Partial Public Class dsKundeKort
             End Set
         End Property
 
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableNU_KundeMasterPlan1.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'NU_KundeMasterPlan1' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNU_KundeMasterPlan1.AutoDatoColumn) = value
-            End Set
-        End Property
-
         Public Property Koreuger() As String
             Get
                 Try 
@@ -2859,195 +2640,6 @@ Partial Public Class dsKundeKort
                 Me(Me.tableNU_KundeMasterPlan1.PriskodeColumn) = value
             End Set
         End Property
-
-        Public Property KunderRow() As KunderRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("Kunder_NU_KundeMasterPlan1")),KunderRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("Kunder_NU_KundeMasterPlan1"))
-            End Set
-        End Property
-
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tableNU_KundeMasterPlan1.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tableNU_KundeMasterPlan1.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableNU_KundeMasterPlan1.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tableNU_KundeMasterPlan1.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tableNU_KundeMasterPlan1.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.StatusColumn)
-        End Function
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableNU_KundeMasterPlan1.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableNU_KundeMasterPlan1.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tableNU_KundeMasterPlan1.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableNU_KundeMasterPlan1.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tableNU_KundeMasterPlan1.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableNU_KundeMasterPlan1.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableNU_KundeMasterPlan1.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGruppeNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.GruppeColumn)
-        End Function
-
-        Public Sub SetGruppeNull()
-            Me(Me.tableNU_KundeMasterPlan1.GruppeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableNU_KundeMasterPlan1.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableNU_KundeMasterPlan1.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableNU_KundeMasterPlan1.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.ChaufforNavnColumn)
-        End Function
-
-        Public Sub SetVagtTekstNull()
-            Me(Me.tableNU_KundeMasterPlan1.VagtTekstColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tableNU_KundeMasterPlan1.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreugerNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.KoreugerColumn)
-        End Function
-
-        Public Sub SetKoreugerNull()
-            Me(Me.tableNU_KundeMasterPlan1.KoreugerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.RekvirentNavnColumn)
-        End Function
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableNU_KundeMasterPlan1.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.MasterStartDatoColumn)
-        End Function
-
-        Public Sub SetMasterStartDatoNull()
-            Me(Me.tableNU_KundeMasterPlan1.MasterStartDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPriskodeNull() As Boolean
-            Return Me.IsNull(Me.tableNU_KundeMasterPlan1.PriskodeColumn)
-        End Function
 
     End Class
 
@@ -3431,178 +3023,6 @@ Partial Public Class dsKundeKort
             End Set
         End Property
 
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tableKundeUgePlan.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tableKundeUgePlan.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKundeUgePlan.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tableKundeUgePlan.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tableKundeUgePlan.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.StatusColumn)
-        End Function
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableKundeUgePlan.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableKundeUgePlan.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tableKundeUgePlan.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableKundeUgePlan.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tableKundeUgePlan.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableKundeUgePlan.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableKundeUgePlan.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGruppeNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.GruppeColumn)
-        End Function
-
-        Public Sub SetGruppeNull()
-            Me(Me.tableKundeUgePlan.GruppeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableKundeUgePlan.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableKundeUgePlan.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.ChaufforNavnColumn)
-        End Function
-
-        Public Sub SetVagtTekstNull()
-            Me(Me.tableKundeUgePlan.VagtTekstColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreugerNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.KoreugerColumn)
-        End Function
-
-        Public Sub SetKoreugerNull()
-            Me(Me.tableKundeUgePlan.KoreugerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.RekvirentNavnColumn)
-        End Function
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableKundeUgePlan.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.MasterStartDatoColumn)
-        End Function
-
-        Public Sub SetMasterStartDatoNull()
-            Me(Me.tableKundeUgePlan.MasterStartDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterSlutDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.MasterSlutDatoColumn)
-        End Function
-
-        Public Sub SetMasterSlutDatoNull()
-            Me(Me.tableKundeUgePlan.MasterSlutDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPriskodeNull() As Boolean
-            Return Me.IsNull(Me.tableKundeUgePlan.PriskodeColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -3844,102 +3264,6 @@ Partial Public Class dsKundeKort
             End Set
         End Property
 
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePlanlagtTransport.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tablePlanlagtTransport.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePlanlagtTransport.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tablePlanlagtTransport.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tablePlanlagtTransport.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tablePlanlagtTransport.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tablePlanlagtTransport.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tablePlanlagtTransport.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablePlanlagtTransport.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablePlanlagtTransport.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tablePlanlagtTransport.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tablePlanlagtTransport.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tablePlanlagtTransport.StatusColumn)
-        End Function
-
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePlanlagtTransport.RekvirentNavnColumn)
-        End Function
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tablePlanlagtTransport.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tablePlanlagtTransport.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tablePlanlagtTransport.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tablePlanlagtTransport.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tablePlanlagtTransport.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tablePlanlagtTransport.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePlanlagtTransport.ChaufforNavnColumn)
-        End Function
-
-        Public Sub SetVagtTekstNull()
-            Me(Me.tablePlanlagtTransport.VagtTekstColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePlanlagtTransport.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tablePlanlagtTransport.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -3976,10 +3300,6 @@ Partial Public Class dsKundeKort
                 Me(Me.tableRekvirent.RekvirentNavnColumn) = value
             End Set
         End Property
-
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tableRekvirent.RekvirentNavnColumn)
-        End Function
 
     End Class
 
@@ -4035,18 +3355,6 @@ Partial Public Class dsKundeKort
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KunderRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -4064,18 +3372,6 @@ Partial Public Class dsKundeKort
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As NU_KundePlanRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -4093,18 +3389,6 @@ Partial Public Class dsKundeKort
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As NU_KundeMasterPlan1Row
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -553,14 +553,6 @@ Partial Public Class dsKundeKortEdit
 
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property ClearPassager() As ClearPassagerDataTable
-        Get
-            Return Me.tableClearPassager
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property KundeType() As KundeTypeDataTable
         Get
             Return Me.tableKundeType
@@ -842,12 +834,6 @@ Partial Public Class dsKundeKortEdit
     '''Represents the strongly named DataTable class.
     '''</summary>
     Partial Public Class KommunerDataTable
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
 
         Public Default ReadOnly Property Item(ByVal index As Integer) As KommunerRow
             Get
@@ -922,22 +908,11 @@ Partial Public Class dsKundeKortEdit
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As ClearPassagerRow
             Get
                 Return CType(Me.Rows(index),ClearPassagerRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As ClearPassagerRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),ClearPassagerRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ClearPassagerDataTable = CType(MyBase.Clone,ClearPassagerDataTable)
@@ -1006,13 +981,6 @@ Partial Public Class dsKundeKortEdit
         Public ReadOnly Property KundeTypeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKundeType
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1104,22 +1072,11 @@ Partial Public Class dsKundeKortEdit
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As RekvirentRow
             Get
                 Return CType(Me.Rows(index),RekvirentRow)
             End Get
         End Property
-
-        Public Function FindByRekvirentID(ByVal RekvirentID As Long) As RekvirentRow
-            Return CType(Me.Rows.Find(New Object() {RekvirentID}),RekvirentRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As RekvirentDataTable = CType(MyBase.Clone,RekvirentDataTable)
@@ -1184,13 +1141,6 @@ Partial Public Class dsKundeKortEdit
         Public ReadOnly Property ByNavnColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnByNavn
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1264,13 +1214,6 @@ Partial Public Class dsKundeKortEdit
         Public ReadOnly Property OpdelingColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnOpdeling
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1507,19 +1450,6 @@ Partial Public Class dsKundeKortEdit
             End Set
         End Property
 
-        Public Property Aktiv() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableKunder.AktivColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Aktiv' in table 'Kunder' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKunder.AktivColumn) = value
-            End Set
-        End Property
-
         Public Property Bemarkning() As String
             Get
                 Try 
@@ -1650,22 +1580,6 @@ Partial Public Class dsKundeKortEdit
             End Set
         End Property
 
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tableKunder.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableKunder.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsKundePostNrNull() As Boolean
             Return Me.IsNull(Me.tableKunder.KundePostNrColumn)
         End Function
@@ -1674,48 +1588,12 @@ Partial Public Class dsKundeKortEdit
             Return Me.IsNull(Me.tableKunder.RekvirentIdentColumn)
         End Function
 
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKunder.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAktivNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.AktivColumn)
-        End Function
-
-        Public Sub SetAktivNull()
-            Me(Me.tableKunder.AktivColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.BemarkningColumn)
-        End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tableKunder.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfhAdresseNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.AfhAdresseColumn)
-        End Function
-
-        Public Function IsAflAdresseNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.AflAdresseColumn)
-        End Function
-
         Public Function IsKommuneNrNull() As Boolean
             Return Me.IsNull(Me.tableKunder.KommuneNrColumn)
         End Function
 
         Public Sub SetKommuneNrNull()
             Me(Me.tableKunder.KommuneNrColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableKunder.BagageColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function IsFodselsDagNull() As Boolean
@@ -1882,10 +1760,6 @@ Partial Public Class dsKundeKortEdit
             End Set
         End Property
 
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tableRekvirent.RekvirentNavnColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -1977,18 +1851,6 @@ Partial Public Class dsKundeKortEdit
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KunderRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -532,70 +532,6 @@ Partial Public Class dsLocking
         Me.EndInit
     End Sub
 
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property KoreTurMaster() As KoreTurMasterDataTable
-        Get
-            Return Me.tableKoreTurMaster
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property KoreTurLocked() As KoreTurLockedDataTable
-        Get
-            Return Me.tableKoreTurLocked
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property PassagerMaster() As PassagerMasterDataTable
-        Get
-            Return Me.tablePassagerMaster
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property PassagerLocked() As PassagerLockedDataTable
-        Get
-            Return Me.tablePassagerLocked
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property OpenFares() As OpenFaresDataTable
-        Get
-            Return Me.tableOpenFares
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property OpenPassengers() As OpenPassengersDataTable
-        Get
-            Return Me.tableOpenPassengers
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property recalcFare() As recalcFareDataTable
-        Get
-            Return Me.tablerecalcFare
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property recalcPassager() As recalcPassagerDataTable
-        Get
-            Return Me.tablerecalcPassager
-        End Get
-    End Property
-
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As dsLocking = CType(MyBase.Clone,dsLocking)
         cln.InitVars
@@ -1231,13 +1167,6 @@ Partial Public Class dsLocking
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KoreTurLockedRow
             Get
                 Return CType(Me.Rows(index),KoreTurLockedRow)
@@ -1474,22 +1403,11 @@ Partial Public Class dsLocking
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PassagerMasterRow
             Get
                 Return CType(Me.Rows(index),PassagerMasterRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As PassagerMasterRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),PassagerMasterRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PassagerMasterDataTable = CType(MyBase.Clone,PassagerMasterDataTable)
@@ -1712,13 +1630,6 @@ Partial Public Class dsLocking
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PassagerLockedRow
             Get
                 Return CType(Me.Rows(index),PassagerLockedRow)
@@ -1728,10 +1639,6 @@ Partial Public Class dsLocking
         Public Overloads Sub AddPassagerLockedRow(ByVal row As PassagerLockedRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As PassagerLockedRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),PassagerLockedRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PassagerLockedDataTable = CType(MyBase.Clone,PassagerLockedDataTable)
@@ -2056,22 +1963,11 @@ Partial Public Class dsLocking
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As OpenFaresRow
             Get
                 Return CType(Me.Rows(index),OpenFaresRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As OpenFaresRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),OpenFaresRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As OpenFaresDataTable = CType(MyBase.Clone,OpenFaresDataTable)
@@ -2390,22 +2286,11 @@ Partial Public Class dsLocking
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As OpenPassengersRow
             Get
                 Return CType(Me.Rows(index),OpenPassengersRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As OpenPassengersRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),OpenPassengersRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As OpenPassengersDataTable = CType(MyBase.Clone,OpenPassengersDataTable)
@@ -2584,22 +2469,11 @@ Partial Public Class dsLocking
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As recalcFareRow
             Get
                 Return CType(Me.Rows(index),recalcFareRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As recalcFareRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),recalcFareRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As recalcFareDataTable = CType(MyBase.Clone,recalcFareDataTable)
@@ -2716,22 +2590,11 @@ Partial Public Class dsLocking
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As recalcPassagerRow
             Get
                 Return CType(Me.Rows(index),recalcPassagerRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As recalcPassagerRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),recalcPassagerRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As recalcPassagerDataTable = CType(MyBase.Clone,recalcPassagerDataTable)
@@ -2805,19 +2668,6 @@ Partial Public Class dsLocking
             End Set
         End Property
 
-        Public Property chTidType() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableKoreTurMaster.chTidTypeColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chTidType' in table 'KoreTurMaster' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKoreTurMaster.chTidTypeColumn) = value
-            End Set
-        End Property
-
         Public Property BeregnetTid() As Decimal
             Get
                 Try 
@@ -2883,102 +2733,41 @@ Partial Public Class dsLocking
             End Set
         End Property
 
-        Public Property FakturaSatsBelob() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableKoreTurMaster.FakturaSatsBelobColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FakturaSatsBelob' in table 'KoreTurMaster' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKoreTurMaster.FakturaSatsBelobColumn) = value
-            End Set
-        End Property
-
         Public Function IsDatoNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.DatoColumn)
         End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableKoreTurMaster.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetNUNull()
-            Me(Me.tableKoreTurMaster.NUColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsKorselIdentNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.KorselIdentColumn)
         End Function
 
-        Public Sub SetKorselIdentNull()
-            Me(Me.tableKoreTurMaster.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterKoreTurIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurMaster.MasterKoreTurIdentColumn)
-        End Function
-
-        Public Sub SetMasterKoreTurIdentNull()
-            Me(Me.tableKoreTurMaster.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAutoTypeNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.AutoTypeColumn)
         End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableKoreTurMaster.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsAutoDatoNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.AutoDatoColumn)
         End Function
 
-        Public Sub SetAutoDatoNull()
-            Me(Me.tableKoreTurMaster.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAfgangTidNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.AfgangTidColumn)
         End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableKoreTurMaster.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsAnkomstTidNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.AnkomstTidColumn)
         End Function
 
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableKoreTurMaster.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAfgangStedNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.AfgangStedColumn)
         End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableKoreTurMaster.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsAnkomstStedNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.AnkomstStedColumn)
         End Function
 
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableKoreTurMaster.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsBemarkningNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.BemarkningColumn)
         End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tableKoreTurMaster.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsStatusNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.StatusColumn)
@@ -2988,61 +2777,29 @@ Partial Public Class dsLocking
             Return Me.IsNull(Me.tableKoreTurMaster.PrisColumn)
         End Function
 
-        Public Sub SetPrisNull()
-            Me(Me.tableKoreTurMaster.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurMaster.PrisKodeColumn)
-        End Function
-
         Public Function IsDistanceNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.DistanceColumn)
         End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableKoreTurMaster.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsRekvirentIdentNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.RekvirentIdentColumn)
         End Function
 
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKoreTurMaster.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsVognNummerNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.VognNummerColumn)
         End Function
-
-        Public Sub SetVognNummerNull()
-            Me(Me.tableKoreTurMaster.VognNummerColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsVognNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.VognColumn)
         End Function
 
-        Public Sub SetVognNull()
-            Me(Me.tableKoreTurMaster.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsChaufforNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.ChaufforColumn)
         End Function
 
-        Public Sub SetChaufforNull()
-            Me(Me.tableKoreTurMaster.ChaufforColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsVagtNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.VagtColumn)
         End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tableKoreTurMaster.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsChaufforPrisKodeNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.ChaufforPrisKodeColumn)
@@ -3060,97 +2817,49 @@ Partial Public Class dsLocking
             Return Me.IsNull(Me.tableKoreTurMaster.chDistanceColumn)
         End Function
 
-        Public Sub SetchDistanceNull()
-            Me(Me.tableKoreTurMaster.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IschPrisNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.chPrisColumn)
         End Function
-
-        Public Sub SetchPrisNull()
-            Me(Me.tableKoreTurMaster.chPrisColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IschPrisTypeNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.chPrisTypeColumn)
         End Function
 
-        Public Sub SetchPrisTypeNull()
-            Me(Me.tableKoreTurMaster.chPrisTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IschFlexNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.chFlexColumn)
         End Function
-
-        Public Sub SetchFlexNull()
-            Me(Me.tableKoreTurMaster.chFlexColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IschFlexBrugerBetalingNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.chFlexBrugerBetalingColumn)
         End Function
 
-        Public Sub SetchFlexBrugerBetalingNull()
-            Me(Me.tableKoreTurMaster.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IschStartTidNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.chStartTidColumn)
         End Function
-
-        Public Sub SetchStartTidNull()
-            Me(Me.tableKoreTurMaster.chStartTidColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IschSlutTidNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.chSlutTidColumn)
         End Function
 
-        Public Sub SetchSlutTidNull()
-            Me(Me.tableKoreTurMaster.chSlutTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsBeregnetTidNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.BeregnetTidColumn)
         End Function
-
-        Public Sub SetBeregnetTidNull()
-            Me(Me.tableKoreTurMaster.BeregnetTidColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IschAndetStartTidNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.chAndetStartTidColumn)
         End Function
 
-        Public Sub SetchAndetStartTidNull()
-            Me(Me.tableKoreTurMaster.chAndetStartTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IschAndetSlutTidNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.chAndetSlutTidColumn)
         End Function
-
-        Public Sub SetchAndetSlutTidNull()
-            Me(Me.tableKoreTurMaster.chAndetSlutTidColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IschAfregningNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.chAfregningColumn)
         End Function
 
-        Public Sub SetchAfregningNull()
-            Me(Me.tableKoreTurMaster.chAfregningColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsOmsatningNull() As Boolean
             Return Me.IsNull(Me.tableKoreTurMaster.OmsatningColumn)
         End Function
-
-        Public Sub SetOmsatningNull()
-            Me(Me.tableKoreTurMaster.OmsatningColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -3173,19 +2882,6 @@ Partial Public Class dsLocking
             End Get
             Set
                 Me(Me.tableKoreTurLocked.KoreTurIDColumn) = value
-            End Set
-        End Property
-
-        Public Property TimeStamp() As Byte()
-            Get
-                Try 
-                    Return CType(Me(Me.tableKoreTurLocked.TimeStampColumn),Byte())
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'KoreTurLocked' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKoreTurLocked.TimeStampColumn) = value
             End Set
         End Property
 
@@ -3238,19 +2934,6 @@ Partial Public Class dsLocking
             End Get
             Set
                 Me(Me.tableKoreTurLocked.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableKoreTurLocked.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'KoreTurLocked' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKoreTurLocked.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -3597,19 +3280,6 @@ Partial Public Class dsLocking
             End Set
         End Property
 
-        Public Property chTidType() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableKoreTurLocked.chTidTypeColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chTidType' in table 'KoreTurLocked' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKoreTurLocked.chTidTypeColumn) = value
-            End Set
-        End Property
-
         Public Property BeregnetTid() As Decimal
             Get
                 Try 
@@ -3688,257 +3358,109 @@ Partial Public Class dsLocking
             End Set
         End Property
 
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableKoreTurLocked.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Sub SetNUNull()
             Me(Me.tableKoreTurLocked.NUColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.KorselIdentColumn)
-        End Function
 
         Public Sub SetKorselIdentNull()
             Me(Me.tableKoreTurLocked.KorselIdentColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsMasterKoreTurIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.MasterKoreTurIdentColumn)
-        End Function
-
         Public Sub SetMasterKoreTurIdentNull()
             Me(Me.tableKoreTurLocked.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.AutoTypeColumn)
-        End Function
 
         Public Sub SetAutoTypeNull()
             Me(Me.tableKoreTurLocked.AutoTypeColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.AutoDatoColumn)
-        End Function
-
         Public Sub SetAutoDatoNull()
             Me(Me.tableKoreTurLocked.AutoDatoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.AfgangTidColumn)
-        End Function
 
         Public Sub SetAfgangTidNull()
             Me(Me.tableKoreTurLocked.AfgangTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableKoreTurLocked.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.AfgangStedColumn)
-        End Function
-
         Public Sub SetAfgangStedNull()
             Me(Me.tableKoreTurLocked.AfgangStedColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.AnkomstStedColumn)
-        End Function
 
         Public Sub SetAnkomstStedNull()
             Me(Me.tableKoreTurLocked.AnkomstStedColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.BemarkningColumn)
-        End Function
-
         Public Sub SetBemarkningNull()
             Me(Me.tableKoreTurLocked.BemarkningColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.StatusColumn)
-        End Function
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.PrisColumn)
-        End Function
 
         Public Sub SetPrisNull()
             Me(Me.tableKoreTurLocked.PrisColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.PrisKodeColumn)
-        End Function
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.DistanceColumn)
-        End Function
-
         Public Sub SetDistanceNull()
             Me(Me.tableKoreTurLocked.DistanceColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKoreTurLocked.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNummerNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.VognNummerColumn)
-        End Function
 
         Public Sub SetVognNummerNull()
             Me(Me.tableKoreTurLocked.VognNummerColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.VognColumn)
-        End Function
-
         Public Sub SetVognNull()
             Me(Me.tableKoreTurLocked.VognColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.ChaufforColumn)
-        End Function
 
         Public Sub SetChaufforNull()
             Me(Me.tableKoreTurLocked.ChaufforColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.VagtColumn)
-        End Function
-
         Public Sub SetVagtNull()
             Me(Me.tableKoreTurLocked.VagtColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsChaufforPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.ChaufforPrisKodeColumn)
-        End Function
-
-        Public Function IsChaufforSatsNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.ChaufforSatsColumn)
-        End Function
-
-        Public Function IsChaufforFastPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.ChaufforFastPrisColumn)
-        End Function
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.chDistanceColumn)
-        End Function
 
         Public Sub SetchDistanceNull()
             Me(Me.tableKoreTurLocked.chDistanceColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IschPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.chPrisColumn)
-        End Function
-
         Public Sub SetchPrisNull()
             Me(Me.tableKoreTurLocked.chPrisColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IschPrisTypeNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.chPrisTypeColumn)
-        End Function
 
         Public Sub SetchPrisTypeNull()
             Me(Me.tableKoreTurLocked.chPrisTypeColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IschFlexNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.chFlexColumn)
-        End Function
-
         Public Sub SetchFlexNull()
             Me(Me.tableKoreTurLocked.chFlexColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IschFlexBrugerBetalingNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.chFlexBrugerBetalingColumn)
-        End Function
 
         Public Sub SetchFlexBrugerBetalingNull()
             Me(Me.tableKoreTurLocked.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IschStartTidNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.chStartTidColumn)
-        End Function
-
         Public Sub SetchStartTidNull()
             Me(Me.tableKoreTurLocked.chStartTidColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IschSlutTidNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.chSlutTidColumn)
-        End Function
 
         Public Sub SetchSlutTidNull()
             Me(Me.tableKoreTurLocked.chSlutTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsBeregnetTidNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.BeregnetTidColumn)
-        End Function
-
         Public Sub SetBeregnetTidNull()
             Me(Me.tableKoreTurLocked.BeregnetTidColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IschAndetStartTidNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.chAndetStartTidColumn)
-        End Function
 
         Public Sub SetchAndetStartTidNull()
             Me(Me.tableKoreTurLocked.chAndetStartTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IschAndetSlutTidNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.chAndetSlutTidColumn)
-        End Function
-
         Public Sub SetchAndetSlutTidNull()
             Me(Me.tableKoreTurLocked.chAndetSlutTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IschAfregningNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.chAfregningColumn)
-        End Function
-
         Public Sub SetchAfregningNull()
             Me(Me.tableKoreTurLocked.chAfregningColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsOmsatningNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTurLocked.OmsatningColumn)
-        End Function
 
         Public Sub SetOmsatningNull()
             Me(Me.tableKoreTurLocked.OmsatningColumn) = Global.System.Convert.DBNull
@@ -3965,19 +3487,6 @@ Partial Public Class dsLocking
             End Get
             Set
                 Me(Me.tablePassagerMaster.PassagerIDColumn) = value
-            End Set
-        End Property
-
-        Public Property TimeStamp() As Byte()
-            Get
-                Try 
-                    Return CType(Me(Me.tablePassagerMaster.TimeStampColumn),Byte())
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'PassagerMaster' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePassagerMaster.TimeStampColumn) = value
             End Set
         End Property
 
@@ -4065,19 +3574,6 @@ Partial Public Class dsLocking
             End Get
             Set
                 Me(Me.tablePassagerMaster.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tablePassagerMaster.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'PassagerMaster' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePassagerMaster.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -4293,89 +3789,41 @@ Partial Public Class dsLocking
             Return Me.IsNull(Me.tablePassagerMaster.KorselIdentColumn)
         End Function
 
-        Public Sub SetKorselIdentNull()
-            Me(Me.tablePassagerMaster.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerMaster.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tablePassagerMaster.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsMasterStartDatoNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.MasterStartDatoColumn)
         End Function
-
-        Public Sub SetMasterStartDatoNull()
-            Me(Me.tablePassagerMaster.MasterStartDatoColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsMasterSlutDatoNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.MasterSlutDatoColumn)
         End Function
 
-        Public Sub SetMasterSlutDatoNull()
-            Me(Me.tablePassagerMaster.MasterSlutDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDatoNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.DatoColumn)
         End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tablePassagerMaster.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsAutoTypeNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.AutoTypeColumn)
         End Function
 
-        Public Sub SetAutoTypeNull()
-            Me(Me.tablePassagerMaster.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAutoDatoNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.AutoDatoColumn)
         End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tablePassagerMaster.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsKoreUgerNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.KoreUgerColumn)
         End Function
 
-        Public Sub SetKoreUgerNull()
-            Me(Me.tablePassagerMaster.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsRekvirentIdentNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.RekvirentIdentColumn)
         End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tablePassagerMaster.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsKundeIdentNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.KundeIdentColumn)
         End Function
 
-        Public Sub SetKundeIdentNull()
-            Me(Me.tablePassagerMaster.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAntalPassagererNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.AntalPassagererColumn)
         End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tablePassagerMaster.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsStatusNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.StatusColumn)
@@ -4385,89 +3833,45 @@ Partial Public Class dsLocking
             Return Me.IsNull(Me.tablePassagerMaster.AfgangTidColumn)
         End Function
 
-        Public Sub SetAfgangTidNull()
-            Me(Me.tablePassagerMaster.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAnkomstTidNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.AnkomstTidColumn)
         End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tablePassagerMaster.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsAfgangstedNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.AfgangstedColumn)
         End Function
 
-        Public Sub SetAfgangstedNull()
-            Me(Me.tablePassagerMaster.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAnkomstStedNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.AnkomstStedColumn)
         End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablePassagerMaster.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsBemærkningNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.BemærkningColumn)
         End Function
 
-        Public Sub SetBemærkningNull()
-            Me(Me.tablePassagerMaster.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDistanceNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.DistanceColumn)
         End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tablePassagerMaster.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsPrisNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.PrisColumn)
         End Function
 
-        Public Sub SetPrisNull()
-            Me(Me.tablePassagerMaster.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsGruppeNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.GruppeColumn)
         End Function
-
-        Public Sub SetGruppeNull()
-            Me(Me.tablePassagerMaster.GruppeColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsBagageNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.BagageColumn)
         End Function
 
-        Public Sub SetBagageNull()
-            Me(Me.tablePassagerMaster.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsKundeNummerNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.KundeNummerColumn)
         End Function
 
-        Public Sub SetKundeNummerNull()
-            Me(Me.tablePassagerMaster.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsKundeNavnNull() As Boolean
             Return Me.IsNull(Me.tablePassagerMaster.KundeNavnColumn)
         End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tablePassagerMaster.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -4490,19 +3894,6 @@ Partial Public Class dsLocking
             End Get
             Set
                 Me(Me.tablePassagerLocked.PassagerIDColumn) = value
-            End Set
-        End Property
-
-        Public Property TimeStamp() As Byte()
-            Get
-                Try 
-                    Return CType(Me(Me.tablePassagerLocked.TimeStampColumn),Byte())
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'PassagerLocked' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePassagerLocked.TimeStampColumn) = value
             End Set
         End Property
 
@@ -4590,19 +3981,6 @@ Partial Public Class dsLocking
             End Get
             Set
                 Me(Me.tablePassagerLocked.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tablePassagerLocked.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'PassagerLocked' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePassagerLocked.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -4814,181 +4192,77 @@ Partial Public Class dsLocking
             End Set
         End Property
 
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.KorselIdentColumn)
-        End Function
-
         Public Sub SetKorselIdentNull()
             Me(Me.tablePassagerLocked.KorselIdentColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tablePassagerLocked.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.MasterStartDatoColumn)
-        End Function
 
         Public Sub SetMasterStartDatoNull()
             Me(Me.tablePassagerLocked.MasterStartDatoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsMasterSlutDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.MasterSlutDatoColumn)
-        End Function
-
         Public Sub SetMasterSlutDatoNull()
             Me(Me.tablePassagerLocked.MasterSlutDatoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tablePassagerLocked.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.AutoTypeColumn)
-        End Function
 
         Public Sub SetAutoTypeNull()
             Me(Me.tablePassagerLocked.AutoTypeColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.AutoDatoColumn)
-        End Function
-
         Public Sub SetAutoDatoNull()
             Me(Me.tablePassagerLocked.AutoDatoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.KoreUgerColumn)
-        End Function
 
         Public Sub SetKoreUgerNull()
             Me(Me.tablePassagerLocked.KoreUgerColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.RekvirentIdentColumn)
-        End Function
-
         Public Sub SetRekvirentIdentNull()
             Me(Me.tablePassagerLocked.RekvirentIdentColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.KundeIdentColumn)
-        End Function
 
         Public Sub SetKundeIdentNull()
             Me(Me.tablePassagerLocked.KundeIdentColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.AntalPassagererColumn)
-        End Function
-
         Public Sub SetAntalPassagererNull()
             Me(Me.tablePassagerLocked.AntalPassagererColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.StatusColumn)
-        End Function
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.AfgangTidColumn)
-        End Function
 
         Public Sub SetAfgangTidNull()
             Me(Me.tablePassagerLocked.AfgangTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tablePassagerLocked.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.AfgangstedColumn)
-        End Function
-
         Public Sub SetAfgangstedNull()
             Me(Me.tablePassagerLocked.AfgangstedColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.AnkomstStedColumn)
-        End Function
 
         Public Sub SetAnkomstStedNull()
             Me(Me.tablePassagerLocked.AnkomstStedColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.BemærkningColumn)
-        End Function
-
         Public Sub SetBemærkningNull()
             Me(Me.tablePassagerLocked.BemærkningColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.DistanceColumn)
-        End Function
 
         Public Sub SetDistanceNull()
             Me(Me.tablePassagerLocked.DistanceColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.PrisColumn)
-        End Function
-
         Public Sub SetPrisNull()
             Me(Me.tablePassagerLocked.PrisColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsGruppeNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.GruppeColumn)
-        End Function
 
         Public Sub SetGruppeNull()
             Me(Me.tablePassagerLocked.GruppeColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.BagageColumn)
-        End Function
-
         Public Sub SetBagageNull()
             Me(Me.tablePassagerLocked.BagageColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.KundeNummerColumn)
-        End Function
-
         Public Sub SetKundeNummerNull()
             Me(Me.tablePassagerLocked.KundeNummerColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerLocked.KundeNavnColumn)
-        End Function
 
         Public Sub SetKundeNavnNull()
             Me(Me.tablePassagerLocked.KundeNavnColumn) = Global.System.Convert.DBNull
@@ -5122,19 +4396,6 @@ Partial Public Class dsLocking
             End Set
         End Property
 
-        Public Property MasterKoreTurIdent() As Long
-            Get
-                Try 
-                    Return CType(Me(Me.tableOpenFares.MasterKoreTurIdentColumn),Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterKoreTurIdent' in table 'OpenFares' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableOpenFares.MasterKoreTurIdentColumn) = value
-            End Set
-        End Property
-
         Public Property AutoType() As Integer
             Get
                 Try 
@@ -5145,19 +4406,6 @@ Partial Public Class dsLocking
             End Get
             Set
                 Me(Me.tableOpenFares.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableOpenFares.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'OpenFares' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableOpenFares.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -5226,15 +4474,6 @@ Partial Public Class dsLocking
             End Set
         End Property
 
-        Public Property ManualChanged() As Boolean
-            Get
-                Return CType(Me(Me.tableOpenFares.ManualChangedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableOpenFares.ManualChangedColumn) = value
-            End Set
-        End Property
-
         Public Property VognNummer() As String
             Get
                 Try 
@@ -5295,154 +4534,6 @@ Partial Public Class dsLocking
                 Me(Me.tableOpenFares.SamkorselKodeColumn) = value
             End Set
         End Property
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableOpenFares.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableOpenFares.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableOpenFares.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableOpenFares.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.BemarkningColumn)
-        End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tableOpenFares.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableOpenFares.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.VagtColumn)
-        End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tableOpenFares.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tableOpenFares.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterKoreTurIdentNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.MasterKoreTurIdentColumn)
-        End Function
-
-        Public Sub SetMasterKoreTurIdentNull()
-            Me(Me.tableOpenFares.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableOpenFares.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tableOpenFares.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.StatusColumn)
-        End Function
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableOpenFares.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.PrisKodeColumn)
-        End Function
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableOpenFares.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableOpenFares.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNummerNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.VognNummerColumn)
-        End Function
-
-        Public Sub SetVognNummerNull()
-            Me(Me.tableOpenFares.VognNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableOpenFares.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.ChaufforColumn)
-        End Function
-
-        Public Sub SetChaufforNull()
-            Me(Me.tableOpenFares.ChaufforColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSamkorselKodeNull() As Boolean
-            Return Me.IsNull(Me.tableOpenFares.SamkorselKodeColumn)
-        End Function
 
     End Class
 
@@ -5526,19 +4617,6 @@ Partial Public Class dsLocking
             End Get
             Set
                 Me(Me.tableOpenPassengers.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableOpenPassengers.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'OpenPassengers' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableOpenPassengers.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -5763,174 +4841,6 @@ Partial Public Class dsLocking
             End Set
         End Property
 
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tableOpenPassengers.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tableOpenPassengers.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableOpenPassengers.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableOpenPassengers.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tableOpenPassengers.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tableOpenPassengers.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableOpenPassengers.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tableOpenPassengers.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tableOpenPassengers.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableOpenPassengers.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableOpenPassengers.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tableOpenPassengers.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableOpenPassengers.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tableOpenPassengers.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableOpenPassengers.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableOpenPassengers.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGruppeNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.GruppeColumn)
-        End Function
-
-        Public Sub SetGruppeNull()
-            Me(Me.tableOpenPassengers.GruppeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableOpenPassengers.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tableOpenPassengers.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableOpenPassengers.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.StatusColumn)
-        End Function
-
-        Public Function IsSamkorselKodeNull() As Boolean
-            Return Me.IsNull(Me.tableOpenPassengers.SamkorselKodeColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -6028,14 +4938,6 @@ Partial Public Class dsLocking
             Me(Me.tablerecalcFare.AfgangTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tablerecalcFare.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tablerecalcFare.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAnkomstTidNull() As Boolean
             Return Me.IsNull(Me.tablerecalcFare.AnkomstTidColumn)
         End Function
@@ -6043,18 +4945,6 @@ Partial Public Class dsLocking
         Public Sub SetAnkomstTidNull()
             Me(Me.tablerecalcFare.AnkomstTidColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablerecalcFare.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablerecalcFare.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tablerecalcFare.StatusColumn)
-        End Function
 
     End Class
 
@@ -6145,42 +5035,6 @@ Partial Public Class dsLocking
             End Set
         End Property
 
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tablerecalcPassager.StatusColumn)
-        End Function
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tablerecalcPassager.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tablerecalcPassager.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tablerecalcPassager.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tablerecalcPassager.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tablerecalcPassager.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tablerecalcPassager.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablerecalcPassager.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablerecalcPassager.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -6198,18 +5052,6 @@ Partial Public Class dsLocking
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KoreTurMasterRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -6227,18 +5069,6 @@ Partial Public Class dsLocking
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KoreTurLockedRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -6256,18 +5086,6 @@ Partial Public Class dsLocking
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As PassagerLockedRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

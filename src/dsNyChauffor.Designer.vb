@@ -251,13 +251,6 @@ Partial Public Class dsNyChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforRow
             Get
                 Return CType(Me.Rows(index),ChaufforRow)
@@ -275,18 +268,6 @@ Partial Public Class dsNyChauffor
         Public Overloads Sub AddChaufforRow(ByVal row As ChaufforRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddChaufforRow(ByVal ChaufforNavn As String, ByVal Priskode As Integer, ByVal KmSatsType As Integer, ByVal Provision As Integer, ByVal KorselTimeSatsType As Integer, ByVal VarkstedTimeSatsType As Integer, ByVal AndetTimeSatsType As Integer, ByVal KmProvision As Boolean, ByVal FastKilometerAfregning As Boolean, ByVal FastKilometerSats As Integer, ByVal FastTimeAfregning As Boolean, ByVal FastTimeSats As Integer, ByVal RekvirentAfregning As Boolean, ByVal Aktiv As Boolean, ByVal Aflonning As Integer) As ChaufforRow
-            Dim rowChaufforRow As ChaufforRow = CType(Me.NewRow,ChaufforRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, ChaufforNavn, Priskode, KmSatsType, Provision, KorselTimeSatsType, VarkstedTimeSatsType, AndetTimeSatsType, KmProvision, FastKilometerAfregning, FastKilometerSats, FastTimeAfregning, FastTimeSats, RekvirentAfregning, Aktiv, Aflonning}
-            rowChaufforRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowChaufforRow)
-            Return rowChaufforRow
-        End Function
-
-        Public Function FindByChaufforID(ByVal ChaufforID As Integer) As ChaufforRow
-            Return CType(Me.Rows.Find(New Object() {ChaufforID}),ChaufforRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ChaufforDataTable = CType(MyBase.Clone,ChaufforDataTable)
@@ -372,10 +353,6 @@ Partial Public Class dsNyChauffor
             Return GetType(ChaufforRow)
         End Function
 
-        Public Sub RemoveChaufforRow(ByVal row As ChaufforRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     '''<summary>
@@ -408,22 +385,11 @@ Partial Public Class dsNyChauffor
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As DeaktChaufforRow
             Get
                 Return CType(Me.Rows(index),DeaktChaufforRow)
             End Get
         End Property
-
-        Public Function FindByChaufforID(ByVal ChaufforID As Integer) As DeaktChaufforRow
-            Return CType(Me.Rows.Find(New Object() {ChaufforID}),DeaktChaufforRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DeaktChaufforDataTable = CType(MyBase.Clone,DeaktChaufforDataTable)
@@ -678,26 +644,6 @@ Partial Public Class dsNyChauffor
             End Set
         End Property
 
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.ChaufforNavnColumn)
-        End Function
-
-        Public Function IsPriskodeNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.PriskodeColumn)
-        End Function
-
-        Public Function IsFastTimeSatsNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.FastTimeSatsColumn)
-        End Function
-
-        Public Function IsAktivNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.AktivColumn)
-        End Function
-
-        Public Sub SetAktivNull()
-            Me(Me.tableChauffor.AktivColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -735,10 +681,6 @@ Partial Public Class dsNyChauffor
             End Set
         End Property
 
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tableDeaktChauffor.ChaufforNavnColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -756,18 +698,6 @@ Partial Public Class dsNyChauffor
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As ChaufforRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

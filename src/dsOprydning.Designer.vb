@@ -134,13 +134,6 @@ Partial Public Class dsOprydning
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As RekvirentRow
             Get
                 Return CType(Me.Rows(index),RekvirentRow)
@@ -230,13 +223,6 @@ Partial Public Class dsOprydning
         Public ReadOnly Property RekvirentIdentColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnRekvirentIdent
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -388,13 +374,6 @@ Partial Public Class dsOprydning
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KunderRow
             Get
                 Return CType(Me.Rows(index),KunderRow)
@@ -408,14 +387,6 @@ Partial Public Class dsOprydning
         Public Event KunderRowDeleting As KunderRowChangeEventHandler
 
         Public Event KunderRowDeleted As KunderRowChangeEventHandler
-
-        Public Overloads Sub AddKunderRow(ByVal row As KunderRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Function FindByKundeID(ByVal KundeID As Long) As KunderRow
-            Return CType(Me.Rows.Find(New Object() {KundeID}),KunderRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KunderDataTable = CType(MyBase.Clone,KunderDataTable)
@@ -469,10 +440,6 @@ Partial Public Class dsOprydning
             Me.columnDagsplan.ReadOnly = true
         End Sub
 
-        Public Function NewKunderRow() As KunderRow
-            Return CType(Me.NewRow,KunderRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KunderRow(builder)
         End Function
@@ -480,10 +447,6 @@ Partial Public Class dsOprydning
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(KunderRow)
         End Function
-
-        Public Sub RemoveKunderRow(ByVal row As KunderRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -534,18 +497,6 @@ Partial Public Class dsOprydning
                 Me(Me.tableRekvirent.SatsTypeColumn) = value
             End Set
         End Property
-
-        Public Function IsPriskodeNull() As Boolean
-            Return Me.IsNull(Me.tableRekvirent.PriskodeColumn)
-        End Function
-
-        Public Function IsSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableRekvirent.SatsTypeColumn)
-        End Function
-
-        Public Sub SetSatsTypeNull()
-            Me(Me.tableRekvirent.SatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -622,26 +573,6 @@ Partial Public Class dsOprydning
                 Me(Me.table_PrisKode_1.RekvirentIdentColumn) = value
             End Set
         End Property
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.table_PrisKode_1.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.table_PrisKode_1.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.table_PrisKode_1.PrisKodeColumn)
-        End Function
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.table_PrisKode_1.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.table_PrisKode_1.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -732,38 +663,6 @@ Partial Public Class dsOprydning
             End Set
         End Property
 
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tableKunder.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableKunder.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundePostNrNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.KundePostNrColumn)
-        End Function
-
-        Public Function IsStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.StartDatoColumn)
-        End Function
-
-        Public Function IsSlutDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKunder.SlutDatoColumn)
-        End Function
-
-        Public Sub SetSlutDatoNull()
-            Me(Me.tableKunder.SlutDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -781,18 +680,6 @@ Partial Public Class dsOprydning
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KunderRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -193,13 +193,6 @@ Partial Public Class dsOverenskomst
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As OverenskomstRow
             Get
                 Return CType(Me.Rows(index),OverenskomstRow)
@@ -430,22 +423,6 @@ Partial Public Class dsOverenskomst
                 Me(Me.tableOverenskomst.BonusReduktionColumn) = value
             End Set
         End Property
-
-        Public Function IsStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tableOverenskomst.StartDatoColumn)
-        End Function
-
-        Public Function IsSlutDatoNull() As Boolean
-            Return Me.IsNull(Me.tableOverenskomst.SlutDatoColumn)
-        End Function
-
-        Public Sub SetSlutDatoNull()
-            Me(Me.tableOverenskomst.SlutDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Sub SetBonusProvisionNull()
-            Me(Me.tableOverenskomst.BonusProvisionColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 

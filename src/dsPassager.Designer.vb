@@ -564,14 +564,6 @@ Partial Public Class dsPassager
 
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property PassagerRead() As PassagerReadDataTable
-        Get
-            Return Me.tablePassagerRead
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property PassagerEdit() As PassagerEditDataTable
         Get
             Return Me.tablePassagerEdit
@@ -779,13 +771,6 @@ Partial Public Class dsPassager
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
     End Class
 
     '''<summary>
@@ -870,13 +855,6 @@ Partial Public Class dsPassager
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PassagerEditRow
             Get
                 Return CType(Me.Rows(index),PassagerEditRow)
@@ -886,10 +864,6 @@ Partial Public Class dsPassager
         Public Overloads Sub AddPassagerEditRow(ByVal row As PassagerEditRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As PassagerEditRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),PassagerEditRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PassagerEditDataTable = CType(MyBase.Clone,PassagerEditDataTable)
@@ -1281,19 +1255,6 @@ Partial Public Class dsPassager
             End Set
         End Property
 
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tablePassagerRead.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'PassagerRead' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePassagerRead.AutoDatoColumn) = value
-            End Set
-        End Property
-
         Public Property Dato() As Date
             Get
                 Try 
@@ -1319,170 +1280,6 @@ Partial Public Class dsPassager
                 Me(Me.tablePassagerRead.KoreUgerColumn) = value
             End Set
         End Property
-
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tablePassagerRead.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tablePassagerRead.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tablePassagerRead.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tablePassagerRead.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tablePassagerRead.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.StatusColumn)
-        End Function
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tablePassagerRead.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tablePassagerRead.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tablePassagerRead.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablePassagerRead.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tablePassagerRead.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tablePassagerRead.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tablePassagerRead.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGruppeNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.GruppeColumn)
-        End Function
-
-        Public Sub SetGruppeNull()
-            Me(Me.tablePassagerRead.GruppeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tablePassagerRead.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tablePassagerRead.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tablePassagerRead.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tablePassagerRead.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tablePassagerRead.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tablePassagerRead.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerRead.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tablePassagerRead.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1738,19 +1535,6 @@ Partial Public Class dsPassager
             End Set
         End Property
 
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tablePassagerEdit.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'PassagerEdit' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePassagerEdit.AutoDatoColumn) = value
-            End Set
-        End Property
-
         Public Property Dato() As Date
             Get
                 Try 
@@ -1803,19 +1587,6 @@ Partial Public Class dsPassager
             End Set
         End Property
 
-        Public Property TimeStamp() As Byte()
-            Get
-                Try 
-                    Return CType(Me(Me.tablePassagerEdit.TimeStampColumn),Byte())
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'PassagerEdit' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePassagerEdit.TimeStampColumn) = value
-            End Set
-        End Property
-
         Public Property MasterSlutDato() As Date
             Get
                 Try 
@@ -1829,18 +1600,6 @@ Partial Public Class dsPassager
             End Set
         End Property
 
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tablePassagerEdit.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.MasterPassagerIdentColumn)
-        End Function
-
         Public Sub SetMasterPassagerIdentNull()
             Me(Me.tablePassagerEdit.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
         End Sub
@@ -1852,18 +1611,6 @@ Partial Public Class dsPassager
         Public Sub SetRekvirentIdentNull()
             Me(Me.tablePassagerEdit.RekvirentIdentColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tablePassagerEdit.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.AntalPassagererColumn)
-        End Function
 
         Public Sub SetAntalPassagererNull()
             Me(Me.tablePassagerEdit.AntalPassagererColumn) = Global.System.Convert.DBNull
@@ -1880,10 +1627,6 @@ Partial Public Class dsPassager
         Public Function IsAnkomstTidNull() As Boolean
             Return Me.IsNull(Me.tablePassagerEdit.AnkomstTidColumn)
         End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tablePassagerEdit.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsAfgangstedNull() As Boolean
             Return Me.IsNull(Me.tablePassagerEdit.AfgangstedColumn)
@@ -1909,30 +1652,6 @@ Partial Public Class dsPassager
             Me(Me.tablePassagerEdit.BemærkningColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tablePassagerEdit.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tablePassagerEdit.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGruppeNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.GruppeColumn)
-        End Function
-
-        Public Sub SetGruppeNull()
-            Me(Me.tablePassagerEdit.GruppeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsBagageNull() As Boolean
             Return Me.IsNull(Me.tablePassagerEdit.BagageColumn)
         End Function
@@ -1941,69 +1660,17 @@ Partial Public Class dsPassager
             Me(Me.tablePassagerEdit.BagageColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tablePassagerEdit.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.KundeNavnColumn)
-        End Function
-
         Public Sub SetKundeNavnNull()
             Me(Me.tablePassagerEdit.KundeNavnColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tablePassagerEdit.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.AutoDatoColumn)
-        End Function
 
         Public Sub SetAutoDatoNull()
             Me(Me.tablePassagerEdit.AutoDatoColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tablePassagerEdit.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tablePassagerEdit.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.StatusColumn)
-        End Function
-
-        Public Function IsMasterStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.MasterStartDatoColumn)
-        End Function
-
         Public Sub SetMasterStartDatoNull()
             Me(Me.tablePassagerEdit.MasterStartDatoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsMasterSlutDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerEdit.MasterSlutDatoColumn)
-        End Function
 
         Public Sub SetMasterSlutDatoNull()
             Me(Me.tablePassagerEdit.MasterSlutDatoColumn) = Global.System.Convert.DBNull
@@ -2026,18 +1693,6 @@ Partial Public Class dsPassager
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As PassagerReadRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

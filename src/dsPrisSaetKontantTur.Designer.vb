@@ -60,10 +60,6 @@ Partial Public Class dsPrisSaetKontantTur
         MyBase.Tables.Add(Me.tableKorePlan)
     End Sub
 
-    Private Function ShouldSerializeKorePlan() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -189,13 +185,6 @@ Partial Public Class dsPrisSaetKontantTur
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KorePlanRow
             Get
                 Return CType(Me.Rows(index),KorePlanRow)
@@ -209,14 +198,6 @@ Partial Public Class dsPrisSaetKontantTur
         Public Event KorePlanRowDeleting As KorePlanRowChangeEventHandler
 
         Public Event KorePlanRowDeleted As KorePlanRowChangeEventHandler
-
-        Public Overloads Sub AddKorePlanRow(ByVal row As KorePlanRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As KorePlanRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),KorePlanRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KorePlanDataTable = CType(MyBase.Clone,KorePlanDataTable)
@@ -275,10 +256,6 @@ Partial Public Class dsPrisSaetKontantTur
             Me.columnAnkomstSted.MaxLength = 50
         End Sub
 
-        Public Function NewKorePlanRow() As KorePlanRow
-            Return CType(Me.NewRow,KorePlanRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KorePlanRow(builder)
         End Function
@@ -286,10 +263,6 @@ Partial Public Class dsPrisSaetKontantTur
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(KorePlanRow)
         End Function
-
-        Public Sub RemoveKorePlanRow(ByVal row As KorePlanRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -419,86 +392,13 @@ Partial Public Class dsPrisSaetKontantTur
             End Set
         End Property
 
-        Public Property MasterKoreTurIdent() As Long
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.MasterKoreTurIdentColumn),Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterKoreTurIdent' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.MasterKoreTurIdentColumn) = value
-            End Set
-        End Property
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableKorePlan.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableKorePlan.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsRekvirentIdentNull() As Boolean
             Return Me.IsNull(Me.tableKorePlan.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKorePlan.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableKorePlan.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableKorePlan.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableKorePlan.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableKorePlan.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.PrisKodeColumn)
         End Function
 
         Public Function IsMasterKoreTurIdentNull() As Boolean
             Return Me.IsNull(Me.tableKorePlan.MasterKoreTurIdentColumn)
         End Function
-
-        Public Sub SetMasterKoreTurIdentNull()
-            Me(Me.tableKorePlan.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -517,18 +417,6 @@ Partial Public Class dsPrisSaetKontantTur
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KorePlanRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -343,13 +343,6 @@ Partial Public Class dsPrisSaetTur
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KoreTurRow
             Get
                 Return CType(Me.Rows(index),KoreTurRow)
@@ -363,14 +356,6 @@ Partial Public Class dsPrisSaetTur
         Public Event KoreTurRowDeleting As KoreTurRowChangeEventHandler
 
         Public Event KoreTurRowDeleted As KoreTurRowChangeEventHandler
-
-        Public Overloads Sub AddKoreTurRow(ByVal row As KoreTurRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As KoreTurRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),KoreTurRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KoreTurDataTable = CType(MyBase.Clone,KoreTurDataTable)
@@ -453,10 +438,6 @@ Partial Public Class dsPrisSaetTur
             Me.columnAnkomstSted.MaxLength = 50
         End Sub
 
-        Public Function NewKoreTurRow() As KoreTurRow
-            Return CType(Me.NewRow,KoreTurRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KoreTurRow(builder)
         End Function
@@ -464,10 +445,6 @@ Partial Public Class dsPrisSaetTur
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(KoreTurRow)
         End Function
-
-        Public Sub RemoveKoreTurRow(ByVal row As KoreTurRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -498,13 +475,6 @@ Partial Public Class dsPrisSaetTur
         Public ReadOnly Property chPrisTypeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnchPrisType
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -588,13 +558,6 @@ Partial Public Class dsPrisSaetTur
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As SatserRow
             Get
                 Return CType(Me.Rows(index),SatserRow)
@@ -604,10 +567,6 @@ Partial Public Class dsPrisSaetTur
         Public Overloads Sub AddSatserRow(ByVal row As SatserRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function FindBySatsTypeID(ByVal SatsTypeID As Integer) As SatserRow
-            Return CType(Me.Rows.Find(New Object() {SatsTypeID}),SatserRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As SatserDataTable = CType(MyBase.Clone,SatserDataTable)
@@ -679,13 +638,6 @@ Partial Public Class dsPrisSaetTur
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As VogneRow
             Get
                 Return CType(Me.Rows(index),VogneRow)
@@ -695,10 +647,6 @@ Partial Public Class dsPrisSaetTur
         Public Overloads Sub AddVogneRow(ByVal row As VogneRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function FindByVognID(ByVal VognID As Integer) As VogneRow
-            Return CType(Me.Rows.Find(New Object() {VognID}),VogneRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VogneDataTable = CType(MyBase.Clone,VogneDataTable)
@@ -786,13 +734,6 @@ Partial Public Class dsPrisSaetTur
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As ChaufforRow
             Get
                 Return CType(Me.Rows(index),ChaufforRow)
@@ -810,18 +751,6 @@ Partial Public Class dsPrisSaetTur
         Public Overloads Sub AddChaufforRow(ByVal row As ChaufforRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Overloads Function AddChaufforRow(ByVal ChaufforID As Integer, ByVal ChaufforNavn As String) As ChaufforRow
-            Dim rowChaufforRow As ChaufforRow = CType(Me.NewRow,ChaufforRow)
-            Dim columnValuesArray() As Object = New Object() {ChaufforID, ChaufforNavn}
-            rowChaufforRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowChaufforRow)
-            Return rowChaufforRow
-        End Function
-
-        Public Function FindByChaufforID(ByVal ChaufforID As Integer) As ChaufforRow
-            Return CType(Me.Rows.Find(New Object() {ChaufforID}),ChaufforRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ChaufforDataTable = CType(MyBase.Clone,ChaufforDataTable)
@@ -861,10 +790,6 @@ Partial Public Class dsPrisSaetTur
             Return GetType(ChaufforRow)
         End Function
 
-        Public Sub RemoveChaufforRow(ByVal row As ChaufforRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     '''<summary>
@@ -897,22 +822,11 @@ Partial Public Class dsPrisSaetTur
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PrisKodeRow
             Get
                 Return CType(Me.Rows(index),PrisKodeRow)
             End Get
         End Property
-
-        Public Overloads Sub AddPrisKodeRow(ByVal row As PrisKodeRow)
-            Me.Rows.Add(row)
-        End Sub
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PrisKodeDataTable = CType(MyBase.Clone,PrisKodeDataTable)
@@ -939,10 +853,6 @@ Partial Public Class dsPrisSaetTur
             Me.columnPrisKodeID.Unique = true
             Me.columnPrisKode.MaxLength = 50
         End Sub
-
-        Public Function NewPrisKodeRow() As PrisKodeRow
-            Return CType(Me.NewRow,PrisKodeRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New PrisKodeRow(builder)
@@ -1000,22 +910,11 @@ Partial Public Class dsPrisSaetTur
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As RekvirentRow
             Get
                 Return CType(Me.Rows(index),RekvirentRow)
             End Get
         End Property
-
-        Public Function FindByRekvirentID(ByVal RekvirentID As Long) As RekvirentRow
-            Return CType(Me.Rows.Find(New Object() {RekvirentID}),RekvirentRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As RekvirentDataTable = CType(MyBase.Clone,RekvirentDataTable)
@@ -1300,121 +1199,17 @@ Partial Public Class dsPrisSaetTur
             Return Me.IsNull(Me.tableKoreTur.AfgangTidColumn)
         End Function
 
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableKoreTur.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAnkomstTidNull() As Boolean
             Return Me.IsNull(Me.tableKoreTur.AnkomstTidColumn)
         End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableKoreTur.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsAfgangStedNull() As Boolean
             Return Me.IsNull(Me.tableKoreTur.AfgangStedColumn)
         End Function
 
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableKoreTur.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAnkomstStedNull() As Boolean
             Return Me.IsNull(Me.tableKoreTur.AnkomstStedColumn)
         End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableKoreTur.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableKoreTur.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableKoreTur.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.StatusColumn)
-        End Function
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKoreTur.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.PrisKodeColumn)
-        End Function
-
-        Public Function IsBeregnetTidNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.BeregnetTidColumn)
-        End Function
-
-        Public Sub SetBeregnetTidNull()
-            Me(Me.tableKoreTur.BeregnetTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexBrugerBetalingNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.chFlexBrugerBetalingColumn)
-        End Function
-
-        Public Sub SetchFlexBrugerBetalingNull()
-            Me(Me.tableKoreTur.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.chFlexColumn)
-        End Function
-
-        Public Sub SetchFlexNull()
-            Me(Me.tableKoreTur.chFlexColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.chDistanceColumn)
-        End Function
-
-        Public Sub SetchDistanceNull()
-            Me(Me.tableKoreTur.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.chPrisColumn)
-        End Function
-
-        Public Sub SetchPrisNull()
-            Me(Me.tableKoreTur.chPrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisTypeNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.chPrisTypeColumn)
-        End Function
-
-        Public Sub SetchPrisTypeNull()
-            Me(Me.tableKoreTur.chPrisTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tableKoreTur.ChaufforColumn)
-        End Function
-
-        Public Sub SetChaufforNull()
-            Me(Me.tableKoreTur.ChaufforColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1453,14 +1248,6 @@ Partial Public Class dsPrisSaetTur
             End Set
         End Property
 
-        Public Function IschPrisTypeNull() As Boolean
-            Return Me.IsNull(Me.tablePrisType.chPrisTypeColumn)
-        End Function
-
-        Public Sub SetchPrisTypeNull()
-            Me(Me.tablePrisType.chPrisTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -1497,14 +1284,6 @@ Partial Public Class dsPrisSaetTur
                 Me(Me.tableSatser.SatstypeColumn) = value
             End Set
         End Property
-
-        Public Function IsSatstypeNull() As Boolean
-            Return Me.IsNull(Me.tableSatser.SatstypeColumn)
-        End Function
-
-        Public Sub SetSatstypeNull()
-            Me(Me.tableSatser.SatstypeColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1543,14 +1322,6 @@ Partial Public Class dsPrisSaetTur
             End Set
         End Property
 
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableVogne.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableVogne.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -1587,10 +1358,6 @@ Partial Public Class dsPrisSaetTur
                 Me(Me.tableChauffor.ChaufforNavnColumn) = value
             End Set
         End Property
-
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tableChauffor.ChaufforNavnColumn)
-        End Function
 
     End Class
 
@@ -1629,10 +1396,6 @@ Partial Public Class dsPrisSaetTur
             End Set
         End Property
 
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tablePrisKode.PrisKodeColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -1670,10 +1433,6 @@ Partial Public Class dsPrisSaetTur
             End Set
         End Property
 
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tableRekvirent.RekvirentNavnColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -1691,18 +1450,6 @@ Partial Public Class dsPrisSaetTur
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KoreTurRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -1720,18 +1467,6 @@ Partial Public Class dsPrisSaetTur
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As ChaufforRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

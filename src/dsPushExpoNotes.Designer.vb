@@ -103,13 +103,6 @@ Partial Public Class dsPushExpoNotes
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As TelefonIDRow
             Get
                 Return CType(Me.Rows(index),TelefonIDRow)

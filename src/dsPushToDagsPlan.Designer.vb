@@ -28,30 +28,6 @@ Partial Public Class dsPushToDagsPlan
         Me.EndInit
     End Sub
 
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property Pass() As PassDataTable
-        Get
-            Return Me.tablePass
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property AfgTure() As AfgTureDataTable
-        Get
-            Return Me.tableAfgTure
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property ModtTure() As ModtTureDataTable
-        Get
-            Return Me.tableModtTure
-        End Get
-    End Property
-
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As dsPushToDagsPlan = CType(MyBase.Clone,dsPushToDagsPlan)
         cln.InitVars
@@ -147,22 +123,11 @@ Partial Public Class dsPushToDagsPlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PassRow
             Get
                 Return CType(Me.Rows(index),PassRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As PassRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),PassRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PassDataTable = CType(MyBase.Clone,PassDataTable)
@@ -227,13 +192,6 @@ Partial Public Class dsPushToDagsPlan
         Public ReadOnly Property KoreTurIdentColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKoreTurIdent
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -302,13 +260,6 @@ Partial Public Class dsPushToDagsPlan
         Public ReadOnly Property DatoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnDato
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -408,14 +359,6 @@ Partial Public Class dsPushToDagsPlan
                 Me(Me.tablePass.DatoColumn) = value
             End Set
         End Property
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePass.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tablePass.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 

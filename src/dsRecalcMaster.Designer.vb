@@ -78,10 +78,6 @@ Partial Public Class dsRecalcMaster
         MyBase.Tables.Add(Me.tablePassager)
     End Sub
 
-    Private Function ShouldSerializeKorePlan() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -167,13 +163,6 @@ Partial Public Class dsRecalcMaster
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KorePlanRow
             Get
                 Return CType(Me.Rows(index),KorePlanRow)
@@ -187,14 +176,6 @@ Partial Public Class dsRecalcMaster
         Public Event KorePlanRowDeleting As KorePlanRowChangeEventHandler
 
         Public Event KorePlanRowDeleted As KorePlanRowChangeEventHandler
-
-        Public Overloads Sub AddKorePlanRow(ByVal row As KorePlanRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As KorePlanRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),KorePlanRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KorePlanDataTable = CType(MyBase.Clone,KorePlanDataTable)
@@ -238,10 +219,6 @@ Partial Public Class dsRecalcMaster
             Me.columnAnkomstSted.MaxLength = 50
         End Sub
 
-        Public Function NewKorePlanRow() As KorePlanRow
-            Return CType(Me.NewRow,KorePlanRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KorePlanRow(builder)
         End Function
@@ -249,10 +226,6 @@ Partial Public Class dsRecalcMaster
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(KorePlanRow)
         End Function
-
-        Public Sub RemoveKorePlanRow(ByVal row As KorePlanRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -350,22 +323,11 @@ Partial Public Class dsRecalcMaster
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PassagerRow
             Get
                 Return CType(Me.Rows(index),PassagerRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As PassagerRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),PassagerRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PassagerDataTable = CType(MyBase.Clone,PassagerDataTable)
@@ -529,17 +491,9 @@ Partial Public Class dsRecalcMaster
             Me(Me.tableKorePlan.AnkomstTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AfgangStedColumn)
-        End Function
-
         Public Sub SetAfgangStedNull()
             Me(Me.tableKorePlan.AfgangStedColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AnkomstStedColumn)
-        End Function
 
         Public Sub SetAnkomstStedNull()
             Me(Me.tableKorePlan.AnkomstStedColumn) = Global.System.Convert.DBNull
@@ -686,49 +640,17 @@ Partial Public Class dsRecalcMaster
             Return Me.IsNull(Me.tablePassager.AfgangTidColumn)
         End Function
 
-        Public Sub SetAfgangTidNull()
-            Me(Me.tablePassager.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAnkomstTidNull() As Boolean
             Return Me.IsNull(Me.tablePassager.AnkomstTidColumn)
         End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tablePassager.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsAfgangstedNull() As Boolean
             Return Me.IsNull(Me.tablePassager.AfgangstedColumn)
         End Function
 
-        Public Sub SetAfgangstedNull()
-            Me(Me.tablePassager.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAnkomstStedNull() As Boolean
             Return Me.IsNull(Me.tablePassager.AnkomstStedColumn)
         End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablePassager.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.MasterStartDatoColumn)
-        End Function
-
-        Public Sub SetMasterStartDatoNull()
-            Me(Me.tablePassager.MasterStartDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterSlutDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePassager.MasterSlutDatoColumn)
-        End Function
-
-        Public Sub SetMasterSlutDatoNull()
-            Me(Me.tablePassager.MasterSlutDatoColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsKundeStartDatoNull() As Boolean
             Return Me.IsNull(Me.tablePassager.KundeStartDatoColumn)
@@ -755,18 +677,6 @@ Partial Public Class dsRecalcMaster
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KorePlanRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

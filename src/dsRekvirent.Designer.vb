@@ -56,14 +56,6 @@ Partial Public Class dsRekvirent
 
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property RekvirentPrisInfo() As RekvirentPrisInfoDataTable
-        Get
-            Return Me.tableRekvirentPrisInfo
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property SatsTyper() As SatsTyperDataTable
         Get
             Return Me.tableSatsTyper
@@ -306,13 +298,6 @@ Partial Public Class dsRekvirent
         Public ReadOnly Property EANNummerColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnEANNummer
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -565,13 +550,6 @@ Partial Public Class dsRekvirent
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As RekvirentEditRow
             Get
                 Return CType(Me.Rows(index),RekvirentEditRow)
@@ -581,10 +559,6 @@ Partial Public Class dsRekvirent
         Public Overloads Sub AddRekvirentEditRow(ByVal row As RekvirentEditRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function FindByRekvirentID(ByVal RekvirentID As Long) As RekvirentEditRow
-            Return CType(Me.Rows.Find(New Object() {RekvirentID}),RekvirentEditRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As RekvirentEditDataTable = CType(MyBase.Clone,RekvirentEditDataTable)
@@ -730,13 +704,6 @@ Partial Public Class dsRekvirent
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As RekvirentPrisInfoRow
             Get
                 Return CType(Me.Rows(index),RekvirentPrisInfoRow)
@@ -813,26 +780,11 @@ Partial Public Class dsRekvirent
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As SatsTyperRow
             Get
                 Return CType(Me.Rows(index),SatsTyperRow)
             End Get
         End Property
-
-        Public Overloads Sub AddSatsTyperRow(ByVal row As SatsTyperRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Function FindBySatsTypeID(ByVal SatsTypeID As Integer) As SatsTyperRow
-            Return CType(Me.Rows.Find(New Object() {SatsTypeID}),SatsTyperRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As SatsTyperDataTable = CType(MyBase.Clone,SatsTyperDataTable)
@@ -863,10 +815,6 @@ Partial Public Class dsRekvirent
             Me.columnSatstype.MaxLength = 64
             Me.columnSatsTypeGruppe.MaxLength = 1
         End Sub
-
-        Public Function NewSatsTyperRow() As SatsTyperRow
-            Return CType(Me.NewRow,SatsTyperRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New SatsTyperRow(builder)
@@ -908,22 +856,11 @@ Partial Public Class dsRekvirent
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PrisKodeRow
             Get
                 Return CType(Me.Rows(index),PrisKodeRow)
             End Get
         End Property
-
-        Public Overloads Sub AddPrisKodeRow(ByVal row As PrisKodeRow)
-            Me.Rows.Add(row)
-        End Sub
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PrisKodeDataTable = CType(MyBase.Clone,PrisKodeDataTable)
@@ -950,10 +887,6 @@ Partial Public Class dsRekvirent
             Me.columnPrisKodeID.Unique = true
             Me.columnPrisKode.MaxLength = 50
         End Sub
-
-        Public Function NewPrisKodeRow() As PrisKodeRow
-            Return CType(Me.NewRow,PrisKodeRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New PrisKodeRow(builder)
@@ -982,13 +915,6 @@ Partial Public Class dsRekvirent
             Me.InitClass
             Me.EndInit
         End Sub
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
 
         Public Default ReadOnly Property Item(ByVal index As Integer) As chTimeAfregningTyperRow
             Get
@@ -1049,13 +975,6 @@ Partial Public Class dsRekvirent
             Me.InitClass
             Me.EndInit
         End Sub
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
 
         Public Default ReadOnly Property Item(ByVal index As Integer) As chAfregningGruppeRow
             Get
@@ -1126,13 +1045,6 @@ Partial Public Class dsRekvirent
         Public ReadOnly Property chAfregningTypeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnchAfregningType
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1316,18 +1228,6 @@ Partial Public Class dsRekvirent
                 Me(Me.tableRekvirent.EANNummerColumn) = value
             End Set
         End Property
-
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tableRekvirent.RekvirentNavnColumn)
-        End Function
-
-        Public Function IsRekvirentAdresse1Null() As Boolean
-            Return Me.IsNull(Me.tableRekvirent.RekvirentAdresse1Column)
-        End Function
-
-        Public Function IsPrisKodeIDNull() As Boolean
-            Return Me.IsNull(Me.tableRekvirent.PrisKodeIDColumn)
-        End Function
 
     End Class
 
@@ -1595,29 +1495,9 @@ Partial Public Class dsRekvirent
             Return Me.IsNull(Me.tableRekvirentEdit.RekvirentAdresse1Column)
         End Function
 
-        Public Function IsSamkorselKodeNull() As Boolean
-            Return Me.IsNull(Me.tableRekvirentEdit.SamkorselKodeColumn)
-        End Function
-
-        Public Function IsPriskodeNull() As Boolean
-            Return Me.IsNull(Me.tableRekvirentEdit.PriskodeColumn)
-        End Function
-
         Public Function IsSatsTypeNull() As Boolean
             Return Me.IsNull(Me.tableRekvirentEdit.SatsTypeColumn)
         End Function
-
-        Public Sub SetSatsTypeNull()
-            Me(Me.tableRekvirentEdit.SatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAktivNull() As Boolean
-            Return Me.IsNull(Me.tableRekvirentEdit.AktivColumn)
-        End Function
-
-        Public Sub SetAktivNull()
-            Me(Me.tableRekvirentEdit.AktivColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1668,10 +1548,6 @@ Partial Public Class dsRekvirent
             Return Me.IsNull(Me.tableRekvirentPrisInfo.SatsTypeColumn)
         End Function
 
-        Public Sub SetSatsTypeNull()
-            Me(Me.tableRekvirentPrisInfo.SatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -1709,27 +1585,6 @@ Partial Public Class dsRekvirent
             End Set
         End Property
 
-        Public Property SatsTypeGruppe() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSatsTyper.SatsTypeGruppeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SatsTypeGruppe' in table 'SatsTyper' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSatsTyper.SatsTypeGruppeColumn) = value
-            End Set
-        End Property
-
-        Public Function IsSatstypeNull() As Boolean
-            Return Me.IsNull(Me.tableSatsTyper.SatstypeColumn)
-        End Function
-
-        Public Sub SetSatstypeNull()
-            Me(Me.tableSatsTyper.SatstypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -1766,10 +1621,6 @@ Partial Public Class dsRekvirent
                 Me(Me.tablePrisKode.PrisKodeColumn) = value
             End Set
         End Property
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tablePrisKode.PrisKodeColumn)
-        End Function
 
     End Class
 

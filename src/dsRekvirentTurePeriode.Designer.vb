@@ -474,25 +474,9 @@ Partial Public Class dsRekvirentTurePeriode
 
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property PeriodeTureBilag1() As PeriodeTureBilag1DataTable
-        Get
-            Return Me.tablePeriodeTureBilag1
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property BilagPeriodePassager() As BilagPeriodePassagerDataTable
         Get
             Return Me.tableBilagPeriodePassager
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property PeriodeTure() As PeriodeTureDataTable
-        Get
-            Return Me.tablePeriodeTure
         End Get
     End Property
 
@@ -821,13 +805,6 @@ Partial Public Class dsRekvirentTurePeriode
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PeriodeTureBilag1Row
             Get
                 Return CType(Me.Rows(index),PeriodeTureBilag1Row)
@@ -841,10 +818,6 @@ Partial Public Class dsRekvirentTurePeriode
         Public Event PeriodeTureBilag1RowDeleting As PeriodeTureBilag1RowChangeEventHandler
 
         Public Event PeriodeTureBilag1RowDeleted As PeriodeTureBilag1RowChangeEventHandler
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As PeriodeTureBilag1Row
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),PeriodeTureBilag1Row)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PeriodeTureBilag1DataTable = CType(MyBase.Clone,PeriodeTureBilag1DataTable)
@@ -989,13 +962,6 @@ Partial Public Class dsRekvirentTurePeriode
         Public ReadOnly Property PrisColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnPris
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1379,150 +1345,6 @@ Partial Public Class dsRekvirentTurePeriode
             End Set
         End Property
 
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablePeriodeTureBilag.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.chDistanceColumn)
-        End Function
-
-        Public Sub SetchDistanceNull()
-            Me(Me.tablePeriodeTureBilag.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.StatusColumn)
-        End Function
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tablePeriodeTureBilag.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tablePeriodeTureBilag.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.PrisKodeColumn)
-        End Function
-
-        Public Function IschPrisNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.chPrisColumn)
-        End Function
-
-        Public Sub SetchPrisNull()
-            Me(Me.tablePeriodeTureBilag.chPrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.chFlexColumn)
-        End Function
-
-        Public Sub SetchFlexNull()
-            Me(Me.tablePeriodeTureBilag.chFlexColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisTypeNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.chPrisTypeColumn)
-        End Function
-
-        Public Sub SetchPrisTypeNull()
-            Me(Me.tablePeriodeTureBilag.chPrisTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tablePeriodeTureBilag.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tablePeriodeTureBilag.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tablePeriodeTureBilag.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tablePeriodeTureBilag.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexBrugerBetalingNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.chFlexBrugerBetalingColumn)
-        End Function
-
-        Public Sub SetchFlexBrugerBetalingNull()
-            Me(Me.tablePeriodeTureBilag.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBeregnetTidNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.BeregnetTidColumn)
-        End Function
-
-        Public Sub SetBeregnetTidNull()
-            Me(Me.tablePeriodeTureBilag.BeregnetTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tablePeriodeTureBilag.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.ChaufforColumn)
-        End Function
-
-        Public Sub SetChaufforNull()
-            Me(Me.tablePeriodeTureBilag.ChaufforColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tablePeriodeTureBilag.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tablePeriodeTureBilag.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -1690,19 +1512,6 @@ Partial Public Class dsRekvirentTurePeriode
             End Set
         End Property
 
-        Public Property ChaufforPrisKode() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tablePeriodeTureBilag1.ChaufforPrisKodeColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ChaufforPrisKode' in table 'PeriodeTureBilag1' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePeriodeTureBilag1.ChaufforPrisKodeColumn) = value
-            End Set
-        End Property
-
         Public Property KmProvision() As Boolean
             Get
                 Try 
@@ -1767,102 +1576,6 @@ Partial Public Class dsRekvirentTurePeriode
                 Me(Me.tablePeriodeTureBilag1.RekvirentIdentColumn) = value
             End Set
         End Property
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tablePeriodeTureBilag1.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablePeriodeTureBilag1.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.chDistanceColumn)
-        End Function
-
-        Public Sub SetchDistanceNull()
-            Me(Me.tablePeriodeTureBilag1.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.chPrisColumn)
-        End Function
-
-        Public Sub SetchPrisNull()
-            Me(Me.tablePeriodeTureBilag1.chPrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.chFlexColumn)
-        End Function
-
-        Public Sub SetchFlexNull()
-            Me(Me.tablePeriodeTureBilag1.chFlexColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tablePeriodeTureBilag1.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.ChaufforNavnColumn)
-        End Function
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tablePeriodeTureBilag1.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforSatsNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.ChaufforSatsColumn)
-        End Function
-
-        Public Function IsBeregnetTidNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.BeregnetTidColumn)
-        End Function
-
-        Public Sub SetBeregnetTidNull()
-            Me(Me.tablePeriodeTureBilag1.BeregnetTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.ChaufforPrisKodeColumn)
-        End Function
-
-        Public Function IschFlexBrugerBetalingNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.chFlexBrugerBetalingColumn)
-        End Function
-
-        Public Sub SetchFlexBrugerBetalingNull()
-            Me(Me.tablePeriodeTureBilag1.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.PrisKodeColumn)
-        End Function
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag1.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tablePeriodeTureBilag1.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -1992,163 +1705,12 @@ Partial Public Class dsRekvirentTurePeriode
             End Set
         End Property
 
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableBilagPeriodePassager.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableBilagPeriodePassager.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tableBilagPeriodePassager.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tableBilagPeriodePassager.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableBilagPeriodePassager.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableBilagPeriodePassager.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableBilagPeriodePassager.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableBilagPeriodePassager.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tableBilagPeriodePassager.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tableBilagPeriodePassager.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableBilagPeriodePassager.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableBilagPeriodePassager.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKommuneNrNull() As Boolean
-            Return Me.IsNull(Me.tableBilagPeriodePassager.KommuneNrColumn)
-        End Function
-
-        Public Sub SetKommuneNrNull()
-            Me(Me.tableBilagPeriodePassager.KommuneNrColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
     Partial Public Class PeriodeTureRow
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTure.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tablePeriodeTure.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTure.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tablePeriodeTure.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTure.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablePeriodeTure.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTure.chDistanceColumn)
-        End Function
-
-        Public Sub SetchDistanceNull()
-            Me(Me.tablePeriodeTure.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTure.chPrisColumn)
-        End Function
-
-        Public Sub SetchPrisNull()
-            Me(Me.tablePeriodeTure.chPrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisTypeNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTure.chPrisTypeColumn)
-        End Function
-
-        Public Sub SetchPrisTypeNull()
-            Me(Me.tablePeriodeTure.chPrisTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTure.chFlexColumn)
-        End Function
-
-        Public Sub SetchFlexNull()
-            Me(Me.tablePeriodeTure.chFlexColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexBrugerBetalingNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTure.chFlexBrugerBetalingColumn)
-        End Function
-
-        Public Sub SetchFlexBrugerBetalingNull()
-            Me(Me.tablePeriodeTure.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTure.PrisKodeColumn)
-        End Function
-
-        Public Function IsSatstypeNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTure.SatstypeColumn)
-        End Function
-
-        Public Sub SetSatstypeNull()
-            Me(Me.tablePeriodeTure.SatstypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeIDNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTure.PrisKodeIDColumn)
-        End Function
-
-        Public Function IsBeregnetTidNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTure.BeregnetTidColumn)
-        End Function
-
-        Public Sub SetBeregnetTidNull()
-            Me(Me.tablePeriodeTure.BeregnetTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTure.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tablePeriodeTure.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -2167,18 +1729,6 @@ Partial Public Class dsRekvirentTurePeriode
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As PeriodeTureBilagRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -2196,18 +1746,6 @@ Partial Public Class dsRekvirentTurePeriode
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As PeriodeTureBilag1Row
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -2225,18 +1763,6 @@ Partial Public Class dsRekvirentTurePeriode
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As BilagPeriodePassagerRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -502,30 +502,6 @@ Partial Public Class dsRepKoreLister
 
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property PlannerKoreListe() As PlannerKoreListeDataTable
-        Get
-            Return Me.tablePlannerKoreListe
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property PlannerKoreListeChauffor() As PlannerKoreListeChaufforDataTable
-        Get
-            Return Me.tablePlannerKoreListeChauffor
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property UgePlanKoreListe() As UgePlanKoreListeDataTable
-        Get
-            Return Me.tableUgePlanKoreListe
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property KoreListe() As KoreListeDataTable
         Get
             Return Me.tableKoreListe
@@ -755,13 +731,6 @@ Partial Public Class dsRepKoreLister
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PlannerKoreListeRow
             Get
                 Return CType(Me.Rows(index),PlannerKoreListeRow)
@@ -840,22 +809,11 @@ Partial Public Class dsRepKoreLister
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PlannerKoreListeChaufforRow
             Get
                 Return CType(Me.Rows(index),PlannerKoreListeChaufforRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As PlannerKoreListeChaufforRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),PlannerKoreListeChaufforRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PlannerKoreListeChaufforDataTable = CType(MyBase.Clone,PlannerKoreListeChaufforDataTable)
@@ -1164,22 +1122,11 @@ Partial Public Class dsRepKoreLister
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As UgePlanKoreListeRow
             Get
                 Return CType(Me.Rows(index),UgePlanKoreListeRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As UgePlanKoreListeRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),UgePlanKoreListeRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As UgePlanKoreListeDataTable = CType(MyBase.Clone,UgePlanKoreListeDataTable)
@@ -1444,13 +1391,6 @@ Partial Public Class dsRepKoreLister
         Public ReadOnly Property BagageColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnBagage
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1861,118 +1801,6 @@ Partial Public Class dsRepKoreLister
             End Set
         End Property
 
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tablePlannerKoreListe.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tablePlannerKoreListe.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tablePlannerKoreListe.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablePlannerKoreListe.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tablePlannerKoreListe.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.BemarkningColumn)
-        End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tablePlannerKoreListe.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tablePlannerKoreListe.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tablePlannerKoreListe.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.ChaufforNavnColumn)
-        End Function
-
-        Public Sub SetVagtTekstNull()
-            Me(Me.tablePlannerKoreListe.VagtTekstColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tablePlannerKoreListe.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tablePlannerKoreListe.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.StartDatoColumn)
-        End Function
-
-        Public Function IsSlutDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.SlutDatoColumn)
-        End Function
-
-        Public Sub SetSlutDatoNull()
-            Me(Me.tablePlannerKoreListe.SlutDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tablePlannerKoreListe.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListe.StatusColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -2050,45 +1878,6 @@ Partial Public Class dsRepKoreLister
             End Get
             Set
                 Me(Me.tablePlannerKoreListeChauffor.KundeNavnColumn) = value
-            End Set
-        End Property
-
-        Public Property passAfgangTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePlannerKoreListeChauffor.passAfgangTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'passAfgangTid' in table 'PlannerKoreListeChauffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePlannerKoreListeChauffor.passAfgangTidColumn) = value
-            End Set
-        End Property
-
-        Public Property passAnkomstSted() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePlannerKoreListeChauffor.passAnkomstStedColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'passAnkomstSted' in table 'PlannerKoreListeChauffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePlannerKoreListeChauffor.passAnkomstStedColumn) = value
-            End Set
-        End Property
-
-        Public Property passAnkomstTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePlannerKoreListeChauffor.passAnkomstTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'passAnkomstTid' in table 'PlannerKoreListeChauffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePlannerKoreListeChauffor.passAnkomstTidColumn) = value
             End Set
         End Property
 
@@ -2179,19 +1968,6 @@ Partial Public Class dsRepKoreLister
             End Set
         End Property
 
-        Public Property passAfgangSted() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePlannerKoreListeChauffor.passAfgangStedColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'passAfgangSted' in table 'PlannerKoreListeChauffor' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePlannerKoreListeChauffor.passAfgangStedColumn) = value
-            End Set
-        End Property
-
         Public Property KundeIdent() As Long
             Get
                 Try 
@@ -2230,106 +2006,6 @@ Partial Public Class dsRepKoreLister
                 Me(Me.tablePlannerKoreListeChauffor.StatusColumn) = value
             End Set
         End Property
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListeChauffor.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tablePlannerKoreListeChauffor.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListeChauffor.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tablePlannerKoreListeChauffor.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListeChauffor.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tablePlannerKoreListeChauffor.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListeChauffor.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablePlannerKoreListeChauffor.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListeChauffor.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tablePlannerKoreListeChauffor.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListeChauffor.BemarkningColumn)
-        End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tablePlannerKoreListeChauffor.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListeChauffor.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tablePlannerKoreListeChauffor.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListeChauffor.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tablePlannerKoreListeChauffor.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListeChauffor.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tablePlannerKoreListeChauffor.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListeChauffor.ChaufforNavnColumn)
-        End Function
-
-        Public Sub SetVagtTekstNull()
-            Me(Me.tablePlannerKoreListeChauffor.VagtTekstColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListeChauffor.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tablePlannerKoreListeChauffor.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListeChauffor.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tablePlannerKoreListeChauffor.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tablePlannerKoreListeChauffor.StatusColumn)
-        End Function
 
     End Class
 
@@ -2411,45 +2087,6 @@ Partial Public Class dsRepKoreLister
             End Set
         End Property
 
-        Public Property passAfgangTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUgePlanKoreListe.passAfgangTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'passAfgangTid' in table 'UgePlanKoreListe' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUgePlanKoreListe.passAfgangTidColumn) = value
-            End Set
-        End Property
-
-        Public Property passAnkomstSted() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUgePlanKoreListe.passAnkomstStedColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'passAnkomstSted' in table 'UgePlanKoreListe' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUgePlanKoreListe.passAnkomstStedColumn) = value
-            End Set
-        End Property
-
-        Public Property passAnkomstTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUgePlanKoreListe.passAnkomstTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'passAnkomstTid' in table 'UgePlanKoreListe' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUgePlanKoreListe.passAnkomstTidColumn) = value
-            End Set
-        End Property
-
         Public Property KoreTurID() As Long
             Get
                 Try 
@@ -2515,19 +2152,6 @@ Partial Public Class dsRepKoreLister
             End Set
         End Property
 
-        Public Property passAfgangSted() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUgePlanKoreListe.passAfgangStedColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'passAfgangSted' in table 'UgePlanKoreListe' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUgePlanKoreListe.passAfgangStedColumn) = value
-            End Set
-        End Property
-
         Public Property KundeIdent() As Long
             Get
                 Try 
@@ -2577,19 +2201,6 @@ Partial Public Class dsRepKoreLister
             End Get
             Set
                 Me(Me.tableUgePlanKoreListe.SlutDatoColumn) = value
-            End Set
-        End Property
-
-        Public Property PassBemarkning() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUgePlanKoreListe.PassBemarkningColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PassBemarkning' in table 'UgePlanKoreListe' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUgePlanKoreListe.PassBemarkningColumn) = value
             End Set
         End Property
 
@@ -2666,130 +2277,6 @@ Partial Public Class dsRepKoreLister
                 Me(Me.tableUgePlanKoreListe.KoreUgerColumn) = value
             End Set
         End Property
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableUgePlanKoreListe.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableUgePlanKoreListe.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableUgePlanKoreListe.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableUgePlanKoreListe.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableUgePlanKoreListe.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.BemarkningColumn)
-        End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tableUgePlanKoreListe.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableUgePlanKoreListe.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableUgePlanKoreListe.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNavnNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.ChaufforNavnColumn)
-        End Function
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tableUgePlanKoreListe.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tableUgePlanKoreListe.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.StartDatoColumn)
-        End Function
-
-        Public Function IsSlutDatoNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.SlutDatoColumn)
-        End Function
-
-        Public Sub SetSlutDatoNull()
-            Me(Me.tableUgePlanKoreListe.SlutDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableUgePlanKoreListe.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.StatusColumn)
-        End Function
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableUgePlanKoreListe.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tableUgePlanKoreListe.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tableUgePlanKoreListe.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -2910,58 +2397,6 @@ Partial Public Class dsRepKoreLister
             End Set
         End Property
 
-        Public Property passAfgangTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableKoreListe.passAfgangTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'passAfgangTid' in table 'KoreListe' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKoreListe.passAfgangTidColumn) = value
-            End Set
-        End Property
-
-        Public Property passAfgangsted() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableKoreListe.passAfgangstedColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'passAfgangsted' in table 'KoreListe' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKoreListe.passAfgangstedColumn) = value
-            End Set
-        End Property
-
-        Public Property passAnkomstSted() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableKoreListe.passAnkomstStedColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'passAnkomstSted' in table 'KoreListe' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKoreListe.passAnkomstStedColumn) = value
-            End Set
-        End Property
-
-        Public Property passAnkomstTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableKoreListe.passAnkomstTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'passAnkomstTid' in table 'KoreListe' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKoreListe.passAnkomstTidColumn) = value
-            End Set
-        End Property
-
         Public Property KoreTurID() As Long
             Get
                 Try 
@@ -3027,94 +2462,6 @@ Partial Public Class dsRepKoreLister
             End Set
         End Property
 
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKoreListe.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableKoreListe.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNummerNull() As Boolean
-            Return Me.IsNull(Me.tableKoreListe.VognNummerColumn)
-        End Function
-
-        Public Sub SetVognNummerNull()
-            Me(Me.tableKoreListe.VognNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableKoreListe.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableKoreListe.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableKoreListe.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableKoreListe.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableKoreListe.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableKoreListe.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableKoreListe.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableKoreListe.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableKoreListe.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableKoreListe.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tableKoreListe.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tableKoreListe.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tableKoreListe.BemarkningColumn)
-        End Function
-
-        Public Sub SetBemarkningNull()
-            Me(Me.tableKoreListe.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tableKoreListe.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tableKoreListe.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableKoreListe.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableKoreListe.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -3132,18 +2479,6 @@ Partial Public Class dsRepKoreLister
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As PlannerKoreListeRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -562,22 +562,6 @@ Partial Public Class dsReportData
 
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property PassagerPris() As PassagerPrisDataTable
-        Get
-            Return Me.tablePassagerPris
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property TurPassBilag() As TurPassBilagDataTable
-        Get
-            Return Me.tableTurPassBilag
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property KontantPrisBilagView() As KontantPrisBilagViewDataTable
         Get
             Return Me.tableKontantPrisBilagView
@@ -863,13 +847,6 @@ Partial Public Class dsReportData
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PeriodeTureBilagRow
             Get
                 Return CType(Me.Rows(index),PeriodeTureBilagRow)
@@ -883,10 +860,6 @@ Partial Public Class dsReportData
         Public Event PeriodeTureBilagRowDeleting As PeriodeTureBilagRowChangeEventHandler
 
         Public Event PeriodeTureBilagRowDeleted As PeriodeTureBilagRowChangeEventHandler
-
-        Public Overloads Sub AddPeriodeTureBilagRow(ByVal row As PeriodeTureBilagRow)
-            Me.Rows.Add(row)
-        End Sub
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PeriodeTureBilagDataTable = CType(MyBase.Clone,PeriodeTureBilagDataTable)
@@ -904,9 +877,6 @@ Partial Public Class dsReportData
     '''Represents the strongly named DataTable class.
     '''</summary>
     Partial Public Class KmPrisBilagViewDataTable
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As KmPrisBilagViewRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),KmPrisBilagViewRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KmPrisBilagViewDataTable = CType(MyBase.Clone,KmPrisBilagViewDataTable)
@@ -1023,13 +993,6 @@ Partial Public Class dsReportData
         Public ReadOnly Property PostByColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnPostBy
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -1171,22 +1134,11 @@ Partial Public Class dsReportData
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As PassagerPrisRow
             Get
                 Return CType(Me.Rows(index),PassagerPrisRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As PassagerPrisRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),PassagerPrisRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PassagerPrisDataTable = CType(MyBase.Clone,PassagerPrisDataTable)
@@ -1307,22 +1259,11 @@ Partial Public Class dsReportData
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As TurPassBilagRow
             Get
                 Return CType(Me.Rows(index),TurPassBilagRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As TurPassBilagRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),TurPassBilagRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As TurPassBilagDataTable = CType(MyBase.Clone,TurPassBilagDataTable)
@@ -1480,22 +1421,11 @@ Partial Public Class dsReportData
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KontantPrisBilagViewRow
             Get
                 Return CType(Me.Rows(index),KontantPrisBilagViewRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As KontantPrisBilagViewRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),KontantPrisBilagViewRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KontantPrisBilagViewDataTable = CType(MyBase.Clone,KontantPrisBilagViewDataTable)
@@ -1675,22 +1605,11 @@ Partial Public Class dsReportData
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As FlexPrisBilagViewRow
             Get
                 Return CType(Me.Rows(index),FlexPrisBilagViewRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As FlexPrisBilagViewRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),FlexPrisBilagViewRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As FlexPrisBilagViewDataTable = CType(MyBase.Clone,FlexPrisBilagViewDataTable)
@@ -1874,22 +1793,11 @@ Partial Public Class dsReportData
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As TimePrisBilagViewRow
             Get
                 Return CType(Me.Rows(index),TimePrisBilagViewRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As TimePrisBilagViewRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),TimePrisBilagViewRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As TimePrisBilagViewDataTable = CType(MyBase.Clone,TimePrisBilagViewDataTable)
@@ -2262,150 +2170,6 @@ Partial Public Class dsReportData
             End Set
         End Property
 
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablePeriodeTureBilag.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.chDistanceColumn)
-        End Function
-
-        Public Sub SetchDistanceNull()
-            Me(Me.tablePeriodeTureBilag.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.StatusColumn)
-        End Function
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tablePeriodeTureBilag.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tablePeriodeTureBilag.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.PrisKodeColumn)
-        End Function
-
-        Public Function IschPrisNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.chPrisColumn)
-        End Function
-
-        Public Sub SetchPrisNull()
-            Me(Me.tablePeriodeTureBilag.chPrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.chFlexColumn)
-        End Function
-
-        Public Sub SetchFlexNull()
-            Me(Me.tablePeriodeTureBilag.chFlexColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisTypeNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.chPrisTypeColumn)
-        End Function
-
-        Public Sub SetchPrisTypeNull()
-            Me(Me.tablePeriodeTureBilag.chPrisTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tablePeriodeTureBilag.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tablePeriodeTureBilag.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tablePeriodeTureBilag.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tablePeriodeTureBilag.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexBrugerBetalingNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.chFlexBrugerBetalingColumn)
-        End Function
-
-        Public Sub SetchFlexBrugerBetalingNull()
-            Me(Me.tablePeriodeTureBilag.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBeregnetTidNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.BeregnetTidColumn)
-        End Function
-
-        Public Sub SetBeregnetTidNull()
-            Me(Me.tablePeriodeTureBilag.BeregnetTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tablePeriodeTureBilag.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.ChaufforColumn)
-        End Function
-
-        Public Sub SetChaufforNull()
-            Me(Me.tablePeriodeTureBilag.ChaufforColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tablePeriodeTureBilag.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tablePeriodeTureBilag.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tablePeriodeTureBilag.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -2559,62 +2323,6 @@ Partial Public Class dsReportData
                 Me(Me.tableKmPrisBilagView.SatstypeColumn) = value
             End Set
         End Property
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKmPrisBilagView.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableKmPrisBilagView.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableKmPrisBilagView.StatusColumn)
-        End Function
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableKmPrisBilagView.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableKmPrisBilagView.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableKmPrisBilagView.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableKmPrisBilagView.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableKmPrisBilagView.chDistanceColumn)
-        End Function
-
-        Public Sub SetchDistanceNull()
-            Me(Me.tableKmPrisBilagView.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKmPrisBilagView.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableKmPrisBilagView.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableKmPrisBilagView.PrisKodeColumn)
-        End Function
-
-        Public Function IsSatstypeNull() As Boolean
-            Return Me.IsNull(Me.tableKmPrisBilagView.SatstypeColumn)
-        End Function
-
-        Public Sub SetSatstypeNull()
-            Me(Me.tableKmPrisBilagView.SatstypeColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -2798,62 +2506,6 @@ Partial Public Class dsReportData
             End Set
         End Property
 
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerPris.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tablePassagerPris.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerPris.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tablePassagerPris.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerPris.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tablePassagerPris.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerPris.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tablePassagerPris.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerPris.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tablePassagerPris.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerPris.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tablePassagerPris.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKommuneNrNull() As Boolean
-            Return Me.IsNull(Me.tablePassagerPris.KommuneNrColumn)
-        End Function
-
-        Public Sub SetKommuneNrNull()
-            Me(Me.tablePassagerPris.KommuneNrColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -2916,22 +2568,6 @@ Partial Public Class dsReportData
                 Me(Me.tableTurPassBilag.KundeNavnColumn) = value
             End Set
         End Property
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableTurPassBilag.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableTurPassBilag.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableTurPassBilag.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableTurPassBilag.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -3087,82 +2723,6 @@ Partial Public Class dsReportData
             End Set
         End Property
 
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKontantPrisBilagView.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableKontantPrisBilagView.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableKontantPrisBilagView.StatusColumn)
-        End Function
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableKontantPrisBilagView.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableKontantPrisBilagView.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableKontantPrisBilagView.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableKontantPrisBilagView.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableKontantPrisBilagView.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableKontantPrisBilagView.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableKontantPrisBilagView.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableKontantPrisBilagView.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableKontantPrisBilagView.chDistanceColumn)
-        End Function
-
-        Public Sub SetchDistanceNull()
-            Me(Me.tableKontantPrisBilagView.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKontantPrisBilagView.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableKontantPrisBilagView.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKontantPrisBilagView.chPrisColumn)
-        End Function
-
-        Public Sub SetchPrisNull()
-            Me(Me.tableKontantPrisBilagView.chPrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisTypeNull() As Boolean
-            Return Me.IsNull(Me.tableKontantPrisBilagView.chPrisTypeColumn)
-        End Function
-
-        Public Sub SetchPrisTypeNull()
-            Me(Me.tableKontantPrisBilagView.chPrisTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -3303,74 +2863,6 @@ Partial Public Class dsReportData
                 Me(Me.tableFlexPrisBilagView.chFlexBrugerBetalingColumn) = value
             End Set
         End Property
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableFlexPrisBilagView.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableFlexPrisBilagView.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableFlexPrisBilagView.StatusColumn)
-        End Function
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableFlexPrisBilagView.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableFlexPrisBilagView.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableFlexPrisBilagView.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableFlexPrisBilagView.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableFlexPrisBilagView.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableFlexPrisBilagView.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableFlexPrisBilagView.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableFlexPrisBilagView.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableFlexPrisBilagView.chDistanceColumn)
-        End Function
-
-        Public Sub SetchDistanceNull()
-            Me(Me.tableFlexPrisBilagView.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexNull() As Boolean
-            Return Me.IsNull(Me.tableFlexPrisBilagView.chFlexColumn)
-        End Function
-
-        Public Sub SetchFlexNull()
-            Me(Me.tableFlexPrisBilagView.chFlexColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexBrugerBetalingNull() As Boolean
-            Return Me.IsNull(Me.tableFlexPrisBilagView.chFlexBrugerBetalingColumn)
-        End Function
-
-        Public Sub SetchFlexBrugerBetalingNull()
-            Me(Me.tableFlexPrisBilagView.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -3513,66 +3005,6 @@ Partial Public Class dsReportData
             End Set
         End Property
 
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableTimePrisBilagView.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableTimePrisBilagView.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableTimePrisBilagView.StatusColumn)
-        End Function
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableTimePrisBilagView.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableTimePrisBilagView.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableTimePrisBilagView.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableTimePrisBilagView.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableTimePrisBilagView.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableTimePrisBilagView.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableTimePrisBilagView.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableTimePrisBilagView.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBeregnetTidNull() As Boolean
-            Return Me.IsNull(Me.tableTimePrisBilagView.BeregnetTidColumn)
-        End Function
-
-        Public Sub SetBeregnetTidNull()
-            Me(Me.tableTimePrisBilagView.BeregnetTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSatstypeNull() As Boolean
-            Return Me.IsNull(Me.tableTimePrisBilagView.SatstypeColumn)
-        End Function
-
-        Public Sub SetSatstypeNull()
-            Me(Me.tableTimePrisBilagView.SatstypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -3590,18 +3022,6 @@ Partial Public Class dsReportData
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As PeriodeTureBilagRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -3619,18 +3039,6 @@ Partial Public Class dsReportData
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KmPrisBilagViewRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

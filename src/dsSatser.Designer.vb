@@ -44,14 +44,6 @@ Partial Public Class dsSatser
         End Get
     End Property
 
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property DagsSatser() As DagsSatserDataTable
-        Get
-            Return Me.tableDagsSatser
-        End Get
-    End Property
-
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As dsSatser = CType(MyBase.Clone,dsSatser)
         cln.InitVars
@@ -144,13 +136,6 @@ Partial Public Class dsSatser
         Public ReadOnly Property SatsTypeGruppeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnSatsTypeGruppe
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -270,13 +255,6 @@ Partial Public Class dsSatser
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As SatserRow
             Get
                 Return CType(Me.Rows(index),SatserRow)
@@ -381,22 +359,11 @@ Partial Public Class dsSatser
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As DagsSatserRow
             Get
                 Return CType(Me.Rows(index),DagsSatserRow)
             End Get
         End Property
-
-        Public Function FindBySatsID(ByVal SatsID As Integer) As DagsSatserRow
-            Return CType(Me.Rows.Find(New Object() {SatsID}),DagsSatserRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DagsSatserDataTable = CType(MyBase.Clone,DagsSatserDataTable)
@@ -484,14 +451,6 @@ Partial Public Class dsSatser
             End Set
         End Property
 
-        Public Function IsSatstypeNull() As Boolean
-            Return Me.IsNull(Me.tableSatsTyper.SatstypeColumn)
-        End Function
-
-        Public Sub SetSatstypeNull()
-            Me(Me.tableSatsTyper.SatstypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -568,14 +527,6 @@ Partial Public Class dsSatser
             End Set
         End Property
 
-        Public Function IsSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableSatser.SatsTypeColumn)
-        End Function
-
-        Public Sub SetSatsTypeNull()
-            Me(Me.tableSatser.SatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Sub SetTilNull()
             Me(Me.tableSatser.TilColumn) = Global.System.Convert.DBNull
         End Sub
@@ -629,14 +580,6 @@ Partial Public Class dsSatser
                 Me(Me.tableDagsSatser.SatsColumn) = value
             End Set
         End Property
-
-        Public Function IsSatsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableDagsSatser.SatsTypeColumn)
-        End Function
-
-        Public Sub SetSatsTypeNull()
-            Me(Me.tableDagsSatser.SatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 

@@ -78,10 +78,6 @@ Partial Public Class dsTurRekvirent
         MyBase.Tables.Add(Me.tableRekvirent)
     End Sub
 
-    Private Function ShouldSerializeKorePlan() As Boolean
-        Return false
-    End Function
-
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
@@ -159,13 +155,6 @@ Partial Public Class dsTurRekvirent
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KorePlanRow
             Get
                 Return CType(Me.Rows(index),KorePlanRow)
@@ -179,14 +168,6 @@ Partial Public Class dsTurRekvirent
         Public Event KorePlanRowDeleting As KorePlanRowChangeEventHandler
 
         Public Event KorePlanRowDeleted As KorePlanRowChangeEventHandler
-
-        Public Overloads Sub AddKorePlanRow(ByVal row As KorePlanRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As KorePlanRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),KorePlanRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KorePlanDataTable = CType(MyBase.Clone,KorePlanDataTable)
@@ -223,10 +204,6 @@ Partial Public Class dsTurRekvirent
             Me.columnKoreTurID.Unique = true
         End Sub
 
-        Public Function NewKorePlanRow() As KorePlanRow
-            Return CType(Me.NewRow,KorePlanRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KorePlanRow(builder)
         End Function
@@ -234,10 +211,6 @@ Partial Public Class dsTurRekvirent
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(KorePlanRow)
         End Function
-
-        Public Sub RemoveKorePlanRow(ByVal row As KorePlanRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -300,13 +273,6 @@ Partial Public Class dsTurRekvirent
         Public ReadOnly Property SatsTypeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnSatsType
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -423,18 +389,6 @@ Partial Public Class dsTurRekvirent
             End Set
         End Property
 
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKorePlan.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.PrisKodeColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -498,10 +452,6 @@ Partial Public Class dsTurRekvirent
             End Set
         End Property
 
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tableRekvirent.RekvirentNavnColumn)
-        End Function
-
         Public Function IsPriskodeNull() As Boolean
             Return Me.IsNull(Me.tableRekvirent.PriskodeColumn)
         End Function
@@ -509,10 +459,6 @@ Partial Public Class dsTurRekvirent
         Public Function IsSatsTypeNull() As Boolean
             Return Me.IsNull(Me.tableRekvirent.SatsTypeColumn)
         End Function
-
-        Public Sub SetSatsTypeNull()
-            Me(Me.tableRekvirent.SatsTypeColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -531,18 +477,6 @@ Partial Public Class dsTurRekvirent
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KorePlanRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

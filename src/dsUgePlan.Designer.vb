@@ -996,13 +996,6 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KorePlanRow
             Get
                 Return CType(Me.Rows(index),KorePlanRow)
@@ -1165,22 +1158,11 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As viewKoreplanPassagerRow
             Get
                 Return CType(Me.Rows(index),viewKoreplanPassagerRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As viewKoreplanPassagerRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),viewKoreplanPassagerRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As viewKoreplanPassagerDataTable = CType(MyBase.Clone,viewKoreplanPassagerDataTable)
@@ -1376,22 +1358,11 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As viewKoreplanRow
             Get
                 Return CType(Me.Rows(index),viewKoreplanRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As viewKoreplanRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),viewKoreplanRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As viewKoreplanDataTable = CType(MyBase.Clone,viewKoreplanDataTable)
@@ -1489,13 +1460,6 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As UgedagRow
             Get
                 Return CType(Me.Rows(index),UgedagRow)
@@ -1584,26 +1548,11 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As VagtRow
             Get
                 Return CType(Me.Rows(index),VagtRow)
             End Get
         End Property
-
-        Public Overloads Sub AddVagtRow(ByVal row As VagtRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Function FindByVagtID(ByVal VagtID As Integer) As VagtRow
-            Return CType(Me.Rows.Find(New Object() {VagtID}),VagtRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VagtDataTable = CType(MyBase.Clone,VagtDataTable)
@@ -1630,10 +1579,6 @@ Partial Public Class dsUgePlan
             Me.columnVagtID.Unique = true
             Me.columnVogn.MaxLength = 50
         End Sub
-
-        Public Function NewVagtRow() As VagtRow
-            Return CType(Me.NewRow,VagtRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New VagtRow(builder)
@@ -1691,13 +1636,6 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KunderRow
             Get
                 Return CType(Me.Rows(index),KunderRow)
@@ -1711,10 +1649,6 @@ Partial Public Class dsUgePlan
         Public Event KunderRowDeleting As KunderRowChangeEventHandler
 
         Public Event KunderRowDeleted As KunderRowChangeEventHandler
-
-        Public Overloads Sub AddKunderRow(ByVal row As KunderRow)
-            Me.Rows.Add(row)
-        End Sub
 
         Public Function FindByKundeID(ByVal KundeID As Long) As KunderRow
             Return CType(Me.Rows.Find(New Object() {KundeID}),KunderRow)
@@ -1746,10 +1680,6 @@ Partial Public Class dsUgePlan
             Me.columnKundeNavn.MaxLength = 50
         End Sub
 
-        Public Function NewKunderRow() As KunderRow
-            Return CType(Me.NewRow,KunderRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KunderRow(builder)
         End Function
@@ -1757,10 +1687,6 @@ Partial Public Class dsUgePlan
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(KunderRow)
         End Function
-
-        Public Sub RemoveKunderRow(ByVal row As KunderRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -1810,22 +1736,11 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As RekvirentRow
             Get
                 Return CType(Me.Rows(index),RekvirentRow)
             End Get
         End Property
-
-        Public Function FindByRekvirentID(ByVal RekvirentID As Long) As RekvirentRow
-            Return CType(Me.Rows.Find(New Object() {RekvirentID}),RekvirentRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As RekvirentDataTable = CType(MyBase.Clone,RekvirentDataTable)
@@ -2101,13 +2016,6 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KorePlanPassagerEditRow
             Get
                 Return CType(Me.Rows(index),KorePlanPassagerEditRow)
@@ -2117,10 +2025,6 @@ Partial Public Class dsUgePlan
         Public Overloads Sub AddKorePlanPassagerEditRow(ByVal row As KorePlanPassagerEditRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As KorePlanPassagerEditRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),KorePlanPassagerEditRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KorePlanPassagerEditDataTable = CType(MyBase.Clone,KorePlanPassagerEditDataTable)
@@ -2383,22 +2287,11 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As LaastePassagererRow
             Get
                 Return CType(Me.Rows(index),LaastePassagererRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As LaastePassagererRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),LaastePassagererRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As LaastePassagererDataTable = CType(MyBase.Clone,LaastePassagererDataTable)
@@ -2545,22 +2438,11 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KlargjorteTureRow
             Get
                 Return CType(Me.Rows(index),KlargjorteTureRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As KlargjorteTureRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),KlargjorteTureRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KlargjorteTureDataTable = CType(MyBase.Clone,KlargjorteTureDataTable)
@@ -2669,22 +2551,11 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KlargjortePassagerRow
             Get
                 Return CType(Me.Rows(index),KlargjortePassagerRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As KlargjortePassagerRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),KlargjortePassagerRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KlargjortePassagerDataTable = CType(MyBase.Clone,KlargjortePassagerDataTable)
@@ -2767,13 +2638,6 @@ Partial Public Class dsUgePlan
         Public ReadOnly Property VognIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnVognID
-            End Get
-        End Property
-
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
             End Get
         End Property
 
@@ -2865,13 +2729,6 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As TreeAabneTureRow
             Get
                 Return CType(Me.Rows(index),TreeAabneTureRow)
@@ -2954,13 +2811,6 @@ Partial Public Class dsUgePlan
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As TreeXpandedNodesRow
             Get
                 Return CType(Me.Rows(index),TreeXpandedNodesRow)
@@ -3037,22 +2887,11 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As TureTilGenberegnRow
             Get
                 Return CType(Me.Rows(index),TureTilGenberegnRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As TureTilGenberegnRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),TureTilGenberegnRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As TureTilGenberegnDataTable = CType(MyBase.Clone,TureTilGenberegnDataTable)
@@ -3124,22 +2963,11 @@ Partial Public Class dsUgePlan
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As tmpTureRow
             Get
                 Return CType(Me.Rows(index),tmpTureRow)
             End Get
         End Property
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As tmpTureRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),tmpTureRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As tmpTureDataTable = CType(MyBase.Clone,tmpTureDataTable)
@@ -3195,19 +3023,6 @@ Partial Public Class dsUgePlan
             End Set
         End Property
 
-        Public Property TimeStamp() As Byte()
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.TimeStampColumn),Byte())
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.TimeStampColumn) = value
-            End Set
-        End Property
-
         Public Property Dato() As Date
             Get
                 Try 
@@ -3234,19 +3049,6 @@ Partial Public Class dsUgePlan
             End Set
         End Property
 
-        Public Property MasterKoreTurIdent() As Long
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.MasterKoreTurIdentColumn),Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterKoreTurIdent' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.MasterKoreTurIdentColumn) = value
-            End Set
-        End Property
-
         Public Property AutoType() As Integer
             Get
                 Try 
@@ -3257,19 +3059,6 @@ Partial Public Class dsUgePlan
             End Get
             Set
                 Me(Me.tableKorePlan.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -3590,32 +3379,6 @@ Partial Public Class dsUgePlan
             End Set
         End Property
 
-        Public Property chStartTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.chStartTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chStartTid' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.chStartTidColumn) = value
-            End Set
-        End Property
-
-        Public Property chSlutTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.chSlutTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chSlutTid' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.chSlutTidColumn) = value
-            End Set
-        End Property
-
         Public Property chTidType() As Integer
             Get
                 Try 
@@ -3642,32 +3405,6 @@ Partial Public Class dsUgePlan
             End Set
         End Property
 
-        Public Property chAndetStartTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.chAndetStartTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAndetStartTid' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.chAndetStartTidColumn) = value
-            End Set
-        End Property
-
-        Public Property chAndetSlutTid() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlan.chAndetSlutTidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'chAndetSlutTid' in table 'KorePlan' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlan.chAndetSlutTidColumn) = value
-            End Set
-        End Property
-
         Public Property chAfregning() As Decimal
             Get
                 Try 
@@ -3681,112 +3418,36 @@ Partial Public Class dsUgePlan
             End Set
         End Property
 
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.DatoColumn)
-        End Function
-
         Public Sub SetDatoNull()
             Me(Me.tableKorePlan.DatoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Sub SetNUNull()
-            Me(Me.tableKorePlan.NUColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tableKorePlan.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterKoreTurIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.MasterKoreTurIdentColumn)
-        End Function
 
         Public Sub SetMasterKoreTurIdentNull()
             Me(Me.tableKorePlan.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableKorePlan.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AutoDatoColumn)
-        End Function
-
         Public Sub SetAutoDatoNull()
             Me(Me.tableKorePlan.AutoDatoColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AfgangTidColumn)
-        End Function
 
         Public Sub SetAfgangTidNull()
             Me(Me.tableKorePlan.AfgangTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AnkomstTidColumn)
-        End Function
-
         Public Sub SetAnkomstTidNull()
             Me(Me.tableKorePlan.AnkomstTidColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AfgangStedColumn)
-        End Function
 
         Public Sub SetAfgangStedNull()
             Me(Me.tableKorePlan.AfgangStedColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.AnkomstStedColumn)
-        End Function
-
         Public Sub SetAnkomstStedNull()
             Me(Me.tableKorePlan.AnkomstStedColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsBemarkningNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.BemarkningColumn)
-        End Function
-
         Public Sub SetBemarkningNull()
             Me(Me.tableKorePlan.BemarkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.StatusColumn)
-        End Function
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableKorePlan.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.PrisKodeColumn)
-        End Function
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableKorePlan.DistanceColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function IsRekvirentIdentNull() As Boolean
@@ -3797,136 +3458,36 @@ Partial Public Class dsUgePlan
             Me(Me.tableKorePlan.RekvirentIdentColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsVognNummerNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.VognNummerColumn)
-        End Function
-
         Public Sub SetVognNummerNull()
             Me(Me.tableKorePlan.VognNummerColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.VognColumn)
-        End Function
 
         Public Sub SetVognNull()
             Me(Me.tableKorePlan.VognColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsChaufforNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.ChaufforColumn)
-        End Function
-
         Public Sub SetChaufforNull()
             Me(Me.tableKorePlan.ChaufforColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.VagtColumn)
-        End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tableKorePlan.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsChaufforPrisKodeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.ChaufforPrisKodeColumn)
-        End Function
-
-        Public Function IsChaufforSatsNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.ChaufforSatsColumn)
-        End Function
-
-        Public Function IsChaufforFastPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.ChaufforFastPrisColumn)
-        End Function
-
-        Public Function IschDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chDistanceColumn)
-        End Function
-
-        Public Sub SetchDistanceNull()
-            Me(Me.tableKorePlan.chDistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chPrisColumn)
-        End Function
-
-        Public Sub SetchPrisNull()
-            Me(Me.tableKorePlan.chPrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschPrisTypeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chPrisTypeColumn)
-        End Function
-
-        Public Sub SetchPrisTypeNull()
-            Me(Me.tableKorePlan.chPrisTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chFlexColumn)
-        End Function
-
-        Public Sub SetchFlexNull()
-            Me(Me.tableKorePlan.chFlexColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschFlexBrugerBetalingNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chFlexBrugerBetalingColumn)
-        End Function
-
-        Public Sub SetchFlexBrugerBetalingNull()
-            Me(Me.tableKorePlan.chFlexBrugerBetalingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschStartTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chStartTidColumn)
-        End Function
 
         Public Sub SetchStartTidNull()
             Me(Me.tableKorePlan.chStartTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IschSlutTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chSlutTidColumn)
-        End Function
-
         Public Sub SetchSlutTidNull()
             Me(Me.tableKorePlan.chSlutTidColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsBeregnetTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.BeregnetTidColumn)
-        End Function
 
         Public Sub SetBeregnetTidNull()
             Me(Me.tableKorePlan.BeregnetTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IschAndetStartTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chAndetStartTidColumn)
-        End Function
-
         Public Sub SetchAndetStartTidNull()
             Me(Me.tableKorePlan.chAndetStartTidColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IschAndetSlutTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chAndetSlutTidColumn)
-        End Function
-
         Public Sub SetchAndetSlutTidNull()
             Me(Me.tableKorePlan.chAndetSlutTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IschAfregningNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.chAfregningColumn)
-        End Function
-
-        Public Sub SetchAfregningNull()
-            Me(Me.tableKorePlan.chAfregningColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -3950,19 +3511,6 @@ Partial Public Class dsUgePlan
             End Get
             Set
                 Me(Me.tableKorePlanPassager.PassagerIDColumn) = value
-            End Set
-        End Property
-
-        Public Property TimeStamp() As Byte()
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlanPassager.TimeStampColumn),Byte())
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'KorePlanPassager' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlanPassager.TimeStampColumn) = value
             End Set
         End Property
 
@@ -4024,19 +3572,6 @@ Partial Public Class dsUgePlan
             End Get
             Set
                 Me(Me.tableKorePlanPassager.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlanPassager.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'KorePlanPassager' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlanPassager.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -4274,185 +3809,25 @@ Partial Public Class dsUgePlan
             End Set
         End Property
 
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.KorselIdentColumn)
-        End Function
-
-        Public Sub SetKorselIdentNull()
-            Me(Me.tableKorePlanPassager.KorselIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tableKorePlanPassager.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableKorePlanPassager.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableKorePlanPassager.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.AutoDatoColumn)
-        End Function
-
-        Public Sub SetAutoDatoNull()
-            Me(Me.tableKorePlanPassager.AutoDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tableKorePlanPassager.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsRekvirentIdentNull() As Boolean
             Return Me.IsNull(Me.tableKorePlanPassager.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableKorePlanPassager.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tableKorePlanPassager.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tableKorePlanPassager.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.StatusColumn)
         End Function
 
         Public Function IsAfgangTidNull() As Boolean
             Return Me.IsNull(Me.tableKorePlanPassager.AfgangTidColumn)
         End Function
 
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableKorePlanPassager.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAnkomstTidNull() As Boolean
             Return Me.IsNull(Me.tableKorePlanPassager.AnkomstTidColumn)
         End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableKorePlanPassager.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsAfgangstedNull() As Boolean
             Return Me.IsNull(Me.tableKorePlanPassager.AfgangstedColumn)
         End Function
 
-        Public Sub SetAfgangstedNull()
-            Me(Me.tableKorePlanPassager.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAnkomstStedNull() As Boolean
             Return Me.IsNull(Me.tableKorePlanPassager.AnkomstStedColumn)
         End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableKorePlanPassager.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tableKorePlanPassager.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDistanceNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.DistanceColumn)
-        End Function
-
-        Public Sub SetDistanceNull()
-            Me(Me.tableKorePlanPassager.DistanceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableKorePlanPassager.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGruppeNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.GruppeColumn)
-        End Function
-
-        Public Sub SetGruppeNull()
-            Me(Me.tableKorePlanPassager.GruppeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableKorePlanPassager.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNummerNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.KundeNummerColumn)
-        End Function
-
-        Public Sub SetKundeNummerNull()
-            Me(Me.tableKorePlanPassager.KundeNummerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableKorePlanPassager.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.MasterStartDatoColumn)
-        End Function
-
-        Public Sub SetMasterStartDatoNull()
-            Me(Me.tableKorePlanPassager.MasterStartDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterSlutDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassager.MasterSlutDatoColumn)
-        End Function
-
-        Public Sub SetMasterSlutDatoNull()
-            Me(Me.tableKorePlanPassager.MasterSlutDatoColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -4738,146 +4113,6 @@ Partial Public Class dsUgePlan
             End Set
         End Property
 
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableviewKoreplanPassager.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableviewKoreplanPassager.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeIdentNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.KundeIdentColumn)
-        End Function
-
-        Public Sub SetKundeIdentNull()
-            Me(Me.tableviewKoreplanPassager.KundeIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAntalPassagererNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.AntalPassagererColumn)
-        End Function
-
-        Public Sub SetAntalPassagererNull()
-            Me(Me.tableviewKoreplanPassager.AntalPassagererColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableviewKoreplanPassager.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableviewKoreplanPassager.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tableviewKoreplanPassager.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableviewKoreplanPassager.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tableviewKoreplanPassager.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableviewKoreplanPassager.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKundeNavnNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.KundeNavnColumn)
-        End Function
-
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableviewKoreplanPassager.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.RekvirentNavnColumn)
-        End Function
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tableviewKoreplanPassager.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableviewKoreplanPassager.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.MasterStartDatoColumn)
-        End Function
-
-        Public Sub SetMasterStartDatoNull()
-            Me(Me.tableviewKoreplanPassager.MasterStartDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStartDatoNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.StartDatoColumn)
-        End Function
-
-        Public Function IsSlutDatoNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.SlutDatoColumn)
-        End Function
-
-        Public Sub SetSlutDatoNull()
-            Me(Me.tableviewKoreplanPassager.SlutDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSamkorselKodeNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.SamkorselKodeColumn)
-        End Function
-
-        Public Function IsMasterSlutDatoNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplanPassager.MasterSlutDatoColumn)
-        End Function
-
-        Public Sub SetMasterSlutDatoNull()
-            Me(Me.tableviewKoreplanPassager.MasterSlutDatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -5006,66 +4241,6 @@ Partial Public Class dsUgePlan
             End Set
         End Property
 
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplan.VagtColumn)
-        End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tableviewKoreplan.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplan.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableviewKoreplan.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplan.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableviewKoreplan.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplan.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableviewKoreplan.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangStedNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplan.AfgangStedColumn)
-        End Function
-
-        Public Sub SetAfgangStedNull()
-            Me(Me.tableviewKoreplan.AfgangStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplan.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableviewKoreplan.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplan.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableviewKoreplan.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSamkorselKodeNull() As Boolean
-            Return Me.IsNull(Me.tableviewKoreplan.SamkorselKodeColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -5131,14 +4306,6 @@ Partial Public Class dsUgePlan
             End Set
         End Property
 
-        Public Function IsVognNull() As Boolean
-            Return Me.IsNull(Me.tableVagt.VognColumn)
-        End Function
-
-        Public Sub SetVognNull()
-            Me(Me.tableVagt.VognColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -5180,10 +4347,6 @@ Partial Public Class dsUgePlan
             Return Me.IsNull(Me.tableKunder.KundeNavnColumn)
         End Function
 
-        Public Sub SetKundeNavnNull()
-            Me(Me.tableKunder.KundeNavnColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -5221,10 +4384,6 @@ Partial Public Class dsUgePlan
             End Set
         End Property
 
-        Public Function IsRekvirentNavnNull() As Boolean
-            Return Me.IsNull(Me.tableRekvirent.RekvirentNavnColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -5246,19 +4405,6 @@ Partial Public Class dsUgePlan
             End Get
             Set
                 Me(Me.tableKorePlanPassagerEdit.PassagerIDColumn) = value
-            End Set
-        End Property
-
-        Public Property TimeStamp() As Byte()
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlanPassagerEdit.TimeStampColumn),Byte())
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'KorePlanPassagerEdit' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlanPassagerEdit.TimeStampColumn) = value
             End Set
         End Property
 
@@ -5320,19 +4466,6 @@ Partial Public Class dsUgePlan
             End Get
             Set
                 Me(Me.tableKorePlanPassagerEdit.AutoTypeColumn) = value
-            End Set
-        End Property
-
-        Public Property AutoDato() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableKorePlanPassagerEdit.AutoDatoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AutoDato' in table 'KorePlanPassagerEdit' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKorePlanPassagerEdit.AutoDatoColumn) = value
             End Set
         End Property
 
@@ -5570,25 +4703,13 @@ Partial Public Class dsUgePlan
             End Set
         End Property
 
-        Public Function IsKorselIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassagerEdit.KorselIdentColumn)
-        End Function
-
         Public Sub SetKorselIdentNull()
             Me(Me.tableKorePlanPassagerEdit.KorselIdentColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassagerEdit.MasterPassagerIdentColumn)
-        End Function
-
         Public Sub SetMasterPassagerIdentNull()
             Me(Me.tableKorePlanPassagerEdit.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
         End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassagerEdit.DatoColumn)
-        End Function
 
         Public Sub SetDatoNull()
             Me(Me.tableKorePlanPassagerEdit.DatoColumn) = Global.System.Convert.DBNull
@@ -5646,20 +4767,8 @@ Partial Public Class dsUgePlan
             Return Me.IsNull(Me.tableKorePlanPassagerEdit.StatusColumn)
         End Function
 
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassagerEdit.AfgangTidColumn)
-        End Function
-
         Public Sub SetAfgangTidNull()
             Me(Me.tableKorePlanPassagerEdit.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlanPassagerEdit.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableKorePlanPassagerEdit.AnkomstTidColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function IsAfgangstedNull() As Boolean
@@ -5926,90 +5035,6 @@ Partial Public Class dsUgePlan
             End Set
         End Property
 
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableLaastePassagerer.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableLaastePassagerer.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangTidNull() As Boolean
-            Return Me.IsNull(Me.tableLaastePassagerer.AfgangTidColumn)
-        End Function
-
-        Public Sub SetAfgangTidNull()
-            Me(Me.tableLaastePassagerer.AfgangTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAfgangstedNull() As Boolean
-            Return Me.IsNull(Me.tableLaastePassagerer.AfgangstedColumn)
-        End Function
-
-        Public Sub SetAfgangstedNull()
-            Me(Me.tableLaastePassagerer.AfgangstedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstStedNull() As Boolean
-            Return Me.IsNull(Me.tableLaastePassagerer.AnkomstStedColumn)
-        End Function
-
-        Public Sub SetAnkomstStedNull()
-            Me(Me.tableLaastePassagerer.AnkomstStedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnkomstTidNull() As Boolean
-            Return Me.IsNull(Me.tableLaastePassagerer.AnkomstTidColumn)
-        End Function
-
-        Public Sub SetAnkomstTidNull()
-            Me(Me.tableLaastePassagerer.AnkomstTidColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBemærkningNull() As Boolean
-            Return Me.IsNull(Me.tableLaastePassagerer.BemærkningColumn)
-        End Function
-
-        Public Sub SetBemærkningNull()
-            Me(Me.tableLaastePassagerer.BemærkningColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBagageNull() As Boolean
-            Return Me.IsNull(Me.tableLaastePassagerer.BagageColumn)
-        End Function
-
-        Public Sub SetBagageNull()
-            Me(Me.tableLaastePassagerer.BagageColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRekvirentIdentNull() As Boolean
-            Return Me.IsNull(Me.tableLaastePassagerer.RekvirentIdentColumn)
-        End Function
-
-        Public Sub SetRekvirentIdentNull()
-            Me(Me.tableLaastePassagerer.RekvirentIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tableLaastePassagerer.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tableLaastePassagerer.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrisNull() As Boolean
-            Return Me.IsNull(Me.tableLaastePassagerer.PrisColumn)
-        End Function
-
-        Public Sub SetPrisNull()
-            Me(Me.tableLaastePassagerer.PrisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStatusNull() As Boolean
-            Return Me.IsNull(Me.tableLaastePassagerer.StatusColumn)
-        End Function
-
     End Class
 
     '''<summary>
@@ -6047,19 +5072,6 @@ Partial Public Class dsUgePlan
             End Set
         End Property
 
-        Public Property MasterKoreTurIdent() As Long
-            Get
-                Try 
-                    Return CType(Me(Me.tableKlargjorteTure.MasterKoreTurIdentColumn),Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterKoreTurIdent' in table 'KlargjorteTure' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableKlargjorteTure.MasterKoreTurIdentColumn) = value
-            End Set
-        End Property
-
         Public Property Vagt() As Long
             Get
                 Try 
@@ -6072,30 +5084,6 @@ Partial Public Class dsUgePlan
                 Me(Me.tableKlargjorteTure.VagtColumn) = value
             End Set
         End Property
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKlargjorteTure.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableKlargjorteTure.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMasterKoreTurIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKlargjorteTure.MasterKoreTurIdentColumn)
-        End Function
-
-        Public Sub SetMasterKoreTurIdentNull()
-            Me(Me.tableKlargjorteTure.MasterKoreTurIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVagtNull() As Boolean
-            Return Me.IsNull(Me.tableKlargjorteTure.VagtColumn)
-        End Function
-
-        Public Sub SetVagtNull()
-            Me(Me.tableKlargjorteTure.VagtColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -6155,22 +5143,6 @@ Partial Public Class dsUgePlan
                 Me(Me.tableKlargjortePassager.DatoColumn) = value
             End Set
         End Property
-
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tableKlargjortePassager.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tableKlargjortePassager.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKlargjortePassager.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableKlargjortePassager.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -6300,18 +5272,6 @@ Partial Public Class dsUgePlan
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KorePlanRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -6329,18 +5289,6 @@ Partial Public Class dsUgePlan
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KorePlanPassagerRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     '''<summary>
@@ -6358,18 +5306,6 @@ Partial Public Class dsUgePlan
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KunderRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

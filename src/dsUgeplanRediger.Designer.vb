@@ -28,14 +28,6 @@ Partial Public Class dsUgeplanRediger
 
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property EditPassager() As EditPassagerDataTable
-        Get
-            Return Me.tableEditPassager
-        End Get
-    End Property
-
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property KorePlan() As KorePlanDataTable
         Get
             Return Me.tableKorePlan
@@ -77,10 +69,6 @@ Partial Public Class dsUgeplanRediger
         Me.tableKorePlan = New KorePlanDataTable()
         MyBase.Tables.Add(Me.tableKorePlan)
     End Sub
-
-    Private Function ShouldSerializeKorePlan() As Boolean
-        Return false
-    End Function
 
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
@@ -207,22 +195,11 @@ Partial Public Class dsUgeplanRediger
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As EditPassagerRow
             Get
                 Return CType(Me.Rows(index),EditPassagerRow)
             End Get
         End Property
-
-        Public Function FindByPassagerID(ByVal PassagerID As Long) As EditPassagerRow
-            Return CType(Me.Rows.Find(New Object() {PassagerID}),EditPassagerRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As EditPassagerDataTable = CType(MyBase.Clone,EditPassagerDataTable)
@@ -346,13 +323,6 @@ Partial Public Class dsUgeplanRediger
             End Get
         End Property
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As KorePlanRow
             Get
                 Return CType(Me.Rows(index),KorePlanRow)
@@ -366,14 +336,6 @@ Partial Public Class dsUgeplanRediger
         Public Event KorePlanRowDeleting As KorePlanRowChangeEventHandler
 
         Public Event KorePlanRowDeleted As KorePlanRowChangeEventHandler
-
-        Public Overloads Sub AddKorePlanRow(ByVal row As KorePlanRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Function FindByKoreTurID(ByVal KoreTurID As Long) As KorePlanRow
-            Return CType(Me.Rows.Find(New Object() {KoreTurID}),KorePlanRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KorePlanDataTable = CType(MyBase.Clone,KorePlanDataTable)
@@ -404,10 +366,6 @@ Partial Public Class dsUgeplanRediger
             Me.columnKoreTurID.Unique = true
         End Sub
 
-        Public Function NewKorePlanRow() As KorePlanRow
-            Return CType(Me.NewRow,KorePlanRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KorePlanRow(builder)
         End Function
@@ -415,10 +373,6 @@ Partial Public Class dsUgeplanRediger
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(KorePlanRow)
         End Function
-
-        Public Sub RemoveKorePlanRow(ByVal row As KorePlanRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -583,38 +537,6 @@ Partial Public Class dsUgeplanRediger
             End Set
         End Property
 
-        Public Function IsMasterPassagerIdentNull() As Boolean
-            Return Me.IsNull(Me.tableEditPassager.MasterPassagerIdentColumn)
-        End Function
-
-        Public Sub SetMasterPassagerIdentNull()
-            Me(Me.tableEditPassager.MasterPassagerIdentColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableEditPassager.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableEditPassager.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutoTypeNull() As Boolean
-            Return Me.IsNull(Me.tableEditPassager.AutoTypeColumn)
-        End Function
-
-        Public Sub SetAutoTypeNull()
-            Me(Me.tableEditPassager.AutoTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKoreUgerNull() As Boolean
-            Return Me.IsNull(Me.tableEditPassager.KoreUgerColumn)
-        End Function
-
-        Public Sub SetKoreUgerNull()
-            Me(Me.tableEditPassager.KoreUgerColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsAfgangTidNull() As Boolean
             Return Me.IsNull(Me.tableEditPassager.AfgangTidColumn)
         End Function
@@ -700,14 +622,6 @@ Partial Public Class dsUgeplanRediger
             End Set
         End Property
 
-        Public Function IsDatoNull() As Boolean
-            Return Me.IsNull(Me.tableKorePlan.DatoColumn)
-        End Function
-
-        Public Sub SetDatoNull()
-            Me(Me.tableKorePlan.DatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     '''<summary>
@@ -725,18 +639,6 @@ Partial Public Class dsUgeplanRediger
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-
-        Public ReadOnly Property Row() As KorePlanRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class

@@ -93,13 +93,6 @@ Partial Public Class dsVagtTyper
             Me.EndInit
         End Sub
 
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-
         Public Default ReadOnly Property Item(ByVal index As Integer) As VagtTyperRow
             Get
                 Return CType(Me.Rows(index),VagtTyperRow)

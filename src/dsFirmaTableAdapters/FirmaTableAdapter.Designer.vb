@@ -206,26 +206,6 @@ Namespace dsFirmaTableAdapters
             Return returnValue
         End Function
         
-        <Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData() As dsFirma.FirmaDataTable
-            Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Dim dataTable As dsFirma.FirmaDataTable = New dsFirma.FirmaDataTable()
-            Me.Adapter.Fill(dataTable)
-            Return dataTable
-        End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataTable As dsFirma.FirmaDataTable) As Integer
-            Return Me.Adapter.Update(dataTable)
-        End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataSet As dsFirma) As Integer
-            Return Me.Adapter.Update(dataSet, "Firma")
-        End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
-            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
-        End Function
-        
         Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
             Return Me.Adapter.Update(dataRows)
         End Function

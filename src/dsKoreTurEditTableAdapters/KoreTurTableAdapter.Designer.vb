@@ -64,32 +64,6 @@ Namespace dsKoreTurEditTableAdapters
             End Set
         End Property
         
-        Friend Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
-            Get
-                Return Me._transaction
-            End Get
-            Set
-                Me._transaction = value
-                Dim i As Integer = 0
-                Do While (i < Me.CommandCollection.Length)
-                    Me.CommandCollection(i).Transaction = Me._transaction
-                    i = (i + 1)
-                Loop
-                If ((Not (Me.Adapter) Is Nothing)  _
-                        AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
-                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
-                End If
-                If ((Not (Me.Adapter) Is Nothing)  _
-                        AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
-                    Me.Adapter.InsertCommand.Transaction = Me._transaction
-                End If
-                If ((Not (Me.Adapter) Is Nothing)  _
-                        AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
-                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
-                End If
-            End Set
-        End Property
-        
         Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
             Get
                 If (Me._commandCollection Is Nothing) Then
@@ -264,15 +238,6 @@ Namespace dsKoreTurEditTableAdapters
             Return returnValue
         End Function
         
-        <Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData(ByVal KoreTurID As Long) As dsKoreTurEdit.KoreTurDataTable
-            Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Me.Adapter.SelectCommand.Parameters(0).Value = CType(KoreTurID,Long)
-            Dim dataTable As dsKoreTurEdit.KoreTurDataTable = New dsKoreTurEdit.KoreTurDataTable()
-            Me.Adapter.Fill(dataTable)
-            Return dataTable
-        End Function
-        
         Public Overloads Overridable Function Indberet(ByVal ChaufforSats As Integer, ByVal chDistance As Decimal, ByVal chPris As Decimal, ByVal chFlex As Decimal, ByVal BeregnetTid As Decimal, ByVal Original_KoreTurID As Long) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
             command.Parameters(0).Value = CType(ChaufforSats,Integer)
@@ -395,18 +360,6 @@ Namespace dsKoreTurEditTableAdapters
         
         Public Overloads Overridable Function Update(ByVal dataTable As dsKoreTurEdit.KoreTurDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
-        End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataSet As dsKoreTurEdit) As Integer
-            Return Me.Adapter.Update(dataSet, "KoreTur")
-        End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
-            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
-        End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
-            Return Me.Adapter.Update(dataRows)
         End Function
     End Class
 End Namespace

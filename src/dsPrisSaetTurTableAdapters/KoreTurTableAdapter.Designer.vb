@@ -64,32 +64,6 @@ Namespace dsPrisSaetTurTableAdapters
             End Set
         End Property
         
-        Friend Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
-            Get
-                Return Me._transaction
-            End Get
-            Set
-                Me._transaction = value
-                Dim i As Integer = 0
-                Do While (i < Me.CommandCollection.Length)
-                    Me.CommandCollection(i).Transaction = Me._transaction
-                    i = (i + 1)
-                Loop
-                If ((Not (Me.Adapter) Is Nothing)  _
-                        AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
-                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
-                End If
-                If ((Not (Me.Adapter) Is Nothing)  _
-                        AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
-                    Me.Adapter.InsertCommand.Transaction = Me._transaction
-                End If
-                If ((Not (Me.Adapter) Is Nothing)  _
-                        AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
-                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
-                End If
-            End Set
-        End Property
-        
         Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
             Get
                 If (Me._commandCollection Is Nothing) Then
@@ -241,15 +215,6 @@ Namespace dsPrisSaetTurTableAdapters
             Return returnValue
         End Function
         
-        <Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData(ByVal KoreTurID As Long) As dsPrisSaetTur.KoreTurDataTable
-            Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Me.Adapter.SelectCommand.Parameters(0).Value = CType(KoreTurID,Long)
-            Dim dataTable As dsPrisSaetTur.KoreTurDataTable = New dsPrisSaetTur.KoreTurDataTable()
-            Me.Adapter.Fill(dataTable)
-            Return dataTable
-        End Function
-        
         Public Overloads Overridable Function UpdateKoretur(ByVal Pris As Decimal, ByVal PrisKode As Short, ByVal FakturaSats As Integer, ByVal RekvirentIdent As Long, ByVal Vogn As Integer, ByVal chDistance As Decimal, ByVal chPris As Decimal, ByVal chPrisType As Integer, ByVal chFlex As Decimal, ByVal chFlexBrugerBetaling As Decimal, ByVal BeregnetTid As Decimal, ByVal Chauffor As Integer, ByVal Original_KoreTurID As Long) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(1)
             command.Parameters(0).Value = CType(Pris,Decimal)
@@ -303,22 +268,6 @@ Namespace dsPrisSaetTurTableAdapters
             Else
                 Return CType(returnValue,Object)
             End If
-        End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataTable As dsPrisSaetTur.KoreTurDataTable) As Integer
-            Return Me.Adapter.Update(dataTable)
-        End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataSet As dsPrisSaetTur) As Integer
-            Return Me.Adapter.Update(dataSet, "KoreTur")
-        End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
-            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
-        End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
-            Return Me.Adapter.Update(dataRows)
         End Function
     End Class
 End Namespace

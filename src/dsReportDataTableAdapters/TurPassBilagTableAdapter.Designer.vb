@@ -64,32 +64,6 @@ Namespace dsReportDataTableAdapters
             End Set
         End Property
         
-        Friend Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
-            Get
-                Return Me._transaction
-            End Get
-            Set
-                Me._transaction = value
-                Dim i As Integer = 0
-                Do While (i < Me.CommandCollection.Length)
-                    Me.CommandCollection(i).Transaction = Me._transaction
-                    i = (i + 1)
-                Loop
-                If ((Not (Me.Adapter) Is Nothing)  _
-                        AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
-                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
-                End If
-                If ((Not (Me.Adapter) Is Nothing)  _
-                        AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
-                    Me.Adapter.InsertCommand.Transaction = Me._transaction
-                End If
-                If ((Not (Me.Adapter) Is Nothing)  _
-                        AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
-                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
-                End If
-            End Set
-        End Property
-        
         Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
             Get
                 If (Me._commandCollection Is Nothing) Then
@@ -163,29 +137,6 @@ Namespace dsReportDataTableAdapters
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
             Return returnValue
-        End Function
-        
-        <Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData(ByVal RekvirentID As Global.System.Nullable(Of Long), ByVal Start As Global.System.Nullable(Of Date), ByVal Slut As Global.System.Nullable(Of Date)) As dsReportData.TurPassBilagDataTable
-            Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            If (RekvirentID.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(0).Value = CType(RekvirentID.Value,Long)
-            Else
-                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
-            End If
-            If (Start.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(1).Value = CType(Start.Value,Date)
-            Else
-                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
-            End If
-            If (Slut.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(2).Value = CType(Slut.Value,Date)
-            Else
-                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
-            End If
-            Dim dataTable As dsReportData.TurPassBilagDataTable = New dsReportData.TurPassBilagDataTable()
-            Me.Adapter.Fill(dataTable)
-            Return dataTable
         End Function
         
     End Class

@@ -95,7 +95,7 @@ Public Class DriverTests
         Assert.Equal(12.5D, CDec(Scalar("SELECT chDistance FROM KorePlan WHERE KoreTurID = @p0", laast)))
         Assert.Equal(2, CInt(Scalar("SELECT Status FROM KorePlanPassager WHERE KoreTurIdent = @p0", laast)))
         Assert.Empty(f.DsChaufforEjIndberettetTure.Ture.Select("KoreTurID IN (" & id & "," & laast & ")"))
-        Dim rapport = f.DsChauffor.chPeriodeTure.FindByKoreTurID(laast)
+        Dim rapport = CType(f.DsChauffor.chPeriodeTure.Select("KoreTurID = " & laast)(0), dsChauffor.chPeriodeTureRow)
         Assert.Equal(12.5D * 12.5D, rapport.Korsel)
 
         VaelgRaekke(f.ChIndberettedeTureDataGridView, "DataGridViewTextBoxColumn15", laast)
@@ -117,7 +117,7 @@ Public Class DriverTests
             f.ButtonSletIndberetning.PerformClick()
         End Using
         Assert.True(IsDBNull(Scalar("SELECT Chauffor FROM KorePlan WHERE KoreTurID = @p0", laast)))
-        Assert.Null(f.DsChauffor.chPeriodeTure.FindByKoreTurID(laast))
+        Assert.Empty(f.DsChauffor.chPeriodeTure.Select("KoreTurID = " & laast))
         f.Close()
     End Sub
 
