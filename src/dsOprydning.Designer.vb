@@ -2,6 +2,8 @@ Option Strict Off
 Option Explicit On
 
 Partial Public Class dsOprydning
+    Inherits Global.System.Data.DataSet
+
     Private tableRekvirent As RekvirentDataTable
 
     Private table_PrisKode_1 As _PrisKode_1DataTable
@@ -50,6 +52,27 @@ Partial Public Class dsOprydning
 
     Friend Overloads Sub InitVars()
         Me.InitVars(true)
+    End Sub
+
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableRekvirent = CType(MyBase.Tables("Rekvirent"), RekvirentDataTable)
+        If (initTable = True) Then
+            If (Not (Me.tableRekvirent) Is Nothing) Then
+                Me.tableRekvirent.InitVars()
+            End If
+        End If
+        Me.table_PrisKode_1 = CType(MyBase.Tables("PrisKode-1"), _PrisKode_1DataTable)
+        If (initTable = True) Then
+            If (Not (Me.table_PrisKode_1) Is Nothing) Then
+                Me.table_PrisKode_1.InitVars()
+            End If
+        End If
+        Me.tableKunder = CType(MyBase.Tables("Kunder"), KunderDataTable)
+        If (initTable = True) Then
+            If (Not (Me.tableKunder) Is Nothing) Then
+                Me.tableKunder.InitVars()
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -186,6 +209,8 @@ Partial Public Class dsOprydning
     '''Represents the strongly named DataTable class.
     '''</summary>
     Partial Public Class _PrisKode_1DataTable
+        Inherits Global.System.Data.TypedTableBase(Of _PrisKode_1Row)
+
         Private columnKoreTurID As Global.System.Data.DataColumn
 
         Private columnDato As Global.System.Data.DataColumn
@@ -195,6 +220,14 @@ Partial Public Class dsOprydning
         Private columnFakturaSats As Global.System.Data.DataColumn
 
         Private columnRekvirentIdent As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New()
+            Me.TableName = "PrisKode-1"
+            Me.BeginInit()
+            Me.InitClass()
+            Me.EndInit()
+        End Sub
 
         Public ReadOnly Property KoreTurIDColumn() As Global.System.Data.DataColumn
             Get

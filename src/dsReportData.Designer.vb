@@ -536,6 +536,23 @@ Partial Public Class dsReportData
 
     Private tableTimePrisBilagView As TimePrisBilagViewDataTable
 
+    ' TurBelob of the km and hourly vouchers is computed from the trip's units and the rate.
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+        Me.InitExpressions
+    End Sub
+
+    Private Sub InitExpressions()
+        Me.KmPrisBilagView.TurBelobColumn.Expression = "chDistance * SatsBelob"
+        Me.TimePrisBilagView.TurBelobColumn.Expression = "BeregnetTid * SatsBelob"
+    End Sub
+
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property PeriodeTureBilag() As PeriodeTureBilagDataTable
@@ -877,6 +894,10 @@ Partial Public Class dsReportData
     '''Represents the strongly named DataTable class.
     '''</summary>
     Partial Public Class KmPrisBilagViewDataTable
+
+        Private Sub InitExpressions()
+            Me.TurBelobColumn.Expression = "chDistance * SatsBelob"
+        End Sub
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As KmPrisBilagViewDataTable = CType(MyBase.Clone,KmPrisBilagViewDataTable)

@@ -1,5 +1,5 @@
 ' Stand-in for the push notification service that PushExpoNotes posts to: an HTTP listener on 127.0.0.1
-' that answers every POST with 200 and a small JSON ticket, as a push service would, and appends each
+' that answers each POST with 200 and a small JSON ticket, as a push service would, and appends each
 ' request body as one line to the file named by --out, so a run can read what was sent.
 ' Usage: PushServer --port 5080 --out pushes.jsonl
 Module Program
@@ -16,17 +16,12 @@ Module Program
         Console.WriteLine("listening on 127.0.0.1:" & port)
         Do
             Dim ctx As HttpListenerContext = listener.GetContext()
-            Dim answer As String = "{""errors"":[{""code"":""METHOD_NOT_ALLOWED"",""message"":""POST only""}]}"
-            ctx.Response.StatusCode = 405
-            If ctx.Request.HttpMethod = "POST" Then
-                Dim body As String
-                Using reader As New StreamReader(ctx.Request.InputStream, Encoding.UTF8)
-                    body = reader.ReadToEnd()
-                End Using
-                File.AppendAllText(outFile, body.Replace(vbCr, "").Replace(vbLf, "") & vbLf)
-                answer = "{""data"":{""status"":""ok"",""id"":""" & Guid.NewGuid().ToString() & """}}"
-                ctx.Response.StatusCode = 200
-            End If
+            Dim body As String
+            Using reader As New StreamReader(ctx.Request.InputStream, Encoding.UTF8)
+                body = reader.ReadToEnd()
+            End Using
+            File.AppendAllText(outFile, body.Replace(vbCr, "").Replace(vbLf, "") & vbLf)
+            Dim answer As String = "{""data"":{""status"":""ok"",""id"":""" & Guid.NewGuid().ToString() & """}}"
             Dim bytes As Byte() = Encoding.UTF8.GetBytes(answer)
             ctx.Response.ContentType = "application/json; charset=utf-8"
             ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)

@@ -105,15 +105,8 @@ Public Module SqlFunctions
         c.CreateFunction(Of Object, Object)("TODATE", Function(v) If(AsDate(v).HasValue, Canon(AsDate(v).Value), v))
         c.CreateFunction(Of String, Object, Object, Object)("DATEADD", AddressOf DateAdd)
         c.CreateFunction(Of String, Object, Object, Object)("DATEDIFF", AddressOf DateDiff)
-        c.CreateFunction(Of String, Object, Object)("DATEPART", AddressOf DatePart)
-        c.CreateFunction(Of String, Object, Object)("DATENAME", Function(p, d) If(p.ToLowerInvariant().StartsWith("m") AndAlso AsDate(d).HasValue,
-                                                                                AsDate(d).Value.ToString("MMMM", Inv), DatePart(p, d)))
-        c.CreateFunction(Of Object, Object)("YEAR", Function(d) DatePart("year", d))
-        c.CreateFunction(Of Object, Object)("MONTH", Function(d) DatePart("month", d))
-        c.CreateFunction(Of Object, Object)("DAY", Function(d) DatePart("day", d))
         c.CreateFunction(Of String, Object, Object)("CONVERT", Function(t, v) Convert(t, v, Nothing))
         c.CreateFunction(Of String, Object, Object, Object)("CONVERT", AddressOf Convert)
-        c.CreateFunction(Of Object, Object)("LEN", Function(v) If(IsNull(v), Nothing, CObj(CStr(v).TrimEnd().Length)))
     End Sub
 
     ReadOnly LikeCache As New Concurrent.ConcurrentDictionary(Of String, Regex)
@@ -143,59 +136,19 @@ Public Module SqlFunctions
     Private Function DateAdd(part As String, n As Object, d As Object) As Object
         Dim dt = AsDate(d)
         If IsNull(n) OrElse Not dt.HasValue Then Return Nothing
-        Dim k = CInt(Math.Truncate(CDbl(n))), v = dt.Value
-        Select Case part.ToLowerInvariant()
-            Case "yy", "yyyy", "year" : v = v.AddYears(k)
-            Case "q", "qq", "quarter" : v = v.AddMonths(3 * k)
-            Case "m", "mm", "month" : v = v.AddMonths(k)
-            Case "wk", "ww", "week" : v = v.AddDays(7 * k)
-            Case "hh", "hour" : v = v.AddHours(k)
-            Case "mi", "n", "minute" : v = v.AddMinutes(k)
-            Case "ss", "s", "second" : v = v.AddSeconds(k)
-            Case "ms", "millisecond" : v = v.AddMilliseconds(k)
-            Case Else : v = v.AddDays(k)
-        End Select
-        Return Canon(v)
+        Dim k = CInt(Math.Truncate(CDbl(n)))
+        ' the program adds months (m) and days (dd)
+        Return Canon(If(part.ToLowerInvariant() = "m", dt.Value.AddMonths(k), dt.Value.AddDays(k)))
     End Function
 
-    ''' <summary>Number of part boundaries crossed from a to b, as SQL Server counts them.</summary>
+    ''' <summary>Number of day boundaries crossed from a to b (the program counts days only).</summary>
     Private Function DateDiff(part As String, a As Object, b As Object) As Object
         Dim x = AsDate(a), y = AsDate(b)
         If Not x.HasValue OrElse Not y.HasValue Then Return Nothing
-        Dim d1 = x.Value, d2 = y.Value
-        Select Case part.ToLowerInvariant()
-            Case "yy", "yyyy", "year" : Return CLng(d2.Year - d1.Year)
-            Case "q", "qq", "quarter" : Return CLng((d2.Year - d1.Year) * 4 + (d2.Month - 1) \ 3 - (d1.Month - 1) \ 3)
-            Case "m", "mm", "month" : Return CLng((d2.Year - d1.Year) * 12 + d2.Month - d1.Month)
-            Case "wk", "ww", "week" : Return CLng((d2.Date.AddDays(-d2.DayOfWeek) - d1.Date.AddDays(-d1.DayOfWeek)).Days \ 7)
-            Case "hh", "hour" : Return CLng((d2.Date.AddHours(d2.Hour) - d1.Date.AddHours(d1.Hour)).TotalHours)
-            Case "mi", "n", "minute" : Return CLng(Math.Floor((d2 - d1).TotalMinutes + (d1.Second - d2.Second) / 60.0 + 0.000001))
-            Case "ss", "s", "second" : Return CLng(Math.Floor((d2 - d1).TotalSeconds))
-            Case Else : Return CLng((d2.Date - d1.Date).Days)
-        End Select
+        Return CLng((y.Value.Date - x.Value.Date).Days)
     End Function
 
-    Private Function DatePart(part As String, d As Object) As Object
-        Dim x = AsDate(d)
-        If Not x.HasValue Then Return Nothing
-        Dim v = x.Value
-        Select Case part.ToLowerInvariant()
-            Case "yy", "yyyy", "year" : Return CLng(v.Year)
-            Case "q", "qq", "quarter" : Return CLng((v.Month - 1) \ 3 + 1)
-            Case "m", "mm", "month" : Return CLng(v.Month)
-            Case "dy", "y", "dayofyear" : Return CLng(v.DayOfYear)
-            Case "wk", "ww", "week" : Return CLng((v.DayOfYear - 1 + New DateTime(v.Year, 1, 1).DayOfWeek) \ 7 + 1)
-            Case "isowk", "isoww", "iso_week" : Return CLng(ISOWeek.GetWeekOfYear(v))
-            Case "dw", "w", "weekday" : Return CLng(v.DayOfWeek) + 1
-            Case "hh", "hour" : Return CLng(v.Hour)
-            Case "mi", "n", "minute" : Return CLng(v.Minute)
-            Case "ss", "s", "second" : Return CLng(v.Second)
-            Case "ms", "millisecond" : Return CLng(v.Millisecond)
-            Case Else : Return CLng(v.Day)
-        End Select
-    End Function
-
-    ''' <summary>CONVERT(type, value [, style]) and CAST(value AS type).</summary>
+    ''' <summary>CONVERT(type, value [, style]).</summary>
     Private Function Convert(typ As String, v As Object, style As Object) As Object
         If IsNull(v) Then Return Nothing
         Dim t = SqlType.Parse(typ), d = AsDate(v)
@@ -204,21 +157,8 @@ Public Module SqlFunctions
             Return If(Not d.HasValue, Nothing, If(t.Name = "date", Canon(d.Value.Date), Canon(d.Value)))
         End If
         If t.IsText() Then
-            If d.HasValue AndAlso TypeOf v Is String AndAlso (Not IsNull(style) OrElse CStr(v).Length = 23) Then
-                Dim f = "MMM dd yyyy h:mmtt"
-                Select Case If(IsNull(style), 0, CInt(style))
-                    Case 101 : f = "MM/dd/yyyy"
-                    Case 103 : f = "dd/MM/yyyy"
-                    Case 104 : f = "dd.MM.yyyy"
-                    Case 105 : f = "dd-MM-yyyy"
-                    Case 112 : f = "yyyyMMdd"
-                    Case 23 : f = "yyyy-MM-dd"
-                    Case 108 : f = "HH:mm:ss"
-                    Case 20, 120 : f = "yyyy-MM-dd HH:mm:ss"
-                    Case 21, 121 : f = "yyyy-MM-dd HH:mm:ss.fff"
-                End Select
-                Return d.Value.ToString(f, Inv)
-            End If
+            ' the program's date styles: 104 dd.MM.yyyy, 105 dd-MM-yyyy
+            If d.HasValue AndAlso TypeOf v Is String AndAlso Not IsNull(style) Then Return d.Value.ToString(If(CInt(style) = 104, "dd.MM.yyyy", "dd-MM-yyyy"), Inv)
             Return If(TypeOf v Is Double, CDbl(v).ToString(Inv), v.ToString())
         End If
         Dim num As Double

@@ -1,6 +1,6 @@
 ' Stand-in for SQL Server: a TDS 7.4 listener on 127.0.0.1 that hands every statement to SQLite, one SQLite file per
 ' catalog in --data, created on first use from <catalog>.sql in --schema.
-' Usage: SqlServer [--port N (default 1433; 0 = any free port)] [--data DIR] [--schema DIR] [--trace 1 (statements to stderr)]
+' Usage: SqlServer [--port N (default 1433; 0 = any free port)] [--data DIR] [--schema DIR]
 
 Module Program
     Sub Main(args As String())
@@ -8,7 +8,6 @@ Module Program
         For i = 0 To args.Length - 2 Step 2
             opt(args(i)) = args(i + 1)
         Next
-        Session.Trace = opt.ContainsKey("--trace")
         CultureInfo.DefaultThreadCurrentCulture = CultureInfo.InvariantCulture
         CultureInfo.CurrentCulture = CultureInfo.InvariantCulture
         Encoding.RegisterProvider(CodePagesEncodingProvider.Instance)

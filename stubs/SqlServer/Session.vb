@@ -3,7 +3,6 @@
 
 Public Class Session
     Implements IDisposable
-    Public Shared Trace As Boolean
     ReadOnly db As Db, conn As SqliteConnection
     Dim inTran As Boolean
 
@@ -58,7 +57,6 @@ Public Class Session
             Tran(If(s.Verb = "BEGIN", "BEGIN", s.Verb))
             Return (0, -1L)
         End If
-        If Trace Then Console.Error.WriteLine(s.Sql)
         Using cmd = conn.CreateCommand()
             cmd.CommandText = s.Sql
             For Each p In pars
@@ -137,20 +135,10 @@ Public Class Session
         Return values.Where(Function(v) TypeOf v Is Double).Select(Function(v) (Decimal.GetBits(CDec(Math.Round(CDbl(v), 10)) / 1.0000000000000000000000000000D)(3) >> 16) And &HFF).DefaultIfEmpty(0).Max()
     End Function
 
-    ''' <summary>SQL Server's error number, class and message for a failing statement.</summary>
+    ''' <summary>SQL Server's error number, class and message for a failing statement: 547 for a foreign-key conflict.</summary>
     Private Shared Function SqlError(ex As Exception) As (number As Integer, cls As Integer, msg As String)
         Dim se = TryCast(ex, SqliteException)
-        If se Is Nothing Then Return (50000, 16, ex.Message)
-        Dim m = se.Message
-        Select Case se.SqliteExtendedErrorCode
-            Case 787 : Return (547, 16, "The statement conflicted with a FOREIGN KEY or REFERENCE constraint. " & m)
-            Case 275 : Return (547, 16, "The statement conflicted with a CHECK constraint. " & m)
-            Case 1555, 2067 : Return (2627, 14, "Violation of PRIMARY KEY or UNIQUE KEY constraint. Cannot insert duplicate key. " & m)
-            Case 1299 : Return (515, 16, "Cannot insert the value NULL into a column that does not allow nulls. " & m)
-        End Select
-        If m.Contains("no such table") Then Return (208, 16, "Invalid object name. " & m)
-        If m.Contains("no such column") Then Return (207, 16, "Invalid column name. " & m)
-        If m.Contains("syntax error") Then Return (102, 15, "Incorrect syntax. " & m)
-        Return (50000, 16, m)
+        If se IsNot Nothing AndAlso se.SqliteExtendedErrorCode = 787 Then Return (547, 16, "The statement conflicted with a FOREIGN KEY or REFERENCE constraint. " & se.Message)
+        Return (50000, 16, ex.Message)
     End Function
 End Class

@@ -217,35 +217,17 @@ Public Module SqlTranslate
             If (tk.Kind = "i"c OrElse tk.Kind = "q"c) AndAlso tk.Name.Equals("dbo", StringComparison.OrdinalIgnoreCase) AndAlso Nxt(toks, i) = "." Then
                 toks.RemoveRange(i, 2) : Continue While
             End If
-            If tk.Kind = "p"c AndAlso tk.Text.Equals("@@IDENTITY", StringComparison.OrdinalIgnoreCase) Then
-                toks(i) = T("last_insert_rowid") : toks.InsertRange(i + 1, {T("("), T(")")})
-            End If
-            If tk.IsWord("CURRENT_TIMESTAMP") Then toks(i) = T("GETDATE") : toks.InsertRange(i + 1, {T("("), T(")")})
             If tk.Kind = "i"c AndAlso Nxt(toks, i) = "(" Then
                 Select Case tk.Text.ToUpperInvariant()
                     Case "SCOPE_IDENTITY" : tk.Text = "last_insert_rowid"
                     Case "ISNULL" : tk.Text = "IFNULL"
-                    Case "GETDATE", "GETUTCDATE", "SYSDATETIME" : tk.Text = "GETDATE"
-                    Case "DATEADD", "DATEDIFF", "DATEPART", "DATENAME"
+                    Case "DATEADD", "DATEDIFF"
                         If toks(i + 2).Kind = "i"c Then toks(i + 2) = T("'" & toks(i + 2).Text & "'", "s"c)
                     Case "CONVERT"
                         Dim c = Close(toks, i + 1), a = NextArg(toks, i + 2, c)
                         Dim typ = String.Concat(toks.Skip(i + 2).Take(a - i - 2).Select(Function(x) x.Name))
                         toks.RemoveRange(i + 2, a - i - 2)
                         toks.Insert(i + 2, T("'" & typ & "'", "s"c))
-                    Case "CAST"
-                        Dim c = Close(toks, i + 1), d = 0, asAt = -1
-                        For j = i + 2 To c - 1
-                            If toks(j).Text = "(" Then d += 1
-                            If toks(j).Text = ")" Then d -= 1
-                            If d = 0 AndAlso toks(j).IsWord("AS") Then asAt = j
-                        Next
-                        If asAt > 0 Then
-                            Dim typ = String.Concat(toks.Skip(asAt + 1).Take(c - asAt - 1).Select(Function(x) x.Name))
-                            toks.RemoveRange(asAt, c - asAt)
-                            toks.InsertRange(i + 2, {T("'" & typ & "'", "s"c), T(",")})
-                            tk.Text = "CONVERT"
-                        End If
                 End Select
             End If
             ' GETDATE() - 1: datetime arithmetic in days
@@ -254,23 +236,6 @@ Public Module SqlTranslate
                 Dim n = If(toks(i + 3).Text = "-", "-", "") & toks(i + 4).Text
                 toks.RemoveRange(i, 5)
                 toks.InsertRange(i, {T("DATEADD"), T("("), T("'dd'", "s"c), T(","), T(n, "n"c), T(","), T("GETDATE"), T("("), T(")"), T(")")})
-            End If
-            ' SELECT TOP n ... -> SELECT ... LIMIT n
-            If tk.IsWord("SELECT") Then
-                Dim j = i + 1
-                If j < toks.Count AndAlso toks(j).IsWord("DISTINCT", "ALL") Then j += 1
-                If j < toks.Count AndAlso toks(j).IsWord("TOP") Then
-                    Dim paren = Nxt(toks, j) = "("
-                    Dim n = toks(j + If(paren, 2, 1)).Text
-                    toks.RemoveRange(j, If(paren, 4, 2))
-                    Dim d = 0, k = j
-                    While k < toks.Count
-                        If toks(k).Text = "(" Then d += 1
-                        If toks(k).Text = ")" Then d -= 1 : If d < 0 Then Exit While
-                        k += 1
-                    End While
-                    toks.InsertRange(k, {T("LIMIT"), T(n, "n"c)})
-                End If
             End If
             i += 1
         End While
