@@ -208,6 +208,13 @@ Public Class DagsPlanTests
             f.btnIPUdeblevet.PerformClick()
         End Using
         Assert.Equal(2, Status(los))
+        For Each trin In {(f.btnIPForgaeves, 3), (f.btnIPAflyst, 1), (f.btnIPKoert, 0)}
+            Vaelg(f.TreeViewUnplanned, "P" & los)
+            Using New DialogAnswerer(DialogResult.Yes)
+                trin.Item1.PerformClick()
+            End Using
+            Assert.Equal(trin.Item2, Status(los))
+        Next
         Vaelg(f.TreeViewUnplanTure, "P" & gp)
         f.btnGroupAflys.PerformClick()
         Assert.Equal(1, Status(gp))

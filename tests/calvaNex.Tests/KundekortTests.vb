@@ -178,4 +178,22 @@ Public Class KundekortTests
         f.Close()
         Assert.Equal(1, CInt(Sql("SELECT Status " & kopi, k(1), Today.AddDays(7))))
     End Sub
+
+    <Fact>
+    Public Sub A_planned_day_is_marked_no_show_then_driven_in_vain_then_driven_after_all()
+        Dim k = NyKunde("Olga Ørn")
+        Dim f = Aabn(k(0))
+        f.TabControl1.SelectedTab = f.TabPage5
+        f.KalenderFra.Value = Today
+        f.KalenderTil.Value = Today.AddDays(6)
+        f.ButtonIndlaesKalender.PerformClick()
+        For Each trin In {(f.ButtonUdeblevet, 2), (f.ButtonForgaeves, 3), (f.ButtonKoert, 0)}
+            Vaelg(f.PlanlagtTransportDataGridView, f.PlanlagtTransportBindingSource, "Dato1", Today)
+            Using New DialogAnswerer(DialogResult.Yes)
+                trin.Item1.PerformClick()
+            End Using
+            Assert.Equal(trin.Item2, CInt(Sql("SELECT Status FROM KorePlanPassager WHERE MasterPassagerIdent = @p0 AND Dato = @p1", k(1), Today)))
+        Next
+        f.Close()
+    End Sub
 End Class

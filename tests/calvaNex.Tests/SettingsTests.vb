@@ -107,6 +107,21 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub The_voucher_folder_is_chosen_and_cancelling_the_choice_clears_it()
+        Dim f = Indstillinger()
+        f.SetBilagPath.SelectedPath = db.DataDir
+        Using New DialogAnswerer(New Action(Of Form)(Sub(d) d.AcceptButton.PerformClick()))
+            f.ButtonBilagPath.PerformClick()
+        End Using
+        Assert.Equal(db.DataDir, My.Settings.BilagPath)
+        Assert.Equal(db.DataDir, f.LabelBilagPath.Text)
+        Using New DialogAnswerer(DialogResult.Cancel)
+            f.ButtonBilagPath.PerformClick()
+        End Using
+        Assert.Equal("", My.Settings.BilagPath)
+    End Sub
+
+    <Fact>
     Public Sub A_logged_in_user_of_the_firm_is_unlocked_but_not_oneself()
         Dim id = CInt(Scalar("calvaNexLogin", "INSERT INTO [User](CustID, UserNavn, Password, LoginTime, Navn) VALUES('TAXA', 'laast', 'x', @p0, 'Låst Bruger'); SELECT SCOPE_IDENTITY()", Now))
         Dim f = Indstillinger()

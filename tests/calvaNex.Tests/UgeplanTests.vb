@@ -150,6 +150,28 @@ Public Class UgeplanTests
     End Sub
 
     <Fact>
+    Public Sub An_unplanned_and_a_group_passenger_are_edited_and_the_group_trip_recalculated()
+        Dim fri = NyTur("Ulla Ulv", "13:00"), grp = NyTur("Gert Gran", "14:00")
+        Sql("UPDATE KorePlanPassager SET KoreTurIdent = 0 WHERE PassagerID = @p0", fri(2))
+        Sql("UPDATE KorePlan SET Vagt = 0 WHERE KoreTurID = @p0", grp(1))
+        Dim f = Plan.Vis(Of FormUgePlan)()
+        For Each trin In {(f.TreeViewIkkePlanlagte, fri(2), f.ButtonRedigerPassager), (f.TreeViewGrupper, grp(2), f.ButtonEditPass)}
+            Node(trin.Item1, "P" & trin.Item2)
+            Using New DialogAnswerer(New Action(Of Form)(Sub(d As Form)
+                                         Dim e = CType(d, FormUgeplanEditpassager)
+                                         e.AfgangTidMaskedTextBox.Text = "1230"
+                                         e.AfgangTidMaskedTextBox.DataBindings(0).WriteValue()
+                                         e.ButtonGem.PerformClick()
+                                     End Sub))
+                trin.Item3.PerformClick()
+            End Using
+        Next
+        f.Close()
+        Assert.Equal("12:30", Sql("SELECT AfgangTid FROM KorePlanPassager WHERE PassagerID = @p0", fri(2)).ToString().Trim())
+        Assert.Equal("12:30", Sql("SELECT AfgangTid FROM KorePlan WHERE KoreTurID = @p0", grp(1)).ToString().Trim())
+    End Sub
+
+    <Fact>
     Public Sub A_master_trip_gets_a_cash_price_and_its_account()
         Dim t = NyTur("Erik Eg", "13:00")
         Dim konto = CLng(Sql("INSERT INTO Rekvirent(RekvirentNavn, Priskode, SatsType) VALUES('Kommunen', 4, 7); SELECT SCOPE_IDENTITY()"))
