@@ -225,7 +225,9 @@ Public Class TaxaPlan
         ' Each menu keeps one window per kind. A second click maximizes and activates that window
         ' instead of opening another.
         If frmKundeKort Is Nothing OrElse frmKundeKort.IsDisposed Then
+            ' Its own BindingContext, as a form has on .NET: under Mono an MDI child shares the main window's, and the card's fields bind only when that one is new.
             frmKundeKort = New formKundeKort With {
+                .BindingContext = New BindingContext(),
                 .MdiParent = Me,
                 .WindowState = FormWindowState.Maximized
             }

@@ -39,6 +39,8 @@ Partial Public Class formKundeKort
         End If
     End Sub
     Private Sub KunderDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles KunderDataGridView.SelectionChanged
+        ' Mono's grid clears its selection while the closing form disposes it; the week plan grid is gone by then.
+        If Disposing Then Return
         If KunderDataGridView.SelectedRows.Count > 0 Then
             ' Column 16 must hold the KundeID, because it is used as the key into the Kunder
             ' table.

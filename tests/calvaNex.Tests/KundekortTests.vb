@@ -196,4 +196,37 @@ Public Class KundekortTests
         Next
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub Closed_with_rows_selected_it_leaves_the_program_running_and_opens_again_with_the_card()
+        Dim k = NyKunde("Poul Pil")
+        Dim main = db.StartBehindLogin(1)
+        Dim fejl As New List(Of Exception)
+        Dim h As Threading.ThreadExceptionEventHandler = Sub(s, e) fejl.Add(e.Exception)
+        AddHandler Application.ThreadException, h
+        Try
+            main.KundekortToolStripMenuItem.PerformClick()
+            Dim f = CType(main.ActiveMdiChild, formKundeKort)
+            f.CheckBox1.Checked = True
+            Vaelg(f.KunderDataGridView, f.BindingSource1, "KundeID", k(0))
+            Vaelg(f.KundeUgePlanDataGridView, f.KundeUgePlanBindingSource, "PassagerID", k(1))
+            f.TabControl1.SelectedTab = f.TabPage5
+            f.ButtonIndlaesKalender.PerformClick()
+            Vaelg(f.PlanlagtTransportDataGridView, f.PlanlagtTransportBindingSource, "PassagerID", k(1))
+            f.Close()
+            Application.DoEvents()
+            Assert.Empty(fejl)
+            ' it opens again, and the selected card's fields show it
+            main.KundekortToolStripMenuItem.PerformClick()
+            Dim igen = Assert.IsType(Of formKundeKort)(Assert.Single(main.MdiChildren))
+            Assert.NotSame(f, igen)
+            igen.CheckBox1.Checked = True
+            Vaelg(igen.KunderDataGridView, igen.BindingSource1, "KundeID", k(0))
+            Assert.Equal("Poul Pil", igen.Label12.Text)
+        Finally
+            RemoveHandler Application.ThreadException, h
+            main.Close()
+            Application.DoEvents()
+        End Try
+    End Sub
 End Class
