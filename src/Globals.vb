@@ -11,4 +11,18 @@ Module Globals
         Forgaeves = 3
     End Enum
 
+    ''' <summary>
+    ''' Under Mono the grid (its DataGridView has a new_row_editing field) drops its new-row line while it adds a row typed there, and
+    ''' then takes the added row for that line, so a Tab or a second add cancels the row or commits it still blank. Called from the
+    ''' BindingSource's ListChanged: when an added row has no new-row line below it, it is made a plain row and the line comes back.
+    ''' </summary>
+    Public Sub NyLinjeTilbage(grid As DataGridView, bs As BindingSource, e As System.ComponentModel.ListChangedEventArgs)
+        Dim nyLinje = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If nyLinje IsNot Nothing AndAlso e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso grid.Rows.Count = bs.Count Then
+            nyLinje.SetValue(grid, False)
+            grid.AllowUserToAddRows = False
+            grid.AllowUserToAddRows = True
+        End If
+    End Sub
+
 End Module

@@ -11,6 +11,10 @@ Public Class Kommuner
 
     End Sub
 
+    Private Sub KommunerBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles KommunerBindingSource.ListChanged
+        NyLinjeTilbage(KommunerDataGridView1, KommunerBindingSource, e)
+    End Sub
+
     Private Sub btnFortryd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFortryd.Click
         Me.Close()
     End Sub

@@ -10,6 +10,10 @@ Public Class Postnumre
 
     End Sub
 
+    Private Sub PostNrBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles PostNrBindingSource.ListChanged
+        NyLinjeTilbage(PostNrDataGridView, PostNrBindingSource, e)
+    End Sub
+
     ''' <summary>
     ''' Closes without Update, so grid edits never reach the database.
     ''' </summary>

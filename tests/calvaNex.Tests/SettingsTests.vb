@@ -53,6 +53,20 @@ Public Class SettingsTests
         Vent()
     End Sub
 
+    ''' <summary>Types the values into a grid's new-row line, a cell at a time, as a user who clicks the first row, then the line, types and tabs.</summary>
+    Private Shared Sub NyLinje(grid As DataGridView, ParamArray vaerdier() As String)
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(0).Cells(0)
+        Dim r = grid.NewRowIndex
+        For i = 0 To vaerdier.Length - 1
+            grid.CurrentCell = grid.Rows(r).Cells(i)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = vaerdier(i)
+            grid.NotifyCurrentCellDirty(True)
+            Vent()
+        Next
+    End Sub
+
     ''' <summary>Adds a row behind a grid, as a row typed into the grid's new-row line ends up.</summary>
     Private Shared Sub Ny(tabel As DataTable, ParamArray vaerdier() As Object)
         tabel.Rows.Add(vaerdier)
@@ -149,22 +163,28 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub Municipalities_and_postcodes_are_saved()
+    Public Sub Municipalities_and_postcodes_typed_into_the_new_row_line_are_saved()
+        Dim antal = {"Kommuner", "PostNr"}.Select(Function(t) CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM " & t))).ToArray()
         Dim f = Indstillinger()
         Using New DialogAnswerer(Svar(Sub(d)
-                                          Ny(CType(d, Kommuner).DsKommuner.Kommuner, "999", "Prøvekommune")
+                                          NyLinje(CType(d, Kommuner).KommunerDataGridView1, "999", "Prøvekommune")
+                                          CType(d, Kommuner).btnGem.Focus()
                                           CType(d, Kommuner).btnGem.PerformClick()
                                       End Sub))
             f.btnKommuner.PerformClick()
         End Using
         Using New DialogAnswerer(Svar(Sub(d)
-                                          Ny(CType(d, Postnumre).DsPostNummer.PostNr, "9990", "Prøveby")
+                                          NyLinje(CType(d, Postnumre).PostNrDataGridView, "9990", "Prøveby")
+                                          CType(d, Postnumre).btnGem.Focus()
                                           CType(d, Postnumre).btnGem.PerformClick()
                                       End Sub))
             f.btnPostNumre.PerformClick()
         End Using
         Assert.Equal("Prøvekommune", Scalar("calvaNexPlan", "SELECT KommuneNavn FROM Kommuner WHERE KommuneNr = '999'"))
         Assert.Equal("Prøveby", Scalar("calvaNexPlan", "SELECT ByNavn FROM PostNr WHERE PostNr = '9990'"))
+        ' exactly that row: no blank row beside it
+        Assert.Equal(antal(0) + 1, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM Kommuner")))
+        Assert.Equal(antal(1) + 1, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM PostNr")))
     End Sub
 
     <Fact>
