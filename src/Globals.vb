@@ -13,7 +13,7 @@ Module Globals
 
     ''' <summary>
     ''' Under Mono the grid (its DataGridView has a new_row_editing field) drops its new-row line while it adds a row typed there, and
-    ''' then takes the added row for that line, so a Tab or a second add cancels the row or commits it still blank. Called from the
+    ''' then takes the added row for that line: the first Tab cancels the row, or a second add starts that commits it still blank. Called from the
     ''' BindingSource's ListChanged: when an added row has no new-row line below it, it is made a plain row and the line comes back.
     ''' </summary>
     Public Sub NyLinjeTilbage(grid As DataGridView, bs As BindingSource, e As System.ComponentModel.ListChangedEventArgs)
