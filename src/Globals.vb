@@ -25,4 +25,41 @@ Module Globals
         End If
     End Sub
 
+    ''' <summary>
+    ''' Mono's grid neither commits nor drops a row added from its new-row line when the cursor or the focus leaves it: going to the new-row line
+    ''' it cancels the row, going to another row the BindingSource commits it and Mono's DataView reports that as a second ItemAdded (a row too
+    ''' many in the grid), and a row left with nothing typed is committed blank (NoNullAllowed). Called from the grid's RowLeave and Leave, after
+    ''' the cell's value is in the row (Mono raises RowLeave on every change of cell, and for other rows while it adds one): the pending added row
+    ''' is committed with its list events held back; with nothing typed, the CurrencyManager is kept from committing it, and NyRaekkeFortrudt
+    ''' drops it once another row is entered.
+    ''' </summary>
+    Public Sub NyRaekkeForladt(grid As DataGridView, bs As BindingSource)
+        If grid.CurrentCellAddress.Y <> bs.Position Then Return
+        Dim raekke = TryCast(bs.Current, DataRowView)
+        If raekke Is Nothing OrElse Not raekke.IsNew Then Return
+        If Not grid.IsCurrentCellDirty AndAlso raekke.Row.ItemArray.All(Function(v) IsDBNull(v)) Then
+            GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(bs.CurrencyManager, -1)
+        Else
+            bs.RaiseListChangedEvents = False
+            bs.EndEdit()
+            bs.RaiseListChangedEvents = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Called from the grid's RowEnter: an added row left with nothing typed (see NyRaekkeForladt) is dropped, as .NET's grid does, when another
+    ''' row is entered. The grid's current cell is cleared meanwhile, or Mono's grid would move onto the new-row line while it removes the row and
+    ''' start another add there.
+    ''' </summary>
+    Public Sub NyRaekkeFortrudt(grid As DataGridView, bs As BindingSource, e As DataGridViewCellEventArgs)
+        Dim sidste = bs.Count - 1
+        Dim raekke = If(sidste < 0, Nothing, TryCast(bs(sidste), DataRowView))
+        If raekke Is Nothing OrElse Not raekke.IsNew OrElse e.RowIndex = sidste Then Return
+        Dim celle = GetType(DataGridView).GetField("currentCell", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim maal = grid.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        celle?.SetValue(grid, Nothing)
+        raekke.CancelEdit()
+        celle?.SetValue(grid, maal)
+    End Sub
+
 End Module

@@ -15,6 +15,14 @@ Public Class Kommuner
         NyLinjeTilbage(KommunerDataGridView1, KommunerBindingSource, e)
     End Sub
 
+    Private Sub KommunerDataGridView1_RowLeave(sender As Object, e As EventArgs) Handles KommunerDataGridView1.RowLeave, KommunerDataGridView1.Leave
+        NyRaekkeForladt(KommunerDataGridView1, KommunerBindingSource)
+    End Sub
+
+    Private Sub KommunerDataGridView1_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles KommunerDataGridView1.RowEnter
+        NyRaekkeFortrudt(KommunerDataGridView1, KommunerBindingSource, e)
+    End Sub
+
     Private Sub btnFortryd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFortryd.Click
         Me.Close()
     End Sub

@@ -14,6 +14,14 @@ Public Class Postnumre
         NyLinjeTilbage(PostNrDataGridView, PostNrBindingSource, e)
     End Sub
 
+    Private Sub PostNrDataGridView_RowLeave(sender As Object, e As EventArgs) Handles PostNrDataGridView.RowLeave, PostNrDataGridView.Leave
+        NyRaekkeForladt(PostNrDataGridView, PostNrBindingSource)
+    End Sub
+
+    Private Sub PostNrDataGridView_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles PostNrDataGridView.RowEnter
+        NyRaekkeFortrudt(PostNrDataGridView, PostNrBindingSource, e)
+    End Sub
+
     ''' <summary>
     ''' Closes without Update, so grid edits never reach the database.
     ''' </summary>

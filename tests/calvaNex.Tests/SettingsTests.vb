@@ -53,10 +53,15 @@ Public Class SettingsTests
         Vent()
     End Sub
 
-    ''' <summary>Types the values into a grid's new-row line, a cell at a time, as a user who clicks the first row, then the line, types and tabs.</summary>
-    Private Shared Sub NyLinje(grid As DataGridView, ParamArray vaerdier() As String)
+    ''' <summary>Clicks the first cell of a grid row.</summary>
+    Private Shared Sub Klik(grid As DataGridView, raekke As Integer)
         grid.Focus()
-        grid.CurrentCell = grid.Rows(0).Cells(0)
+        grid.CurrentCell = grid.Rows(raekke).Cells(0)
+        Vent()
+    End Sub
+
+    ''' <summary>Types the values into a grid's new-row line, a cell at a time, as a user who clicks the line, types and tabs.</summary>
+    Private Shared Sub NyLinje(grid As DataGridView, ParamArray vaerdier() As String)
         Dim r = grid.NewRowIndex
         For i = 0 To vaerdier.Length - 1
             grid.CurrentCell = grid.Rows(r).Cells(i)
@@ -163,28 +168,47 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub Municipalities_and_postcodes_typed_into_the_new_row_line_are_saved()
+    Public Sub Municipalities_and_postcodes_typed_into_the_new_row_line_are_saved_and_an_untouched_line_is_not()
         Dim antal = {"Kommuner", "PostNr"}.Select(Function(t) CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM " & t))).ToArray()
         Dim f = Indstillinger()
         Using New DialogAnswerer(Svar(Sub(d)
-                                          NyLinje(CType(d, Kommuner).KommunerDataGridView1, "999", "Prøvekommune")
+                                          Dim g = CType(d, Kommuner).KommunerDataGridView1
+                                          Klik(g, 0)
+                                          NyLinje(g, "999", "Prøvekommune")
+                                          NyLinje(g, "998", "Anden kommune")
+                                          ' an added row left blank: another cell of it, then the focus to Gem
+                                          Klik(g, g.NewRowIndex)
+                                          g.CurrentCell = g.CurrentRow.Cells(1)
                                           CType(d, Kommuner).btnGem.Focus()
                                           CType(d, Kommuner).btnGem.PerformClick()
                                       End Sub))
             f.btnKommuner.PerformClick()
         End Using
         Using New DialogAnswerer(Svar(Sub(d)
-                                          NyLinje(CType(d, Postnumre).PostNrDataGridView, "9990", "Prøveby")
+                                          Dim g = CType(d, Postnumre).PostNrDataGridView
+                                          Klik(g, 0)
+                                          ' an added row left blank: for the new-row line, then for the first row
+                                          Klik(g, g.NewRowIndex)
+                                          Klik(g, g.NewRowIndex)
+                                          Klik(g, 0)
+                                          Assert.Equal(0, g.CurrentCell.RowIndex)
+                                          NyLinje(g, "9990", "Prøveby")
+                                          Klik(g, 0)
+                                          ' the grid shows the rows and the new-row line, no row too many
+                                          Assert.Equal(CType(d, Postnumre).DsPostNummer.PostNr.Rows.Count + 1, g.Rows.Count)
+                                          NyLinje(g, "9991", "Andenby")
                                           CType(d, Postnumre).btnGem.Focus()
                                           CType(d, Postnumre).btnGem.PerformClick()
                                       End Sub))
             f.btnPostNumre.PerformClick()
         End Using
         Assert.Equal("Prøvekommune", Scalar("calvaNexPlan", "SELECT KommuneNavn FROM Kommuner WHERE KommuneNr = '999'"))
+        Assert.Equal("Anden kommune", Scalar("calvaNexPlan", "SELECT KommuneNavn FROM Kommuner WHERE KommuneNr = '998'"))
         Assert.Equal("Prøveby", Scalar("calvaNexPlan", "SELECT ByNavn FROM PostNr WHERE PostNr = '9990'"))
-        ' exactly that row: no blank row beside it
-        Assert.Equal(antal(0) + 1, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM Kommuner")))
-        Assert.Equal(antal(1) + 1, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM PostNr")))
+        ' exactly those rows: no blank row beside them
+        Assert.Equal(antal(0) + 2, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM Kommuner")))
+        Assert.Equal("Andenby", Scalar("calvaNexPlan", "SELECT ByNavn FROM PostNr WHERE PostNr = '9991'"))
+        Assert.Equal(antal(1) + 2, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM PostNr")))
     End Sub
 
     <Fact>
