@@ -12,6 +12,17 @@ Module Globals
     End Enum
 
     ''' <summary>
+    ''' Hooks the mends below for the new-row line of a grid bound to bs, for Mono's grid: the BindingSource's ListChanged, the grid's RowLeave,
+    ''' Leave and RowEnter.
+    ''' </summary>
+    Public Sub NyLinjeUnderMono(grid As DataGridView, bs As BindingSource)
+        AddHandler bs.ListChanged, Sub(s, e) NyLinjeTilbage(grid, bs, e)
+        AddHandler grid.RowLeave, Sub(s, e) NyRaekkeForladt(grid, bs)
+        AddHandler grid.Leave, Sub(s, e) NyRaekkeForladt(grid, bs)
+        AddHandler grid.RowEnter, Sub(s, e) NyRaekkeFortrudt(grid, bs, e)
+    End Sub
+
+    ''' <summary>
     ''' Under Mono the grid (its DataGridView has a new_row_editing field) drops its new-row line while it adds a row typed there, and
     ''' then takes the added row for that line: the first Tab cancels the row, or a second add starts that commits it still blank. Called from the
     ''' BindingSource's ListChanged: when an added row has no new-row line below it, it is made a plain row and the line comes back.

@@ -1,6 +1,7 @@
 Public Class Kommuner
 
     Private Sub Kommuner_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        NyLinjeUnderMono(KommunerDataGridView1, KommunerBindingSource)
         ' Set before Fill so the configured database is queried.
         Me.KommunerTableAdapter.Connection.ConnectionString = rdSettings.Settings.rdConnStr
         Me.KommunerTableAdapter.Fill(Me.DsKommuner.Kommuner)
@@ -9,18 +10,6 @@ Public Class Kommuner
         Me.KommunerDataGridView1.DataSource = Nothing
         Me.KommunerDataGridView1.DataSource = Me.KommunerBindingSource
 
-    End Sub
-
-    Private Sub KommunerBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles KommunerBindingSource.ListChanged
-        NyLinjeTilbage(KommunerDataGridView1, KommunerBindingSource, e)
-    End Sub
-
-    Private Sub KommunerDataGridView1_RowLeave(sender As Object, e As EventArgs) Handles KommunerDataGridView1.RowLeave, KommunerDataGridView1.Leave
-        NyRaekkeForladt(KommunerDataGridView1, KommunerBindingSource)
-    End Sub
-
-    Private Sub KommunerDataGridView1_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles KommunerDataGridView1.RowEnter
-        NyRaekkeFortrudt(KommunerDataGridView1, KommunerBindingSource, e)
     End Sub
 
     Private Sub btnFortryd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFortryd.Click
