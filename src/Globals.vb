@@ -41,8 +41,8 @@ Module Globals
     ''' it cancels the row, going to another row the BindingSource commits it and Mono's DataView reports that as a second ItemAdded (a row too
     ''' many in the grid), and a row left with nothing typed is committed blank (NoNullAllowed). Called from the grid's RowLeave and Leave, after
     ''' the cell's value is in the row (Mono raises RowLeave on every change of cell, and for other rows while it adds one): the pending added row
-    ''' is committed with its list events held back; with nothing typed, the CurrencyManager is kept from committing it, and NyRaekkeFortrudt
-    ''' drops it once another row is entered.
+    ''' is committed with its list events held back; with nothing typed, or when the table refuses it, the CurrencyManager is kept from committing
+    ''' it, and NyRaekkeFortrudt drops it once another row is entered.
     ''' </summary>
     Public Sub NyRaekkeForladt(grid As DataGridView, bs As BindingSource)
         If grid.CurrentCellAddress.Y <> bs.Position Then Return
@@ -52,7 +52,13 @@ Module Globals
             GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(bs.CurrencyManager, -1)
         Else
             bs.RaiseListChangedEvents = False
-            bs.EndEdit()
+            Try
+                bs.EndEdit()
+            Catch ex As Exception When TypeOf ex Is DataException OrElse TypeOf ex Is ArgumentException
+                ' The table's own message, as .NET's grid shows it; within the row the cursor goes on and the row can be corrected.
+                MessageBox.Show(ex.Message)
+                GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(bs.CurrencyManager, -1)
+            End Try
             bs.RaiseListChangedEvents = True
         End If
     End Sub

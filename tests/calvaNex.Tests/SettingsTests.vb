@@ -64,6 +64,7 @@ Public Class SettingsTests
     Private Shared Sub NyLinje(grid As DataGridView, ParamArray vaerdier() As String)
         Dim r = grid.NewRowIndex
         For i = 0 To vaerdier.Length - 1
+            If vaerdier(i) Is Nothing Then Continue For
             grid.CurrentCell = grid.Rows(r).Cells(i)
             grid.BeginEdit(True)
             grid.EditingControl.Text = vaerdier(i)
@@ -209,6 +210,42 @@ Public Class SettingsTests
         Assert.Equal(antal(0) + 2, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM Kommuner")))
         Assert.Equal("Andenby", Scalar("calvaNexPlan", "SELECT ByNavn FROM PostNr WHERE PostNr = '9991'"))
         Assert.Equal(antal(1) + 2, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM PostNr")))
+    End Sub
+
+    <Fact>
+    Public Sub A_new_row_the_table_refuses_shows_its_error_and_is_not_saved()
+        Dim antal = {"Kommuner", "PostNr"}.Select(Function(t) CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM " & t))).ToArray()
+        Dim f = Indstillinger()
+        Dim fejl As New List(Of String)
+        ' a name with no number, a number in use (left for its name, then for another row), a good row, and a name alone on the line at Gem;
+        ' the messages are answered from within the dialog, which itself is left open (None)
+        Dim afvist = Sub(g As DataGridView, brugt As String, godt As String, gem As Button)
+                         Using answer As New DialogAnswerer(DialogResult.None, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK)
+                             Klik(g, 0)
+                             NyLinje(g, Nothing, "Uden nummer")
+                             Klik(g, 0)
+                             NyLinje(g, brugt, "Dobbelt")
+                             Klik(g, 0)
+                             NyLinje(g, godt, "Hvidovre")
+                             NyLinje(g, Nothing, "Ingen nummer")
+                             gem.Focus()
+                             gem.PerformClick()
+                             fejl.AddRange(answer.Seen.Skip(1))
+                         End Using
+                     End Sub
+        Using New DialogAnswerer(Svar(Sub(d) afvist(CType(d, Kommuner).KommunerDataGridView1, "751", "152", CType(d, Kommuner).btnGem)))
+            f.btnKommuner.PerformClick()
+        End Using
+        Using New DialogAnswerer(Svar(Sub(d) afvist(CType(d, Postnumre).PostNrDataGridView, "8000", "2650", CType(d, Postnumre).btnGem)))
+            f.btnPostNumre.PerformClick()
+        End Using
+        Assert.Equal({": Column 'KommuneNr' does not allow nulls.", ": Column 'KommuneNr' is constrained to be unique.  Value '751' is already present.",
+                      ": Column 'PostNr' does not allow nulls.", ": Column 'PostNr' is constrained to be unique.  Value '8000' is already present."}, fejl.Distinct())
+        Assert.Equal(antal(0) + 1, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM Kommuner")))
+        Assert.Equal("Aarhus", Scalar("calvaNexPlan", "SELECT KommuneNavn FROM Kommuner WHERE KommuneNr = '751'"))
+        Assert.Equal(antal(1) + 1, CInt(Scalar("calvaNexPlan", "SELECT COUNT(*) FROM PostNr")))
+        Assert.Equal("Aarhus C", Scalar("calvaNexPlan", "SELECT ByNavn FROM PostNr WHERE PostNr = '8000'"))
+        Assert.Equal("Hvidovre", Scalar("calvaNexPlan", "SELECT ByNavn FROM PostNr WHERE PostNr = '2650'"))
     End Sub
 
     <Fact>
