@@ -48,18 +48,20 @@ Module Globals
         If grid.CurrentCellAddress.Y <> bs.Position Then Return
         Dim raekke = TryCast(bs.Current, DataRowView)
         If raekke Is Nothing OrElse Not raekke.IsNew Then Return
-        If Not grid.IsCurrentCellDirty AndAlso raekke.Row.ItemArray.All(Function(v) IsDBNull(v)) Then
-            GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(bs.CurrencyManager, -1)
-        Else
+        Dim holdTilbage = Not grid.IsCurrentCellDirty AndAlso raekke.Row.ItemArray.All(Function(v) IsDBNull(v))
+        If Not holdTilbage Then
             bs.RaiseListChangedEvents = False
             Try
                 bs.EndEdit()
             Catch ex As Exception When TypeOf ex Is DataException OrElse TypeOf ex Is ArgumentException
                 ' The table's own message, as .NET's grid shows it; within the row the cursor goes on and the row can be corrected.
                 MessageBox.Show(ex.Message)
-                GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(bs.CurrencyManager, -1)
+                holdTilbage = True
             End Try
             bs.RaiseListChangedEvents = True
+        End If
+        If holdTilbage Then
+            GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(bs.CurrencyManager, -1)
         End If
     End Sub
 
