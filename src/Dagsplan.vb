@@ -98,6 +98,7 @@ Module Dagsplan
         If IsDBNull(rwPass("KundeIdent")) OrElse CLng(rwPass("KundeIdent")) = 0 Then
             PassagerNavn = rwPass("AntalPassagerer").ToString & " passagerer."
         Else
+            PassagerNavn = String.Empty
             rwKunder = Kunder.FindByKundeID(CLng(rwPass("KundeIdent")))
             If Not rwKunder Is Nothing AndAlso Not rwKunder.IsNavnNull Then
                 PassagerNavn = rwKunder.Navn
@@ -200,7 +201,7 @@ Module Dagsplan
         For Each rwVagt As dsDagsplan.dynVagtRow In Vagt
             ikKoreNode = New TreeNode
             ikKoreNode.Name = "V" & CInt(rwVagt("VagtID")).ToString
-            ikKoreNode.NodeFont = New Font(New Font(planTree.Font, FontStyle.Bold), FontStyle.Underline)
+            ikKoreNode.NodeFont = New Font(planTree.Font, FontStyle.Underline)
             ikKoreNode.ImageIndex = 0
             ikKoreNode.SelectedImageIndex = 0
             ikKoreNode.Text = Mid(rwVagt("Vogn").ToString, 1, 50).PadRight(88) & " - " & rwVagt("TelefonID").ToString & Mid(rwVagt("ChaufforNavn").ToString, 1, 26).PadRight(28)
@@ -267,6 +268,8 @@ Module Dagsplan
                         If Not FareNode Is Nothing AndAlso Not AabneTure.FindByKoreTurID(CLng(rwTur("KoreturID"))) Is Nothing Then
                             FareNode.Expand()
                         End If
+                    Else
+                        vagtPass.Dispose()
                     End If
                 Else
                     TomKorsel += "*" & rwTur("KoreturID").ToString & vbCrLf
@@ -295,7 +298,7 @@ Module Dagsplan
         ltGroupNode = New TreeNode
         ltGroupNode.Name = "N"
         ltGroupNode.Text = "Ny gruppe"
-        ltGroupNode.NodeFont = New Font(New Font(unplanTureTree.Font, FontStyle.Bold), FontStyle.Underline)
+        ltGroupNode.NodeFont = New Font(unplanTureTree.Font, FontStyle.Underline)
         ltGroupNode.ImageKey = "Tur"
         ltGroupNode.SelectedImageKey = "Tur"
         unplanTureTree.Nodes.Add(ltGroupNode)
@@ -316,7 +319,7 @@ Module Dagsplan
                 OprPass += 1
                 If CInt(rwUxPass("PassagerID")) = SelectedNode Then
                     uxPasgNode.Parent.Expand()
-                    planTree.SelectedNode = uxPasgNode
+                    unplanTureTree.SelectedNode = uxPasgNode
                 End If
             Next
             If FareNode.Nodes.Count > 0 Then
