@@ -13,16 +13,14 @@ Module DatoOgTid
         'laver klokkeslæt beregning
         If Start.Length < 5 Or Slut.Length < 5 Then Return 1
 
-        StartTimeH = CInt(Mid(Start, 1, 2))
-        StartTimeMin = CInt(Mid(Start, 4, 2))
-        SlutTimeH = CInt(Mid(Slut, 1, 2))
-        SlutTimeMin = CInt(Mid(Slut, 4, 2))
+        If Not Integer.TryParse(Mid(Start, 1, 2), StartTimeH) OrElse Not Integer.TryParse(Mid(Start, 4, 2), StartTimeMin) Then Return 2
+        If Not Integer.TryParse(Mid(Slut, 1, 2), SlutTimeH) OrElse Not Integer.TryParse(Mid(Slut, 4, 2), SlutTimeMin) Then Return 3
 
-        If StartTimeH > 23 Or StartTimeMin > 59 Then
+        If StartTimeH < 0 Or StartTimeH > 23 Or StartTimeMin < 0 Or StartTimeMin > 59 Then
             Return 2
         End If
 
-        If SlutTimeH > 23 Or SlutTimeMin > 59 Then
+        If SlutTimeH < 0 Or SlutTimeH > 23 Or SlutTimeMin < 0 Or SlutTimeMin > 59 Then
             Return 3
         End If
 
