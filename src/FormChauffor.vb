@@ -53,111 +53,114 @@ Public Class FormChauffor
     ''' </summary>
     Private Sub hentIndberettedeTure()
         Me.Cursor = Cursors.WaitCursor
-        If RadioButtonIndberetdato.Checked Then
-            ' The string round trip drops the time of day, so both range bounds fall on whole
-            ' days.
-            SelDato1 = KoreDato.Value.ToString("dd-MM-yyyy")
-            selDato2 = KoreDato.Value.ToString("dd-MM-yyyy")
-        ElseIf RadioButtonDennePeriode.Checked Then
-            SelDato1 = dtpPeriodeStart.Value.ToString("dd-MM-yyyy")
-            selDato2 = dtpPeriodeSlut.Value.ToString("dd-MM-yyyy")
-        End If
-        Dim CurrChauff As dsChauffor.ChaufforRow
-        CurrChauff = DsChauffor.Chauffor.FindByChaufforID(ComboBoxChauffor.SelectedValue)
-        ' Without a matching chauffeur row, the grid and labels keep their previous contents.
-        If CurrChauff Is Nothing Then Exit Sub
-        ChPeriodeTureTableAdapter.Fill(DsChauffor.chPeriodeTure, SelDato1, selDato2, ComboBoxChauffor.SelectedValue)
-        BeregnDato = Date.MinValue
-        For Each Tur As dsChauffor.chPeriodeTureRow In DsChauffor.chPeriodeTure.Rows
-            ' Korsel is derived as Distance times RekvirentSats, for example 12.5 × 8.00 = 100.00.
-            ' This loop must run before the SUM(Korsel) below and before the Total row is added,
-            ' or the total would miss these values.
-            Tur.Korsel = Tur.Distance * Tur.RekvirentSats
-        Next
-        taVagter.Fill(tblVagter, CurrChauff.ChaufforID, SelDato1, selDato2)
-        Vagter = tblVagter.Rows(0)
-
-        If Not Vagter Is Nothing Then
-            ' Shows the shift count and hours, for example "3    (22.50 timer)".
-            LabelVagter.Text = Vagter.Antal.ToString() & "    (" & Vagter.Timer.ToString("#0.00") & " timer)"
-        Else
-            LabelVagter.Text = "Kan ikke beregnes."
-        End If
-
         Try
-            Dim TotalRow As dsChauffor.chPeriodeTureRow
-            ' The total is appended as an ordinary row of chPeriodeTure, so both the grid and the
-            ' PDF report show it. Its AfgangSted "Total" is what the grid's CellFormatting looks
-            ' for. Its null Dato makes the passenger pane clear when the row is selected.
-            TotalRow = DsChauffor.chPeriodeTure.NewchPeriodeTureRow
-            TotalRow.SetDatoNull()
-            TotalRow.SetAfgangTidNull()
-            TotalRow.SetAnkomstTidNull()
-            TotalRow.AfgangSted = "Total"
-            TotalRow.SetAnkomstStedNull()
-            TotalRow.SetChaufforNull()
+            If RadioButtonIndberetdato.Checked Then
+                ' The string round trip drops the time of day, so both range bounds fall on whole
+                ' days.
+                SelDato1 = KoreDato.Value.ToString("dd-MM-yyyy")
+                selDato2 = KoreDato.Value.ToString("dd-MM-yyyy")
+            ElseIf RadioButtonDennePeriode.Checked Then
+                SelDato1 = dtpPeriodeStart.Value.ToString("dd-MM-yyyy")
+                selDato2 = dtpPeriodeSlut.Value.ToString("dd-MM-yyyy")
+            End If
+            Dim CurrChauff As dsChauffor.ChaufforRow
+            CurrChauff = DsChauffor.Chauffor.FindByChaufforID(ComboBoxChauffor.SelectedValue)
+            ' Without a matching chauffeur row, the grid and labels keep their previous contents.
+            If CurrChauff Is Nothing Then Exit Sub
+            ChPeriodeTureTableAdapter.Fill(DsChauffor.chPeriodeTure, SelDato1, selDato2, ComboBoxChauffor.SelectedValue)
+            BeregnDato = Date.MinValue
+            For Each Tur As dsChauffor.chPeriodeTureRow In DsChauffor.chPeriodeTure.Rows
+                ' Korsel is derived as Distance times RekvirentSats, for example 12.5 × 8.00 = 100.00.
+                ' This loop must run before the SUM(Korsel) below and before the Total row is added,
+                ' or the total would miss these values.
+                Tur.Korsel = Tur.Distance * Tur.RekvirentSats
+            Next
+            taVagter.Fill(tblVagter, CurrChauff.ChaufforID, SelDato1, selDato2)
+            Vagter = tblVagter.Rows(0)
 
-            ' SUM over an empty table returns DBNull, so each total falls back to 0. The sums are
-            ' taken before TotalRow is added, so the row never counts itself.
-            If Not IsDBNull(DsChauffor.chPeriodeTure.Compute("SUM(Distance)", "")) Then
-                TotalRow.Distance = DsChauffor.chPeriodeTure.Compute("SUM(Distance)", "")
+            If Not Vagter Is Nothing Then
+                ' Shows the shift count and hours, for example "3    (22.50 timer)".
+                LabelVagter.Text = Vagter.Antal.ToString() & "    (" & Vagter.Timer.ToString("#0.00") & " timer)"
             Else
-                TotalRow.Distance = 0
+                LabelVagter.Text = "Kan ikke beregnes."
             End If
-            If Not IsDBNull(DsChauffor.chPeriodeTure.Compute("SUM(Pris)", "")) Then
-                TotalRow.Pris = DsChauffor.chPeriodeTure.Compute("SUM(Pris)", "")
-            Else
-                TotalRow.Pris = 0
-            End If
-            If Not IsDBNull(DsChauffor.chPeriodeTure.Compute("SUM(Flex)", "")) Then
-                TotalRow.Flex = DsChauffor.chPeriodeTure.Compute("SUM(Flex)", "")
-            Else
-                TotalRow.Flex = 0
-            End If
-            If Not IsDBNull(DsChauffor.chPeriodeTure.Compute("SUM(BeregnetTid)", "")) Then
-                TotalRow.BeregnetTid = DsChauffor.chPeriodeTure.Compute("SUM(BeregnetTid)", "")
-            Else
-                TotalRow.BeregnetTid = 0
-            End If
-            If Not IsDBNull(DsChauffor.chPeriodeTure.Compute("SUM(Korsel)", "")) Then
-                TotalRow.Korsel = DsChauffor.chPeriodeTure.Compute("SUM(Korsel)", "")
-            Else
-                TotalRow.Korsel = 0
-            End If
-            TotalRow.SetSatstypeNull()
-            DsChauffor.chPeriodeTure.AddchPeriodeTureRow(TotalRow)
-            ' Aflonning selects the pay form. 1 is hourly pay, 2 is commission and 3 is base pay.
-            Select Case CurrChauff.Aflonning
-                Case 1          ' Timeløn
-                    Label7.Text = "Timeløn"
-                    If Not TotalRow.IsBeregnetTidNull Then
-                        ' Hourly pay is BeregnetTid times the rate of type FastTimeSats valid on
-                        ' SelDato1, for example 7.5 × 180.00 = 1,350.00. The rate of the first day
-                        ' is used for the whole range.
-                        LabelAfregningTotal.Text = (TotalRow.BeregnetTid * hentDagensSats(SelDato1, CurrChauff.FastTimeSats)).ToString("#,##0.00")
-                    Else
-                        LabelAfregningTotal.Text = "0,00"
-                    End If
-                Case 2
-                    ' Overenskomst is the agreement row loaded for KoreDato in
-                    ' KoreDato_ValueChanged, not for the selected period. If it is not loaded, the
-                    ' Try below shows the error.
-                    Label7.Text = "Provision - " & Overenskomst.Provision.ToString & "%"
-                    ' Commission is (Pris + Flex + Korsel) × Provision / 100, for example (2000 +
-                    ' 500 + 100) × 40 / 100 = 1,040.00.
-                    LabelAfregningTotal.Text = ((TotalRow.Pris + TotalRow.Flex + TotalRow.Korsel) * Overenskomst.Provision / 100).ToString("#,##0.00")
-                Case 3
-                    Label7.Text = "Basisløn"
-                    ' Base pay uses the same formula as commission; only the label text differs.
-                    LabelAfregningTotal.Text = ((TotalRow.Pris + TotalRow.Flex + TotalRow.Korsel) * Overenskomst.Provision / 100).ToString("#,##0.00")
-                Case Else
-                    Label7.Text = "Ukendt"
-                    LabelAfregningTotal.Text = String.Empty
-            End Select
-        Catch ex As Exception
-            MsgBox(ex.Message)
+
+            Try
+                Dim TotalRow As dsChauffor.chPeriodeTureRow
+                ' The total is appended as an ordinary row of chPeriodeTure, so both the grid and the
+                ' PDF report show it. Its AfgangSted "Total" is what the grid's CellFormatting looks
+                ' for. Its null Dato makes the passenger pane clear when the row is selected.
+                TotalRow = DsChauffor.chPeriodeTure.NewchPeriodeTureRow
+                TotalRow.SetDatoNull()
+                TotalRow.SetAfgangTidNull()
+                TotalRow.SetAnkomstTidNull()
+                TotalRow.AfgangSted = "Total"
+                TotalRow.SetAnkomstStedNull()
+                TotalRow.SetChaufforNull()
+
+                ' SUM over an empty table returns DBNull, so each total falls back to 0. The sums are
+                ' taken before TotalRow is added, so the row never counts itself.
+                If Not IsDBNull(DsChauffor.chPeriodeTure.Compute("SUM(Distance)", "")) Then
+                    TotalRow.Distance = DsChauffor.chPeriodeTure.Compute("SUM(Distance)", "")
+                Else
+                    TotalRow.Distance = 0
+                End If
+                If Not IsDBNull(DsChauffor.chPeriodeTure.Compute("SUM(Pris)", "")) Then
+                    TotalRow.Pris = DsChauffor.chPeriodeTure.Compute("SUM(Pris)", "")
+                Else
+                    TotalRow.Pris = 0
+                End If
+                If Not IsDBNull(DsChauffor.chPeriodeTure.Compute("SUM(Flex)", "")) Then
+                    TotalRow.Flex = DsChauffor.chPeriodeTure.Compute("SUM(Flex)", "")
+                Else
+                    TotalRow.Flex = 0
+                End If
+                If Not IsDBNull(DsChauffor.chPeriodeTure.Compute("SUM(BeregnetTid)", "")) Then
+                    TotalRow.BeregnetTid = DsChauffor.chPeriodeTure.Compute("SUM(BeregnetTid)", "")
+                Else
+                    TotalRow.BeregnetTid = 0
+                End If
+                If Not IsDBNull(DsChauffor.chPeriodeTure.Compute("SUM(Korsel)", "")) Then
+                    TotalRow.Korsel = DsChauffor.chPeriodeTure.Compute("SUM(Korsel)", "")
+                Else
+                    TotalRow.Korsel = 0
+                End If
+                TotalRow.SetSatstypeNull()
+                DsChauffor.chPeriodeTure.AddchPeriodeTureRow(TotalRow)
+                ' Aflonning selects the pay form. 1 is hourly pay, 2 is commission and 3 is base pay.
+                Select Case CurrChauff.Aflonning
+                    Case 1          ' Timeløn
+                        Label7.Text = "Timeløn"
+                        If Not TotalRow.IsBeregnetTidNull Then
+                            ' Hourly pay is BeregnetTid times the rate of type FastTimeSats valid on
+                            ' SelDato1, for example 7.5 × 180.00 = 1,350.00. The rate of the first day
+                            ' is used for the whole range.
+                            LabelAfregningTotal.Text = (TotalRow.BeregnetTid * hentDagensSats(SelDato1, CurrChauff.FastTimeSats)).ToString("#,##0.00")
+                        Else
+                            LabelAfregningTotal.Text = "0,00"
+                        End If
+                    Case 2
+                        ' Overenskomst is the agreement row loaded for KoreDato in
+                        ' KoreDato_ValueChanged, not for the selected period. If it is not loaded, the
+                        ' Try below shows the error.
+                        Label7.Text = "Provision - " & Overenskomst.Provision.ToString & "%"
+                        ' Commission is (Pris + Flex + Korsel) × Provision / 100, for example (2000 +
+                        ' 500 + 100) × 40 / 100 = 1,040.00.
+                        LabelAfregningTotal.Text = ((TotalRow.Pris + TotalRow.Flex + TotalRow.Korsel) * Overenskomst.Provision / 100).ToString("#,##0.00")
+                    Case 3
+                        Label7.Text = "Basisløn"
+                        ' Base pay uses the same formula as commission; only the label text differs.
+                        LabelAfregningTotal.Text = ((TotalRow.Pris + TotalRow.Flex + TotalRow.Korsel) * Overenskomst.Provision / 100).ToString("#,##0.00")
+                    Case Else
+                        Label7.Text = "Ukendt"
+                        LabelAfregningTotal.Text = String.Empty
+                End Select
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
-        Me.Cursor = Cursors.Default
 
     End Sub
 
@@ -246,10 +249,10 @@ Public Class FormChauffor
         ' start day 20 and today the 5th gives the 20th of last month to the 19th of this month.
         If Today.Day >= My.Settings.ChaufforPeriodeStart Then
             ' Setting the period pickers raises their ValueChanged, which reloads the settlement.
-            dtpPeriodeStart.Value = My.Settings.ChaufforPeriodeStart.ToString() & "-" & Month(Today).ToString() & "-" & Year(Today).ToString()
+            dtpPeriodeStart.Value = New Date(Year(Today), Month(Today), My.Settings.ChaufforPeriodeStart)
             dtpPeriodeSlut.Value = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, dtpPeriodeStart.Value))
         Else
-            dtpPeriodeStart.Value = My.Settings.ChaufforPeriodeStart.ToString() & "-" & Month(DateAdd(DateInterval.Month, -1, Today)).ToString() & "-" & Year(DateAdd(DateInterval.Month, -1, Today)).ToString()
+            dtpPeriodeStart.Value = New Date(Year(DateAdd(DateInterval.Month, -1, Today)), Month(DateAdd(DateInterval.Month, -1, Today)), Math.Min(CInt(My.Settings.ChaufforPeriodeStart), Date.DaysInMonth(Year(DateAdd(DateInterval.Month, -1, Today)), Month(DateAdd(DateInterval.Month, -1, Today)))))
             dtpPeriodeSlut.Value = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, dtpPeriodeStart.Value))
         End If
         Try
@@ -274,11 +277,15 @@ Public Class FormChauffor
         End If
 
         TureTableAdapter.Fill(DsChaufforEjIndberettetTure.Ture, KoreDato.Value.ToString("dd-MM-yyyy"), Weekday(KoreDato.Value, FirstDayOfWeek.Sunday), Uge, CInt(ComboBoxVagtVogne.SelectedValue))
-        hentIndberettedeTure()
-        RadioButtonIndberetdato.Text = KoreDato.Value.ToString("dd-MM-yyyy")
         taOverenskomst.Fill(tblOverenskomst, CDate(KoreDato.Value.ToString("dd-MM-yyyy")))
         ' The first agreement row for the day feeds the commission and base-pay calculations.
-        Overenskomst = tblOverenskomst.Rows(0)
+        If tblOverenskomst.Rows.Count > 0 Then
+            Overenskomst = tblOverenskomst.Rows(0)
+        Else
+            Overenskomst = Nothing
+        End If
+        hentIndberettedeTure()
+        RadioButtonIndberetdato.Text = KoreDato.Value.ToString("dd-MM-yyyy")
         ' masterDato shares the working date with other forms when syncWorkDate is set.
         TaxaPlan.masterDato = KoreDato.Value
     End Sub
@@ -351,6 +358,7 @@ Public Class FormChauffor
                 If IndberetVagt.ShowDialog = DialogResult.OK Then
                     hentIndberettedeTure()
                 End If
+                IndberetVagt.Dispose()
                 Return
             End If
         Else
@@ -474,11 +482,11 @@ Public Class FormChauffor
         SaveBilag.FileName = "Periodeopgørelse " & ComboBoxChauffor.Text & " " & SelDato1.ToString("dd-MM-yyyy") & " - " & selDato2.ToString("dd-MM-yyyy") & ".pdf"
         If SaveBilag.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' write to file
-            Dim stream As System.IO.Stream = New System.IO.FileStream(SaveBilag.FileName, IO.FileMode.Create)
-            ' FileMode.Create overwrites an existing file of the same name.
-            stream.Write(bytes, 0, bytes.Length)
-            stream.Close()
-            stream.Dispose()
+            Using stream As System.IO.Stream = New System.IO.FileStream(SaveBilag.FileName, IO.FileMode.Create)
+                ' FileMode.Create overwrites an existing file of the same name.
+                stream.Write(bytes, 0, bytes.Length)
+                stream.Close()
+            End Using
         End If
 
         bytes = Nothing
@@ -495,6 +503,7 @@ Public Class FormChauffor
         If IndberetVagt.ShowDialog = DialogResult.OK Then
             hentIndberettedeTure()
         End If
+        IndberetVagt.Dispose()
     End Sub
 
     Private Sub CheckBoxVisKunVagter_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxVisKunVagter.CheckedChanged

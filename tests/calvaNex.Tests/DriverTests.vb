@@ -298,6 +298,8 @@ Public Class DriverTests
         f.dtpPeriodeSlut.Value = start.AddDays(27)
         f.ButtonGetOverenskomst.PerformClick()
         Assert.Equal((23077.4D).ToString("#,##0.00"), f.Label12.Text)
+        ' Pickers moved after the fetch: shifts and turnover both stay on the fetched period.
+        f.dtpPeriodeStart.Value = start.AddDays(7)
         f.ButtonGetIndberetninger.PerformClick()
         f.ButtonCalculate.PerformClick()
         Dim jens = f.DsChaufforAfregning.Chauffor.FindByChaufforID(1)
