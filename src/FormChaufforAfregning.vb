@@ -80,6 +80,7 @@ Public Class FormChaufforAfregning
             Label13.Text = periodeBonusMal.ToString("#,##0.00")
             ' Calculate stays disabled until the reports have been loaded.
             ButtonGetIndberetninger.Enabled = True
+            ButtonCalculate.Enabled = False
 
             Cursor = Cursors.Default
         End If
@@ -107,23 +108,21 @@ Public Class FormChaufforAfregning
         ' otherwise it starts this month. It ends the day before the same date one month later.
         ' With start day 15 and today 10 March, the period is 15 Feb to 14 Mar.
         If Today.Day < My.Settings.ChaufforPeriodeStart Then
-            dtpPeriodeStart.Value = My.Settings.ChaufforPeriodeStart.ToString & "-" & _
-            Month(DateAdd(DateInterval.Month, -1, Today)).ToString & "-" & _
-            Year(DateAdd(DateInterval.Month, -1, Today)).ToString()
+            dtpPeriodeStart.Value = New Date(Year(DateAdd(DateInterval.Month, -1, Today)), _
+            Month(DateAdd(DateInterval.Month, -1, Today)), Math.Min(My.Settings.ChaufforPeriodeStart, _
+            Date.DaysInMonth(Year(DateAdd(DateInterval.Month, -1, Today)), Month(DateAdd(DateInterval.Month, -1, Today)))))
 
             dtpPeriodeSlut.Value = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, _
             dtpPeriodeStart.Value))
         Else
-            dtpPeriodeStart.Value = My.Settings.ChaufforPeriodeStart.ToString & "-" & _
-            Month(Today).ToString & "-" & Year(Today).ToString()
+            dtpPeriodeStart.Value = New Date(Year(Today), Month(Today), My.Settings.ChaufforPeriodeStart)
 
             dtpPeriodeSlut.Value = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, _
             dtpPeriodeStart.Value))
         End If
     End Sub
     ''' <summary>
-    ''' Shifts are filtered by the period stored when the agreement was fetched. Turnover is
-    ''' filtered by the pickers' current values.
+    ''' Shifts and turnover are filtered by the period stored when the agreement was fetched.
     ''' </summary>
     Private Sub ButtonGetIndberetninger_Click(sender As Object, e As EventArgs) Handles ButtonGetIndberetninger.Click
         ChaufforTableAdapter.Fill(DsChaufforAfregning.Chauffor)
@@ -163,8 +162,8 @@ Public Class FormChaufforAfregning
                 sjauffor.Timer = 0.0
             End If
             'Omsætning
-            taOmsatning.Fill(tblOmsatning, dtpPeriodeStart.Value.ToString("dd-MM-yyyy"), _
-            dtpPeriodeSlut.Value.ToString("dd-MM-yyyy"), sjauffor.ChaufforID)
+            taOmsatning.Fill(tblOmsatning, PeriodeStart.ToString("dd-MM-yyyy"), _
+            PeriodeSlut.ToString("dd-MM-yyyy"), sjauffor.ChaufforID)
             For Each Omsatning As dsChaufforAfregning.OmsatningRow In tblOmsatning.Rows
                 ' Turnover is distance times rate plus chPris plus chFlex. Kontant and Flex below
                 ' sum those parts separately.

@@ -165,6 +165,18 @@ Public Class DriverTests
             f.ButtonSletIndberetning.PerformClick()
         End Using
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM KorePlan WHERE KoreTurID = @p0", vagt)))
+
+        ' Paid by commission: a day before any agreement shows the settlement's error, and the
+        ' day's own agreement is back in place when the date returns.
+        Scalar("UPDATE Chauffor SET Aflonning = 2 WHERE ChaufforID = @p0", chauffor)
+        Aktiver(f)
+        Vaelg(f.ComboBoxChauffor, chauffor)
+        Using answer As New DialogAnswerer(DialogResult.OK)
+            f.KoreDato.Value = #1/6/2019#
+            Assert.Single(answer.Seen)
+        End Using
+        f.KoreDato.Value = Today
+        Assert.Equal("Provision - 40%", f.Label7.Text)
         f.Close()
     End Sub
 
