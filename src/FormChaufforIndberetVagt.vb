@@ -28,9 +28,8 @@ Public Class FormChaufforIndberetVagt
         If Me.VagtID = 0 Then
             Label1.Text = Dato.ToString("dd.MM.yyyy")
             Vagt = tblVagt.NewVagtRow
-            ' The text round-trip drops the time of day, and the parse follows the current
-            ' culture.
-            Vagt.Dato = CDate(Dato.ToString("dd-MM-yyyy"))
+            ' Only the date part is kept; the time of day is dropped.
+            Vagt.Dato = Dato.Date
             Vagt.SetNUNull()
             Vagt.SetKorselIdentNull()
             Vagt.SetMasterKoreTurIdentNull()
