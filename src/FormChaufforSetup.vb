@@ -65,7 +65,7 @@ Public Class FormChaufforSetup
     End Sub
 
     Private Sub ButtonPassword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPassword.Click
-        Dim str As String = InputBox("Angiv nyt password for " & Chauff.ChaufforNavn, "Skift password", Me.DsChaufforSetup.ChaufforLogin.Rows(0)("Password").ToString)
+        Dim str As String = InputBox("Angiv nyt password for " & Chauff.ChaufforNavn, "Skift password", String.Empty)
 
         If Not String.IsNullOrEmpty(str) Then
             Dim huskID As Integer = CInt(Me.ChaufforDataGridView.SelectedRows(0).Cells("DataGridViewTextBoxColumn1").Value)
@@ -115,6 +115,7 @@ Public Class FormChaufforSetup
     End Sub
 
     Private Sub RadioButtonTimelon_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonTimelon.CheckedChanged, RadioButtonProvision.CheckedChanged, RadioButtonBasisLon.CheckedChanged
+        If Chauff Is Nothing Then Exit Sub
         If Me.RadioButtonTimelon.Checked Then
             Me.ComboBoxTimeSats.Enabled = True
             Chauff.Aflonning = 1
