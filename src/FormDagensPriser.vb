@@ -100,7 +100,7 @@ Public Class FormDagensPriser
     KontantTypeTableAdapter.ClearBeforeFill = False
     KontantTypeTableAdapter.Fill(DsDagensPriser.KontantType)
     ' Dato
-    StartDato.Value = CDate("01-" & Today.AddMonths(-1).Month.ToString & "-" & Today.AddMonths(-1).Year.ToString)
+    StartDato.Value = New Date(Today.AddMonths(-1).Year, Today.AddMonths(-1).Month, 1)
     ' Subtracting today's day number gives the last day of the previous month, e.g. the 17th minus
     ' 17 days.
     SlutDato.Value = Today.AddDays(-Today.Day)
@@ -198,10 +198,10 @@ Public Class FormDagensPriser
         End If
       End If
       If bilagFilNavn <> String.Empty Then
-        Dim stream As Stream = New FileStream(bilagFilNavn, FileMode.Create)
-        stream.Write(bytes, 0, bytes.Length)
-        stream.Close()
-        stream.Dispose()
+        Using stream As Stream = New FileStream(bilagFilNavn, FileMode.Create)
+          stream.Write(bytes, 0, bytes.Length)
+          stream.Close()
+        End Using
       End If
     Catch Ex As Exception
       MsgBox(Ex.Message)
