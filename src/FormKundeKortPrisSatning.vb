@@ -9,7 +9,7 @@ Public Class FormKundeKortPrisSatning
             ' check skips.
             If r.Priskode = 0 Then
                 Me.KundeUgePlanTableAdapter.UpdatePrisMaster(r.Pris, r.PassagerID)
-                Me.KundeUgePlanTableAdapter.UpdatePrisPlanlagte(r.Pris, r.PassagerID, CDate(Today.ToString("dd-MM-yyyy")))
+                Me.KundeUgePlanTableAdapter.UpdatePrisPlanlagte(r.Pris, r.PassagerID, Today)
             End If
         Next
         Me.DialogResult = Windows.Forms.DialogResult.OK
