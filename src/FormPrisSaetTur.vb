@@ -121,6 +121,11 @@ Public Class FormPrisSaetTur
     If PrisTextBox.Text = "" Then
       PrisTextBox.Text = "0,00"
     End If
+    If Not IsNumeric(PrisTextBox.Text) Then
+      MessageBox.Show("Angiv pris som tal - evt. 0", My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
+      PrisTextBox.Focus()
+      Exit Sub
+    End If
 
     ' Writes straight to the database through the adapter, not through the DataSet, so values
     ' bound to KoreTurBindingSource are not saved unless they are passed here.
