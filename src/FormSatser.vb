@@ -36,6 +36,8 @@ Public Class FormSatser
             ' Because ClearBeforeFill is set, the table then holds only this type's rates. The row
             ' counts and searches elsewhere rely on that.
             SatserTableAdapter.Fill(DsSatser.Satser, CInt(SatsTyperDataGridView.SelectedRows(0).Cells("SatsTypeID").Value))
+        Else
+            DsSatser.Satser.Clear()
         End If
     End Sub
 
@@ -88,6 +90,9 @@ Public Class FormSatser
     End Sub
 
     Private Sub ButtonNySats_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNySats.Click
+        If SatsTyperDataGridView.SelectedRows.Count = 0 Then
+            Exit Sub
+        End If
         ' The open rate is the row with no "Til". If several rows qualify, the last one wins.
         For irow As Integer = 0 To DsSatser.Satser.Rows.Count - 1  ' find prevSats
             If IsDBNull(DsSatser.Satser.Rows(irow).Item("Til")) Then

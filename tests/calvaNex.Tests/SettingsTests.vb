@@ -252,6 +252,7 @@ Public Class SettingsTests
     Public Sub Rate_type_and_dated_rates_stay_adjoining()
         Dim f = Vis(Of FormSatser)()
         f.rbAfregning.Checked = True
+        f.ButtonNySats.PerformClick()   ' the group has no type yet, so there is nothing to add a rate to
         Using New DialogAnswerer(Skriv("Prøvesats"))
             f.ButtonOpretSatsType.PerformClick()
         End Using
