@@ -85,6 +85,12 @@ Public Class FormUgePlan
     Dim TomKorsel As Integer
 
     ''' <summary>
+    ''' Node fonts shared by every rebuild of the trees.
+    ''' </summary>
+    Dim fontVagt As Font
+    Dim fontPass As Font
+
+    ''' <summary>
     ''' Runs on every activation. The weekday is reset from TaxaPlan.masterDato and all data is
     ''' reloaded each time the form regains focus. Weekday counts Sunday as 1, so UgedagID values
     ''' must run 1 = Sunday to 7 = Saturday for the selection to land.
@@ -137,6 +143,9 @@ Public Class FormUgePlan
         Catch ex As Exception
             MsgBox("FormUgePlan_Load(setImageList):" & ex.Message)
         End Try
+
+        fontVagt = New Font(TreeViewKorePlan.Font, FontStyle.Underline)
+        fontPass = New Font(TreeViewKorePlan.Font, FontStyle.Regular)
 
         Me.ButtonSoeg.ImageList = TaxaPlan.imgList
         Me.ButtonSoeg.ImageKey = "Search"
@@ -330,7 +339,7 @@ Public Class FormUgePlan
                 PassNode.ForeColor = Drawing.Color.Green
             End If
 
-            PassNode.NodeFont = New Font(TreeViewKorePlan.Font, FontStyle.Regular)
+            PassNode.NodeFont = fontPass
             PassNode.ImageKey = "Pas"
             PassNode.SelectedImageKey = "Pas"
             PassNode.Name = "P" & CInt(passager.Item("PassagerID")).ToString
@@ -374,7 +383,7 @@ Public Class FormUgePlan
 
             VagtNode.Name = "V" & Vagt.VagtID.ToString
 
-            VagtNode.NodeFont = New Font(New Font(TreeViewKorePlan.Font, FontStyle.Bold), FontStyle.Underline)
+            VagtNode.NodeFont = fontVagt
             VagtNode.ImageIndex = 0
             VagtNode.SelectedImageIndex = 0
             VagtNode.Text = Mid(Vagt.Vogn.ToString, 1, 50).PadRight(118)
@@ -581,7 +590,7 @@ Public Class FormUgePlan
         ' Allowed drops are a passenger or trip onto a shift, and a passenger onto a trip.
         ' Everything else, including empty space, is refused.
         Dim targetNode As TreeNode = DirectCast(sender, TreeView).GetNodeAt(targetPoint)
-        If targetNode Is Nothing Then
+        If targetNode Is Nothing OrElse e.Data.GetData(GetType(TreeNode)) Is Nothing Then
             e.Effect = DragDropEffects.None
         Else
             Dim draggedNode As TreeNode = CType(e.Data.GetData(GetType(TreeNode)), TreeNode)
@@ -674,7 +683,7 @@ Public Class FormUgePlan
 
         ' Only passengers from the other two trees may be dropped; reordering inside this tree is
         ' refused.
-        If draggedNode.TreeView IsNot TreeViewIkkePlanlagte AndAlso Mid(draggedNode.Name, 1, 1) = "P" Then
+        If draggedNode IsNot Nothing AndAlso draggedNode.TreeView IsNot TreeViewIkkePlanlagte AndAlso Mid(draggedNode.Name, 1, 1) = "P" Then
             e.Effect = DragDropEffects.Move
         Else
             e.Effect = DragDropEffects.None
@@ -716,7 +725,7 @@ Public Class FormUgePlan
             GrpNode.Name = "N"
             GrpNode.Text = "Ny gruppe"
 
-            GrpNode.NodeFont = New Font(New Font(TreeViewKorePlan.Font, FontStyle.Bold), FontStyle.Underline)
+            GrpNode.NodeFont = fontVagt
             GrpNode.ImageKey = "Tur"
             GrpNode.SelectedImageKey = "Tur"
             TreeViewGrupper.Nodes.Add(GrpNode)
@@ -870,7 +879,9 @@ Public Class FormUgePlan
         Dim targetNode As TreeNode = DirectCast(sender, TreeView).GetNodeAt(targetPoint)
         Dim draggedNode As TreeNode = CType(e.Data.GetData(GetType(TreeNode)), TreeNode)
 
-        If targetNode IsNot Nothing Then
+        If draggedNode Is Nothing Then
+            e.Effect = DragDropEffects.None
+        ElseIf targetNode IsNot Nothing Then
             Select Case Mid(targetNode.Name, 1, 1)
                 Case "T", "N"
                     If Mid(draggedNode.Name, 1, 1) = "P" Then
@@ -1249,7 +1260,7 @@ Public Class FormUgePlan
         If tNode IsNot Nothing Then
             If MessageBox.Show("Vil du slette passageren ?", My.Settings.ProgNavn, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 ' A result above 0 means the passenger was deleted, and the screen is reloaded.
-                If UgePlan.sletPassagerUgeplan(CLng(Mid(tNode.Name, 2)), CDate(Today.ToString("dd-MM-yyyy"))) > 0 Then
+                If UgePlan.sletPassagerUgeplan(CLng(Mid(tNode.Name, 2)), Today) > 0 Then
                     '--------------- getData -------------
                     Call getData()
 
@@ -1334,6 +1345,11 @@ Public Class FormUgePlan
     End Sub
 
     Private Sub ButtonPDF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPDF.Click
+    End Sub
+
+    Private Sub FormUgePlan_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+        If fontVagt IsNot Nothing Then fontVagt.Dispose()
+        If fontPass IsNot Nothing Then fontPass.Dispose()
     End Sub
 
 End Class
