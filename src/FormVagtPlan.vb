@@ -133,7 +133,7 @@ Public Class FormVagtPlan
                 ' The driver is notified before the release is written.
                 PushExpoNotes.PushNote(0, frigorVognId, CDate(Today.ToString("dd-MM-yyyy")), "Kontoret har taget din bil.", "")
                 MasterVagtPlanTableAdapter.frigorVogn(MasterVagtPlanDataGridView.SelectedRows(0).Cells("DataGridViewTextBoxColumn1").Value())
-                MasterVagtPlanTableAdapter.FillMasterVagtplan(VagtPlan.MasterVagtPlan)
+                Call refreshVagtplan()
                 ' The refill clears the table, so the selection is found again by that same
                 ' VagtID.
                 MasterVagtPlanBindingSource.Position = MasterVagtPlanBindingSource.Find("VagtID", frigorVognId)
