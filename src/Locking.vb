@@ -501,7 +501,7 @@ Module Locking
                     If CInt(pass("Status")) <> 1 _
                         OrElse (CInt(pass("Status")) = 1 AndAlso SortedPaxIndex.Count = BestiltPaxIndex.Count) Then
                         ' <= lets a later passenger with an equal time replace the pickup place.
-                        If Not Tur.IsAfgangTidNull AndAlso pass("AfgangTid").ToString <= Tur.AfgangTid Then
+                        If Not Tur.IsAfgangTidNull AndAlso Not IsDBNull(pass("AfgangTid")) AndAlso pass("AfgangTid").ToString <= Tur.AfgangTid Then
                             Tur.AfgangTid = pass("AfgangTid").ToString
                             Tur.AfgangSted = pass("AfgangSted").ToString
                         End If

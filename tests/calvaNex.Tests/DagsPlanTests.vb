@@ -190,10 +190,13 @@ Public Class DagsPlanTests
         Assert.Equal(1, Status(p1))
         Assert.Equal(1, Status(p2))
         Assert.Equal(1, CInt(Sql("SELECT Status FROM KorePlan WHERE KoreTurID = @p0", tur)))
+        ' a fellow passenger without a pickup time leaves the trip's time to the timed one
+        Sql("UPDATE KorePlanPassager SET AfgangTid = NULL, Status = 0 WHERE PassagerID = @p0", NyPassager(tur, "Gorm Utid", Today))
         Vaelg(f.TreeViewPlan, "P" & p2)
         f.btnKoert.PerformClick()
         Assert.Equal(0, Status(p2))
         Assert.Equal(0, CInt(Sql("SELECT Status FROM KorePlan WHERE KoreTurID = @p0", tur)))
+        Assert.Equal("08:00", Sql("SELECT AfgangTid FROM KorePlan WHERE KoreTurID = @p0", tur).ToString().Trim())
         f.Close()
     End Sub
 
