@@ -115,10 +115,13 @@ Module OpSaetning
         Kalender_CMD.Parameters("@MasterOverWritePlan").Value = My.Settings.MasterOverWritePlan
 
 
-        ' There is no Try here, so connection and SQL errors reach the caller.
+        ' There is no Catch here, so connection and SQL errors reach the caller.
         booking_sqlConnection.Open()
-        Kalender_CMD.ExecuteNonQuery()
-        booking_sqlConnection.Close()
+        Try
+            Kalender_CMD.ExecuteNonQuery()
+        Finally
+            booking_sqlConnection.Close()
+        End Try
 
     End Sub
 
