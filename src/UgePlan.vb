@@ -98,7 +98,7 @@ Module UgePlan
         Next
         ' og nu masteren
         taEditPass.FillMaster(tblEditPass, PassagerID)
-        P = CType(tblEditPass.Rows(0), EditPassagerRow)
+        If tblEditPass.Rows.Count > 0 Then P = CType(tblEditPass.Rows(0), EditPassagerRow) Else P = Nothing
         If P IsNot Nothing Then
             sletPassagerUgeplan = taEditPass.sletPassager(P.PassagerID)
             If P.KoreTurIdent > 0 Then
