@@ -66,10 +66,10 @@ Module XportReport
         If sf.ShowDialog() = DialogResult.OK Then
             ' FileMode.Create truncates an existing file of the same name. If another program has
             ' it open, the constructor throws IOException before anything is written.
-            Dim sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
-            sstrm.Write(bytes, 0, bytes.Length)
-            sstrm.Close()
-            sstrm.Dispose()
+            Using sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
+                sstrm.Write(bytes, 0, bytes.Length)
+                sstrm.Close()
+            End Using
         End If
 
         bytes = Nothing
@@ -129,18 +129,19 @@ Module XportReport
             sf.FileName = "Periodeopgørelse " & Rekv.RekvirentNavn.Replace("/", "-").Replace("\", "-") & " " & Start.ToString("dd-MM-yyyy") & " - " & Slut.ToString("dd-MM-yyyy") & ".pdf"
 
             If sf.ShowDialog() = DialogResult.OK Then
-                Dim sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
-                sstrm.Write(bytes, 0, bytes.Length)
-                sstrm.Close()
-                sstrm.Dispose()
+                Using sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
+                    sstrm.Write(bytes, 0, bytes.Length)
+                    sstrm.Close()
+                End Using
             End If
 
             bytes = Nothing
-            BilagR.Dispose()
         Catch ioex As IOException
             MessageBox.Show("Kan ikke overskrive dokumentet - det er åbent.", My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show("XporterKmPrisRapport: " & ex.Message, My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            BilagR.Dispose()
         End Try
     End Sub
 
@@ -188,18 +189,19 @@ Module XportReport
             sf.FileName = "Periodeopgørelse " & Rekv.RekvirentNavn.Replace("/", "-").Replace("\", "-") & " " & Start.ToString("dd-MM-yyyy") & " - " & Slut.ToString("dd-MM-yyyy") & ".pdf"
 
             If sf.ShowDialog() = DialogResult.OK Then
-                Dim sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
-                sstrm.Write(bytes, 0, bytes.Length)
-                sstrm.Close()
-                sstrm.Dispose()
+                Using sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
+                    sstrm.Write(bytes, 0, bytes.Length)
+                    sstrm.Close()
+                End Using
             End If
 
             bytes = Nothing
-            BilagR.Dispose()
         Catch ioex As IOException
             MessageBox.Show("Kan ikke overskrive dokumentet - det er åbent.", My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show("XporterKontantPrisRapport: " & ex.Message, My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            BilagR.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -245,18 +247,19 @@ Module XportReport
             sf.FileName = "Periodeopgørelse " & Rekv.RekvirentNavn.Replace("/", "-").Replace("\", "-") & " " & Start.ToString("dd-MM-yyyy") & " - " & Slut.ToString("dd-MM-yyyy") & ".pdf"
 
             If sf.ShowDialog() = DialogResult.OK Then
-                Dim sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
-                sstrm.Write(bytes, 0, bytes.Length)
-                sstrm.Close()
-                sstrm.Dispose()
+                Using sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
+                    sstrm.Write(bytes, 0, bytes.Length)
+                    sstrm.Close()
+                End Using
             End If
 
             bytes = Nothing
-            BilagR.Dispose()
         Catch ioex As IOException
             MessageBox.Show("Kan ikke overskrive dokumentet - det er åbent.", My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show("XporterFlexPrisRapport: " & ex.Message, My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            BilagR.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -302,18 +305,19 @@ Module XportReport
             sf.FileName = "Periodeopgørelse " & Rekv.RekvirentNavn.Replace("/", "-").Replace("\", "-") & " " & Start.ToString("dd-MM-yyyy") & " - " & Slut.ToString("dd-MM-yyyy") & ".pdf"
 
             If sf.ShowDialog() = DialogResult.OK Then
-                Dim sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
-                sstrm.Write(bytes, 0, bytes.Length)
-                sstrm.Close()
-                sstrm.Dispose()
+                Using sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
+                    sstrm.Write(bytes, 0, bytes.Length)
+                    sstrm.Close()
+                End Using
             End If
 
             bytes = Nothing
-            BilagR.Dispose()
         Catch ioex As IOException
             MessageBox.Show("Kan ikke overskrive dokumentet - det er åbent.", My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show("XporterTimePrisRapport: " & ex.Message, My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            BilagR.Dispose()
         End Try
     End Sub
 
@@ -347,18 +351,19 @@ Module XportReport
             sf.FileName = "Periodeopgørelse " & Rekv.RekvirentNavn.Replace("/", "-").Replace("\", "-") & " " & Start.ToString("dd-MM-yyyy") & " - " & Slut.ToString("dd-MM-yyyy") & ".pdf"
 
             If sf.ShowDialog() = DialogResult.OK Then
-                Dim sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
-                sstrm.Write(bytes, 0, bytes.Length)
-                sstrm.Close()
-                sstrm.Dispose()
+                Using sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
+                    sstrm.Write(bytes, 0, bytes.Length)
+                    sstrm.Close()
+                End Using
             End If
 
             bytes = Nothing
-            BilagR.Dispose()
         Catch ioex As IOException
             MessageBox.Show("Kan ikke overskrive dokumentet - det er åbent.", My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show("XporterListeMedPassagerer: " & ex.Message, My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            BilagR.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -385,18 +390,19 @@ Module XportReport
             sf.FileName = "Periodeopgørelse " & Rekv.RekvirentNavn.Replace("/", "-").Replace("\", "-") & " " & Start.ToString("dd-MM-yyyy") & " - " & Slut.ToString("dd-MM-yyyy") & ".xls"
 
             If sf.ShowDialog() = DialogResult.OK Then
-                Dim sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
-                sstrm.Write(bytes, 0, bytes.Length)
-                sstrm.Close()
-                sstrm.Dispose()
+                Using sstrm As Stream = New FileStream(sf.FileName, FileMode.Create)
+                    sstrm.Write(bytes, 0, bytes.Length)
+                    sstrm.Close()
+                End Using
             End If
 
             bytes = Nothing
-            BilagR.Dispose()
         Catch ioex As IOException
             MessageBox.Show("Kan ikke overskrive dokumentet - det er åbent.", My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show("XporterListeMedPassagererExcel: " & ex.Message, My.Settings.ProgNavn, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            BilagR.Dispose()
         End Try
     End Sub
 End Module
