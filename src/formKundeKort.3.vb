@@ -109,7 +109,7 @@ Partial Public Class formKundeKort
             currPassagerID = Pass.PassagerID
             If MessageBox.Show("Vil du slette passageren ?", My.Settings.ProgNavn, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 ' The plan list is reloaded only when the call returns more than zero.
-                If UgePlan.sletPassagerUgeplan(Pass.PassagerID, CDate(Today.ToString("dd-MM-yyyy"))) > 0 Then
+                If UgePlan.sletPassagerUgeplan(Pass.PassagerID, Today) > 0 Then
                     KundeUgePlanTableAdapter.Fill(DsKundeKort.KundeUgePlan, Kunde.KundeID)
                 End If
             End If
@@ -117,6 +117,7 @@ Partial Public Class formKundeKort
     End Sub
 
     Private Sub ButtonPrisSatning_Click(sender As Object, e As EventArgs) Handles ButtonPrisSatning.Click
+        If Kunde Is Nothing Then Exit Sub
         Dim f As New FormKundeKortPrisSatning
         f.KundeID = Kunde.KundeID
         If f.ShowDialog() = DialogResult.OK Then
@@ -197,6 +198,7 @@ Partial Public Class formKundeKort
         End If
     End Sub
     Private Sub ButtonKoert_Click(sender As Object, e As EventArgs) Handles ButtonKoert.Click
+        If PlanlagtTransportDataGridView.SelectedRows.Count = 0 Then Exit Sub
         If MessageBox.Show("Skal de markerede ture køres alligevel ?", My.Settings.ProgNavn, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ' The index is kept because fillKalender rebuilds the table. Reselecting by index
             ' assumes the reload gives the same order and enough rows.
@@ -223,6 +225,7 @@ Partial Public Class formKundeKort
     End Sub
 
     Private Sub ButtonAflyst_Click(sender As Object, e As EventArgs) Handles ButtonAflyst.Click
+        If PlanlagtTransportDataGridView.SelectedRows.Count = 0 Then Exit Sub
         If MessageBox.Show("Vil du aflyse de markerede ture ?", My.Settings.ProgNavn, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             Dim vRecord As Integer = PlanlagtTransportDataGridView.SelectedRows(0).Index
             ' Same steps as ButtonKoert_Click, but the passenger is cancelled instead of driven.
@@ -290,7 +293,7 @@ Partial Public Class formKundeKort
         Filter = String.Empty
         ' Quotes are doubled so that a name with an apostrophe stays a valid filter expression.
         ' Every clause ends in " AND ".
-        If TextBoxKundeFilter.Text.Length > 0 Then Filter &= "KundeNavn LIKE '*" & TextBoxKundeFilter.Text.Replace("'", "''") & "*' AND "
+        If TextBoxKundeFilter.Text.Length > 0 Then Filter &= "KundeNavn LIKE '*" & EscapeLike(TextBoxKundeFilter.Text.Replace("'", "''")) & "*' AND "
         If Not CheckBox1.Checked Then
             ' Unless CheckBox1 is checked, inactive customers and those with neither master nor
             ' calendar trips are hidden.
@@ -305,6 +308,18 @@ Partial Public Class formKundeKort
             BindingSource1.Filter = String.Empty
         End If
     End Sub
+
+    Private Function EscapeLike(value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
+                sb.Append("[").Append(c).Append("]")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub TextBoxKundeFilter_TextChanged(sender As Object, e As EventArgs) Handles TextBoxKundeFilter.TextChanged, CheckBox1.CheckedChanged
         setFilter()

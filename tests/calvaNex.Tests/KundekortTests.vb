@@ -47,6 +47,8 @@ Public Class KundekortTests
         Assert.Equal(1, f.BindingSource1.Count)
         f.TextBoxKundeFilter.Text = "ingen sådan kunde"
         Assert.Equal(0, f.BindingSource1.Count)
+        f.TextBoxKundeFilter.Text = "in*rid"   ' a star is looked for as itself
+        Assert.Equal(0, f.BindingSource1.Count)
         f.Close()
     End Sub
 
@@ -187,6 +189,12 @@ Public Class KundekortTests
         f.KalenderFra.Value = Today
         f.KalenderTil.Value = Today.AddDays(6)
         f.ButtonIndlaesKalender.PerformClick()
+        f.PlanlagtTransportDataGridView.ClearSelection()
+        For Each knap In {f.ButtonKoert, f.ButtonAflyst}   ' with no day marked they do nothing
+            Using New DialogAnswerer(DialogResult.Yes)
+                knap.PerformClick()
+            End Using
+        Next
         For Each trin In {(f.ButtonUdeblevet, 2), (f.ButtonForgaeves, 3), (f.ButtonKoert, 0)}
             Vaelg(f.PlanlagtTransportDataGridView, f.PlanlagtTransportBindingSource, "Dato1", Today)
             Using New DialogAnswerer(DialogResult.Yes)
