@@ -79,19 +79,25 @@ Public Class FormKundeKortEdit
         Else
 
             If FodselsDagDateTimePicker.Checked Then
-                ' Going through a dd-MM-yyyy string drops the time of day. With Option Strict Off,
-                ' the string is converted back to Date using the current culture.
-                Kunde.FodselsDag = FodselsDagDateTimePicker.Value.ToString("dd-MM-yyyy")
+                ' Taking .Date drops the time of day.
+                Kunde.FodselsDag = FodselsDagDateTimePicker.Value.Date
             Else
                 Kunde.SetFodselsDagNull()
             End If
-            Kunde.StartDato = StartDatoDateTimePicker.Value.ToString("dd-MM-yyyy")
+            Kunde.StartDato = StartDatoDateTimePicker.Value.Date
 
             If SlutDatoDateTimePicker.Checked Then
-                Kunde.SlutDato = SlutDatoDateTimePicker.Value.ToString("dd-MM-yyyy")
+                Kunde.SlutDato = SlutDatoDateTimePicker.Value.Date
+            Else
+                Kunde.SetSlutDatoNull()
+            End If
 
+            KunderBindingSource.EndEdit()
+            KunderTableAdapter.Update(DsKundeKortEdit.Kunder)
+
+            If SlutDatoDateTimePicker.Checked Then
                 ' Deletes this customer's passenger entries after the end date. These deletes go
-                ' straight to the database, separately from the Update of the customer row below.
+                ' straight to the database, separately from the Update of the customer row above.
                 taClearPassager.Fill(tblClearPassager, Kunde.KundeID, Kunde.SlutDato)
                 For Each r As dsKundeKortEdit.ClearPassagerRow In tblClearPassager.Rows
                     taClearPassager.removePassager(r.PassagerID)
@@ -101,14 +107,8 @@ Public Class FormKundeKortEdit
                         Locking.recalcFare(r.KoreTurIdent)
                     End If
                 Next
-
-            Else
-                Kunde.SetSlutDatoNull()
             End If
 
-
-            KunderBindingSource.EndEdit()
-            KunderTableAdapter.Update(DsKundeKortEdit.Kunder)
             formKundeKort.currKundeID = Kunde.KundeID ' currKundeID fra formKundeKort
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
