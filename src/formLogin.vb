@@ -23,9 +23,13 @@ Public Class formLogin
         sqlCmd.Parameters("@parmDato").Value = Now()
         sqlCmd.Parameters("@parmuser").Value = UserID
 
-        sqlConn.Open()
-        sqlCmd.ExecuteNonQuery()
-        sqlConn.Close()
+        Try
+            sqlConn.Open()
+            sqlCmd.ExecuteNonQuery()
+        Finally
+            sqlConn.Close()
+            sqlCmd.Dispose()
+        End Try
     End Sub
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
