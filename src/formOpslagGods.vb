@@ -24,7 +24,12 @@ Public Class formOpslagGods
             Me.GodsBindingSource.EndEdit()
             Me.GodsTableAdapter.Update(Me.DsOpslagGods)
         Catch ex As SqlException
-            MessageBox.Show("Godset kan ikke slettes - det anvendes fortsat af kunder.", calvaNex.rdSettings.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            If ex.Number = 547 Then
+                MessageBox.Show("Godset kan ikke slettes - det anvendes fortsat af kunder.", calvaNex.rdSettings.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            Else
+                Me.DialogResult = DialogResult.None
+                MessageBox.Show(ex.Message, calvaNex.rdSettings.Settings.constPROGRAMNAVN, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
         End Try
     End Sub
 
