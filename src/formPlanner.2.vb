@@ -144,7 +144,7 @@ Partial Public Class formPlanner
                         btnEditPassager.Enabled = False
                         ' Driven is offered for a trip whose status is not 0, and cancel only
                         ' while it has no status or status 0.
-                        btnKoert.Enabled = .Status <> 0
+                        btnKoert.Enabled = Not .IsStatusNull AndAlso .Status <> 0
                         btnAflyst.Enabled = .IsStatusNull OrElse .Status = 0
                         btnUdeblevet.Enabled = False
                         btnForgaeves.Enabled = False
