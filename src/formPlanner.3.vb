@@ -71,7 +71,7 @@ Partial Public Class formPlanner
 
     Private Sub TreeViewUnplanned_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles TreeViewUnplanned.DragOver
         ' Only passengers dragged from another tree are accepted here.
-        If draggedNode.TreeView IsNot TreeViewUnplanned AndAlso Mid(draggedNode.Name, 1, 1) = "P" Then
+        If draggedNode IsNot Nothing AndAlso draggedNode.TreeView IsNot TreeViewUnplanned AndAlso Mid(draggedNode.Name, 1, 1) = "P" Then
             e.Effect = System.Windows.Forms.DragDropEffects.Move
         Else
             e.Effect = System.Windows.Forms.DragDropEffects.None
@@ -367,13 +367,14 @@ Partial Public Class formPlanner
 
                 If .ShowDialog() = DialogResult.OK Then
                     ' FileMode.Create overwrites any file of the same name.
-                    Dim fs As Stream = New FileStream(SaveBilag.FileName, FileMode.Create)
-                    fs.Write(bytes, 0, bytes.Length)
-                    fs.Close()
-                    fs.Dispose()
+                    Using fs As Stream = New FileStream(SaveBilag.FileName, FileMode.Create)
+                        fs.Write(bytes, 0, bytes.Length)
+                        fs.Close()
+                    End Using
                 End If
             End With
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
         End Try
 
@@ -418,10 +419,10 @@ Partial Public Class formPlanner
                     .FileName = "Køreliste " & Plandato.Value.ToString("dd-MM-yyyy") & ".pdf"
 
                     If .ShowDialog() = DialogResult.OK Then
-                        Dim fs As Stream = New FileStream(SaveBilag.FileName, FileMode.Create)
-                        fs.Write(bytes, 0, bytes.Length)
-                        fs.Close()
-                        fs.Dispose()
+                        Using fs As Stream = New FileStream(SaveBilag.FileName, FileMode.Create)
+                            fs.Write(bytes, 0, bytes.Length)
+                            fs.Close()
+                        End Using
 
                         ' This opens the saved PDF with its default program. The Excel export does
                         ' not do this.
@@ -452,10 +453,10 @@ Partial Public Class formPlanner
                     .FileName = "Køreplan " & Plandato.Value.ToString("dd-MM-yyyy") & ".pdf"
 
                     If .ShowDialog() = DialogResult.OK Then
-                        Dim fs As Stream = New FileStream(SaveBilag.FileName, FileMode.Create)
-                        fs.Write(bytes, 0, bytes.Length)
-                        fs.Close()
-                        fs.Dispose()
+                        Using fs As Stream = New FileStream(SaveBilag.FileName, FileMode.Create)
+                            fs.Write(bytes, 0, bytes.Length)
+                            fs.Close()
+                        End Using
 
                         Process.Start(SaveBilag.FileName)
                     End If
