@@ -57,7 +57,10 @@ Public Class formcalvaNexSettings
         Dato.readFeriePlan()
         ' These values are saved only here, while the check boxes with handlers below save at
         ' once.
-        My.Settings.KalenderDageFrem = CInt(tbKalAntalDageFrem.Text)
+        Dim dageFrem As Integer
+        If Integer.TryParse(tbKalAntalDageFrem.Text, dageFrem) Then
+            My.Settings.KalenderDageFrem = dageFrem
+        End If
         My.Settings.AutoUpdateKalender = cbAutoUpdateKalender.Checked
         My.Settings.GemMaaneder = GemKoreplanMaander.Value
         My.Settings.AutoLock = CheckBoxAutolock.Checked
