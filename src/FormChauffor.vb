@@ -252,7 +252,8 @@ Public Class FormChauffor
             dtpPeriodeStart.Value = New Date(Year(Today), Month(Today), My.Settings.ChaufforPeriodeStart)
             dtpPeriodeSlut.Value = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, dtpPeriodeStart.Value))
         Else
-            dtpPeriodeStart.Value = New Date(Year(DateAdd(DateInterval.Month, -1, Today)), Month(DateAdd(DateInterval.Month, -1, Today)), Math.Min(CInt(My.Settings.ChaufforPeriodeStart), Date.DaysInMonth(Year(DateAdd(DateInterval.Month, -1, Today)), Month(DateAdd(DateInterval.Month, -1, Today)))))
+            Dim sidsteMaaned As Date = DateAdd(DateInterval.Month, -1, Today)
+            dtpPeriodeStart.Value = New Date(sidsteMaaned.Year, sidsteMaaned.Month, Math.Min(My.Settings.ChaufforPeriodeStart, Date.DaysInMonth(sidsteMaaned.Year, sidsteMaaned.Month)))
             dtpPeriodeSlut.Value = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, dtpPeriodeStart.Value))
         End If
         Try

@@ -108,9 +108,9 @@ Public Class FormChaufforAfregning
         ' otherwise it starts this month. It ends the day before the same date one month later.
         ' With start day 15 and today 10 March, the period is 15 Feb to 14 Mar.
         If Today.Day < My.Settings.ChaufforPeriodeStart Then
-            dtpPeriodeStart.Value = New Date(Year(DateAdd(DateInterval.Month, -1, Today)), _
-            Month(DateAdd(DateInterval.Month, -1, Today)), Math.Min(My.Settings.ChaufforPeriodeStart, _
-            Date.DaysInMonth(Year(DateAdd(DateInterval.Month, -1, Today)), Month(DateAdd(DateInterval.Month, -1, Today)))))
+            Dim sidsteMaaned As Date = DateAdd(DateInterval.Month, -1, Today)
+            dtpPeriodeStart.Value = New Date(sidsteMaaned.Year, sidsteMaaned.Month, _
+            Math.Min(My.Settings.ChaufforPeriodeStart, Date.DaysInMonth(sidsteMaaned.Year, sidsteMaaned.Month)))
 
             dtpPeriodeSlut.Value = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, _
             dtpPeriodeStart.Value))
