@@ -185,8 +185,10 @@ Public Class TaxaPlan
     Private Sub TaxaPlan_Shown(ByVal sender As Object, e As EventArgs) Handles Me.Shown
         ' Vis Login og få User id
         Dim newFormLogin As New formLogin
-        ' Closing here still raises FormClosing.
+        ' Closing here still raises FormClosing, so the user saved by the last start is cleared
+        ' first: nobody logged in, and that user's session may be open elsewhere.
         If newFormLogin.ShowDialog = DialogResult.Cancel Then
+            My.Settings.UserID = 0
             Me.Close()
         Else
             ' The role checks below read My.Settings after the login dialog has closed and the

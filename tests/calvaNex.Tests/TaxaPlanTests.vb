@@ -82,6 +82,24 @@ Public Class TaxaPlanTests
     End Sub
 
     <Fact>
+    Public Sub A_cancelled_login_ends_no_session_of_the_user_saved_by_the_last_start()
+        Dim login = Today.AddHours(7)
+        My.Settings.UserID = CInt(Scalar("calvaNexLogin", "INSERT INTO [User](CustID, UserNavn, Password, LoginTime) VALUES('TAXA', 'andetsteds', 'x', @p0); SELECT SCOPE_IDENTITY()", login))
+        Dim bruger = My.Settings.UserID
+        main = My.Forms.TaxaPlan
+        Using New DialogAnswerer(DialogResult.Cancel)
+            main.Show()
+            Dim until = Now.AddSeconds(30)
+            Do Until main.IsDisposed OrElse Now > until
+                Application.DoEvents()
+            Loop
+        End Using
+        Assert.True(main.IsDisposed)
+        Assert.Equal(login, CDate(Scalar("calvaNexLogin", "SELECT LoginTime FROM [User] WHERE UserID = @p0", bruger)))
+        Assert.Equal(0, CInt(Scalar("calvaNexLogin", "SELECT COUNT(*) FROM Login WHERE UserID = @p0", bruger)))
+    End Sub
+
+    <Fact>
     Public Sub The_program_name_survives_the_settings_saved_at_exit()
         ' a session that reads its user but shows no message, and saves its settings on exit (SaveMySettingsOnExit)
         Dim sessionen As New My.MySettings
